@@ -1,0 +1,4 @@
+Partial Class LimbusGrid
+    Inherits System.Windows.Forms.UserControl
+
+End Class

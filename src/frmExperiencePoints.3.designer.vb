@@ -1,0 +1,4 @@
+Partial Class frmExperiencePoints
+    Inherits System.Windows.Forms.Form
+
+End Class

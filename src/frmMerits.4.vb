@@ -1,0 +1,450 @@
+Partial Public Class frmMerits
+    Inherits System.Windows.Forms.Form
+
+#Region "General Merits Methods"
+
+    ''' <summary>
+    ''' Refreshes the rows of the general merit category in ffcExperience.MeritsCurrentCategory.
+    ''' Values are always rewritten; names only when refreshNames is True, so callers that just
+    ''' changed a value can skip the name lookups. Only categories 1, 2, 3, 4, 5 and 8 are handled.
+    ''' Any other category leaves every label as it was but still updates the totals.
+    ''' </summary>
+    Friend Sub RefreshGeneralMerits(Optional refreshNames As Boolean = False)
+        ' Layout is suspended while up to 38 label texts change, so the table is laid out once at
+        ' the end instead of after each assignment. It must be paired with the ResumeLayout below.
+        tlpMeritsGeneralMerits.SuspendLayout()
+        ' Row indexes are zero-based and label suffixes one-based: label N shows row N - 1. Row
+        ' counts per category are 3, 7, 19, 14, 5 and 14. Labels above a category's count are not
+        ' touched here and keep their earlier text.
+        Select Case ffcExperience.MeritsCurrentCategory
+            Case 1
+                If refreshNames Then
+                    lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(1, 0)
+                    lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(1, 1)
+                    lblMeritsGeneral3.Text = PlayerMerits.ReturnMeritsName(1, 2)
+                End If
+                lblMeritsGeneralValue1.Text = PlayerMerits.ReturnMerits(1, 0)
+                lblMeritsGeneralValue2.Text = PlayerMerits.ReturnMerits(1, 1)
+                lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(1, 2)
+            Case 2
+                If refreshNames Then
+                    lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(2, 0)
+                    lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(2, 1)
+                    lblMeritsGeneral3.Text = PlayerMerits.ReturnMeritsName(2, 2)
+                    lblMeritsGeneral4.Text = PlayerMerits.ReturnMeritsName(2, 3)
+                    lblMeritsGeneral5.Text = PlayerMerits.ReturnMeritsName(2, 4)
+                    lblMeritsGeneral6.Text = PlayerMerits.ReturnMeritsName(2, 5)
+                    lblMeritsGeneral7.Text = PlayerMerits.ReturnMeritsName(2, 6)
+                End If
+                lblMeritsGeneralValue1.Text = PlayerMerits.ReturnMerits(2, 0)
+                lblMeritsGeneralValue2.Text = PlayerMerits.ReturnMerits(2, 1)
+                lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(2, 2)
+                lblMeritsGeneralValue4.Text = PlayerMerits.ReturnMerits(2, 3)
+                lblMeritsGeneralValue5.Text = PlayerMerits.ReturnMerits(2, 4)
+                lblMeritsGeneralValue6.Text = PlayerMerits.ReturnMerits(2, 5)
+                lblMeritsGeneralValue7.Text = PlayerMerits.ReturnMerits(2, 6)
+            Case 3
+                If refreshNames Then
+                    lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(3, 0)
+                    lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(3, 1)
+                    lblMeritsGeneral3.Text = PlayerMerits.ReturnMeritsName(3, 2)
+                    lblMeritsGeneral4.Text = PlayerMerits.ReturnMeritsName(3, 3)
+                    lblMeritsGeneral5.Text = PlayerMerits.ReturnMeritsName(3, 4)
+                    lblMeritsGeneral6.Text = PlayerMerits.ReturnMeritsName(3, 5)
+                    lblMeritsGeneral7.Text = PlayerMerits.ReturnMeritsName(3, 6)
+                    lblMeritsGeneral8.Text = PlayerMerits.ReturnMeritsName(3, 7)
+                    lblMeritsGeneral9.Text = PlayerMerits.ReturnMeritsName(3, 8)
+                    lblMeritsGeneral10.Text = PlayerMerits.ReturnMeritsName(3, 9)
+                    lblMeritsGeneral11.Text = PlayerMerits.ReturnMeritsName(3, 10)
+                    lblMeritsGeneral12.Text = PlayerMerits.ReturnMeritsName(3, 11)
+                    lblMeritsGeneral13.Text = PlayerMerits.ReturnMeritsName(3, 12)
+                    lblMeritsGeneral14.Text = PlayerMerits.ReturnMeritsName(3, 13)
+                    lblMeritsGeneral15.Text = PlayerMerits.ReturnMeritsName(3, 14)
+                    lblMeritsGeneral16.Text = PlayerMerits.ReturnMeritsName(3, 15)
+                    lblMeritsGeneral17.Text = PlayerMerits.ReturnMeritsName(3, 16)
+                    lblMeritsGeneral18.Text = PlayerMerits.ReturnMeritsName(3, 17)
+                    lblMeritsGeneral19.Text = PlayerMerits.ReturnMeritsName(3, 18)
+                End If
+                lblMeritsGeneralValue1.Text = PlayerMerits.ReturnMerits(3, 0)
+                lblMeritsGeneralValue2.Text = PlayerMerits.ReturnMerits(3, 1)
+                lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(3, 2)
+                lblMeritsGeneralValue4.Text = PlayerMerits.ReturnMerits(3, 3)
+                lblMeritsGeneralValue5.Text = PlayerMerits.ReturnMerits(3, 4)
+                lblMeritsGeneralValue6.Text = PlayerMerits.ReturnMerits(3, 5)
+                lblMeritsGeneralValue7.Text = PlayerMerits.ReturnMerits(3, 6)
+                lblMeritsGeneralValue8.Text = PlayerMerits.ReturnMerits(3, 7)
+                lblMeritsGeneralValue9.Text = PlayerMerits.ReturnMerits(3, 8)
+                lblMeritsGeneralValue10.Text = PlayerMerits.ReturnMerits(3, 9)
+                lblMeritsGeneralValue11.Text = PlayerMerits.ReturnMerits(3, 10)
+                lblMeritsGeneralValue12.Text = PlayerMerits.ReturnMerits(3, 11)
+                lblMeritsGeneralValue13.Text = PlayerMerits.ReturnMerits(3, 12)
+                lblMeritsGeneralValue14.Text = PlayerMerits.ReturnMerits(3, 13)
+                lblMeritsGeneralValue15.Text = PlayerMerits.ReturnMerits(3, 14)
+                lblMeritsGeneralValue16.Text = PlayerMerits.ReturnMerits(3, 15)
+                lblMeritsGeneralValue17.Text = PlayerMerits.ReturnMerits(3, 16)
+                lblMeritsGeneralValue18.Text = PlayerMerits.ReturnMerits(3, 17)
+                lblMeritsGeneralValue19.Text = PlayerMerits.ReturnMerits(3, 18)
+            Case 4
+                If refreshNames Then
+                    lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(4, 0)
+                    lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(4, 1)
+                    lblMeritsGeneral3.Text = PlayerMerits.ReturnMeritsName(4, 2)
+                    lblMeritsGeneral4.Text = PlayerMerits.ReturnMeritsName(4, 3)
+                    lblMeritsGeneral5.Text = PlayerMerits.ReturnMeritsName(4, 4)
+                    lblMeritsGeneral6.Text = PlayerMerits.ReturnMeritsName(4, 5)
+                    lblMeritsGeneral7.Text = PlayerMerits.ReturnMeritsName(4, 6)
+                    lblMeritsGeneral8.Text = PlayerMerits.ReturnMeritsName(4, 7)
+                    lblMeritsGeneral9.Text = PlayerMerits.ReturnMeritsName(4, 8)
+                    lblMeritsGeneral10.Text = PlayerMerits.ReturnMeritsName(4, 9)
+                    lblMeritsGeneral11.Text = PlayerMerits.ReturnMeritsName(4, 10)
+                    lblMeritsGeneral12.Text = PlayerMerits.ReturnMeritsName(4, 11)
+                    lblMeritsGeneral13.Text = PlayerMerits.ReturnMeritsName(4, 12)
+                    lblMeritsGeneral14.Text = PlayerMerits.ReturnMeritsName(4, 13)
+                End If
+                lblMeritsGeneralValue1.Text = PlayerMerits.ReturnMerits(4, 0)
+                lblMeritsGeneralValue2.Text = PlayerMerits.ReturnMerits(4, 1)
+                lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(4, 2)
+                lblMeritsGeneralValue4.Text = PlayerMerits.ReturnMerits(4, 3)
+                lblMeritsGeneralValue5.Text = PlayerMerits.ReturnMerits(4, 4)
+                lblMeritsGeneralValue6.Text = PlayerMerits.ReturnMerits(4, 5)
+                lblMeritsGeneralValue7.Text = PlayerMerits.ReturnMerits(4, 6)
+                lblMeritsGeneralValue8.Text = PlayerMerits.ReturnMerits(4, 7)
+                lblMeritsGeneralValue9.Text = PlayerMerits.ReturnMerits(4, 8)
+                lblMeritsGeneralValue10.Text = PlayerMerits.ReturnMerits(4, 9)
+                lblMeritsGeneralValue11.Text = PlayerMerits.ReturnMerits(4, 10)
+                lblMeritsGeneralValue12.Text = PlayerMerits.ReturnMerits(4, 11)
+                lblMeritsGeneralValue13.Text = PlayerMerits.ReturnMerits(4, 12)
+                lblMeritsGeneralValue14.Text = PlayerMerits.ReturnMerits(4, 13)
+            Case 5
+                If refreshNames Then
+                    lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(5, 0)
+                    lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(5, 1)
+                    lblMeritsGeneral3.Text = PlayerMerits.ReturnMeritsName(5, 2)
+                    lblMeritsGeneral4.Text = PlayerMerits.ReturnMeritsName(5, 3)
+                    lblMeritsGeneral5.Text = PlayerMerits.ReturnMeritsName(5, 4)
+                End If
+                lblMeritsGeneralValue1.Text = PlayerMerits.ReturnMerits(5, 0)
+                lblMeritsGeneralValue2.Text = PlayerMerits.ReturnMerits(5, 1)
+                lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(5, 2)
+                lblMeritsGeneralValue4.Text = PlayerMerits.ReturnMerits(5, 3)
+                lblMeritsGeneralValue5.Text = PlayerMerits.ReturnMerits(5, 4)
+            Case 8
+                If refreshNames Then
+                    lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(8, 0)
+                    lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(8, 1)
+                    lblMeritsGeneral3.Text = PlayerMerits.ReturnMeritsName(8, 2)
+                    lblMeritsGeneral4.Text = PlayerMerits.ReturnMeritsName(8, 3)
+                    lblMeritsGeneral5.Text = PlayerMerits.ReturnMeritsName(8, 4)
+                    lblMeritsGeneral6.Text = PlayerMerits.ReturnMeritsName(8, 5)
+                    lblMeritsGeneral7.Text = PlayerMerits.ReturnMeritsName(8, 6)
+                    lblMeritsGeneral8.Text = PlayerMerits.ReturnMeritsName(8, 7)
+                    lblMeritsGeneral9.Text = PlayerMerits.ReturnMeritsName(8, 8)
+                    lblMeritsGeneral10.Text = PlayerMerits.ReturnMeritsName(8, 9)
+                    lblMeritsGeneral11.Text = PlayerMerits.ReturnMeritsName(8, 10)
+                    lblMeritsGeneral12.Text = PlayerMerits.ReturnMeritsName(8, 11)
+                    lblMeritsGeneral13.Text = PlayerMerits.ReturnMeritsName(8, 12)
+                    lblMeritsGeneral14.Text = PlayerMerits.ReturnMeritsName(8, 13)
+                End If
+                lblMeritsGeneralValue1.Text = PlayerMerits.ReturnMerits(8, 0)
+                lblMeritsGeneralValue2.Text = PlayerMerits.ReturnMerits(8, 1)
+                lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(8, 2)
+                lblMeritsGeneralValue4.Text = PlayerMerits.ReturnMerits(8, 3)
+                lblMeritsGeneralValue5.Text = PlayerMerits.ReturnMerits(8, 4)
+                lblMeritsGeneralValue6.Text = PlayerMerits.ReturnMerits(8, 5)
+                lblMeritsGeneralValue7.Text = PlayerMerits.ReturnMerits(8, 6)
+                lblMeritsGeneralValue8.Text = PlayerMerits.ReturnMerits(8, 7)
+                lblMeritsGeneralValue9.Text = PlayerMerits.ReturnMerits(8, 8)
+                lblMeritsGeneralValue10.Text = PlayerMerits.ReturnMerits(8, 9)
+                lblMeritsGeneralValue11.Text = PlayerMerits.ReturnMerits(8, 10)
+                lblMeritsGeneralValue12.Text = PlayerMerits.ReturnMerits(8, 11)
+                lblMeritsGeneralValue13.Text = PlayerMerits.ReturnMerits(8, 12)
+                lblMeritsGeneralValue14.Text = PlayerMerits.ReturnMerits(8, 13)
+        End Select
+        ' The totals are recomputed on every refresh, even when no case matched, so they follow
+        ' any value change made before this call.
+        UpdateMeritsTotal()
+        tlpMeritsGeneralMerits.ResumeLayout()
+    End Sub
+
+    ''' <summary>
+    ''' Returns every general category header to the plain Control color. The job headers use the
+    ''' same pair: ButtonHighlight for the selected one and Control for the rest.
+    ''' </summary>
+    Private Sub ResetGeneralMeritsColors()
+        lblMeritsGeneralMeritsHPMP.BackColor = SystemColors.Control
+        lblMeritsGeneralMeritsAttributes.BackColor = SystemColors.Control
+        lblMeritsGeneralMeritsCombatSkills.BackColor = SystemColors.Control
+        lblMeritsGeneralMeritsMagicSkills.BackColor = SystemColors.Control
+        lblMeritsGeneralMeritsOthers.BackColor = SystemColors.Control
+        lblMeritsGeneralMeritsWeaponSkills.BackColor = SystemColors.Control
+    End Sub
+#End Region
+
+#Region "JobSpecific Changes"
+
+    ''' <summary>
+    ''' Switches the job-specific view to job index categorySelected (0 to 21). It highlights that
+    ''' job's header, shows its rows and reloads names and values. An index outside 0 to 21 hides
+    ''' every row, highlights nothing and reloads only the totals.
+    ''' </summary>
+    Friend Sub SwitchJobMeritsNew(categorySelected As Integer)
+        'get and set the new category
+        ffcExperience.MeritsSwitching = True
+        ' This must be set before RefreshJobMerits below, because that method picks the job from
+        ' this field, not from the argument.
+        ffcExperience.MeritsCurrentJob = categorySelected
+
+        'hide all of the exist labels
+        HideJobMerits()
+
+        'reset all of the colors
+        ResetJobSpecificMeritsColors()
+
+        'next set the new labels to show
+        Select Case categorySelected
+            ' The pair passed to ShowJobMerits for each job must match the third and fourth
+            ' arguments of UpdateJobDisplay for the same job in RefreshJobMerits. For example, job
+            ' 12 uses (7, 8) in both places. The largest values, 7 and 8, equal the row counts of
+            ' the two groups that HideJobMerits covers.
+            Case 0
+                lblMeritsJobSpecificMeritsWAR.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 1
+                lblMeritsJobSpecificMeritsMNK.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 2
+                lblMeritsJobSpecificMeritsWHM.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 3
+                lblMeritsJobSpecificMeritsBLM.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(7, 6)
+            Case 4
+                lblMeritsJobSpecificMeritsRDM.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(7, 6)
+            Case 5
+                lblMeritsJobSpecificMeritsTHF.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 6
+                lblMeritsJobSpecificMeritsPLD.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 7
+                lblMeritsJobSpecificMeritsDRK.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 8
+                lblMeritsJobSpecificMeritsBST.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 9
+                lblMeritsJobSpecificMeritsBRD.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 10
+                lblMeritsJobSpecificMeritsRNG.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 11
+                lblMeritsJobSpecificMeritsSAM.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 12
+                lblMeritsJobSpecificMeritsNIN.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(7, 8)
+            Case 13
+                lblMeritsJobSpecificMeritsDRG.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 14
+                lblMeritsJobSpecificMeritsSMN.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 6)
+            Case 15
+                lblMeritsJobSpecificMeritsBLU.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 16
+                lblMeritsJobSpecificMeritsCOR.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 17
+                lblMeritsJobSpecificMeritsPUP.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 18
+                lblMeritsJobSpecificMeritsDNC.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(4, 4)
+            Case 19
+                lblMeritsJobSpecificMeritsSCH.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(4, 6)
+            Case 20
+                lblMeritsJobSpecificMeritsGEO.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+            Case 21
+                lblMeritsJobSpecificMeritsRUN.BackColor = SystemColors.ButtonHighlight
+                ShowJobMerits(5, 4)
+        End Select
+        ' Names are reloaded as well, because the rows now belong to a different job than before.
+        RefreshJobMerits(True)
+        ' MeritsSwitching stays True across the hide, highlight, show and refresh steps, and is
+        ' cleared only after all of them have run.
+        ffcExperience.MeritsSwitching = False
+    End Sub
+
+    ''' <summary>
+    ''' Reloads the rows of the job in ffcExperience.MeritsCurrentJob and then the totals. The first
+    ''' two arguments to UpdateJobDisplay are the job index plus 20 and plus 50. For example, job 7
+    ''' uses 27 and 57. Any job outside 0 to 21 updates only the totals.
+    ''' </summary>
+    Friend Sub RefreshJobMerits(Optional refreshNames As Boolean = False)
+        Select Case ffcExperience.MeritsCurrentJob
+            Case 0
+                ' The last two numbers per job must stay in step with the ShowJobMerits call for
+                ' that job in SwitchJobMeritsNew.
+                UpdateJobDisplay(20, 50, 5, 4, refreshNames)
+            Case 1
+                UpdateJobDisplay(21, 51, 5, 4, refreshNames)
+            Case 2
+                UpdateJobDisplay(22, 52, 5, 4, refreshNames)
+            Case 3
+                UpdateJobDisplay(23, 53, 7, 6, refreshNames)
+            Case 4
+                UpdateJobDisplay(24, 54, 7, 6, refreshNames)
+            Case 5
+                UpdateJobDisplay(25, 55, 5, 4, refreshNames)
+            Case 6
+                UpdateJobDisplay(26, 56, 5, 4, refreshNames)
+            Case 7
+                UpdateJobDisplay(27, 57, 5, 4, refreshNames)
+            Case 8
+                UpdateJobDisplay(28, 58, 5, 4, refreshNames)
+            Case 9
+                UpdateJobDisplay(29, 59, 5, 4, refreshNames)
+            Case 10
+                UpdateJobDisplay(30, 60, 5, 4, refreshNames)
+            Case 11
+                UpdateJobDisplay(31, 61, 5, 4, refreshNames)
+            Case 12
+                UpdateJobDisplay(32, 62, 7, 8, refreshNames)
+            Case 13
+                UpdateJobDisplay(33, 63, 5, 4, refreshNames)
+            Case 14
+                UpdateJobDisplay(34, 64, 5, 6, refreshNames)
+            Case 15
+                UpdateJobDisplay(35, 65, 5, 4, refreshNames)
+            Case 16
+                UpdateJobDisplay(36, 66, 5, 4, refreshNames)
+            Case 17
+                UpdateJobDisplay(37, 67, 5, 4, refreshNames)
+            Case 18
+                UpdateJobDisplay(38, 68, 4, 4, refreshNames)
+            Case 19
+                UpdateJobDisplay(39, 69, 4, 6, refreshNames)
+            Case 20
+                UpdateJobDisplay(40, 70, 5, 4, refreshNames)
+            Case 21
+                UpdateJobDisplay(41, 71, 5, 4, refreshNames)
+        End Select
+        ' Runs after the job rows are updated, so the totals reflect the values just loaded.
+        UpdateMeritsTotal()
+    End Sub
+
+    ''' <summary>
+    ''' Hides the name, value, minus and plus controls of every job-specific row: rows 11 to 17 of
+    ''' the first group and rows 21 to 28 of the second. A job with fewer rows than the previous one
+    ''' then shows no leftover rows. A row added to either group must also be added here, or it
+    ''' stays visible across job switches.
+    ''' </summary>
+    Private Sub HideJobMerits()
+        lblMeritsJobSpecific11.Visible = False
+        lblMeritsJobSpecific12.Visible = False
+        lblMeritsJobSpecific13.Visible = False
+        lblMeritsJobSpecific14.Visible = False
+        lblMeritsJobSpecific15.Visible = False
+        lblMeritsJobSpecific16.Visible = False
+        lblMeritsJobSpecific17.Visible = False
+        lblMeritsJobSpecificValue11.Visible = False
+        lblMeritsJobSpecificValue12.Visible = False
+        lblMeritsJobSpecificValue13.Visible = False
+        lblMeritsJobSpecificValue14.Visible = False
+        lblMeritsJobSpecificValue15.Visible = False
+        lblMeritsJobSpecificValue16.Visible = False
+        lblMeritsJobSpecificValue17.Visible = False
+        rbtMeritsJobSpecificMinus11.Visible = False
+        rbtMeritsJobSpecificMinus12.Visible = False
+        rbtMeritsJobSpecificMinus13.Visible = False
+        rbtMeritsJobSpecificMinus14.Visible = False
+        rbtMeritsJobSpecificMinus15.Visible = False
+        rbtMeritsJobSpecificMinus16.Visible = False
+        rbtMeritsJobSpecificMinus17.Visible = False
+        rbtMeritsJobSpecificPlus11.Visible = False
+        rbtMeritsJobSpecificPlus12.Visible = False
+        rbtMeritsJobSpecificPlus13.Visible = False
+        rbtMeritsJobSpecificPlus14.Visible = False
+        rbtMeritsJobSpecificPlus15.Visible = False
+        rbtMeritsJobSpecificPlus16.Visible = False
+        rbtMeritsJobSpecificPlus17.Visible = False
+
+
+        ' The second group has eight rows, one more than the first, which matches the largest
+        ' second count (8) passed to ShowJobMerits.
+        lblMeritsJobSpecific21.Visible = False
+        lblMeritsJobSpecific22.Visible = False
+        lblMeritsJobSpecific23.Visible = False
+        lblMeritsJobSpecific24.Visible = False
+        lblMeritsJobSpecific25.Visible = False
+        lblMeritsJobSpecific26.Visible = False
+        lblMeritsJobSpecific27.Visible = False
+        lblMeritsJobSpecific28.Visible = False
+        lblMeritsJobSpecificValue21.Visible = False
+        lblMeritsJobSpecificValue22.Visible = False
+        lblMeritsJobSpecificValue23.Visible = False
+        lblMeritsJobSpecificValue24.Visible = False
+        lblMeritsJobSpecificValue25.Visible = False
+        lblMeritsJobSpecificValue26.Visible = False
+        lblMeritsJobSpecificValue27.Visible = False
+        lblMeritsJobSpecificValue28.Visible = False
+        rbtMeritsJobSpecificMinus21.Visible = False
+        rbtMeritsJobSpecificMinus22.Visible = False
+        rbtMeritsJobSpecificMinus23.Visible = False
+        rbtMeritsJobSpecificMinus24.Visible = False
+        rbtMeritsJobSpecificMinus25.Visible = False
+        rbtMeritsJobSpecificMinus26.Visible = False
+        rbtMeritsJobSpecificMinus27.Visible = False
+        rbtMeritsJobSpecificMinus28.Visible = False
+        rbtMeritsJobSpecificPlus21.Visible = False
+        rbtMeritsJobSpecificPlus22.Visible = False
+        rbtMeritsJobSpecificPlus23.Visible = False
+        rbtMeritsJobSpecificPlus24.Visible = False
+        rbtMeritsJobSpecificPlus25.Visible = False
+        rbtMeritsJobSpecificPlus26.Visible = False
+        rbtMeritsJobSpecificPlus27.Visible = False
+        rbtMeritsJobSpecificPlus28.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Clears the highlight from all 22 job headers, listed in the same order as job indexes 0 to
+    ''' 21. The caller then sets only the selected header to ButtonHighlight.
+    ''' </summary>
+    Private Sub ResetJobSpecificMeritsColors()
+
+
+        lblMeritsJobSpecificMeritsWAR.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsMNK.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsWHM.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsBLM.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsRDM.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsTHF.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsPLD.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsDRK.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsBST.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsBRD.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsRNG.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsSAM.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsNIN.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsDRG.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsSMN.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsBLU.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsCOR.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsPUP.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsDNC.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsSCH.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsGEO.BackColor = SystemColors.Control
+        lblMeritsJobSpecificMeritsRUN.BackColor = SystemColors.Control
+
+    End Sub
+
+
+
+#End Region
+
+End Class

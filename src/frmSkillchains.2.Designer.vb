@@ -1,0 +1,54 @@
+Partial Class frmSkillchains
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents numLELevel3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLELevel2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLELevel1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label540 As System.Windows.Forms.Label
+    Friend WithEvents Label542 As System.Windows.Forms.Label
+    Friend WithEvents Label541 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtLEInput As System.Windows.Forms.TextBox
+    Friend WithEvents chkSkillchainsCampaign As System.Windows.Forms.CheckBox
+    Friend WithEvents rtbDisplaySkillchains As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label852 As System.Windows.Forms.Label
+    Friend WithEvents cmbWeaponSkill5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbWeapon5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents chkSkillchainsSteps5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSkillchainsTrust As System.Windows.Forms.CheckBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents cmbWeapon6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbWeaponSkill6 As System.Windows.Forms.ComboBox
+    Friend WithEvents chkSkillchainsSteps6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSkillchainsMerit As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSkillchainsQuest As System.Windows.Forms.CheckBox
+    Friend WithEvents clbWeaponSkill1 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents lblWeaponSkill1More As System.Windows.Forms.Label
+    Friend WithEvents lblWeaponSkill1 As System.Windows.Forms.Label
+    Friend WithEvents clbWeaponSkill2 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents lblWeaponSkill2More As System.Windows.Forms.Label
+    Friend WithEvents lblWeaponSkill2 As System.Windows.Forms.Label
+    Friend WithEvents clbWeaponSkill3 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents lblWeaponSkill3More As System.Windows.Forms.Label
+    Friend WithEvents lblWeaponSkill3 As System.Windows.Forms.Label
+    Friend WithEvents clbWeaponSkill4 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents lblWeaponSkill4More As System.Windows.Forms.Label
+    Friend WithEvents lblWeaponSkill4 As System.Windows.Forms.Label
+    Friend WithEvents clbWeaponSkill5 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents lblWeaponSkill5More As System.Windows.Forms.Label
+    Friend WithEvents lblWeaponSkill5 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmSkillchains
+    Inherits System.Windows.Forms.Form
+
+End Class

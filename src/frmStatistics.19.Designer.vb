@@ -1,0 +1,55 @@
+Partial Class frmStatistics
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkEnhancingEnSpellDayOpposite As System.Windows.Forms.RadioButton
+    Friend WithEvents chkEnhancingEnSpellDayNeutral As System.Windows.Forms.RadioButton
+    Friend WithEvents chkEnhancingEnSpellDayCorresponding As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox535 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel16 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents lblEnSpellDamage As System.Windows.Forms.Label
+    Friend WithEvents GroupBox372 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkEnhancingEnSpellWeatherOpposite As System.Windows.Forms.RadioButton
+    Friend WithEvents chkEnhancingEnSpellWeatherCorresponding As System.Windows.Forms.RadioButton
+    Friend WithEvents cmbEnhancingEnSpellWeatherOpposite As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEnhancingEnSpellWeatherCorresponding As System.Windows.Forms.ComboBox
+    Friend WithEvents chkEnhancingEnSpellWeatherNeutral As System.Windows.Forms.RadioButton
+    Friend WithEvents tabMagicHealing As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox62 As GroupBox
+    Friend WithEvents grpStatisticsMagicHealingWeather As GroupBox
+    Friend WithEvents cmbStatisticsMagicHealingWeatherDark As ComboBox
+    Friend WithEvents cmbStatisticsMagicHealingWeatherLight As ComboBox
+    Friend WithEvents radStatisticsMagicHealingWeatherDark As RadioButton
+    Friend WithEvents radStatisticsMagicHealingWeatherLight As RadioButton
+    Friend WithEvents radStatisticsMagicHealingWeatherOther As RadioButton
+    Friend WithEvents grpStatisticsMagicHealingDay As GroupBox
+    Friend WithEvents radStatisticsMagicHealingDayDark As RadioButton
+    Friend WithEvents radStatisticsMagicHealingDayLight As RadioButton
+    Friend WithEvents radStatisticsMagicHealingDayOther As RadioButton
+    Friend WithEvents grpStatisticsMagicHealingJobAbilities As GroupBox
+    Friend WithEvents chkStatisticsMagicHealingDivineSeal As CheckBox
+    Friend WithEvents chkStatisticsMagicHealingRapture As CheckBox
+    Friend WithEvents tlpStatisticsMagicHealingBlueMagic As TableLayoutPanel
+    Friend WithEvents Label166 As Label
+    Friend WithEvents Label121 As Label
+    Friend WithEvents lblStatisticsMagicHealingExuviation As Label
+    Friend WithEvents lblStatisticsMagicHealingExuviationHPMP As Label
+    Friend WithEvents lblStatisticsMagicHealingMagicFruitHPMP As Label
+    Friend WithEvents lblStatisticsMagicHealingMagicFruit As Label
+    Friend WithEvents Label119 As Label
+    Friend WithEvents Label118 As Label
+    Friend WithEvents lblStatisticsMagicHealingWildCarrot As Label
+    Friend WithEvents lblStatisticsMagicHealingWildCarrotHPMP As Label
+    Friend WithEvents lblStatisticsMagicHealingHealingBreezeHPMP As Label
+    Friend WithEvents lblStatisticsMagicHealingHealingBreeze As Label
+    Friend WithEvents Label117 As Label
+    Friend WithEvents Label116 As Label
+    Friend WithEvents lblStatisticsMagicHealingPollen As Label
+    Friend WithEvents lblStatisticsMagicHealingPollenHPMP As Label
+    Friend WithEvents lblStatisticsMagicHealingPleniluneEmbrace As Label
+    Friend WithEvents lblStatisticsMagicHealingPleniluneEmbraceHPMP As Label
+    Friend WithEvents TableLayoutPanel104 As TableLayoutPanel
+    Friend WithEvents lblStatisticsMagicHealingCure1 As Label
+    Friend WithEvents lblStatisticsMagicHealingCureI As Label
+    Friend WithEvents lblStatisticsMagicHealingCureII As Label
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmStatistics
+    Inherits System.Windows.Forms.Form
+
+End Class

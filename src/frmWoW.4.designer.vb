@@ -1,0 +1,49 @@
+Partial Class frmWoW
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbPvPHonorHandsType As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPvPHonorChestType As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPvPHonorShoulderType As System.Windows.Forms.ComboBox
+    Friend WithEvents butOpenHonor As System.Windows.Forms.Button
+    Friend WithEvents butSaveHonor As System.Windows.Forms.Button
+    Friend WithEvents OpenFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFile As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents txtPvPHonorPerDay As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblPvPHonorSummaryCompleted As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblPvPHonorHead As System.Windows.Forms.Label
+    Friend WithEvents lblPvPHonorHands As System.Windows.Forms.Label
+    Friend WithEvents lblPvPHonorChest As System.Windows.Forms.Label
+    Friend WithEvents lblPvPHonorLegs As System.Windows.Forms.Label
+    Friend WithEvents lblPvPHonorShoulder As System.Windows.Forms.Label
+    Friend WithEvents chkPvPHonorShoulder As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorHead As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorRanged As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorTrinket1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorFinger1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorNeck As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorBack As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorOffhand As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorMain As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorFeet As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorWaist As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorWrist As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorLegs As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorHands As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorChest As System.Windows.Forms.CheckBox
+    Friend WithEvents butClearHonor As System.Windows.Forms.Button
+    Friend WithEvents chkPvPHonorTrinket2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPvPHonorFinger2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbPvPHonorTrinket2Type As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPvPHonorFinger2Type As System.Windows.Forms.ComboBox
+    Friend WithEvents txtPvPHonorTrinket2Marks As System.Windows.Forms.TextBox
+    Friend WithEvents txtPvPHonorFinger2Marks As System.Windows.Forms.TextBox
+    Friend WithEvents txtPvPHonorTrinket2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPvPHonorFinger2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPvPHonorTrinket2 As System.Windows.Forms.Label
+    Friend WithEvents lblPvPHonorFinger2 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+End Class
