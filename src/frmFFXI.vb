@@ -44,4 +44,133 @@ Partial Class frmFFXI
     ''' progress text on the UI thread when work runs on another thread.
     ''' </summary>
     Public Delegate Sub SetProgressCallback(ByVal text As String)
+
+    ''' <summary>
+    ''' The screen that MarkDisplayedForm last named; Save, Open and Clear act on it.
+    ''' </summary>
+    Private DisplayedForm As String = ""
+
+    ''' <summary>
+    ''' The Abyssea checklist that tsmiClearAbyssea clears.
+    ''' </summary>
+    Friend AbyssiteAtmaChecklist As New AbyssiteAtmaChecklist
+
+    ''' <summary>
+    ''' Called from each screen's Activated handler with the screen's name.
+    ''' </summary>
+    Friend Sub MarkDisplayedForm(ByVal formName As String)
+        DisplayedForm = formName
+    End Sub
+
+    Private Sub frmFFXI_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = ffcGeneral.ReturnTitleVersion()
+
+        SetLaunchStatus("Reading settings...", 10)
+        ffcGeneral.ReadFFCSettings()
+        If ffcGeneral.FFCSettingsError <> "" Then
+            MsgBox(ffcGeneral.FFCSettingsError, MsgBoxStyle.Critical, "FFXI Calculator")
+        End If
+
+        SetLaunchStatus("Ready", 100)
+        timerVanaTime.Start()
+        timerUpdateCheckLaunch.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Start-up progress on the splash screen, when one is showing.
+    ''' </summary>
+    Private Sub SetLaunchStatus(ByVal text As String, ByVal percent As Integer)
+        Dim splash As frmSplash2 = TryCast(My.Application.SplashScreen, frmSplash2)
+        If splash IsNot Nothing AndAlso splash.IsHandleCreated Then
+            splash.SetLaunchStatus(text)
+            splash.SetPercentStatus(percent)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows a screen as a borderless pane filling the main window's client area.
+    ''' </summary>
+    Private Sub ShowScreen(ByVal screen As Form)
+        screen.MdiParent = Me
+        screen.Location = New Point(0, 0)
+        screen.Show()
+        screen.Activate()
+    End Sub
+
+    Private Sub tsbMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbMacros.Click
+        ShowScreen(frmMacros)
+    End Sub
+
+    Private Sub tsbFFXISettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbFFXISettings.Click
+        ShowScreen(frmFFXISettings)
+    End Sub
+
+    Private Sub tsmiAboutFFXICalculator_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiAboutFFXICalculator.Click
+        frmAbout.ShowDialog(Me)
+    End Sub
+
+    Private Sub tsmiToolsOptions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiToolsOptions.Click
+        frmPreferences.ShowDialog(Me)
+    End Sub
+
+    Private Sub tsmiHelpCenter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiHelpCenter.Click
+        System.Diagnostics.Process.Start("http://www.calcsite.example")
+    End Sub
+
+    ''' <summary>
+    ''' Saves the displayed screen through its own Save.
+    ''' </summary>
+    Private Sub SaveDisplayedForm()
+        Select Case DisplayedForm
+            Case "Macros"
+                frmMacros.MacrosSave()
+            Case "FFXI Settings"
+                frmFFXISettings.SettingsSave()
+        End Select
+    End Sub
+
+    Private Sub tsbSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSave.Click
+        SaveDisplayedForm()
+    End Sub
+
+    Private Sub tsbOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbOpen.Click
+        Select Case DisplayedForm
+            Case "Macros"
+                frmMacros.MacrosOpen()
+            Case "FFXI Settings"
+                frmFFXISettings.SettingsOpen()
+        End Select
+    End Sub
+
+    Private Sub tsmiClearAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearAll.Click
+        frmMacros.MacrosClear()
+        frmFFXISettings.ClearSettings()
+        AbyssiteAtmaChecklist.Clear()
+    End Sub
+
+    Private Sub tsmiClearMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMacros.Click
+        frmMacros.MacrosClear()
+    End Sub
+
+    Private Sub tsmiClearFFXISettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearFFXISettings.Click
+        frmFFXISettings.ClearSettings()
+    End Sub
+
+    Private Sub tsmiClearAbyssea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearAbyssea.Click
+        AbyssiteAtmaChecklist.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' With the save prompt option on, offers the displayed screen's Save before closing.
+    ''' </summary>
+    Private Sub frmFFXI_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If ffcGeneral.FFCSavePrompt AndAlso DisplayedForm <> "" Then
+            Select Case MsgBox("Save " & DisplayedForm & " before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "FFXI Calculator")
+                Case MsgBoxResult.Yes
+                    SaveDisplayedForm()
+                Case MsgBoxResult.Cancel
+                    e.Cancel = True
+            End Select
+        End If
+    End Sub
 End Class
