@@ -179,9 +179,9 @@ Partial Public Class frmExperiencePoints
     End Sub
 
     ''' <summary>
-    ''' Both checkboxes share this handler. Either one toggling triggers a full recalculation.
+    ''' All fifteen Maat checkboxes share this handler. Any one toggling triggers a full recalculation.
     ''' </summary>
-    Private Sub chkExpJobsMaat_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkExpJobsMaat14.CheckedChanged, chkExpJobsMaat15.CheckedChanged
+    Private Sub chkExpJobsMaat_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkExpJobsMaat1.CheckedChanged, chkExpJobsMaat2.CheckedChanged, chkExpJobsMaat3.CheckedChanged, chkExpJobsMaat4.CheckedChanged, chkExpJobsMaat5.CheckedChanged, chkExpJobsMaat6.CheckedChanged, chkExpJobsMaat7.CheckedChanged, chkExpJobsMaat8.CheckedChanged, chkExpJobsMaat9.CheckedChanged, chkExpJobsMaat10.CheckedChanged, chkExpJobsMaat11.CheckedChanged, chkExpJobsMaat12.CheckedChanged, chkExpJobsMaat13.CheckedChanged, chkExpJobsMaat14.CheckedChanged, chkExpJobsMaat15.CheckedChanged
         CalculateExp()
     End Sub
 

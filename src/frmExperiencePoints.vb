@@ -1,7 +1,64 @@
 Partial Public Class frmExperiencePoints
     Inherits System.Windows.Forms.Form
 
+    Private Sub frmExperiencePoints_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        frmFFXI.MarkDisplayedForm("Experience Points")
+    End Sub
+
 #Region "Other Job Calculations"
+
+    ''' <summary>
+    ''' Recomputes every total from the inputs. Earned counts the current levels (plus each level-99
+    ''' buffer) and the merits spent, each worth 10,000 limit points, plus the stored limit points;
+    ''' desired counts the desired levels and merits. The completion totals show what remains, the
+    ''' hours it takes at the per-hour rate (in thousands) and the kills at the per-monster rate,
+    ''' "--" while a rate is 0. Every input's change handler calls it, also while
+    ''' InitializeComponent sets the first values, so it reads only controls and plain values.
+    ''' </summary>
+    Private Sub CalculateExp()
+        Dim jobsCurrent() As NumericUpDown = {numExpJobsCurrent1, numExpJobsCurrent2, numExpJobsCurrent3, numExpJobsCurrent4, numExpJobsCurrent5, numExpJobsCurrent6, numExpJobsCurrent7, numExpJobsCurrent8, numExpJobsCurrent9, numExpJobsCurrent10, numExpJobsCurrent11, numExpJobsCurrent12, numExpJobsCurrent13, numExpJobsCurrent14, numExpJobsCurrent15, numExpJobsCurrent16, numExpJobsCurrent17, numExpJobsCurrent18, numExpJobsCurrent19, numExpJobsCurrent20, numExpJobsCurrent21, numExpJobsCurrent22}
+        Dim jobsDesired() As NumericUpDown = {numExpJobsDesired1, numExpJobsDesired2, numExpJobsDesired3, numExpJobsDesired4, numExpJobsDesired5, numExpJobsDesired6, numExpJobsDesired7, numExpJobsDesired8, numExpJobsDesired9, numExpJobsDesired10, numExpJobsDesired11, numExpJobsDesired12, numExpJobsDesired13, numExpJobsDesired14, numExpJobsDesired15, numExpJobsDesired16, numExpJobsDesired17, numExpJobsDesired18, numExpJobsDesired19, numExpJobsDesired20, numExpJobsDesired21, numExpJobsDesired22}
+        Dim jobsBuffer() As TextBox = {txtExpJobsBuffer1, txtExpJobsBuffer2, txtExpJobsBuffer3, txtExpJobsBuffer4, txtExpJobsBuffer5, txtExpJobsBuffer6, txtExpJobsBuffer7, txtExpJobsBuffer8, txtExpJobsBuffer9, txtExpJobsBuffer10, txtExpJobsBuffer11, txtExpJobsBuffer12, txtExpJobsBuffer13, txtExpJobsBuffer14, txtExpJobsBuffer15, txtExpJobsBuffer16, txtExpJobsBuffer17, txtExpJobsBuffer18, txtExpJobsBuffer19, txtExpJobsBuffer20, txtExpJobsBuffer21, txtExpJobsBuffer22}
+        Dim earnedLevels As Integer = 0
+        Dim desiredLevels As Integer = 0
+        Dim earnedJobs As Double = 0
+        Dim desiredJobs As Double = 0
+
+        For job As Integer = 0 To jobsCurrent.Length - 1
+            earnedLevels += CInt(jobsCurrent(job).Value)
+            desiredLevels += CInt(jobsDesired(job).Value)
+            earnedJobs += ffcExperience.ReturnExp(CInt(jobsCurrent(job).Value)) + Val(jobsBuffer(job).Text)
+            desiredJobs += ffcExperience.ReturnExp(CInt(jobsDesired(job).Value))
+        Next
+
+        Dim earnedMerits As Double = Val(txtExpMeritsCurrent.Text) * 10000 + Val(txtExpStoredLimitPoints.Text)
+        Dim desiredMerits As Double = numExpMeritsDesired.Value * 10000
+        ' What is already held beyond the goal leaves nothing to earn, not a negative amount.
+        Dim remaining As Double = Math.Max(0, (desiredJobs + desiredMerits) - (earnedJobs + earnedMerits))
+
+        lblExpEarnedLevels.Text = earnedLevels.ToString()
+        lblExpEarnedJobs.Text = Format(earnedJobs, "#,##0")
+        lblExpEarnedMerits.Text = Format(earnedMerits, "#,##0")
+        lblExpEarnedOverall.Text = Format(earnedJobs + earnedMerits, "#,##0")
+        lblExpDesiredLevels.Text = desiredLevels.ToString()
+        lblExpDesiredJobs.Text = Format(desiredJobs, "#,##0")
+        lblExpDesiredMerits.Text = Format(desiredMerits, "#,##0")
+        lblExpDesiredOverall.Text = Format(desiredJobs + desiredMerits, "#,##0")
+        lblExpTotalsEXP.Text = Format(remaining, "#,##0")
+
+        If Val(txtExpPerHour.Text) = 0 Then
+            lblExpTotalsHours.Text = "--"
+        Else
+            lblExpTotalsHours.Text = Format(remaining / (Val(txtExpPerHour.Text) * 1000), "#,##0.0") & " hours"
+        End If
+        If Val(txtExpPerMonster.Text) = 0 Then
+            lblExpTotalsKills.Text = "--"
+        Else
+            lblExpTotalsKills.Text = Format(Math.Ceiling(remaining / Val(txtExpPerMonster.Text)), "#,##0")
+        End If
+
+        MaatsCap()
+    End Sub
 
 #Region "Maat's Caps"
     ''' <summary>
