@@ -208,8 +208,10 @@ Partial Public Class frmExperiencePoints
             Dim sw As New StreamWriter(FileName, False)
             ' The saved file is positional: this header, then 21 current levels, 21 desired
             ' levels, 21 buffer texts, current merits, desired merits, stored points, rate per
-            ' hour and rate per monster, which is 69 lines. Any reader must follow the same order,
-            ' so insert or remove lines only together with it.
+            ' hour and rate per monster, then job 22's current level, desired level and buffer,
+            ' which is 72 lines. Job 22 comes last so that files written before it was saved stay
+            ' readable. Any reader must follow the same order, so insert or remove lines only
+            ' together with it.
             sw.WriteLine("2.90Exp")
             sw.WriteLine(numExpJobsCurrent1.Value)
             sw.WriteLine(numExpJobsCurrent2.Value)
@@ -283,6 +285,9 @@ Partial Public Class frmExperiencePoints
             ' whole number.
             sw.WriteLine(Val(txtExpPerHour.Text))
             sw.WriteLine(Val(txtExpPerMonster.Text))
+            sw.WriteLine(numExpJobsCurrent22.Value)
+            sw.WriteLine(numExpJobsDesired22.Value)
+            sw.WriteLine(txtExpJobsBuffer22.Text)
             sw.Close()
         End If
     End Sub

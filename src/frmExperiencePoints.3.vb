@@ -8,10 +8,12 @@ Partial Public Class frmExperiencePoints
     ''' </summary>
     Friend Sub OpenExp(ByVal fileType As String, ByRef ffcReader As System.IO.StreamReader)
         Select Case fileType
-            ' A 2.90 record is 68 lines in this exact order: 21 current levels, 21 desired levels,
+            ' A 2.90 record is 71 lines in this exact order: 21 current levels, 21 desired levels,
             ' 21 buffer texts, then current merits, desired merits, stored limit points, per-hour
-            ' and per-monster rates. The order must match whatever writes the file, since one
-            ' missing or swapped line shifts every later field.
+            ' and per-monster rates, then job 22's current level, desired level and buffer. Files
+            ' saved before job 22 was written end after the rates (68 lines). The order must match
+            ' whatever writes the file, since one missing or swapped line shifts every later
+            ' field.
             Case "2.90Exp"
                 ' Clearing first matters because this format may not fill every field. Without it,
                 ' any field not read here would keep the value from the plan that was open before.
@@ -103,6 +105,11 @@ Partial Public Class frmExperiencePoints
                     txtExpStoredLimitPoints.Text = ffcReader.ReadLine()
                     txtExpPerHour.Text = ffcReader.ReadLine()
                     txtExpPerMonster.Text = ffcReader.ReadLine()
+                    If ffcReader.Peek <> -1 Then
+                        numExpJobsCurrent22.Value = CDec(ffcReader.ReadLine())
+                        numExpJobsDesired22.Value = CDec(ffcReader.ReadLine())
+                        txtExpJobsBuffer22.Text = ffcReader.ReadLine()
+                    End If
                 End While
             ' A 2.21 record is 41 lines: 18 current levels, 18 desired levels, current merits,
             ' desired merits, stored limit points, per-hour and per-monster rates. It has no

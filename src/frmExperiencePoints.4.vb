@@ -185,6 +185,20 @@ Partial Public Class frmExperiencePoints
                 clipBuffer = clipBuffer & Space(2) & "Scholar " & numExpJobsCurrent20.Value.ToString & vbNewLine
             End If
         End If
+        If numExpJobsDesired21.Value > 1 Then
+            If numExpJobsDesired21.Value > numExpJobsCurrent21.Value Then
+                clipBuffer = clipBuffer & Space(2) & "Geomancer " & numExpJobsCurrent21.Value.ToString & " > " & numExpJobsDesired21.Value.ToString & vbNewLine
+            Else
+                clipBuffer = clipBuffer & Space(2) & "Geomancer " & numExpJobsCurrent21.Value.ToString & vbNewLine
+            End If
+        End If
+        If numExpJobsDesired22.Value > 1 Then
+            If numExpJobsDesired22.Value > numExpJobsCurrent22.Value Then
+                clipBuffer = clipBuffer & Space(2) & "Rune Fencer " & numExpJobsCurrent22.Value.ToString & " > " & numExpJobsDesired22.Value.ToString & vbNewLine
+            Else
+                clipBuffer = clipBuffer & Space(2) & "Rune Fencer " & numExpJobsCurrent22.Value.ToString & vbNewLine
+            End If
+        End If
 
 
         ' With a single argument, SetDataObject places non-persistent data on the clipboard, so

@@ -71,6 +71,18 @@ Partial Class frmFFXI
             MsgBox(ffcGeneral.FFCSettingsError, MsgBoxStyle.Critical, "FFXI Calculator")
         End If
 
+        SetLaunchStatus("Building experience table...", 40)
+        ffcExperience.BuildTNLTable()
+
+        ' A file named on the command line, else the default file, opens at start when it is an
+        ' Experience Points file.
+        Dim startFile As String = ffcGeneral.FFCDefaultFile
+        If My.Application.CommandLineArgs.Count > 0 Then startFile = My.Application.CommandLineArgs(0)
+        If System.IO.File.Exists(startFile) AndAlso System.IO.File.ReadLines(startFile).FirstOrDefault() Like "*Exp" Then
+            OpenExpFile(startFile)
+            ShowScreen(frmExperiencePoints)
+        End If
+
         SetLaunchStatus("Ready", 100)
         timerVanaTime.Start()
         timerUpdateCheckLaunch.Start()
@@ -95,6 +107,10 @@ Partial Class frmFFXI
         screen.Location = New Point(0, 0)
         screen.Show()
         screen.Activate()
+    End Sub
+
+    Private Sub tsbExperiencePoints_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbExperiencePoints.Click
+        ShowScreen(frmExperiencePoints)
     End Sub
 
     Private Sub tsbMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbMacros.Click
@@ -126,6 +142,8 @@ Partial Class frmFFXI
                 frmMacros.MacrosSave()
             Case "FFXI Settings"
                 frmFFXISettings.SettingsSave()
+            Case "Experience Points"
+                frmExperiencePoints.SaveExp()
         End Select
     End Sub
 
@@ -139,13 +157,36 @@ Partial Class frmFFXI
                 frmMacros.MacrosOpen()
             Case "FFXI Settings"
                 frmFFXISettings.SettingsOpen()
+            Case "Experience Points"
+                ffcGeneral.OpenFile.FileName = ""
+                ffcGeneral.OpenFile.Filter = "Experience Points files (*.ffc)|*.ffc|All files (*.*)|*.*"
+                ffcGeneral.OpenFile.FilterIndex = 1
+                ffcGeneral.OpenFile.Title = "Open FFXI Calculator Experience Points File..."
+                If ffcGeneral.OpenFile.ShowDialog() <> DialogResult.Cancel AndAlso System.IO.File.Exists(ffcGeneral.OpenFile.FileName) Then
+                    OpenExpFile(ffcGeneral.OpenFile.FileName)
+                End If
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Opens an Experience Points file: its first line names the format, and OpenExp reads the rest
+    ''' from the same reader, which is closed here.
+    ''' </summary>
+    Private Sub OpenExpFile(ByVal fileName As String)
+        Dim reader As New System.IO.StreamReader(fileName)
+        frmExperiencePoints.OpenExp(reader.ReadLine(), reader)
+        reader.Close()
     End Sub
 
     Private Sub tsmiClearAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearAll.Click
         frmMacros.MacrosClear()
         frmFFXISettings.ClearSettings()
         AbyssiteAtmaChecklist.Clear()
+        frmExperiencePoints.ClearExp()
+    End Sub
+
+    Private Sub tsmiClearExperiencePoints_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearExperiencePoints.Click
+        frmExperiencePoints.ClearExp()
     End Sub
 
     Private Sub tsmiClearMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMacros.Click
