@@ -13,7 +13,8 @@ Partial Public Class frmExperiencePoints
     ''' desired counts the desired levels and merits. The completion totals show what remains, the
     ''' hours it takes at the per-hour rate (in thousands) and the kills at the per-monster rate,
     ''' "--" while a rate is 0. Every input's change handler calls it, also while
-    ''' InitializeComponent sets the first values, so it reads only controls and plain values.
+    ''' InitializeComponent is still setting the first values, when a level can still read 0
+    ''' (ReturnExp counts it as 0 EXP).
     ''' </summary>
     Private Sub CalculateExp()
         Dim jobsCurrent() As NumericUpDown = {numExpJobsCurrent1, numExpJobsCurrent2, numExpJobsCurrent3, numExpJobsCurrent4, numExpJobsCurrent5, numExpJobsCurrent6, numExpJobsCurrent7, numExpJobsCurrent8, numExpJobsCurrent9, numExpJobsCurrent10, numExpJobsCurrent11, numExpJobsCurrent12, numExpJobsCurrent13, numExpJobsCurrent14, numExpJobsCurrent15, numExpJobsCurrent16, numExpJobsCurrent17, numExpJobsCurrent18, numExpJobsCurrent19, numExpJobsCurrent20, numExpJobsCurrent21, numExpJobsCurrent22}
