@@ -102,6 +102,13 @@ Partial Public Class frmCrafting
 
                 Me.txtDisplaySearchResults.Text = searchResults
 
+                ' The search has ended; one asked for while it ran starts now.
+                CraftingSearchRunning = False
+                If CraftingSearchPending Then
+                    CraftingSearchPending = False
+                    StartCraftingSearch()
+                End If
+
             End If
 
         End If
@@ -134,7 +141,7 @@ Partial Public Class frmCrafting
             Me.lblCraftingProcessorThreads.Text = "(" + ffcGeneral.ProcessorThreads.ToString + " Threads)"
         End If
 
-        CalculateVanaTime()
+        CalculateVanaTime(DateTime.UtcNow)
 
         Me.timerVanaTime.Enabled = True
 

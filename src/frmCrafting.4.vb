@@ -35,6 +35,140 @@ Partial Public Class frmCrafting
     Private Sub chkCraftingLiveSearch_CheckedChanged(sender As Object, e As System.EventArgs) Handles chkCraftingLiveSearch.CheckedChanged
     End Sub
 
+    Private Sub cmbCraftingSearch_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbCraftingSearch.SelectedIndexChanged
+
+        StartCraftingSearch()
+
+    End Sub
+
+    Private Sub numCraftingLevelMin_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCraftingLevelMin.ValueChanged
+
+        ' Pushes the maximum up when the minimum rises above it, as the maximum's handler does the
+        ' other way round.
+        If numCraftingLevelMin.Value > numCraftingLevelMax.Value Then
+            numCraftingLevelMax.Value = numCraftingLevelMin.Value
+        End If
+        StartCraftingSearch()
+
+    End Sub
+
+    ''' <summary>
+    ''' Searches as the text is typed when live search is on. Display All turns live search off
+    ''' before it sets its text, so it searches once.
+    ''' </summary>
+    Private Sub txtSearchString_TextChanged(sender As Object, e As System.EventArgs) Handles txtSearchString.TextChanged
+
+        If chkCraftingLiveSearch.Checked Then
+            StartCraftingSearch()
+        End If
+
+    End Sub
+
+    Private Sub txtSearchString_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearchString.KeyPress
+
+        ' Enter searches.
+        If e.KeyChar = ChrW(Keys.Enter) Then
+            e.Handled = True
+            StartCraftingSearch()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' True from the start of a search until SetSearchResults shows its results. A search asked
+    ''' for in that time sets CraftingSearchPending and starts when the running one ends.
+    ''' </summary>
+    Private CraftingSearchRunning As Boolean
+    Private CraftingSearchPending As Boolean
+
+    ''' <summary>
+    ''' Searches the eight crafts for the search text with the chosen craft, level range and
+    ''' options: one thread per craft when multithreading is checked, else one craft after
+    ''' another. Each craft's SearchRecipeListT ends in SetSearchResults, which shows the results
+    ''' once all eight are done. An empty search text searches nothing.
+    ''' </summary>
+    Private Sub StartCraftingSearch()
+
+        If txtSearchString.Text = "" Then
+            Exit Sub
+        End If
+
+        If CraftingSearchRunning Then
+            CraftingSearchPending = True
+            Exit Sub
+        End If
+        CraftingSearchRunning = True
+
+        RecipeSearchCompleteAlchemy = 0
+        RecipeSearchCompleteBonecraft = 0
+        RecipeSearchCompleteClothcraft = 0
+        RecipeSearchCompleteCooking = 0
+        RecipeSearchCompleteGoldsmithing = 0
+        RecipeSearchCompleteLeathercraft = 0
+        RecipeSearchCompleteSmithing = 0
+        RecipeSearchCompleteWoodworking = 0
+
+        ffcRecipes.ResultsFound = 0
+        ffcRecipes.ResultsFoundAlchemy = 0
+        ffcRecipes.ResultsFoundBonecraft = 0
+        ffcRecipes.ResultsFoundClothcraft = 0
+        ffcRecipes.ResultsFoundCooking = 0
+        ffcRecipes.ResultsFoundGoldsmithing = 0
+        ffcRecipes.ResultsFoundLeathercraft = 0
+        ffcRecipes.ResultsFoundSmithing = 0
+        ffcRecipes.ResultsFoundWoodworking = 0
+
+        StartTimeT = DateTime.Now
+
+        ' The fields after maxItems and recipeName, in the order SearchRecipeListT reads them:
+        ' searchItem, craftSkill (the combo's index, 0 for All), searchMats, minLevel, maxLevel,
+        ' searchUnknown, displayRelated.
+        Dim searchArgs As String = "$" & txtSearchString.Text & "$" & cmbCraftingSearch.SelectedIndex & "$" & chkCraftingMats.Checked & "$" & numCraftingLevelMin.Value & "$" & numCraftingLevelMax.Value & "$" & chkCraftingUnknown.Checked & "$" & chkCraftingRelated.Checked
+        Dim craftArgs() As String = {
+            ffcRecipes.AlchemyRecipeTotal & "$Alchemy" & searchArgs,
+            ffcRecipes.BonecraftRecipeTotal & "$Bonecraft" & searchArgs,
+            ffcRecipes.ClothcraftRecipeTotal & "$Clothcraft" & searchArgs,
+            ffcRecipes.CookingRecipeTotal & "$Cooking" & searchArgs,
+            ffcRecipes.GoldsmithingRecipeTotal & "$Goldsmithing" & searchArgs,
+            ffcRecipes.LeathercraftRecipeTotal & "$Leathercraft" & searchArgs,
+            ffcRecipes.SmithingRecipeTotal & "$Smithing" & searchArgs,
+            ffcRecipes.WoodworkingRecipeTotal & "$Woodworking" & searchArgs}
+
+        If chkCraftingMultithreading.Checked Then
+            AlchemyThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+            BonecraftThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+            ClothcraftThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+            CookingThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+            GoldsmithingThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+            LeathercraftThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+            SmithingThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+            WoodworkingThread = New System.Threading.Thread(AddressOf SearchRecipeListT)
+
+            Dim craftThreads() As System.Threading.Thread = {AlchemyThread, BonecraftThread, ClothcraftThread, CookingThread, GoldsmithingThread, LeathercraftThread, SmithingThread, WoodworkingThread}
+            For craftIndex As Integer = 0 To 7
+                craftThreads(craftIndex).Start(craftArgs(craftIndex))
+            Next
+        Else
+            For Each craftArg As String In craftArgs
+                SearchRecipeListT(craftArg)
+            Next
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Called by the guild information tabs' item labels: selects the craft (1 Alchemy to 8
+    ''' Woodworking) and searches the item on the search tab.
+    ''' </summary>
+    Private Sub UseCraftingSearch(ByVal itemName As String, ByVal craftNumber As Integer)
+
+        tabCCrafting.SelectedTab = tabCraftingSearch
+        txtSearchString.Text = itemName
+        cmbCraftingSearch.SelectedIndex = craftNumber
+        StartCraftingSearch()
+
+    End Sub
+
     Private Sub chkCraftingRelated_CheckedChanged(sender As Object, e As System.EventArgs) Handles chkCraftingRelated.CheckedChanged
 
         StartCraftingSearch()
@@ -52,16 +186,30 @@ Partial Public Class frmCrafting
 #Region " Guild Status "
 
     ''' <summary>
-    ''' Turns the real UTC clock into the game weekday, hour, minute and second, then refreshes
-    ''' every guild label from them.
+    ''' Refreshes every guild label from the game weekday and time at the real UTC instant
+    ''' rlTimeNow.
     ''' </summary>
-    Private Sub CalculateVanaTime()
+    Friend Sub CalculateVanaTime(ByVal rlTimeNow As DateTime)
+
+        Dim weekdayText As String = ""
+        Dim hour, minute, second As Integer
+
+        ReturnVanaTime(rlTimeNow, weekdayText, hour, minute, second)
+        GuildTimers(weekdayText, hour, minute, second)
+
+    End Sub
+
+    ''' <summary>
+    ''' Turns a real UTC instant into the game weekday, hour, minute and second. The main
+    ''' window's status bar clock reads it too.
+    ''' </summary>
+    Friend Shared Sub ReturnVanaTime(ByVal RlTimeNow As DateTime, ByRef WeekdayText As String, ByRef vanaHour As Integer, ByRef vanaMinute As Integer, ByRef vanaSecond As Integer)
 
         Const SECONDS_PER_VANA_DAY As Long = 86400
         Const VANA_MINUTES_PER_RL_HOUR As Long = 60
         Const VANA_HOURS_PER_RL_DAY As Long = 24
 
-        Dim WeekdayText As String = ""
+        WeekdayText = ""
 
         Dim Offset As Long = 1117359360
 
@@ -70,7 +218,6 @@ Partial Public Class frmCrafting
         ' VanaOffset is the game epoch in whole Unix seconds less Offset. It does not depend on
         ' the current time, so only the clock reading changes between ticks.
         Dim VanaOffset As Long = CLng(Math.Floor(VanaEpoch.Subtract(UnixEpoch).TotalMilliseconds / 1000) - Offset)
-        Dim RlTimeNow As DateTime = DateTime.UtcNow
 
         ' Each real second adds 25 to this count, and the steps below read it as game seconds:
         ' 86400 per day, 3600 per hour, 60 per minute. The current time is rounded to the whole
@@ -119,7 +266,9 @@ Partial Public Class frmCrafting
         End If
         NewMoonPercent = CInt(Math.Round(CDec(NewMoonPercent)))
 
-        GuildTimers(WeekdayText, CInt(Hour), CInt(Minute), CInt(Second))
+        vanaHour = CInt(Hour)
+        vanaMinute = CInt(Minute)
+        vanaSecond = CInt(Second)
 
     End Sub
 
@@ -271,7 +420,7 @@ Partial Public Class frmCrafting
     ''' </summary>
     Private Sub timerVanaTime_Tick(sender As System.Object, e As System.EventArgs) Handles timerVanaTime.Tick
 
-        CalculateVanaTime()
+        CalculateVanaTime(DateTime.UtcNow)
 
     End Sub
 

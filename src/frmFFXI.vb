@@ -97,6 +97,21 @@ Partial Class frmFFXI
         screen.Activate()
     End Sub
 
+    Private Sub tsbCrafting_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbCrafting.Click
+        ShowScreen(frmCrafting)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the Vana'diel weekday and time in the status bar, from the computation the Crafting
+    ''' screen's guild status uses.
+    ''' </summary>
+    Private Sub timerVanaTime_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerVanaTime.Tick
+        Dim weekdayText As String = ""
+        Dim hour, minute, second As Integer
+        frmCrafting.ReturnVanaTime(DateTime.UtcNow, weekdayText, hour, minute, second)
+        toolStripVanaTime.Text = weekdayText & " " & Format(hour, "00") & ":" & Format(minute, "00")
+    End Sub
+
     Private Sub tsbMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbMacros.Click
         ShowScreen(frmMacros)
     End Sub
