@@ -71,6 +71,9 @@ Partial Class frmFFXI
             MsgBox(ffcGeneral.FFCSettingsError, MsgBoxStyle.Critical, "FFXI Calculator")
         End If
 
+        SetLaunchStatus("Building equipment list...", 50)
+        ffcEquipment.BuildEquipmentList()
+
         SetLaunchStatus("Ready", 100)
         timerVanaTime.Start()
         timerUpdateCheckLaunch.Start()
@@ -103,6 +106,14 @@ Partial Class frmFFXI
 
     Private Sub tsbFFXISettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbFFXISettings.Click
         ShowScreen(frmFFXISettings)
+    End Sub
+
+    Private Sub tsbEquipment_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbEquipment.Click
+        ShowScreen(frmEquipment)
+    End Sub
+
+    Private Sub tsbBattleEvents_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbBattleEvents.Click
+        ShowScreen(frmNotes)
     End Sub
 
     Private Sub tsmiAboutFFXICalculator_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiAboutFFXICalculator.Click
