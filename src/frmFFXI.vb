@@ -74,6 +74,9 @@ Partial Class frmFFXI
         SetLaunchStatus("Building experience table...", 40)
         ffcExperience.BuildTNLTable()
 
+        SetLaunchStatus("Building equipment list...", 50)
+        ffcEquipment.BuildEquipmentList()
+
         ' A file named on the command line, else the default file, opens at start when it is an
         ' Experience Points file.
         Dim startFile As String = ffcGeneral.FFCDefaultFile
@@ -134,6 +137,14 @@ Partial Class frmFFXI
 
     Private Sub tsbFFXISettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbFFXISettings.Click
         ShowScreen(frmFFXISettings)
+    End Sub
+
+    Private Sub tsbEquipment_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbEquipment.Click
+        ShowScreen(frmEquipment)
+    End Sub
+
+    Private Sub tsbBattleEvents_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbBattleEvents.Click
+        ShowScreen(frmNotes)
     End Sub
 
     Private Sub tsmiAboutFFXICalculator_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiAboutFFXICalculator.Click
