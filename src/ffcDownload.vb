@@ -44,9 +44,9 @@ Public Class ffcDownload
         Dim localLocationFilename As String
 
         localLocationFilename = remoteLocationFilename
-        ' Keeps the text from the last "/" onward, including that slash, and decodes only "%20".
-        ' For example, ".../my%20file.zip" gives "/my file.zip".
-        localFilename = localLocationFilename.Substring(localLocationFilename.LastIndexOf("/")).ToString.Replace("%20", " ")
+        ' Keeps the text after the last "/" and decodes only "%20".
+        ' For example, ".../my%20file.zip" gives "my file.zip".
+        localFilename = localLocationFilename.Substring(localLocationFilename.LastIndexOf("/") + 1).ToString.Replace("%20", " ")
         Dim localLocationFull As String = localLocation & "\" & localFilename
 
         DownloadInProgress = True

@@ -204,7 +204,7 @@ Public Class frmFFXISettings
         End If
 
         'Check to see if windower.ini can be set.
-        If Not lblSettingsWindowerINI.Text = "No Windower.ini Selected" Then
+        If Not lblSettingsWindowerINI.Text = "No launcher.ini Selected" Then
             'If it can set the windower.ini
             SaveWindowerINI()
         End If

@@ -39,7 +39,7 @@ Partial Public Class frmWoW
         End If
     End Sub
 
-    Private Sub frmWoW_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmWoW_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BuildGuildExperience()
 
         'Get total experience when guild has 25 levels
@@ -80,6 +80,7 @@ Partial Public Class frmWoW
     End Sub
 
     Private Sub BuildGuildExperience()
+        ReDim GuildExperiencePerLevel(GuildLevels)
         ' Levels 0 and 1 hold no experience. The loops skip them by starting at 2.
         GuildExperiencePerLevel(0) = 0
         GuildExperiencePerLevel(1) = 0

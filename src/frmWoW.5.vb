@@ -165,10 +165,10 @@ Partial Public Class frmWoW
         For Each d As String In My.Computer.FileSystem.GetDirectories(txtBackupSource.Text)
             '' Iterate through each subdirectory here
             NewestDir = GetNewestFile(New DirectoryInfo(d))
-            ' A folder is listed only when its newest file was written strictly after the picked
-            ' date and time, and folders with no files anywhere beneath them are skipped. The list
-            ' is appended to without clearing, so a second click lists the same folders again.
-            If NewestDir IsNot Nothing AndAlso dtpBackup.Value.CompareTo(NewestDir.LastWriteTime) < 0 Then
+            ' A folder is listed only when its newest file was written on or after the picked day,
+            ' and folders with no files anywhere beneath them are skipped. The list is appended to
+            ' without clearing, so a second click lists the same folders again.
+            If NewestDir IsNot Nothing AndAlso dtpBackup.Value.Date.CompareTo(NewestDir.LastWriteTime) < 0 Then
                 'Then list the subs to move
                 txtBackupList.Text += d + "," + NewestDir.LastWriteTime.ToShortDateString + vbCrLf
             End If
