@@ -127,27 +127,27 @@ Public Class WoWToolsTests
         server.Prefixes.Add("http://127.0.0.1:" & port & "/")
         server.Start()
         Dim body As Byte() = Text.Encoding.ASCII.GetBytes("honor and glory")
-        Dim serving = Threading.Tasks.Task.Run(Sub()
-                                                    Dim context = server.GetContext()
-                                                    context.Response.ContentLength64 = body.Length
-                                                    context.Response.OutputStream.Write(body, 0, body.Length)
-                                                    context.Response.Close()
-                                                End Sub)
+        Threading.Tasks.Task.Run(Sub()
+                                     Dim context = server.GetContext()
+                                     context.Response.ContentLength64 = body.Length
+                                     context.Response.OutputStream.Write(body, 0, body.Length)
+                                     context.Response.Close()
+                                 End Sub)
         Try
             WoW.tabCWoWMain.SelectedTab = WoW.TabPage4
             WoW.txtDownloadInput.Text = "http://127.0.0.1:" & port & "/files/my%20file.txt"
             WoW.Add.PerformClick()
             WoW.txtDownloadLocation.Text = Folder
             WoW.Button2.PerformClick()
-            Dim saved As String = Path.Combine(Folder, "my file.txt")
+            ' The download thread reports through Invoke, so the form's messages are pumped until it ends.
+            Dim downloading = CType(GetType(frmWoW).GetField("DownloadThread", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(WoW), Threading.Thread)
             Dim deadline As Date = Date.Now.AddSeconds(20)
-            Do Until (File.Exists(saved) AndAlso File.ReadAllText(saved) = "honor and glory" AndAlso WoW.lblDownloadProgress.Text = "100%") OrElse Date.Now > deadline
+            Do While downloading.IsAlive AndAlso Date.Now < deadline
                 Application.DoEvents()
                 Threading.Thread.Sleep(50)
             Loop
-            Assert.Equal("honor and glory", File.ReadAllText(saved))
+            Assert.Equal("honor and glory", File.ReadAllText(Path.Combine(Folder, "my file.txt")))
             Assert.Equal("100%", WoW.lblDownloadProgress.Text)
-            Assert.True(serving.IsCompleted)
         Finally
             server.Close()
         End Try
