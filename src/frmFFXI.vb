@@ -97,6 +97,10 @@ Partial Class frmFFXI
         screen.Activate()
     End Sub
 
+    Private Sub tsbMerits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbMerits.Click
+        ShowScreen(frmMerits)
+    End Sub
+
     Private Sub tsbMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbMacros.Click
         ShowScreen(frmMacros)
     End Sub
@@ -146,6 +150,11 @@ Partial Class frmFFXI
         frmMacros.MacrosClear()
         frmFFXISettings.ClearSettings()
         AbyssiteAtmaChecklist.Clear()
+        frmMerits.ClearMerits()
+    End Sub
+
+    Private Sub tsmiClearMerits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMerits.Click
+        frmMerits.ClearMerits()
     End Sub
 
     Private Sub tsmiClearMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMacros.Click

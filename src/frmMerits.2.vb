@@ -5,7 +5,7 @@ Partial Public Class frmMerits
     ''' Activated fires every time the form regains focus, not just when it first opens, so the
     ''' marker is refreshed whenever the user returns to this form.
     ''' </summary>
-    Private Sub frmMerits_Activated(sender As Object, e As System.EventArgs)
+    Private Sub frmMerits_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         'Remember what form we are currently working with.
         frmFFXI.MarkDisplayedForm("Merits")
     End Sub
@@ -13,7 +13,7 @@ Partial Public Class frmMerits
     ''' Load runs once, before the first display, so these calls set the starting state of both the
     ''' general and job merit panels.
     ''' </summary>
-    Private Sub frmMerits_Load(sender As Object, e As EventArgs)
+    Private Sub frmMerits_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SwitchGeneralMerits(1)
         SwitchJobMeritsNew(0)
     End Sub

@@ -4,6 +4,51 @@ Partial Public Class frmMerits
 #Region "General Merits Methods"
 
     ''' <summary>
+    ''' The general merit categories, by their Merits category codes (ffcGeneral's mCategory
+    ''' constants).
+    ''' </summary>
+    Friend Enum GeneralMeritsCategories
+        HPMP = mCategoryHPMP
+        Attributes = mCategoryAttributes
+        CombatSkills = mCategoryCombatSkills
+        MagicSkills = mCategoryMagicSkills
+        Others = mCategoryOthers
+        WeaponSkills = mCategoryWeaponSkills
+    End Enum
+
+    ''' <summary>
+    ''' Shows the merit points that every merit set so far costs, as a plain number.
+    ''' </summary>
+    Private Sub UpdateMeritsTotal()
+        lblMeritsCurrent.Text = PlayerMerits.ReturnTotalMeritsCost().ToString()
+    End Sub
+
+    ''' <summary>
+    ''' The 19 general rows, each as its minus button, name label, value label and plus button.
+    ''' </summary>
+    Private Function GeneralMeritsRows() As Control()()
+        Return {New Control() {rbtMeritsGeneralMinus1, lblMeritsGeneral1, lblMeritsGeneralValue1, rbtMeritsGeneralPlus1}, _
+                New Control() {rbtMeritsGeneralMinus2, lblMeritsGeneral2, lblMeritsGeneralValue2, rbtMeritsGeneralPlus2}, _
+                New Control() {rbtMeritsGeneralMinus3, lblMeritsGeneral3, lblMeritsGeneralValue3, rbtMeritsGeneralPlus3}, _
+                New Control() {rbtMeritsGeneralMinus4, lblMeritsGeneral4, lblMeritsGeneralValue4, rbtMeritsGeneralPlus4}, _
+                New Control() {rbtMeritsGeneralMinus5, lblMeritsGeneral5, lblMeritsGeneralValue5, rbtMeritsGeneralPlus5}, _
+                New Control() {rbtMeritsGeneralMinus6, lblMeritsGeneral6, lblMeritsGeneralValue6, rbtMeritsGeneralPlus6}, _
+                New Control() {rbtMeritsGeneralMinus7, lblMeritsGeneral7, lblMeritsGeneralValue7, rbtMeritsGeneralPlus7}, _
+                New Control() {rbtMeritsGeneralMinus8, lblMeritsGeneral8, lblMeritsGeneralValue8, rbtMeritsGeneralPlus8}, _
+                New Control() {rbtMeritsGeneralMinus9, lblMeritsGeneral9, lblMeritsGeneralValue9, rbtMeritsGeneralPlus9}, _
+                New Control() {rbtMeritsGeneralMinus10, lblMeritsGeneral10, lblMeritsGeneralValue10, rbtMeritsGeneralPlus10}, _
+                New Control() {rbtMeritsGeneralMinus11, lblMeritsGeneral11, lblMeritsGeneralValue11, rbtMeritsGeneralPlus11}, _
+                New Control() {rbtMeritsGeneralMinus12, lblMeritsGeneral12, lblMeritsGeneralValue12, rbtMeritsGeneralPlus12}, _
+                New Control() {rbtMeritsGeneralMinus13, lblMeritsGeneral13, lblMeritsGeneralValue13, rbtMeritsGeneralPlus13}, _
+                New Control() {rbtMeritsGeneralMinus14, lblMeritsGeneral14, lblMeritsGeneralValue14, rbtMeritsGeneralPlus14}, _
+                New Control() {rbtMeritsGeneralMinus15, lblMeritsGeneral15, lblMeritsGeneralValue15, rbtMeritsGeneralPlus15}, _
+                New Control() {rbtMeritsGeneralMinus16, lblMeritsGeneral16, lblMeritsGeneralValue16, rbtMeritsGeneralPlus16}, _
+                New Control() {rbtMeritsGeneralMinus17, lblMeritsGeneral17, lblMeritsGeneralValue17, rbtMeritsGeneralPlus17}, _
+                New Control() {rbtMeritsGeneralMinus18, lblMeritsGeneral18, lblMeritsGeneralValue18, rbtMeritsGeneralPlus18}, _
+                New Control() {rbtMeritsGeneralMinus19, lblMeritsGeneral19, lblMeritsGeneralValue19, rbtMeritsGeneralPlus19}}
+    End Function
+
+    ''' <summary>
     ''' Refreshes the rows of the general merit category in ffcExperience.MeritsCurrentCategory.
     ''' Values are always rewritten; names only when refreshNames is True, so callers that just
     ''' changed a value can skip the name lookups. Only categories 1, 2, 3, 4, 5 and 8 are handled.
@@ -410,6 +455,76 @@ Partial Public Class frmMerits
         rbtMeritsJobSpecificPlus27.Visible = False
         rbtMeritsJobSpecificPlus28.Visible = False
     End Sub
+
+    ''' <summary>
+    ''' The mirror of HideJobMerits: shows the first group1Count rows of the first group and the
+    ''' first group2Count rows of the second.
+    ''' </summary>
+    Private Sub ShowJobMerits(ByVal group1Count As Integer, ByVal group2Count As Integer)
+        For Each row As Control() In JobMeritsRows(1).Take(group1Count).Concat(JobMeritsRows(2).Take(group2Count))
+            For Each rowControl As Control In row
+                rowControl.Visible = True
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes the values, and with refreshNames the names, of the first group1Count merits of
+    ''' group1Category into the group 1 rows and the first group2Count of group2Category into the
+    ''' group 2 rows, as RefreshGeneralMerits does for the general rows.
+    ''' </summary>
+    Private Sub UpdateJobDisplay(ByVal group1Category As Integer, ByVal group2Category As Integer, _
+                                 ByVal group1Count As Integer, ByVal group2Count As Integer, _
+                                 ByVal refreshNames As Boolean)
+        UpdateJobGroupDisplay(JobMeritsRows(1), group1Category, group1Count, refreshNames)
+        UpdateJobGroupDisplay(JobMeritsRows(2), group2Category, group2Count, refreshNames)
+    End Sub
+
+    Private Sub UpdateJobGroupDisplay(ByVal rows As Control()(), ByVal category As Integer, _
+                                      ByVal count As Integer, ByVal refreshNames As Boolean)
+        For i As Integer = 0 To count - 1
+            If refreshNames Then rows(i)(1).Text = PlayerMerits.ReturnMeritsName(category, i)
+            rows(i)(2).Text = PlayerMerits.ReturnMerits(category, i).ToString()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The rows of job group 1 (rows 11 to 17) or 2 (rows 21 to 28), each as its minus button,
+    ''' name label, value label and plus button.
+    ''' </summary>
+    Private Function JobMeritsRows(ByVal jobGroup As Integer) As Control()()
+        If jobGroup = 1 Then
+            Return {New Control() {rbtMeritsJobSpecificMinus11, lblMeritsJobSpecific11, lblMeritsJobSpecificValue11, rbtMeritsJobSpecificPlus11}, _
+                    New Control() {rbtMeritsJobSpecificMinus12, lblMeritsJobSpecific12, lblMeritsJobSpecificValue12, rbtMeritsJobSpecificPlus12}, _
+                    New Control() {rbtMeritsJobSpecificMinus13, lblMeritsJobSpecific13, lblMeritsJobSpecificValue13, rbtMeritsJobSpecificPlus13}, _
+                    New Control() {rbtMeritsJobSpecificMinus14, lblMeritsJobSpecific14, lblMeritsJobSpecificValue14, rbtMeritsJobSpecificPlus14}, _
+                    New Control() {rbtMeritsJobSpecificMinus15, lblMeritsJobSpecific15, lblMeritsJobSpecificValue15, rbtMeritsJobSpecificPlus15}, _
+                    New Control() {rbtMeritsJobSpecificMinus16, lblMeritsJobSpecific16, lblMeritsJobSpecificValue16, rbtMeritsJobSpecificPlus16}, _
+                    New Control() {rbtMeritsJobSpecificMinus17, lblMeritsJobSpecific17, lblMeritsJobSpecificValue17, rbtMeritsJobSpecificPlus17}}
+        End If
+        Return {New Control() {rbtMeritsJobSpecificMinus21, lblMeritsJobSpecific21, lblMeritsJobSpecificValue21, rbtMeritsJobSpecificPlus21}, _
+                New Control() {rbtMeritsJobSpecificMinus22, lblMeritsJobSpecific22, lblMeritsJobSpecificValue22, rbtMeritsJobSpecificPlus22}, _
+                New Control() {rbtMeritsJobSpecificMinus23, lblMeritsJobSpecific23, lblMeritsJobSpecificValue23, rbtMeritsJobSpecificPlus23}, _
+                New Control() {rbtMeritsJobSpecificMinus24, lblMeritsJobSpecific24, lblMeritsJobSpecificValue24, rbtMeritsJobSpecificPlus24}, _
+                New Control() {rbtMeritsJobSpecificMinus25, lblMeritsJobSpecific25, lblMeritsJobSpecificValue25, rbtMeritsJobSpecificPlus25}, _
+                New Control() {rbtMeritsJobSpecificMinus26, lblMeritsJobSpecific26, lblMeritsJobSpecificValue26, rbtMeritsJobSpecificPlus26}, _
+                New Control() {rbtMeritsJobSpecificMinus27, lblMeritsJobSpecific27, lblMeritsJobSpecificValue27, rbtMeritsJobSpecificPlus27}, _
+                New Control() {rbtMeritsJobSpecificMinus28, lblMeritsJobSpecific28, lblMeritsJobSpecificValue28, rbtMeritsJobSpecificPlus28}}
+    End Function
+
+    ''' <summary>
+    ''' The 22 job headers in the order of ffcGeneral's job constants (FFCWAR = 0 to FFCRUN = 21).
+    ''' </summary>
+    Private Function JobHeaders() As Label()
+        Return {lblMeritsJobSpecificMeritsWAR, lblMeritsJobSpecificMeritsMNK, lblMeritsJobSpecificMeritsWHM, _
+                lblMeritsJobSpecificMeritsBLM, lblMeritsJobSpecificMeritsRDM, lblMeritsJobSpecificMeritsTHF, _
+                lblMeritsJobSpecificMeritsPLD, lblMeritsJobSpecificMeritsDRK, lblMeritsJobSpecificMeritsBST, _
+                lblMeritsJobSpecificMeritsBRD, lblMeritsJobSpecificMeritsRNG, lblMeritsJobSpecificMeritsSAM, _
+                lblMeritsJobSpecificMeritsNIN, lblMeritsJobSpecificMeritsDRG, lblMeritsJobSpecificMeritsSMN, _
+                lblMeritsJobSpecificMeritsBLU, lblMeritsJobSpecificMeritsCOR, lblMeritsJobSpecificMeritsPUP, _
+                lblMeritsJobSpecificMeritsDNC, lblMeritsJobSpecificMeritsSCH, lblMeritsJobSpecificMeritsGEO, _
+                lblMeritsJobSpecificMeritsRUN}
+    End Function
 
     ''' <summary>
     ''' Clears the highlight from all 22 job headers, listed in the same order as job indexes 0 to

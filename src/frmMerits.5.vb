@@ -109,6 +109,134 @@ Partial Public Class frmMerits
     End Sub
 
     ''' <summary>
+    ''' Lowers a row in the first job-specific group, the mirror of the plus handler above.
+    ''' </summary>
+    Private Sub rbtMeritsJobSpecificMinus1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        rbtMeritsJobSpecificMinus11.Click, _
+        rbtMeritsJobSpecificMinus12.Click, _
+        rbtMeritsJobSpecificMinus13.Click, _
+        rbtMeritsJobSpecificMinus14.Click, _
+        rbtMeritsJobSpecificMinus15.Click, _
+        rbtMeritsJobSpecificMinus16.Click, _
+        rbtMeritsJobSpecificMinus17.Click
+        DecrementMerits(RowOf(JobMeritsRows(1), sender), True, 1)
+    End Sub
+
+    ''' <summary>
+    ''' Raises a row of the general category shown: Plus1 sends row index 0.
+    ''' </summary>
+    Private Sub rbtMeritsGeneralPlus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        rbtMeritsGeneralPlus1.Click, rbtMeritsGeneralPlus2.Click, rbtMeritsGeneralPlus3.Click, _
+        rbtMeritsGeneralPlus4.Click, rbtMeritsGeneralPlus5.Click, rbtMeritsGeneralPlus6.Click, _
+        rbtMeritsGeneralPlus7.Click, rbtMeritsGeneralPlus8.Click, rbtMeritsGeneralPlus9.Click, _
+        rbtMeritsGeneralPlus10.Click, rbtMeritsGeneralPlus11.Click, rbtMeritsGeneralPlus12.Click, _
+        rbtMeritsGeneralPlus13.Click, rbtMeritsGeneralPlus14.Click, rbtMeritsGeneralPlus15.Click, _
+        rbtMeritsGeneralPlus16.Click, rbtMeritsGeneralPlus17.Click, rbtMeritsGeneralPlus18.Click, _
+        rbtMeritsGeneralPlus19.Click
+        IncrementMerits(RowOf(GeneralMeritsRows(), sender), False, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Lowers a row of the general category shown: Minus1 sends row index 0.
+    ''' </summary>
+    Private Sub rbtMeritsGeneralMinus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        rbtMeritsGeneralMinus1.Click, rbtMeritsGeneralMinus2.Click, rbtMeritsGeneralMinus3.Click, _
+        rbtMeritsGeneralMinus4.Click, rbtMeritsGeneralMinus5.Click, rbtMeritsGeneralMinus6.Click, _
+        rbtMeritsGeneralMinus7.Click, rbtMeritsGeneralMinus8.Click, rbtMeritsGeneralMinus9.Click, _
+        rbtMeritsGeneralMinus10.Click, rbtMeritsGeneralMinus11.Click, rbtMeritsGeneralMinus12.Click, _
+        rbtMeritsGeneralMinus13.Click, rbtMeritsGeneralMinus14.Click, rbtMeritsGeneralMinus15.Click, _
+        rbtMeritsGeneralMinus16.Click, rbtMeritsGeneralMinus17.Click, rbtMeritsGeneralMinus18.Click, _
+        rbtMeritsGeneralMinus19.Click
+        DecrementMerits(RowOf(GeneralMeritsRows(), sender), False, 0)
+    End Sub
+
+    ''' <summary>
+    ''' The index of the row that holds rowControl.
+    ''' </summary>
+    Private Function RowOf(ByVal rows As Control()(), ByVal rowControl As Object) As Integer
+        Return Array.FindIndex(rows, Function(row) row.Contains(rowControl))
+    End Function
+
+    ''' <summary>
+    ''' Raises merit meritItem of the general category shown or, with jobSpecific, of the shown
+    ''' job's group jobGroup (1 or 2), within the caps that Merits enforces, and shows the result.
+    ''' </summary>
+    Private Sub IncrementMerits(ByVal meritItem As Integer, ByVal jobSpecific As Boolean, ByVal jobGroup As Integer)
+        PlayerMerits.IncreaseMerits(MeritsCategory(jobSpecific, jobGroup), meritItem)
+        RefreshMerits(jobSpecific)
+    End Sub
+
+    ''' <summary>
+    ''' Lowers a merit as IncrementMerits raises it, never below 0.
+    ''' </summary>
+    Private Sub DecrementMerits(ByVal meritItem As Integer, ByVal jobSpecific As Boolean, ByVal jobGroup As Integer)
+        PlayerMerits.DecreaseMerits(MeritsCategory(jobSpecific, jobGroup), meritItem)
+        RefreshMerits(jobSpecific)
+    End Sub
+
+    ''' <summary>
+    ''' The Merits category code of the general category shown, or of the shown job's group
+    ''' (20 + job for group 1, 50 + job for group 2).
+    ''' </summary>
+    Private Function MeritsCategory(ByVal jobSpecific As Boolean, ByVal jobGroup As Integer) As Integer
+        If Not jobSpecific Then Return MeritsCurrentCategory
+        If jobGroup = 1 Then Return mCategoryWARGroup1 + MeritsCurrentJob
+        Return mCategoryWARGroup2 + MeritsCurrentJob
+    End Function
+
+    Private Sub RefreshMerits(ByVal jobSpecific As Boolean)
+        If jobSpecific Then
+            RefreshJobMerits()
+        Else
+            RefreshGeneralMerits()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Switches the general rows to the category whose header was pressed.
+    ''' </summary>
+    Private Sub lblMeritsGeneralMerits_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles _
+        lblMeritsGeneralMeritsHPMP.MouseDown, _
+        lblMeritsGeneralMeritsAttributes.MouseDown, _
+        lblMeritsGeneralMeritsCombatSkills.MouseDown, _
+        lblMeritsGeneralMeritsMagicSkills.MouseDown, _
+        lblMeritsGeneralMeritsOthers.MouseDown, _
+        lblMeritsGeneralMeritsWeaponSkills.MouseDown
+        If sender Is lblMeritsGeneralMeritsHPMP Then
+            SwitchGeneralMerits(GeneralMeritsCategories.HPMP)
+        ElseIf sender Is lblMeritsGeneralMeritsAttributes Then
+            SwitchGeneralMerits(GeneralMeritsCategories.Attributes)
+        ElseIf sender Is lblMeritsGeneralMeritsCombatSkills Then
+            SwitchGeneralMerits(GeneralMeritsCategories.CombatSkills)
+        ElseIf sender Is lblMeritsGeneralMeritsMagicSkills Then
+            SwitchGeneralMerits(GeneralMeritsCategories.MagicSkills)
+        ElseIf sender Is lblMeritsGeneralMeritsOthers Then
+            SwitchGeneralMerits(GeneralMeritsCategories.Others)
+        ElseIf sender Is lblMeritsGeneralMeritsWeaponSkills Then
+            SwitchGeneralMerits(GeneralMeritsCategories.WeaponSkills)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Switches the job rows to the job whose header was pressed; the index is the header's place
+    ''' in JobHeaders, that is ffcGeneral's job constant.
+    ''' </summary>
+    Private Sub lblMeritsJobSpecificMerits_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles _
+        lblMeritsJobSpecificMeritsWAR.MouseDown, lblMeritsJobSpecificMeritsMNK.MouseDown, _
+        lblMeritsJobSpecificMeritsWHM.MouseDown, lblMeritsJobSpecificMeritsBLM.MouseDown, _
+        lblMeritsJobSpecificMeritsRDM.MouseDown, lblMeritsJobSpecificMeritsTHF.MouseDown, _
+        lblMeritsJobSpecificMeritsPLD.MouseDown, lblMeritsJobSpecificMeritsDRK.MouseDown, _
+        lblMeritsJobSpecificMeritsBST.MouseDown, lblMeritsJobSpecificMeritsBRD.MouseDown, _
+        lblMeritsJobSpecificMeritsRNG.MouseDown, lblMeritsJobSpecificMeritsSAM.MouseDown, _
+        lblMeritsJobSpecificMeritsNIN.MouseDown, lblMeritsJobSpecificMeritsDRG.MouseDown, _
+        lblMeritsJobSpecificMeritsSMN.MouseDown, lblMeritsJobSpecificMeritsBLU.MouseDown, _
+        lblMeritsJobSpecificMeritsCOR.MouseDown, lblMeritsJobSpecificMeritsPUP.MouseDown, _
+        lblMeritsJobSpecificMeritsDNC.MouseDown, lblMeritsJobSpecificMeritsSCH.MouseDown, _
+        lblMeritsJobSpecificMeritsGEO.MouseDown, lblMeritsJobSpecificMeritsRUN.MouseDown
+        SwitchJobMeritsNew(Array.IndexOf(JobHeaders(), sender))
+    End Sub
+
+    ''' <summary>
     ''' Declared Friend, so it can be called from anywhere in the assembly, not only from this
     ''' form's own events.
     ''' </summary>
