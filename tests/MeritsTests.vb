@@ -79,6 +79,20 @@ Public Class MeritsTests
     End Sub
 
     <Fact>
+    Public Sub SendsTheTotalToTheExperiencePointsScreen()
+        Click(Merits.rbtMeritsGeneralPlus1, 2)
+        Merits.butMeritsSetCurrent.PerformClick()
+        Merits.rbtMeritsGeneralPlus2.PerformClick()
+        Merits.butMeritsSetDesired.PerformClick()
+
+        Main.tsbExperiencePoints.PerformClick()
+        Application.DoEvents()
+        Dim exp As frmExperiencePoints = Main.MdiChildren.OfType(Of frmExperiencePoints)().Single()
+        Assert.Equal("3", exp.txtExpMeritsCurrent.Text)
+        Assert.Equal(4D, exp.numExpMeritsDesired.Value)
+    End Sub
+
+    <Fact>
     Public Sub ClearAndClearAllResetEveryMerit()
         Merits.rbtMeritsGeneralPlus1.PerformClick()
         Merits.rbtMeritsJobSpecificPlus21.PerformClick()
