@@ -112,6 +112,10 @@ Partial Class frmFFXI
         screen.Activate()
     End Sub
 
+    Private Sub tsbMerits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbMerits.Click
+        ShowScreen(frmMerits)
+    End Sub
+
     Private Sub tsbExperiencePoints_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbExperiencePoints.Click
         ShowScreen(frmExperiencePoints)
     End Sub
@@ -208,7 +212,12 @@ Partial Class frmFFXI
         frmMacros.MacrosClear()
         frmFFXISettings.ClearSettings()
         AbyssiteAtmaChecklist.Clear()
+        frmMerits.ClearMerits()
         frmExperiencePoints.ClearExp()
+    End Sub
+
+    Private Sub tsmiClearMerits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMerits.Click
+        frmMerits.ClearMerits()
     End Sub
 
     Private Sub tsmiClearExperiencePoints_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearExperiencePoints.Click
