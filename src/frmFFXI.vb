@@ -71,6 +71,9 @@ Partial Class frmFFXI
             MsgBox(ffcGeneral.FFCSettingsError, MsgBoxStyle.Critical, "FFXI Calculator")
         End If
 
+        SetLaunchStatus("Building accuracy food...", 20)
+        ffcAccuracy.BuildAccuracyFood()
+
         SetLaunchStatus("Ready", 100)
         timerVanaTime.Start()
         timerUpdateCheckLaunch.Start()
@@ -103,6 +106,10 @@ Partial Class frmFFXI
 
     Private Sub tsbFFXISettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbFFXISettings.Click
         ShowScreen(frmFFXISettings)
+    End Sub
+
+    Private Sub tsbStatistics_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbStatistics.Click
+        ShowScreen(frmStatistics)
     End Sub
 
     Private Sub tsmiAboutFFXICalculator_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiAboutFFXICalculator.Click
@@ -146,6 +153,9 @@ Partial Class frmFFXI
         frmMacros.MacrosClear()
         frmFFXISettings.ClearSettings()
         AbyssiteAtmaChecklist.Clear()
+        frmStatistics.ClearDelay()
+        frmStatistics.ClearHealing()
+        frmStatistics.ClearBlueMagicChecklist()
     End Sub
 
     Private Sub tsmiClearMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMacros.Click
@@ -158,6 +168,18 @@ Partial Class frmFFXI
 
     Private Sub tsmiClearAbyssea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearAbyssea.Click
         AbyssiteAtmaChecklist.Clear()
+    End Sub
+
+    Private Sub tsmiClearDelay_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearDelay.Click
+        frmStatistics.ClearDelay()
+    End Sub
+
+    Private Sub tsmiClearHealing_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearHealing.Click
+        frmStatistics.ClearHealing()
+    End Sub
+
+    Private Sub tsmiClearBlueMagicChecklist_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearBlueMagicChecklist.Click
+        frmStatistics.ClearBlueMagicChecklist()
     End Sub
 
     ''' <summary>

@@ -603,7 +603,7 @@ Partial Public Class frmStatistics
 
     End Sub
 
-    Private Sub chkEnhancingEnSpell_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEnhancingEnSpellDayOpposite.CheckedChanged, chkEnhancingEnSpellDayNeutral.CheckedChanged, chkEnhancingEnSpellDayCorresponding.CheckedChanged, chkEnhancingEnSpellWeatherCorresponding.CheckedChanged, chkEnhancingEnSpellWeatherNeutral.CheckedChanged
+    Private Sub chkEnhancingEnSpell_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEnhancingEnSpellDayOpposite.CheckedChanged, chkEnhancingEnSpellDayNeutral.CheckedChanged, chkEnhancingEnSpellDayCorresponding.CheckedChanged, chkEnhancingEnSpellWeatherCorresponding.CheckedChanged, chkEnhancingEnSpellWeatherNeutral.CheckedChanged, chkEnhancingEnSpellWeatherOpposite.CheckedChanged
         CalculateEnSpellDamage()
     End Sub
 

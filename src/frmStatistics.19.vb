@@ -838,7 +838,285 @@ Partial Public Class frmStatistics
 #End Region
         End If
     End Sub
+
+    ''' <summary>
+    ''' Applies cure potency, then the weather and day multiplier, flooring the value before each
+    ''' step and the result after it: 100 at 1.5 potency on a light day (1.1) gives 150 * 1.1 = 165.
+    ''' </summary>
+    Private Function ApplyWeatherDayBonus(ByVal value As Double, ByVal potency As Double, ByVal weatherDay As Double) As Double
+        Return SafeFloor(SafeFloor(SafeFloor(value) * potency) * weatherDay)
+    End Function
+
+    ''' <summary>
+    ''' The white-magic cure curve: each tier heals its HP floor plus one point for every rate
+    ''' points of power above the tier's power floor, so Cure I at power 150 (floor 125, rate 15,
+    ''' HP floor 40) heals 41 before the bonuses.
+    ''' </summary>
+    Private Function ReturnCureValueNew(ByVal power As Double, ByVal powerFloor As Double, ByVal rate As Double, ByVal hpFloor As Double, ByVal potency As Double, ByVal weatherDay As Double) As Double
+        Return ApplyWeatherDayBonus(SafeFloor((power - powerFloor) / rate) + hpFloor, potency, weatherDay)
+    End Function
+
+    ''' <summary>
+    ''' The blue-magic and older cure curve: power divided by rate plus a fixed offset, so blue Cure
+    ''' I at power 80 (rate 4, offset 5) gives 25 before the bonuses.
+    ''' </summary>
+    Private Function ReturnCureValue(ByVal power As Double, ByVal rate As Double, ByVal offset As Double, ByVal potency As Double, ByVal weatherDay As Double) As Double
+        Return ApplyWeatherDayBonus(power / rate + offset, potency, weatherDay)
+    End Function
+
+    ''' <summary>
+    ''' Adds up one column of healing equipment boxes; a blank box counts as 0.
+    ''' </summary>
+    Private Function ReturnHealingEquipmentTotal(ByVal ParamArray equipmentBoxes() As TextBox) As Integer
+        Return equipmentBoxes.Sum(Function(equipmentBox) CInt(Val(equipmentBox.Text)))
+    End Function
+
+    ''' <summary>
+    ''' Sums the sixteen MND slot boxes into the read-only MND gear box and returns the sum.
+    ''' </summary>
+    Private Function ReturnMindGear() As Integer
+        Dim intMindGear As Integer = ReturnHealingEquipmentTotal(txtStatisticsMagicHealingMindMain, txtStatisticsMagicHealingMindSub, txtStatisticsMagicHealingMindRange, txtStatisticsMagicHealingMindAmmo, _
+            txtStatisticsMagicHealingMindHead, txtStatisticsMagicHealingMindNeck, txtStatisticsMagicHealingMindEar1, txtStatisticsMagicHealingMindEar2, txtStatisticsMagicHealingMindBody, _
+            txtStatisticsMagicHealingMindHands, txtStatisticsMagicHealingMindRing1, txtStatisticsMagicHealingMindRing2, txtStatisticsMagicHealingMindBack, txtStatisticsMagicHealingMindWaist, _
+            txtStatisticsMagicHealingMindLegs, txtStatisticsMagicHealingMindFeet)
+        txtStatisticsMagicHealingMNDPlus.Text = intMindGear.ToString()
+        Return intMindGear
+    End Function
+
+    ''' <summary>
+    ''' Sums the sixteen VIT slot boxes into the read-only VIT gear box and returns the sum.
+    ''' </summary>
+    Private Function ReturnVitalityGear() As Integer
+        Dim intVitalityGear As Integer = ReturnHealingEquipmentTotal(txtStatisticsMagicHealingVitalityMain, txtStatisticsMagicHealingVitalitySub, txtStatisticsMagicHealingVitalityRange, txtStatisticsMagicHealingVitalityAmmo, _
+            txtStatisticsMagicHealingVitalityHead, txtStatisticsMagicHealingVitalityNeck, txtStatisticsMagicHealingVitalityEar1, txtStatisticsMagicHealingVitalityEar2, txtStatisticsMagicHealingVitalityBody, _
+            txtStatisticsMagicHealingVitalityHands, txtStatisticsMagicHealingVitalityRing1, txtStatisticsMagicHealingVitalityRing2, txtStatisticsMagicHealingVitalityBack, txtStatisticsMagicHealingVitalityWaist, _
+            txtStatisticsMagicHealingVitalityLegs, txtStatisticsMagicHealingVitalityFeet)
+        txtStatisticsMagicHealingVITPlus.Text = intVitalityGear.ToString()
+        Return intVitalityGear
+    End Function
+
+    ''' <summary>
+    ''' Sums the sixteen healing skill slot boxes into the read-only healing skill gear box and
+    ''' returns the sum.
+    ''' </summary>
+    Private Function ReturnHealingSkillGear() As Integer
+        Dim intHealingSkillGear As Integer = ReturnHealingEquipmentTotal(txtStatisticsMagicHealingHealingSkillMain, txtStatisticsMagicHealingHealingSkillSub, txtStatisticsMagicHealingHealingSkillRange, txtStatisticsMagicHealingHealingSkillAmmo, _
+            txtStatisticsMagicHealingHealingSkillHead, txtStatisticsMagicHealingHealingSkillNeck, txtStatisticsMagicHealingHealingSkillEar1, txtStatisticsMagicHealingHealingSkillEar2, txtStatisticsMagicHealingHealingSkillBody, _
+            txtStatisticsMagicHealingHealingSkillHands, txtStatisticsMagicHealingHealingSkillRing1, txtStatisticsMagicHealingHealingSkillRing2, txtStatisticsMagicHealingHealingSkillBack, txtStatisticsMagicHealingHealingSkillWaist, _
+            txtStatisticsMagicHealingHealingSkillLegs, txtStatisticsMagicHealingHealingSkillFeet)
+        txtStatisticsMagicHealingHealingSkillPlus.Text = intHealingSkillGear.ToString()
+        Return intHealingSkillGear
+    End Function
+
+    ''' <summary>
+    ''' Cure potency from the sixteen slot boxes plus the Atma that DetermineCureAtma last found, in
+    ''' percent. CalculateCure applies the cap of 50.
+    ''' </summary>
+    Private Function ReturnCurePotencyTotal() As Integer
+        Return intCureAtmaPotency + ReturnHealingEquipmentTotal(txtStatisticsMagicHealingCurePotencyMain, txtStatisticsMagicHealingCurePotencySub, txtStatisticsMagicHealingCurePotencyRange, txtStatisticsMagicHealingCurePotencyAmmo, _
+            txtStatisticsMagicHealingCurePotencyHead, txtStatisticsMagicHealingCurePotencyNeck, txtStatisticsMagicHealingCurePotencyEar1, txtStatisticsMagicHealingCurePotencyEar2, txtStatisticsMagicHealingCurePotencyBody, _
+            txtStatisticsMagicHealingCurePotencyHands, txtStatisticsMagicHealingCurePotencyRing1, txtStatisticsMagicHealingCurePotencyRing2, txtStatisticsMagicHealingCurePotencyBack, txtStatisticsMagicHealingCurePotencyWaist, _
+            txtStatisticsMagicHealingCurePotencyLegs, txtStatisticsMagicHealingCurePotencyFeet)
+    End Function
+
+    ''' <summary>
+    ''' Cure potency II from its sixteen slot boxes, in percent.
+    ''' </summary>
+    Private Function ReturnCurePotencyIITotal() As Integer
+        Return ReturnHealingEquipmentTotal(txtStatisticsMagicHealingCurePotencyIIMain, txtStatisticsMagicHealingCurePotencyIISub, txtStatisticsMagicHealingCurePotencyIIRange, txtStatisticsMagicHealingCurePotencyIIAmmo, _
+            txtStatisticsMagicHealingCurePotencyIIHead, txtStatisticsMagicHealingCurePotencyIINeck, txtStatisticsMagicHealingCurePotencyIIEar1, txtStatisticsMagicHealingCurePotencyIIEar2, txtStatisticsMagicHealingCurePotencyIIBody, _
+            txtStatisticsMagicHealingCurePotencyIIHands, txtStatisticsMagicHealingCurePotencyIIRing1, txtStatisticsMagicHealingCurePotencyIIRing2, txtStatisticsMagicHealingCurePotencyIIBack, txtStatisticsMagicHealingCurePotencyIIWaist, _
+            txtStatisticsMagicHealingCurePotencyIILegs, txtStatisticsMagicHealingCurePotencyIIFeet)
+    End Function
+
+    ''' <summary>
+    ''' What each Atma in the healing tab's three lists gives: cure potency in percent, or points of
+    ''' the stat named by the "----" heading it stands under. The amounts are not in the program's
+    ''' files; README says where they came from.
+    ''' </summary>
+    Private Shared ReadOnly CureAtmaValues As New Dictionary(Of String, Integer) From {
+        {"Harmony", 10}, {"Rescuer", 10},
+        {"Allure", 20}, {"Desert Worm", 30}, {"Einherjar", 20}, {"Endless Nightmare", 30}, {"Fallen One", 30},
+        {"Glutinous Ooze", 30}, {"Illusions", 20}, {"Lake Lurker", 30}, {"Undying", 30},
+        {"Adamantine", 30}, {"Beast King", 20}, {"Cradle", 20}, {"Echoes", 30}, {"Illuminator", 30},
+        {"Mounted Champion", 30}, {"Purgatory", 30}, {"Shattering Star", 20}, {"Stormbreath", 30}, {"Strangling Wind", 30},
+        {"Despot", 20}, {"Thrashing Tendrils", 30}, {"Untouched", 30}, {"Undying Loyalty", 30}}
+
+    ''' <summary>
+    ''' Cure potency from the chosen Atma, set by DetermineCureAtma.
+    ''' </summary>
+    Private intCureAtmaPotency As Integer
+
+    ''' <summary>
+    ''' Totals the three chosen Atma by the heading each stands under and writes MND (CHR for Waltz,
+    ''' which heals from VIT and CHR) and VIT into the read-only Atma boxes; cure potency goes to
+    ''' ReturnCurePotencyTotal. "None", a heading or no choice adds nothing.
+    ''' </summary>
+    Private Sub DetermineCureAtma()
+        Dim atmaTotals As New Dictionary(Of String, Integer) From {{"----Cure Potency", 0}, {"----MND", 0}, {"----VIT", 0}, {"----CHR", 0}}
+        For Each atmaList As ComboBox In New ComboBox() {cmbStatisticsMagicHealingAtmaOne, cmbStatisticsMagicHealingAtmaTwo, cmbStatisticsMagicHealingAtmaThree}
+            If CureAtmaValues.ContainsKey(atmaList.Text) Then
+                Dim headingIndex As Integer = atmaList.SelectedIndex
+                Do Until atmaTotals.ContainsKey(atmaList.Items(headingIndex).ToString())
+                    headingIndex -= 1
+                Loop
+                atmaTotals(atmaList.Items(headingIndex).ToString()) += CureAtmaValues(atmaList.Text)
+            End If
+        Next
+
+        intCureAtmaPotency = atmaTotals("----Cure Potency")
+        If radStatisticsMagicHealingMagicTypeWhiteBlue.Checked Then
+            txtStatisticsMagicHealingMNDAtma.Text = atmaTotals("----MND").ToString()
+        Else
+            txtStatisticsMagicHealingMNDAtma.Text = atmaTotals("----CHR").ToString()
+        End If
+        txtStatisticsMagicHealingVITAtma.Text = atmaTotals("----VIT").ToString()
+    End Sub
 #End Region
 #End Region
+#End Region
+
+#Region "Healing Handlers"
+    ''' <summary>
+    ''' Gear, food and other bonuses take digits and backspace, and a minus only as the first
+    ''' character of an empty box, since gear and food can lower a stat.
+    ''' </summary>
+    Private Sub HealingEquipment_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
+    Handles txtStatisticsMagicHealingMindMain.KeyPress, txtStatisticsMagicHealingMindSub.KeyPress, txtStatisticsMagicHealingMindRange.KeyPress, txtStatisticsMagicHealingMindAmmo.KeyPress, _
+    txtStatisticsMagicHealingMindHead.KeyPress, txtStatisticsMagicHealingMindNeck.KeyPress, txtStatisticsMagicHealingMindEar1.KeyPress, txtStatisticsMagicHealingMindEar2.KeyPress, _
+    txtStatisticsMagicHealingMindBody.KeyPress, txtStatisticsMagicHealingMindHands.KeyPress, txtStatisticsMagicHealingMindRing1.KeyPress, txtStatisticsMagicHealingMindRing2.KeyPress, _
+    txtStatisticsMagicHealingMindBack.KeyPress, txtStatisticsMagicHealingMindWaist.KeyPress, txtStatisticsMagicHealingMindLegs.KeyPress, txtStatisticsMagicHealingMindFeet.KeyPress, _
+    txtStatisticsMagicHealingVitalityMain.KeyPress, txtStatisticsMagicHealingVitalitySub.KeyPress, txtStatisticsMagicHealingVitalityRange.KeyPress, txtStatisticsMagicHealingVitalityAmmo.KeyPress, _
+    txtStatisticsMagicHealingVitalityHead.KeyPress, txtStatisticsMagicHealingVitalityNeck.KeyPress, txtStatisticsMagicHealingVitalityEar1.KeyPress, txtStatisticsMagicHealingVitalityEar2.KeyPress, _
+    txtStatisticsMagicHealingVitalityBody.KeyPress, txtStatisticsMagicHealingVitalityHands.KeyPress, txtStatisticsMagicHealingVitalityRing1.KeyPress, txtStatisticsMagicHealingVitalityRing2.KeyPress, _
+    txtStatisticsMagicHealingVitalityBack.KeyPress, txtStatisticsMagicHealingVitalityWaist.KeyPress, txtStatisticsMagicHealingVitalityLegs.KeyPress, txtStatisticsMagicHealingVitalityFeet.KeyPress, _
+    txtStatisticsMagicHealingHealingSkillMain.KeyPress, txtStatisticsMagicHealingHealingSkillSub.KeyPress, txtStatisticsMagicHealingHealingSkillRange.KeyPress, txtStatisticsMagicHealingHealingSkillAmmo.KeyPress, _
+    txtStatisticsMagicHealingHealingSkillHead.KeyPress, txtStatisticsMagicHealingHealingSkillNeck.KeyPress, txtStatisticsMagicHealingHealingSkillEar1.KeyPress, txtStatisticsMagicHealingHealingSkillEar2.KeyPress, _
+    txtStatisticsMagicHealingHealingSkillBody.KeyPress, txtStatisticsMagicHealingHealingSkillHands.KeyPress, txtStatisticsMagicHealingHealingSkillRing1.KeyPress, txtStatisticsMagicHealingHealingSkillRing2.KeyPress, _
+    txtStatisticsMagicHealingHealingSkillBack.KeyPress, txtStatisticsMagicHealingHealingSkillWaist.KeyPress, txtStatisticsMagicHealingHealingSkillLegs.KeyPress, txtStatisticsMagicHealingHealingSkillFeet.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyMain.KeyPress, txtStatisticsMagicHealingCurePotencySub.KeyPress, txtStatisticsMagicHealingCurePotencyRange.KeyPress, txtStatisticsMagicHealingCurePotencyAmmo.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyHead.KeyPress, txtStatisticsMagicHealingCurePotencyNeck.KeyPress, txtStatisticsMagicHealingCurePotencyEar1.KeyPress, txtStatisticsMagicHealingCurePotencyEar2.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyBody.KeyPress, txtStatisticsMagicHealingCurePotencyHands.KeyPress, txtStatisticsMagicHealingCurePotencyRing1.KeyPress, txtStatisticsMagicHealingCurePotencyRing2.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyBack.KeyPress, txtStatisticsMagicHealingCurePotencyWaist.KeyPress, txtStatisticsMagicHealingCurePotencyLegs.KeyPress, txtStatisticsMagicHealingCurePotencyFeet.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyIIMain.KeyPress, txtStatisticsMagicHealingCurePotencyIISub.KeyPress, txtStatisticsMagicHealingCurePotencyIIRange.KeyPress, txtStatisticsMagicHealingCurePotencyIIAmmo.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyIIHead.KeyPress, txtStatisticsMagicHealingCurePotencyIINeck.KeyPress, txtStatisticsMagicHealingCurePotencyIIEar1.KeyPress, txtStatisticsMagicHealingCurePotencyIIEar2.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyIIBody.KeyPress, txtStatisticsMagicHealingCurePotencyIIHands.KeyPress, txtStatisticsMagicHealingCurePotencyIIRing1.KeyPress, txtStatisticsMagicHealingCurePotencyIIRing2.KeyPress, _
+    txtStatisticsMagicHealingCurePotencyIIBack.KeyPress, txtStatisticsMagicHealingCurePotencyIIWaist.KeyPress, txtStatisticsMagicHealingCurePotencyIILegs.KeyPress, txtStatisticsMagicHealingCurePotencyIIFeet.KeyPress, _
+    txtStatisticsMagicHealingMNDFood.KeyPress, txtStatisticsMagicHealingMNDOther.KeyPress, txtStatisticsMagicHealingVITFood.KeyPress, txtStatisticsMagicHealingVITOther.KeyPress, _
+    txtStatisticsMagicHealingHealingSkillFood.KeyPress, txtStatisticsMagicHealingHealingSkillOther.KeyPress
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> vbBack And Not (e.KeyChar = "-" And CType(sender, TextBox).Text = "") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub HealingStat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
+    Handles txtStatisticsMagicHealingMND.KeyPress, txtStatisticsMagicHealingVIT.KeyPress, txtStatisticsMagicHealingHealingSkill.KeyPress
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> vbBack Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub HealingInput_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles txtStatisticsMagicHealingMindMain.TextChanged, txtStatisticsMagicHealingMindSub.TextChanged, txtStatisticsMagicHealingMindRange.TextChanged, txtStatisticsMagicHealingMindAmmo.TextChanged, _
+    txtStatisticsMagicHealingMindHead.TextChanged, txtStatisticsMagicHealingMindNeck.TextChanged, txtStatisticsMagicHealingMindEar1.TextChanged, txtStatisticsMagicHealingMindEar2.TextChanged, _
+    txtStatisticsMagicHealingMindBody.TextChanged, txtStatisticsMagicHealingMindHands.TextChanged, txtStatisticsMagicHealingMindRing1.TextChanged, txtStatisticsMagicHealingMindRing2.TextChanged, _
+    txtStatisticsMagicHealingMindBack.TextChanged, txtStatisticsMagicHealingMindWaist.TextChanged, txtStatisticsMagicHealingMindLegs.TextChanged, txtStatisticsMagicHealingMindFeet.TextChanged, _
+    txtStatisticsMagicHealingVitalityMain.TextChanged, txtStatisticsMagicHealingVitalitySub.TextChanged, txtStatisticsMagicHealingVitalityRange.TextChanged, txtStatisticsMagicHealingVitalityAmmo.TextChanged, _
+    txtStatisticsMagicHealingVitalityHead.TextChanged, txtStatisticsMagicHealingVitalityNeck.TextChanged, txtStatisticsMagicHealingVitalityEar1.TextChanged, txtStatisticsMagicHealingVitalityEar2.TextChanged, _
+    txtStatisticsMagicHealingVitalityBody.TextChanged, txtStatisticsMagicHealingVitalityHands.TextChanged, txtStatisticsMagicHealingVitalityRing1.TextChanged, txtStatisticsMagicHealingVitalityRing2.TextChanged, _
+    txtStatisticsMagicHealingVitalityBack.TextChanged, txtStatisticsMagicHealingVitalityWaist.TextChanged, txtStatisticsMagicHealingVitalityLegs.TextChanged, txtStatisticsMagicHealingVitalityFeet.TextChanged, _
+    txtStatisticsMagicHealingHealingSkillMain.TextChanged, txtStatisticsMagicHealingHealingSkillSub.TextChanged, txtStatisticsMagicHealingHealingSkillRange.TextChanged, txtStatisticsMagicHealingHealingSkillAmmo.TextChanged, _
+    txtStatisticsMagicHealingHealingSkillHead.TextChanged, txtStatisticsMagicHealingHealingSkillNeck.TextChanged, txtStatisticsMagicHealingHealingSkillEar1.TextChanged, txtStatisticsMagicHealingHealingSkillEar2.TextChanged, _
+    txtStatisticsMagicHealingHealingSkillBody.TextChanged, txtStatisticsMagicHealingHealingSkillHands.TextChanged, txtStatisticsMagicHealingHealingSkillRing1.TextChanged, txtStatisticsMagicHealingHealingSkillRing2.TextChanged, _
+    txtStatisticsMagicHealingHealingSkillBack.TextChanged, txtStatisticsMagicHealingHealingSkillWaist.TextChanged, txtStatisticsMagicHealingHealingSkillLegs.TextChanged, txtStatisticsMagicHealingHealingSkillFeet.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyMain.TextChanged, txtStatisticsMagicHealingCurePotencySub.TextChanged, txtStatisticsMagicHealingCurePotencyRange.TextChanged, txtStatisticsMagicHealingCurePotencyAmmo.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyHead.TextChanged, txtStatisticsMagicHealingCurePotencyNeck.TextChanged, txtStatisticsMagicHealingCurePotencyEar1.TextChanged, txtStatisticsMagicHealingCurePotencyEar2.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyBody.TextChanged, txtStatisticsMagicHealingCurePotencyHands.TextChanged, txtStatisticsMagicHealingCurePotencyRing1.TextChanged, txtStatisticsMagicHealingCurePotencyRing2.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyBack.TextChanged, txtStatisticsMagicHealingCurePotencyWaist.TextChanged, txtStatisticsMagicHealingCurePotencyLegs.TextChanged, txtStatisticsMagicHealingCurePotencyFeet.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyIIMain.TextChanged, txtStatisticsMagicHealingCurePotencyIISub.TextChanged, txtStatisticsMagicHealingCurePotencyIIRange.TextChanged, txtStatisticsMagicHealingCurePotencyIIAmmo.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyIIHead.TextChanged, txtStatisticsMagicHealingCurePotencyIINeck.TextChanged, txtStatisticsMagicHealingCurePotencyIIEar1.TextChanged, txtStatisticsMagicHealingCurePotencyIIEar2.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyIIBody.TextChanged, txtStatisticsMagicHealingCurePotencyIIHands.TextChanged, txtStatisticsMagicHealingCurePotencyIIRing1.TextChanged, txtStatisticsMagicHealingCurePotencyIIRing2.TextChanged, _
+    txtStatisticsMagicHealingCurePotencyIIBack.TextChanged, txtStatisticsMagicHealingCurePotencyIIWaist.TextChanged, txtStatisticsMagicHealingCurePotencyIILegs.TextChanged, txtStatisticsMagicHealingCurePotencyIIFeet.TextChanged, _
+    txtStatisticsMagicHealingMNDFood.TextChanged, txtStatisticsMagicHealingMNDOther.TextChanged, txtStatisticsMagicHealingVITFood.TextChanged, txtStatisticsMagicHealingVITOther.TextChanged, _
+    txtStatisticsMagicHealingHealingSkillFood.TextChanged, txtStatisticsMagicHealingHealingSkillOther.TextChanged, txtStatisticsMagicHealingMND.TextChanged, txtStatisticsMagicHealingVIT.TextChanged, _
+    txtStatisticsMagicHealingHealingSkill.TextChanged
+        CalculateCure()
+    End Sub
+
+    Private Sub HealingOption_Changed(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles chkStatisticsMagicHealingDivineSeal.CheckedChanged, chkStatisticsMagicHealingRapture.CheckedChanged, _
+    radStatisticsMagicHealingDayDark.CheckedChanged, radStatisticsMagicHealingDayLight.CheckedChanged, radStatisticsMagicHealingDayOther.CheckedChanged, _
+    radStatisticsMagicHealingMagicTypeWhiteBlue.CheckedChanged, radStatisticsMagicHealingMagicTypeWaltz.CheckedChanged, _
+    cmbStatisticsMagicHealingWeatherDark.SelectedIndexChanged, cmbStatisticsMagicHealingWeatherLight.SelectedIndexChanged, _
+    cmbStatisticsMagicHealingAtmaOne.SelectedIndexChanged, cmbStatisticsMagicHealingAtmaTwo.SelectedIndexChanged, cmbStatisticsMagicHealingAtmaThree.SelectedIndexChanged
+        CalculateCure()
+    End Sub
+
+    ''' <summary>
+    ''' As with the En-spell weather, only the checked weather's strength list is enabled; it
+    ''' starts at index 0, and the other list is cleared.
+    ''' </summary>
+    Private Sub radStatisticsMagicHealingWeather_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles radStatisticsMagicHealingWeatherDark.CheckedChanged, radStatisticsMagicHealingWeatherLight.CheckedChanged, radStatisticsMagicHealingWeatherOther.CheckedChanged
+        For Each weatherChoice As KeyValuePair(Of RadioButton, ComboBox) In New Dictionary(Of RadioButton, ComboBox) From {
+            {radStatisticsMagicHealingWeatherLight, cmbStatisticsMagicHealingWeatherLight}, {radStatisticsMagicHealingWeatherDark, cmbStatisticsMagicHealingWeatherDark}}
+            If weatherChoice.Key.Checked Then
+                If weatherChoice.Value.SelectedIndex = -1 Then weatherChoice.Value.SelectedIndex = 0
+                weatherChoice.Value.Enabled = True
+            Else
+                weatherChoice.Value.SelectedIndex = -1
+                weatherChoice.Value.Enabled = False
+            End If
+        Next
+        CalculateCure()
+    End Sub
+
+    ''' <summary>
+    ''' Empties every box the user types into on the Healing tab, puts the Atma, weather, day,
+    ''' job ability and magic type choices back as the screen starts, and recalculates.
+    ''' </summary>
+    Friend Sub ClearHealing()
+        Dim healingBoxes As New List(Of TextBox)(tabMagicHealing.Controls.OfType(Of TextBox)())
+        For Each healingGroup As GroupBox In tabMagicHealing.Controls.OfType(Of GroupBox)()
+            healingBoxes.AddRange(healingGroup.Controls.OfType(Of TextBox)())
+        Next
+        For Each healingBox As TextBox In healingBoxes
+            If Not healingBox.ReadOnly Then healingBox.Text = ""
+        Next
+        cmbStatisticsMagicHealingAtmaOne.SelectedIndex = -1
+        cmbStatisticsMagicHealingAtmaTwo.SelectedIndex = -1
+        cmbStatisticsMagicHealingAtmaThree.SelectedIndex = -1
+        radStatisticsMagicHealingWeatherOther.Checked = True
+        radStatisticsMagicHealingDayOther.Checked = True
+        chkStatisticsMagicHealingRapture.Checked = False
+        chkStatisticsMagicHealingDivineSeal.Checked = False
+        radStatisticsMagicHealingMagicTypeWhiteBlue.Checked = True
+        CalculateCure()
+    End Sub
+#End Region
+
+#Region "Blue Magic Checklist"
+    ''' <summary>
+    ''' ItemCheck comes before the item changes, so the count takes e.CurrentValue out and
+    ''' e.NewValue in.
+    ''' </summary>
+    Private Sub clbBlueMagicSpells_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles clbBlueMagicSpells.ItemCheck
+        Dim intLearned As Integer = clbBlueMagicSpells.CheckedItems.Count
+        If e.CurrentValue = CheckState.Checked Then intLearned -= 1
+        If e.NewValue = CheckState.Checked Then intLearned += 1
+
+        mpbBlueMagicChecklist.Value = intLearned
+        lblBlueMagicChecklistTotal.Text = intLearned.ToString() & "/" & clbBlueMagicSpells.Items.Count.ToString()
+        lblBlueMagicChecklistPercent.Text = Math.Floor(intLearned / clbBlueMagicSpells.Items.Count * 100).ToString() & "%"
+    End Sub
+
+    ''' <summary>
+    ''' Unchecks every spell; ItemCheck brings the bar, total and percent along.
+    ''' </summary>
+    Friend Sub ClearBlueMagicChecklist()
+        For intSpell As Integer = 0 To clbBlueMagicSpells.Items.Count - 1
+            clbBlueMagicSpells.SetItemChecked(intSpell, False)
+        Next
+    End Sub
 #End Region
 End Class
