@@ -865,68 +865,57 @@ Partial Public Class frmStatistics
     End Function
 
     ''' <summary>
-    ''' Adds up one column of healing equipment boxes; a blank box counts as 0.
+    ''' Adds up one healing column's sixteen slot boxes, a blank box counting as 0, and shows the
+    ''' sum in the column's read-only gear box when one is given.
     ''' </summary>
-    Private Function ReturnHealingEquipmentTotal(ByVal ParamArray equipmentBoxes() As TextBox) As Integer
-        Return equipmentBoxes.Sum(Function(equipmentBox) CInt(Val(equipmentBox.Text)))
+    Private Function ReturnHealingEquipmentTotal(ByVal gearBox As TextBox, ByVal ParamArray equipmentBoxes() As TextBox) As Integer
+        Dim intTotal As Integer = equipmentBoxes.Sum(Function(equipmentBox) CInt(Val(equipmentBox.Text)))
+        If gearBox IsNot Nothing Then gearBox.Text = intTotal.ToString()
+        Return intTotal
     End Function
 
-    ''' <summary>
-    ''' Sums the sixteen MND slot boxes into the read-only MND gear box and returns the sum.
-    ''' </summary>
     Private Function ReturnMindGear() As Integer
-        Dim intMindGear As Integer = ReturnHealingEquipmentTotal(txtStatisticsMagicHealingMindMain, txtStatisticsMagicHealingMindSub, txtStatisticsMagicHealingMindRange, txtStatisticsMagicHealingMindAmmo, _
-            txtStatisticsMagicHealingMindHead, txtStatisticsMagicHealingMindNeck, txtStatisticsMagicHealingMindEar1, txtStatisticsMagicHealingMindEar2, txtStatisticsMagicHealingMindBody, _
-            txtStatisticsMagicHealingMindHands, txtStatisticsMagicHealingMindRing1, txtStatisticsMagicHealingMindRing2, txtStatisticsMagicHealingMindBack, txtStatisticsMagicHealingMindWaist, _
-            txtStatisticsMagicHealingMindLegs, txtStatisticsMagicHealingMindFeet)
-        txtStatisticsMagicHealingMNDPlus.Text = intMindGear.ToString()
-        Return intMindGear
+        Return ReturnHealingEquipmentTotal(txtStatisticsMagicHealingMNDPlus, _
+            txtStatisticsMagicHealingMindMain, txtStatisticsMagicHealingMindSub, txtStatisticsMagicHealingMindRange, txtStatisticsMagicHealingMindAmmo, _
+            txtStatisticsMagicHealingMindHead, txtStatisticsMagicHealingMindNeck, txtStatisticsMagicHealingMindEar1, txtStatisticsMagicHealingMindEar2, _
+            txtStatisticsMagicHealingMindBody, txtStatisticsMagicHealingMindHands, txtStatisticsMagicHealingMindRing1, txtStatisticsMagicHealingMindRing2, _
+            txtStatisticsMagicHealingMindBack, txtStatisticsMagicHealingMindWaist, txtStatisticsMagicHealingMindLegs, txtStatisticsMagicHealingMindFeet)
     End Function
 
-    ''' <summary>
-    ''' Sums the sixteen VIT slot boxes into the read-only VIT gear box and returns the sum.
-    ''' </summary>
     Private Function ReturnVitalityGear() As Integer
-        Dim intVitalityGear As Integer = ReturnHealingEquipmentTotal(txtStatisticsMagicHealingVitalityMain, txtStatisticsMagicHealingVitalitySub, txtStatisticsMagicHealingVitalityRange, txtStatisticsMagicHealingVitalityAmmo, _
-            txtStatisticsMagicHealingVitalityHead, txtStatisticsMagicHealingVitalityNeck, txtStatisticsMagicHealingVitalityEar1, txtStatisticsMagicHealingVitalityEar2, txtStatisticsMagicHealingVitalityBody, _
-            txtStatisticsMagicHealingVitalityHands, txtStatisticsMagicHealingVitalityRing1, txtStatisticsMagicHealingVitalityRing2, txtStatisticsMagicHealingVitalityBack, txtStatisticsMagicHealingVitalityWaist, _
-            txtStatisticsMagicHealingVitalityLegs, txtStatisticsMagicHealingVitalityFeet)
-        txtStatisticsMagicHealingVITPlus.Text = intVitalityGear.ToString()
-        Return intVitalityGear
+        Return ReturnHealingEquipmentTotal(txtStatisticsMagicHealingVITPlus, _
+            txtStatisticsMagicHealingVitalityMain, txtStatisticsMagicHealingVitalitySub, txtStatisticsMagicHealingVitalityRange, txtStatisticsMagicHealingVitalityAmmo, _
+            txtStatisticsMagicHealingVitalityHead, txtStatisticsMagicHealingVitalityNeck, txtStatisticsMagicHealingVitalityEar1, txtStatisticsMagicHealingVitalityEar2, _
+            txtStatisticsMagicHealingVitalityBody, txtStatisticsMagicHealingVitalityHands, txtStatisticsMagicHealingVitalityRing1, txtStatisticsMagicHealingVitalityRing2, _
+            txtStatisticsMagicHealingVitalityBack, txtStatisticsMagicHealingVitalityWaist, txtStatisticsMagicHealingVitalityLegs, txtStatisticsMagicHealingVitalityFeet)
     End Function
 
-    ''' <summary>
-    ''' Sums the sixteen healing skill slot boxes into the read-only healing skill gear box and
-    ''' returns the sum.
-    ''' </summary>
     Private Function ReturnHealingSkillGear() As Integer
-        Dim intHealingSkillGear As Integer = ReturnHealingEquipmentTotal(txtStatisticsMagicHealingHealingSkillMain, txtStatisticsMagicHealingHealingSkillSub, txtStatisticsMagicHealingHealingSkillRange, txtStatisticsMagicHealingHealingSkillAmmo, _
-            txtStatisticsMagicHealingHealingSkillHead, txtStatisticsMagicHealingHealingSkillNeck, txtStatisticsMagicHealingHealingSkillEar1, txtStatisticsMagicHealingHealingSkillEar2, txtStatisticsMagicHealingHealingSkillBody, _
-            txtStatisticsMagicHealingHealingSkillHands, txtStatisticsMagicHealingHealingSkillRing1, txtStatisticsMagicHealingHealingSkillRing2, txtStatisticsMagicHealingHealingSkillBack, txtStatisticsMagicHealingHealingSkillWaist, _
-            txtStatisticsMagicHealingHealingSkillLegs, txtStatisticsMagicHealingHealingSkillFeet)
-        txtStatisticsMagicHealingHealingSkillPlus.Text = intHealingSkillGear.ToString()
-        Return intHealingSkillGear
+        Return ReturnHealingEquipmentTotal(txtStatisticsMagicHealingHealingSkillPlus, _
+            txtStatisticsMagicHealingHealingSkillMain, txtStatisticsMagicHealingHealingSkillSub, txtStatisticsMagicHealingHealingSkillRange, txtStatisticsMagicHealingHealingSkillAmmo, _
+            txtStatisticsMagicHealingHealingSkillHead, txtStatisticsMagicHealingHealingSkillNeck, txtStatisticsMagicHealingHealingSkillEar1, txtStatisticsMagicHealingHealingSkillEar2, _
+            txtStatisticsMagicHealingHealingSkillBody, txtStatisticsMagicHealingHealingSkillHands, txtStatisticsMagicHealingHealingSkillRing1, txtStatisticsMagicHealingHealingSkillRing2, _
+            txtStatisticsMagicHealingHealingSkillBack, txtStatisticsMagicHealingHealingSkillWaist, txtStatisticsMagicHealingHealingSkillLegs, txtStatisticsMagicHealingHealingSkillFeet)
     End Function
 
     ''' <summary>
-    ''' Cure potency from the sixteen slot boxes plus the Atma that DetermineCureAtma last found, in
-    ''' percent. CalculateCure applies the cap of 50.
+    ''' Cure potency in percent from the slot boxes plus the Atma that DetermineCureAtma last
+    ''' found; CalculateCure applies the cap of 50.
     ''' </summary>
     Private Function ReturnCurePotencyTotal() As Integer
-        Return intCureAtmaPotency + ReturnHealingEquipmentTotal(txtStatisticsMagicHealingCurePotencyMain, txtStatisticsMagicHealingCurePotencySub, txtStatisticsMagicHealingCurePotencyRange, txtStatisticsMagicHealingCurePotencyAmmo, _
-            txtStatisticsMagicHealingCurePotencyHead, txtStatisticsMagicHealingCurePotencyNeck, txtStatisticsMagicHealingCurePotencyEar1, txtStatisticsMagicHealingCurePotencyEar2, txtStatisticsMagicHealingCurePotencyBody, _
-            txtStatisticsMagicHealingCurePotencyHands, txtStatisticsMagicHealingCurePotencyRing1, txtStatisticsMagicHealingCurePotencyRing2, txtStatisticsMagicHealingCurePotencyBack, txtStatisticsMagicHealingCurePotencyWaist, _
-            txtStatisticsMagicHealingCurePotencyLegs, txtStatisticsMagicHealingCurePotencyFeet)
+        Return intCureAtmaPotency + ReturnHealingEquipmentTotal(Nothing, _
+            txtStatisticsMagicHealingCurePotencyMain, txtStatisticsMagicHealingCurePotencySub, txtStatisticsMagicHealingCurePotencyRange, txtStatisticsMagicHealingCurePotencyAmmo, _
+            txtStatisticsMagicHealingCurePotencyHead, txtStatisticsMagicHealingCurePotencyNeck, txtStatisticsMagicHealingCurePotencyEar1, txtStatisticsMagicHealingCurePotencyEar2, _
+            txtStatisticsMagicHealingCurePotencyBody, txtStatisticsMagicHealingCurePotencyHands, txtStatisticsMagicHealingCurePotencyRing1, txtStatisticsMagicHealingCurePotencyRing2, _
+            txtStatisticsMagicHealingCurePotencyBack, txtStatisticsMagicHealingCurePotencyWaist, txtStatisticsMagicHealingCurePotencyLegs, txtStatisticsMagicHealingCurePotencyFeet)
     End Function
 
-    ''' <summary>
-    ''' Cure potency II from its sixteen slot boxes, in percent.
-    ''' </summary>
     Private Function ReturnCurePotencyIITotal() As Integer
-        Return ReturnHealingEquipmentTotal(txtStatisticsMagicHealingCurePotencyIIMain, txtStatisticsMagicHealingCurePotencyIISub, txtStatisticsMagicHealingCurePotencyIIRange, txtStatisticsMagicHealingCurePotencyIIAmmo, _
-            txtStatisticsMagicHealingCurePotencyIIHead, txtStatisticsMagicHealingCurePotencyIINeck, txtStatisticsMagicHealingCurePotencyIIEar1, txtStatisticsMagicHealingCurePotencyIIEar2, txtStatisticsMagicHealingCurePotencyIIBody, _
-            txtStatisticsMagicHealingCurePotencyIIHands, txtStatisticsMagicHealingCurePotencyIIRing1, txtStatisticsMagicHealingCurePotencyIIRing2, txtStatisticsMagicHealingCurePotencyIIBack, txtStatisticsMagicHealingCurePotencyIIWaist, _
-            txtStatisticsMagicHealingCurePotencyIILegs, txtStatisticsMagicHealingCurePotencyIIFeet)
+        Return ReturnHealingEquipmentTotal(Nothing, _
+            txtStatisticsMagicHealingCurePotencyIIMain, txtStatisticsMagicHealingCurePotencyIISub, txtStatisticsMagicHealingCurePotencyIIRange, txtStatisticsMagicHealingCurePotencyIIAmmo, _
+            txtStatisticsMagicHealingCurePotencyIIHead, txtStatisticsMagicHealingCurePotencyIINeck, txtStatisticsMagicHealingCurePotencyIIEar1, txtStatisticsMagicHealingCurePotencyIIEar2, _
+            txtStatisticsMagicHealingCurePotencyIIBody, txtStatisticsMagicHealingCurePotencyIIHands, txtStatisticsMagicHealingCurePotencyIIRing1, txtStatisticsMagicHealingCurePotencyIIRing2, _
+            txtStatisticsMagicHealingCurePotencyIIBack, txtStatisticsMagicHealingCurePotencyIIWaist, txtStatisticsMagicHealingCurePotencyIILegs, txtStatisticsMagicHealingCurePotencyIIFeet)
     End Function
 
     ''' <summary>
