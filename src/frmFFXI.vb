@@ -71,6 +71,9 @@ Partial Class frmFFXI
             MsgBox(ffcGeneral.FFCSettingsError, MsgBoxStyle.Critical, "FFXI Calculator")
         End If
 
+        SetLaunchStatus("Building accuracy food...", 20)
+        ffcAccuracy.BuildAccuracyFood()
+
         SetLaunchStatus("Building experience table...", 40)
         ffcExperience.BuildTNLTable()
 
@@ -141,6 +144,10 @@ Partial Class frmFFXI
 
     Private Sub tsbFFXISettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbFFXISettings.Click
         ShowScreen(frmFFXISettings)
+    End Sub
+
+    Private Sub tsbStatistics_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbStatistics.Click
+        ShowScreen(frmStatistics)
     End Sub
 
     Private Sub tsbEquipment_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbEquipment.Click
@@ -214,6 +221,9 @@ Partial Class frmFFXI
         AbyssiteAtmaChecklist.Clear()
         frmMerits.ClearMerits()
         frmExperiencePoints.ClearExp()
+        frmStatistics.ClearDelay()
+        frmStatistics.ClearHealing()
+        frmStatistics.ClearBlueMagicChecklist()
     End Sub
 
     Private Sub tsmiClearMerits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMerits.Click
@@ -234,6 +244,18 @@ Partial Class frmFFXI
 
     Private Sub tsmiClearAbyssea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearAbyssea.Click
         AbyssiteAtmaChecklist.Clear()
+    End Sub
+
+    Private Sub tsmiClearDelay_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearDelay.Click
+        frmStatistics.ClearDelay()
+    End Sub
+
+    Private Sub tsmiClearHealing_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearHealing.Click
+        frmStatistics.ClearHealing()
+    End Sub
+
+    Private Sub tsmiClearBlueMagicChecklist_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearBlueMagicChecklist.Click
+        frmStatistics.ClearBlueMagicChecklist()
     End Sub
 
     ''' <summary>
