@@ -2063,8 +2063,8 @@ Partial Class frmCrafting
         '
         'frmCrafting
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(924, 561)
         Me.ControlBox = False
         Me.Controls.Add(Me.tabCCrafting)

@@ -110,6 +110,7 @@ Partial Class frmFFXI
     ''' </summary>
     Private Sub ShowScreen(ByVal screen As Form)
         screen.MdiParent = Me
+        screen.StartPosition = FormStartPosition.Manual
         screen.Location = New Point(0, 0)
         screen.Show()
         screen.Activate()

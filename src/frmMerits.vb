@@ -265,8 +265,8 @@ Partial Public Class frmMerits
         '
         'frmMerits
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(924, 561)
         Me.ControlBox = False
         Me.Controls.AddRange(New Control() {Me.GroupBox2, Me.GroupBox49, Me.GroupBox48})

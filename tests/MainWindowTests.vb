@@ -29,9 +29,11 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ToolbarShowsFFXISettingsAndSaveAndClearAllActOnIt()
+        Main.tsbMacros.PerformClick()
         Main.tsbFFXISettings.PerformClick()
         Application.DoEvents()
         Dim settings As frmFFXISettings = Main.MdiChildren.OfType(Of frmFFXISettings)().Single()
+        Assert.Equal(Point.Empty, settings.Location)
         Assert.Equal("Save FFXI Calculator FFXI Settings File...", CloseModal(Sub() Main.tsbSave.PerformClick()))
 
         settings.txtSettingsDisplayWidth.Text = "1920"
