@@ -587,7 +587,7 @@ Partial Public Class SkillchainCalculator
     ''' </summary>
     Private SCLevels() As Boolean = {True, True, True, False}
     ''' <summary>
-    ''' Caps the level of the closing skill's elements; see GenerateSkillchainsT6.
+    ''' Caps the level of the closing skills' aeonic elements; see GenerateSkillchainsT6.
     ''' </summary>
     Private AeonicLevel As Integer = 0
     ''' <summary>
@@ -643,6 +643,18 @@ Partial Public Class SkillchainCalculator
     Public Sub ReturnSkillchains(ByRef WeaponsAndWeaponSkills As String(,), ByRef SkillchainsList As SkillchainCalculatorResult)
         SkillchainsList = GenerateSkillchainsT6(ReturnWeaponArray(WeaponsAndWeaponSkills, 0), ReturnWeaponArray(WeaponsAndWeaponSkills, 1), WeaponsAndWeaponSkills)
     End Sub
+
+    ''' <summary>
+    ''' The skills of one row of WeaponsAndWeaponSkills: those of the weapon in column 0 chosen in
+    ''' column 1 (or all of them), less the tiers whose display setting is off.
+    ''' </summary>
+    Private Function ReturnWeaponArray(ByRef WeaponsAndWeaponSkills As String(,), ByVal row As Integer) As List(Of WeaponSkill)
+        Dim weaponArray As New List(Of WeaponSkill)
+        For Each item As WeaponSkill In ReturnSpecificWeaponSkills(ReturnWeaponList(WeaponsAndWeaponSkills(row, 0)), WeaponsAndWeaponSkills(row, 1))
+            If VerifyInputWS(item, WeaponsAndWeaponSkills(row, 1)) Then weaponArray.Add(item)
+        Next
+        Return weaponArray
+    End Function
 
     Private Function VerifyInputWS(ByRef WeaponSkillOne As WeaponSkill, ByRef SelectedSkillOne As String) As Boolean
         Dim InputVerified As Boolean = False
@@ -735,77 +747,85 @@ Partial Public Class SkillchainCalculator
     End Function
 
     Public Shared Function ReturnWeaponSkills(ByVal weaponType As String) As List(Of String)
-        ' String cases are compared exactly, case included. An unknown type returns Nothing,
-        ' not an empty list, so callers must test for it.
+        ' An unknown type returns Nothing, not an empty list, so callers must test for it.
+        If ReturnWeaponList(weaponType) Is Nothing Then Return Nothing
+        Return ReturnWeaponSkillList(ReturnWeaponList(weaponType))
+    End Function
+
+    ''' <summary>
+    ''' The skill list of one weapon type, or Nothing for an unknown type.
+    ''' </summary>
+    Private Shared Function ReturnWeaponList(ByVal weaponType As String) As List(Of WeaponSkill)
+        ' String cases are compared exactly, case included.
         Select Case weaponType
             Case mHandToHandWS
-                Return ReturnWeaponSkillList(HandToHandWS)
+                Return HandToHandWS
 
             Case mDaggerWS
-                Return ReturnWeaponSkillList(DaggerWS)
+                Return DaggerWS
 
             Case mSwordWS
-                Return ReturnWeaponSkillList(SwordWS)
+                Return SwordWS
 
             Case mGreatSwordWS
-                Return ReturnWeaponSkillList(GreatSwordWS)
+                Return GreatSwordWS
 
             Case mAxeWS
-                Return ReturnWeaponSkillList(AxeWS)
+                Return AxeWS
 
             Case mGreatAxeWS
-                Return ReturnWeaponSkillList(GreatAxeWS)
+                Return GreatAxeWS
 
             Case mScytheWS
-                Return ReturnWeaponSkillList(ScytheWS)
+                Return ScytheWS
 
             Case mPolearmWS
-                Return ReturnWeaponSkillList(PolearmWS)
+                Return PolearmWS
 
             Case mKatanaWS
-                Return ReturnWeaponSkillList(KatanaWS)
+                Return KatanaWS
 
             Case mGreatKatanaWS
-                Return ReturnWeaponSkillList(GreatKatanaWS)
+                Return GreatKatanaWS
 
             Case mClubWS
-                Return ReturnWeaponSkillList(ClubWS)
+                Return ClubWS
 
             Case mStaffWS
-                Return ReturnWeaponSkillList(StaffWS)
+                Return StaffWS
 
             Case mArcheryWS
-                Return ReturnWeaponSkillList(ArcheryWS)
+                Return ArcheryWS
 
             Case mMarksmanshipWS
-                Return ReturnWeaponSkillList(MarksmanshipWS)
+                Return MarksmanshipWS
 
             Case mAvatarWS
-                Return ReturnWeaponSkillList(AvatarWS)
+                Return AvatarWS
 
             Case mBlueMagicWS
-                Return ReturnWeaponSkillList(BlueMagicWS)
+                Return BlueMagicWS
 
             Case mPuppetHSWS
-                Return ReturnWeaponSkillList(PuppetHSWS)
+                Return PuppetHSWS
 
             Case mPuppetSSWS
-                Return ReturnWeaponSkillList(PuppetSSWS)
+                Return PuppetSSWS
 
             Case mPuppetVEWS
-                Return ReturnWeaponSkillList(PuppetVEWS)
+                Return PuppetVEWS
 
             Case mImmanenceWS
-                Return ReturnWeaponSkillList(ImmanenceWS)
+                Return ImmanenceWS
 
             Case mKonzenIttaiWS
-                Return ReturnWeaponSkillList(KonzenIttaiWS)
+                Return KonzenIttaiWS
 
             Case mWildFlourishWS
-                Return ReturnWeaponSkillList(WildFlourishWS)
+                Return WildFlourishWS
 
             Case mBSTPetWS
-                Return ReturnWeaponSkillList(BSTPetWS)
+                Return BSTPetWS
 
             Case Else
                 Return Nothing
@@ -1055,95 +1075,77 @@ Partial Public Class SkillchainCalculator
     End Property
 
     ''' <summary>
-    ''' Tries every skill of the first list against every skill of the second over three steps.
-    ''' Records the pairs that make at least one allowed chain.
+    ''' Tries every skill of the first list against every skill of the second, and extends each
+    ''' chain made by the skills of the later rows of WeaponsAndWeaponSkills, one row per step.
     ''' </summary>
     Private Function GenerateSkillchainsT6(ByVal WeaponOne As List(Of WeaponSkill), ByVal WeaponTwo As List(Of WeaponSkill), ByVal WeaponsAndWeaponSkills As String(,)) As SkillchainCalculatorResult
         Dim result As New SkillchainCalculatorResult
+        ' The skills of slots 3 to 6, one list per filled slot.
+        Dim NextWeapons As New List(Of List(Of WeaponSkill))
+        For row As Integer = 2 To WeaponsAndWeaponSkills.GetUpperBound(0)
+            NextWeapons.Add(ReturnWeaponArray(WeaponsAndWeaponSkills, row))
+        Next
 
         ' Each opening skill is handled on its own worker. The closing list, result and the
         ' settings fields are read by all workers at once.
         Parallel.ForEach(WeaponOne,
         Sub(ws1)
             For Each ws2 As WeaponSkill In WeaponTwo
-                ' Each pair is checked in three steps, and each step builds its own result
-                ' text. One pair can therefore be recorded up to three times, once for each
-                ' step that yields a chain.
-                For st As Integer = 1 To 3
-                    Dim skillchainResult As String = ""
-                    For sl As Integer = 1 To 4
-                        Dim SkillchainMade As SkillchainElement = New SkillchainElement()
-                        For Each item1 As SkillchainElement In ws1.GetWeaponSkillElements
-                            ' Opening elements are filtered by the SCLevels switches. A level
-                            ' outside 1 to 4 would index past SCLevels and throw.
-                            If SCLevels(item1.SCLevel - 1) Then
-                                For Each item2 As SkillchainElement In ws2.GetWeaponSkillElements
-                                    ' A closing element is tried only when its SCLevel is at
-                                    ' most SCAeonicLevel. This cap is separate from the
-                                    ' SCLevels switches. At the default AeonicLevel of 0,
-                                    ' every element of level 1 or higher is skipped and no row
-                                    ' is produced. With SCAeonicLevel set to 2, a closer's
-                                    ' level 1 and level 2 elements are tried and its level 3
-                                    ' elements are not.
-                                    If item2.SCLevel <= SCAeonicLevel Then
-                                        ' On success MakesSkillchain replaces SkillchainMade
-                                        ' with the table's entry. On failure it leaves
-                                        ' SkillchainMade as it was.
-                                        If MakesSkillchain(item1, item2, SkillchainMade) Then
-                                            ' A made chain goes on only if its level is enabled
-                                            ' and, when weaknesses are selected, it shares an
-                                            ' element code with them.
-                                            If VerifyInputElement(SkillchainMade) Then
-                                                ' SCSteps is indexed by the made chain's level minus
-                                                ' one. SCStepsSetting must therefore be assigned,
-                                                ' with an entry for every level that can occur,
-                                                ' before this runs; the field is Nothing until then.
-                                                ' The Contains test skips a name already in the
-                                                ' text, so each name appears once per step even when
-                                                ' several element pairs produce it.
-                                                If Not skillchainResult.Contains(SkillchainMade.SCName) AndAlso SCSteps(SkillchainMade.SCLevel - 1) Then
-                                                    ' New names go in front, so the text reads newest
-                                                    ' first, each name followed by a line break.
-                                                    skillchainResult = SkillchainMade.SCName & vbNewLine & skillchainResult
-                                                End If
-                                            End If
-                                        End If
-                                    End If
-                                Next
+                ' Each chain a pair makes is kept once, even when several element pairs make it.
+                Dim chainsMade As New List(Of SkillchainElement)
+                For Each item1 As SkillchainElement In ws1.ReturnElements
+                    ' Opening elements are filtered by the SCLevels switches. A level
+                    ' outside 1 to 4 would index past SCLevels and throw.
+                    If SCLevels(item1.SCLevel - 1) Then
+                        For Each item2 As SkillchainElement In ws2.ReturnElements
+                            Dim SkillchainMade As SkillchainElement = New SkillchainElement()
+                            ' An aeonic closing element is tried only when its SCLevel is at
+                            ' most SCAeonicLevel, so never while the aeonic option is off (0).
+                            ' MakesSkillchain replaces SkillchainMade with the table's entry.
+                            If (Not item2.IsAeonic OrElse item2.SCLevel <= SCAeonicLevel) AndAlso MakesSkillchain(item1, item2, SkillchainMade) AndAlso Not chainsMade.Contains(SkillchainMade) Then
+                                chainsMade.Add(SkillchainMade)
+                                NextSkillchainStep(New Skillchain(ws1, ws2, item1, item2, SkillchainMade), NextWeapons, result)
                             End If
                         Next
-                    Next
-
-                    ' skillchainResult starts as an empty string, so a step that yields no
-                    ' allowed chain adds no row.
-                    If skillchainResult IsNot Nothing AndAlso Not skillchainResult = String.Empty Then
-                        ' result is one object shared by every parallel iteration.
-                        ' SkillchainRow both numbers the output and picks the row of
-                        ' WeaponsAndWeaponSkills read on the next line.
-                        result.SkillchainRow = result.SkillchainRow + 1
-                        ' The row read from WeaponsAndWeaponSkills is the running count of
-                        ' recorded results, not the position of ws1 or ws2 in their lists, and
-                        ' columns 0 to 6 are read. The array needs seven columns, and rows up
-                        ' to the last count this line reaches.
-                        result.AddSkillchainResult(WeaponsAndWeaponSkills(result.SkillchainRow, 0) & "," & WeaponsAndWeaponSkills(result.SkillchainRow, 1) & "," & WeaponsAndWeaponSkills(result.SkillchainRow, 2) & "," & WeaponsAndWeaponSkills(result.SkillchainRow, 3) & " + " &
-                                                   WeaponsAndWeaponSkills(result.SkillchainRow, 4) & "," & WeaponsAndWeaponSkills(result.SkillchainRow, 5) & "," & WeaponsAndWeaponSkills(result.SkillchainRow, 6))
-                        result.AddSkillchainResult(skillchainResult)
-
-                        ' These slots are overwritten by every recorded pair. Afterwards they
-                        ' hold the names from whichever pair wrote last.
-                        result.SkillchainWSs(1) = ws1.GetName
-                        result.SkillchainWSs(2) = ws2.GetName
                     End If
-
-                    ' Called after each step's checks, for st from 1 to 3. The next step then
-                    ' reads ws2's elements again through GetWeaponSkillElements.
-                    ws2.NextSkillchainStep(st)
                 Next
             Next
         End Sub)
 
         Return result
     End Function
+
+    ''' <summary>
+    ''' Records a chain whose element passes the level and weakness filters and whose length is
+    ''' switched on, then extends it by each skill of the next filled slot that continues it. A
+    ''' Light or Darkness chain closed by Light or Darkness makes Double Light or Double Darkness,
+    ''' or Radiance or Umbra when the closing element is aeonic; those chains end there.
+    ''' </summary>
+    Private Sub NextSkillchainStep(ByVal chain As Skillchain, ByVal NextWeapons As List(Of List(Of WeaponSkill)), ByVal result As SkillchainCalculatorResult)
+        Dim element As SkillchainElement = chain.DiscoveredElement
+        ' ChainStepsNew counts the chain's skills; SCSteps index 0 is the 2-step switch, and
+        ' NextWeapons index 0 the slot after the second.
+        Dim stepIndex As Integer = chain.ChainStepsNew - 2
+        If VerifyInputElement(element) AndAlso SCSteps(stepIndex) Then
+            result.Add(chain, element)
+        End If
+        If stepIndex >= NextWeapons.Count OrElse element.ReturnValue > SkillchainElement.Light Then Return
+
+        For Each ws As WeaponSkill In NextWeapons(stepIndex)
+            Dim chainsMade As New List(Of SkillchainElement)
+            For Each item2 As SkillchainElement In ws.ReturnElements
+                Dim SkillchainMade As SkillchainElement = New SkillchainElement()
+                If (Not item2.IsAeonic OrElse item2.SCLevel <= SCAeonicLevel) AndAlso MakesSkillchain(element, item2, SkillchainMade) Then
+                    If SkillchainMade.Equals(element) AndAlso element.Equals(ffcGeneral.Light) Then SkillchainMade = If(item2.IsAeonic, ffcGeneral.Radiance, ffcGeneral.DoubleLight)
+                    If SkillchainMade.Equals(element) AndAlso element.Equals(ffcGeneral.Darkness) Then SkillchainMade = If(item2.IsAeonic, ffcGeneral.Umbra, ffcGeneral.DoubleDarkness)
+                    If Not chainsMade.Contains(SkillchainMade) Then
+                        chainsMade.Add(SkillchainMade)
+                        NextSkillchainStep(New Skillchain(chain, ws, item2, SkillchainMade), NextWeapons, result)
+                    End If
+                End If
+            Next
+        Next
+    End Sub
 
     ''' <summary>
     ''' Covers the same 29 ordered pairs as the SkillchainCreation table, written as an If chain

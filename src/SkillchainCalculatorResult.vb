@@ -187,9 +187,8 @@ Public Class SkillchainCalculatorResult
 
                 Dim sOutput = s.ToString
 
-                ' Lines containing "K)" are left out. In the Radiance and Umbra sections every
-                ' line is left out, so those sections hold only the header and blank lines.
-                If Not sOutput.ContainsIgnoreCase("K)") And Not (inputHeader.StartsWith("Radiance") Or inputHeader.StartsWith("Umbra")) Then
+                ' Lines containing "K)" are left out, except in the Radiance and Umbra sections.
+                If Not sOutput.ContainsIgnoreCase("K)") Or (inputHeader.StartsWith("Radiance") Or inputHeader.StartsWith("Umbra")) Then
 
 
                     SB.Append(sOutput).Append(vbNewLine)

@@ -58,6 +58,12 @@ Public Class SkillchainElement
         End Get
     End Property
 
+    Public ReadOnly Property IsAeonic As Boolean
+        Get
+            Return _Aeonic
+        End Get
+    End Property
+
     Public ReadOnly Property SCLevel As Integer
         Get
             Select Case _Value

@@ -105,6 +105,10 @@ Partial Class frmFFXI
         ShowScreen(frmFFXISettings)
     End Sub
 
+    Private Sub tsbSkillchains_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSkillchains.Click
+        ShowScreen(frmSkillchains)
+    End Sub
+
     Private Sub tsmiAboutFFXICalculator_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiAboutFFXICalculator.Click
         frmAbout.ShowDialog(Me)
     End Sub
@@ -126,6 +130,8 @@ Partial Class frmFFXI
                 frmMacros.MacrosSave()
             Case "FFXI Settings"
                 frmFFXISettings.SettingsSave()
+            Case "Skillchains"
+                frmSkillchains.LESave()
         End Select
     End Sub
 
@@ -139,6 +145,8 @@ Partial Class frmFFXI
                 frmMacros.MacrosOpen()
             Case "FFXI Settings"
                 frmFFXISettings.SettingsOpen()
+            Case "Skillchains"
+                frmSkillchains.LEOpen()
         End Select
     End Sub
 
@@ -146,6 +154,7 @@ Partial Class frmFFXI
         frmMacros.MacrosClear()
         frmFFXISettings.ClearSettings()
         AbyssiteAtmaChecklist.Clear()
+        frmSkillchains.ClearLatentEffect()
     End Sub
 
     Private Sub tsmiClearMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMacros.Click

@@ -11,55 +11,55 @@ Partial Public Class frmSkillchains
     Private Sub ChangeWSDisplayNew(ByVal weaponSelectedItem As String, ByRef checkedlistboxWS As CheckedListBox)
         Select Case weaponSelectedItem
             Case "Hand-to-Hand"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Hand-to-Hand").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Hand-to-Hand").ToArray)
             Case "Dagger"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Dagger").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Dagger").ToArray)
             Case "Sword"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Sword").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Sword").ToArray)
             Case "Great Sword"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Great Sword").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Great Sword").ToArray)
             Case "Axe"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Axe").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Axe").ToArray)
             Case "Great Axe"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Great Axe").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Great Axe").ToArray)
             Case "Scythe"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Scythe").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Scythe").ToArray)
             Case "Polearm"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Polearm").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Polearm").ToArray)
             Case "Katana"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Katana").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Katana").ToArray)
             Case "Great Katana"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Great Katana").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Great Katana").ToArray)
             Case "Club"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Club").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Club").ToArray)
             Case "Staff"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Staff").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Staff").ToArray)
             Case "Archery"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Archery").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Archery").ToArray)
             Case "Marksmanship"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Marksmanship").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Marksmanship").ToArray)
             Case "Avatar"
                 checkedlistboxWS.Sorted = True
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Avatar").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Avatar").ToArray)
             Case "Blue Magic"
                 checkedlistboxWS.Sorted = True
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Blue Magic").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Blue Magic").ToArray)
             Case "Harlequin/Stormwaker"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Harlequin/Stormwaker").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Harlequin/Stormwaker").ToArray)
             Case "Sharpshot"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Sharpshot").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Sharpshot").ToArray)
             Case "Valoredge"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Valoredge").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Valoredge").ToArray)
             Case "Immanence"
                 checkedlistboxWS.Sorted = True
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Immanence").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Immanence").ToArray)
             Case "Konzen-ittai"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Konzen-ittai").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Konzen-ittai").ToArray)
             Case "Wild Flourish"
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("Wild Flourish").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("Wild Flourish").ToArray)
             Case "BST Jug Pet"
                 checkedlistboxWS.Sorted = True
-                checkedlistboxWS.Items.AddRange(ReturnWeaponSkills("BST Jug Pet").ToArray)
+                checkedlistboxWS.Items.AddRange(SkillchainCalculator.ReturnWeaponSkills("BST Jug Pet").ToArray)
         End Select
     End Sub
 
@@ -198,16 +198,17 @@ Partial Public Class frmSkillchains
     End Sub
 
     Private Sub butSCSwapWeapons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSCSwapWeapons.Click
-        ' The swap does nothing when weapon 1 is at index 20 or 21. These checks depend on the
-        ' item order of cmbWeapon1, so reordering that list changes which entries are blocked.
+        ' The swap does nothing when weapon 1 is at index 20 or 21 (Konzen-ittai, Wild Flourish,
+        ' which cmbWeapon2 does not hold). These checks depend on the item order of cmbWeapon1.
         If cmbWeapon1.SelectedIndex <> 20 AndAlso cmbWeapon1.SelectedIndex <> 21 Then
             ' While this flag is True, cmbWeapon_SelectedIndexChanged skips UpdateWeaponSkillsNew
             ' and DisplaySkillchains. The weapon changes below therefore don't refresh midway, and
             ' only one DisplaySkillchains runs at the end.
             UpdatingSkillchainsInterfaceSwap = True
 
-            Dim tempWeapon1SelectedIndex As Integer = cmbWeapon1.SelectedIndex
-            Dim tempWeapon2SelectedIndex As Integer = cmbWeapon2.SelectedIndex
+            ' The weapons are swapped by item, as the two lists differ in order.
+            Dim tempWeapon1SelectedItem As Object = cmbWeapon1.SelectedItem
+            Dim tempWeapon2SelectedItem As Object = cmbWeapon2.SelectedItem
 
             ' Both skill indices are saved before either weapon changes, so each can be moved to
             ' the other slot afterwards.
@@ -218,15 +219,16 @@ Partial Public Class frmSkillchains
             cmbWeaponSkill2.SelectedIndex = -1
 
             ' If both slots hold the same weapon, only the two skill indices trade places.
-            If tempWeapon1SelectedIndex <> tempWeapon2SelectedIndex Then
-                cmbWeapon1.SelectedIndex = tempWeapon2SelectedIndex
-                cmbWeapon2.SelectedIndex = tempWeapon1SelectedIndex
+            If tempWeapon1SelectedItem <> tempWeapon2SelectedItem Then
+                cmbWeapon1.SelectedItem = tempWeapon2SelectedItem
+                cmbWeapon2.SelectedItem = tempWeapon1SelectedItem
             End If
 
             ' The skill indices are applied crosswise, after the weapons are swapped, so each
             ' skill follows its weapon to the new slot.
             cmbWeaponSkill1.SelectedIndex = tempSelectedIndex2
             cmbWeaponSkill2.SelectedIndex = tempSelectedIndex
+            SwapCheckedWS(clbWeaponSkill1, clbWeaponSkill2)
 
             ' The flag must be cleared again on every path. While it stays True, choosing a weapon
             ' no longer refreshes anything.
@@ -466,6 +468,20 @@ Partial Public Class frmSkillchains
         End If
     End Sub
 
+    ''' <summary>
+    ''' Hides a slot's pop-up list of weapon skills once the mouse leaves it.
+    ''' </summary>
+    Private Sub clbWeaponSkill_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles clbWeaponSkill1.MouseLeave, _
+                clbWeaponSkill2.MouseLeave, _
+                clbWeaponSkill3.MouseLeave, _
+                clbWeaponSkill4.MouseLeave, _
+                clbWeaponSkill5.MouseLeave, _
+                clbWeaponSkill6.MouseLeave
+
+        CType(sender, CheckedListBox).Visible = False
+    End Sub
+
     Private Sub lblWeaponSkill_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblWeaponSkill1.TextChanged, _
                                                                                                                lblWeaponSkill2.TextChanged, _
                                                                                                                lblWeaponSkill3.TextChanged, _
@@ -691,6 +707,45 @@ Partial Public Class frmSkillchains
             CType(sender, Label).BackColor = SystemColors.Control
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Swaps the weapons and chosen weapon skills of two slots, named by their number labels'
+    ''' text. A weapon the other slot's list does not hold (Konzen-ittai, Wild Flourish, None)
+    ''' stays where it is.
+    ''' </summary>
+    Private Sub SwapWeaponSkills(ByVal target As String, ByVal source As String)
+        Dim targetWeapon As ComboBox = Controls("cmbWeapon" & target)
+        Dim sourceWeapon As ComboBox = Controls("cmbWeapon" & source)
+        Dim tempWeapon As Object = targetWeapon.SelectedItem
+
+        If targetWeapon.Items.Contains(sourceWeapon.SelectedItem) AndAlso sourceWeapon.Items.Contains(tempWeapon) Then
+            UpdatingSkillchainsInterfaceSwap = True
+            targetWeapon.SelectedItem = sourceWeapon.SelectedItem
+            sourceWeapon.SelectedItem = tempWeapon
+            SwapCheckedWS(Controls("clbWeaponSkill" & target), Controls("clbWeaponSkill" & source))
+            UpdatingSkillchainsInterfaceSwap = False
+            DisplaySkillchains()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Moves each list's checked skills to the other list, then rebuilds all lists for the
+    ''' weapons now chosen, keeping those checks. Called while UpdatingSkillchainsInterfaceSwap is
+    ''' True, after the weapons were swapped.
+    ''' </summary>
+    Private Sub SwapCheckedWS(ByVal firstList As CheckedListBox, ByVal secondList As CheckedListBox)
+        Dim firstChecked As List(Of String) = CheckedWS(firstList)
+        Dim secondChecked As List(Of String) = CheckedWS(secondList)
+
+        firstList.Items.Clear()
+        firstList.Items.AddRange(secondChecked.ToArray)
+        FixCheckedItems(firstList, secondChecked)
+        secondList.Items.Clear()
+        secondList.Items.AddRange(firstChecked.ToArray)
+        FixCheckedItems(secondList, firstChecked)
+
+        UpdateWeaponSkillsNew()
     End Sub
 
     'DragnDrop Helper Functions
