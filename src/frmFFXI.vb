@@ -159,6 +159,10 @@ Partial Class frmFFXI
         ShowScreen(frmNotes)
     End Sub
 
+    Private Sub tsbSkillchains_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSkillchains.Click
+        ShowScreen(frmSkillchains)
+    End Sub
+
     Private Sub tsmiAboutFFXICalculator_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiAboutFFXICalculator.Click
         frmAbout.ShowDialog(Me)
     End Sub
@@ -182,6 +186,8 @@ Partial Class frmFFXI
                 frmFFXISettings.SettingsSave()
             Case "Experience Points"
                 frmExperiencePoints.SaveExp()
+            Case "Skillchains"
+                frmSkillchains.LESave()
         End Select
     End Sub
 
@@ -203,6 +209,8 @@ Partial Class frmFFXI
                 If ffcGeneral.OpenFile.ShowDialog() <> DialogResult.Cancel AndAlso System.IO.File.Exists(ffcGeneral.OpenFile.FileName) Then
                     OpenExpFile(ffcGeneral.OpenFile.FileName)
                 End If
+            Case "Skillchains"
+                frmSkillchains.LEOpen()
         End Select
     End Sub
 
@@ -225,6 +233,7 @@ Partial Class frmFFXI
         frmStatistics.ClearDelay()
         frmStatistics.ClearHealing()
         frmStatistics.ClearBlueMagicChecklist()
+        frmSkillchains.ClearLatentEffect()
     End Sub
 
     Private Sub tsmiClearMerits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearMerits.Click
