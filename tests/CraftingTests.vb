@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The Crafting screen as the toolbar shows it: recipe searches, the item labels, the guild
 ''' status and the Vana'diel clock.
@@ -18,13 +16,6 @@ Public Class CraftingTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Main.Dispose()
-    End Sub
-
-    ''' <summary>
-    ''' Raises a control's protected On... event method (a label's Click, a key press).
-    ''' </summary>
-    Private Shared Sub Raise(ByVal control As Control, ByVal onMethod As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {e})
     End Sub
 
     Private ReadOnly Property Results As String

@@ -16,33 +16,6 @@ Public Class ExperiencePointsTests
         File.Delete(FileName)
     End Sub
 
-    ''' <summary>
-    ''' Runs action, typing FileName into the file dialog it opens and accepting it.
-    ''' </summary>
-    Private Sub AnswerFileDialog(ByVal action As Action)
-        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
-                                    If dialog IsNot Nothing Then
-                                        answer.Stop()
-                                        Dim pending As New Stack(Of Control)({dialog})
-                                        While pending.Count > 0
-                                            Dim c As Control = pending.Pop()
-                                            Dim box = TryCast(c, ComboBox)
-                                            If box IsNot Nothing AndAlso box.DropDownStyle = ComboBoxStyle.DropDown Then box.Text = FileName
-                                            For Each child As Control In c.Controls
-                                                pending.Push(child)
-                                            Next
-                                        End While
-                                        dialog.AcceptButton.PerformClick()
-                                    End If
-                                End Sub
-        answer.Start()
-        action()
-        answer.Stop()
-    End Sub
-
     Private Function Levels(ByVal prefix As String) As Decimal()
         Return Enumerable.Range(1, 22).Select(Function(row) DirectCast(Exp.Controls.Find(prefix & row, True).Single(), NumericUpDown).Value).ToArray()
     End Function
@@ -93,11 +66,11 @@ Public Class ExperiencePointsTests
         Exp.txtExpPerMonster.Text = "250"
         Dim current As Decimal() = Levels("numExpJobsCurrent")
         Dim desired As Decimal() = Levels("numExpJobsDesired")
-        AnswerFileDialog(Sub() Main.tsbSave.PerformClick())
+        AnswerFileDialog(FileName, Sub() Main.tsbSave.PerformClick())
         Assert.Equal("2.90Exp", File.ReadLines(FileName).First())
 
         Exp.ClearExp()
-        AnswerFileDialog(Sub() Main.tsbOpen.PerformClick())
+        AnswerFileDialog(FileName, Sub() Main.tsbOpen.PerformClick())
 
         Assert.Equal(current, Levels("numExpJobsCurrent"))
         Assert.Equal(desired, Levels("numExpJobsDesired"))
@@ -114,7 +87,7 @@ Public Class ExperiencePointsTests
         File.WriteAllLines(FileName, lines)
         Exp.numExpJobsCurrent22.Value = 40
 
-        AnswerFileDialog(Sub() Main.tsbOpen.PerformClick())
+        AnswerFileDialog(FileName, Sub() Main.tsbOpen.PerformClick())
 
         Assert.Equal(91D, Exp.numExpJobsCurrent21.Value)
         Assert.Equal(1D, Exp.numExpJobsCurrent22.Value)

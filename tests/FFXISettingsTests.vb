@@ -31,7 +31,7 @@ Public Class FFXISettingsTests
         File.WriteAllLines(ini, {"[launcher]", "x-resolution = 800", "y-resolution = 600"})
         settings.butSettingsLQ.PerformClick()
         settings.chkSettingsWindowed.Checked = True
-        WoWToolsTests.AnswerFileDialog(ini, Sub() settings.butSettingsINISelect.PerformClick())
+        AnswerFileDialog(ini, Sub() settings.butSettingsINISelect.PerformClick())
         Assert.Equal("800", settings.txtSettingsINIDisplayWidth.Text)
 
         Assert.Equal("FFXI Calculator", CloseModal(Sub() settings.butSettingsRegistryApply.PerformClick()))

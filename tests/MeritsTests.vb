@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class MeritsTests
     Implements IDisposable
 
@@ -20,8 +18,7 @@ Public Class MeritsTests
     ''' Raises a mouse event (OnMouseDown, OnMouseUp) on a control as the pointer would.
     ''' </summary>
     Private Shared Sub Mouse(ByVal target As Control, ByVal onEvent As String)
-        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic) _
-            .Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)})
+        Raise(target, onEvent, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
     End Sub
 
     Private Shared Sub Click(ByVal button As Button, ByVal times As Integer)

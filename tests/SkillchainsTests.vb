@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' The Skillchains screen as the toolbar shows it: chosen weapons and skills, the filters, the
 ''' slot swaps and the Weapon Skill Points tracker.
@@ -40,13 +37,6 @@ Public Class SkillchainsTests
         Dim header As Match = Regex.Match(text, "^\S.* - Level \d$", RegexOptions.Multiline)
         Return If(header.Success, text.Substring(header.Index), "")
     End Function
-
-    ''' <summary>
-    ''' Raises a control's event through its protected On... method.
-    ''' </summary>
-    Private Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
-    End Sub
 
     <Fact>
     Public Sub SkillListShownByMoreHidesWhenTheMouseLeavesIt()
@@ -130,25 +120,6 @@ Public Class SkillchainsTests
         Assert.Equal({"Flat Blade"}, Screen.clbWeaponSkill3.CheckedItems.Cast(Of String)())
     End Sub
 
-    ''' <summary>
-    ''' Runs action, answering the file dialog it opens with fileName (Mono's dialog form).
-    ''' </summary>
-    Private Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal fileName As String, ByVal action As Action)
-        Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    Dim box As ComboBox = field("fileNameComboBox")
-                                    If box.Visible Then
-                                        answer.Stop()
-                                        box.Text = fileName
-                                        CType(field("openSaveButton"), Button).PerformClick()
-                                    End If
-                                End Sub
-        answer.Start()
-        action()
-        answer.Stop()
-    End Sub
-
     <Fact>
     Public Sub PointsTrackerTotalsAndSavesThroughTheMainWindow()
         Screen.numLESolo.Value = 10
@@ -161,13 +132,13 @@ Public Class SkillchainsTests
 
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".ffc")
         Try
-            AnswerFileDialog(ffcGeneral.SaveFile, file, Sub() Main.tsbSave.PerformClick())
+            AnswerFileDialog(file, Sub() Main.tsbSave.PerformClick())
             Assert.Equal({"2.22Latent", "10", "4", "2", "1"}, System.IO.File.ReadAllLines(file))
 
             Main.tsmiClearAll.PerformClick()
             Assert.Equal("0", Screen.lblLETotal.Text)
 
-            AnswerFileDialog(ffcGeneral.OpenFile, file, Sub() Main.tsbOpen.PerformClick())
+            AnswerFileDialog(file, Sub() Main.tsbOpen.PerformClick())
             Assert.Equal("29", Screen.lblLETotal.Text)
         Finally
             System.IO.File.Delete(file)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -42,5 +40,30 @@ Friend Module TestSupport
         closer.Stop()
         Return shownTitle
     End Function
+
+    ''' <summary>
+    ''' Runs action, typing fileName into the first file dialog that it opens and accepting it.
+    ''' </summary>
+    Friend Sub AnswerFileDialog(ByVal fileName As String, ByVal action As Action)
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Controls.OfType(Of ComboBox)().Any())
+                                    If dialog Is Nothing Then Return
+                                    answer.Stop()
+                                    dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = fileName
+                                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                                End Sub
+        answer.Start()
+        action()
+        answer.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's event through its protected On... method (a label's Click, a key press,
+    ''' a mouse button, a drop).
+    ''' </summary>
+    Friend Sub Raise(ByVal target As Control, ByVal onMethod As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
 
 End Module

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' frmWoW's tools, opened as the program opens them: Help, About, then a click on the .NET label.
 ''' </summary>
@@ -29,7 +27,7 @@ Public Class WoWToolsTests
                                      Dim about As frmAbout = Application.OpenForms.OfType(Of frmAbout)().FirstOrDefault(Function(f) f.Visible)
                                      If about Is Nothing Then Return
                                      clicker.Stop()
-                                     GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(about.lblAboutDotNet, New Object() {EventArgs.Empty})
+                                     Raise(about.lblAboutDotNet, "OnClick", EventArgs.Empty)
                                      about.Close()
                                  End Sub
         clicker.Start()
@@ -37,23 +35,6 @@ Public Class WoWToolsTests
         Application.DoEvents()
         Return Application.OpenForms.OfType(Of frmWoW)().Single()
     End Function
-
-    ''' <summary>
-    ''' Runs action, typing fileName into the first file dialog that it opens and accepting it.
-    ''' </summary>
-    Friend Shared Sub AnswerFileDialog(ByVal fileName As String, ByVal action As Action)
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Controls.OfType(Of ComboBox)().Any())
-                                    If dialog Is Nothing Then Return
-                                    answer.Stop()
-                                    dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = fileName
-                                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-                                End Sub
-        answer.Start()
-        action()
-        answer.Stop()
-    End Sub
 
     <Fact>
     Public Sub GuildExperienceBarsAreFilledOnLoad()
