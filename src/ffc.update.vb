@@ -84,7 +84,7 @@ Public Class frmUpdate
 
     End Sub
 
-    Private Sub GetFFCVersion()
+    Friend Sub GetFFCVersion()
 
         lblUpdateVersionCurrent.Text = ffcGeneral.ReturnFullVersion(True)
 
@@ -92,9 +92,9 @@ Public Class frmUpdate
 
     Private Sub CheckForUpdate()
 
-        Dim sRemoteFile As String = "http://www.updateserver.example/rtm/ver.dat"
+        Dim sRemoteFile As String = ffcGeneral.FFCUpdateServer & "/rtm/ver.dat"
         Dim sLocalFile As String = Application.StartupPath & "\newver.dat"
-        Dim rHistoryFile As String = "http://www.updateserver.example/rtm/history.dat"
+        Dim rHistoryFile As String = ffcGeneral.FFCUpdateServer & "/rtm/history.dat"
         Dim lHistoryFile As String = Application.StartupPath & "\history.dat"
         Dim strLine As String = ""
         Dim versionSite As String = ""
@@ -189,10 +189,14 @@ Public Class frmUpdate
 
     End Sub
 
-    Private Sub CheckForUpdateNew()
+    ''' <summary>
+    ''' userAgentSuffix marks where the check comes from, e.g. FFCUACheckAtStartup for the one at
+    ''' start-up.
+    ''' </summary>
+    Friend Sub CheckForUpdateNew(Optional ByVal userAgentSuffix As String = "")
 
-        Dim ver5 As String = "http://www.updateserver.example/rtm/ver5.dat"
-        Dim history5 As String = "http://www.updateserver.example/rtm/history5.dat"
+        Dim ver5 As String = ffcGeneral.FFCUpdateServer & "/rtm/ver5.dat"
+        Dim history5 As String = ffcGeneral.FFCUpdateServer & "/rtm/history5.dat"
         Dim versionCheck As String = ""
         Dim versionSite As String = ""
         Dim versionCurrent As String = ""
@@ -208,7 +212,7 @@ Public Class frmUpdate
         Try
             Dim objHttpRequest As HttpWebRequest = DirectCast(HttpWebRequest.Create(ver5), HttpWebRequest)
             objHttpRequest.Timeout = 5000
-            objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent
+            objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent & userAgentSuffix
             objResponseVer = DirectCast(objHttpRequest.GetResponse(), HttpWebResponse)
         Catch exErr As System.Exception
             MsgBox("An error occurred while accessing the website." & vbNewLine & vbNewLine & "Check your internet connection and try again.", MsgBoxStyle.Exclamation)
@@ -216,7 +220,7 @@ Public Class frmUpdate
         End Try
 
         lengthOfFile = objResponseVer.ContentLength
-        Dim rawData As Byte() = New Byte(CInt(lengthOfFile)) {}
+        Dim rawData As Byte() = New Byte(CInt(lengthOfFile) - 1) {}
 
         Dim progCount As Integer = 0
         Dim percentage As Double = 0
@@ -259,7 +263,7 @@ Public Class frmUpdate
         Try
             Dim objHttpRequest As HttpWebRequest = DirectCast(HttpWebRequest.Create(history5), HttpWebRequest)
             objHttpRequest.Timeout = 5000
-            objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent
+            objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent & userAgentSuffix
             objResponseHistory = DirectCast(objHttpRequest.GetResponse(), HttpWebResponse)
         Catch exErr As System.Exception
             MsgBox("An error occurred while accessing the website." & vbNewLine & vbNewLine & "Check your internet connection and try again.", MsgBoxStyle.Exclamation)
@@ -267,7 +271,7 @@ Public Class frmUpdate
         End Try
 
         lengthOfFile = objResponseHistory.ContentLength
-        Dim rawDataHistory As Byte() = New Byte(CInt(lengthOfFile)) {}
+        Dim rawDataHistory As Byte() = New Byte(CInt(lengthOfFile) - 1) {}
 
         Dim progCountHistory As Integer = 0
         percentage = 0
@@ -334,7 +338,7 @@ Public Class frmUpdate
 
         Dim ffcLocal As String = System.Windows.Forms.Application.StartupPath & "\" & "FFXICalculator" & ".exe"
         Dim ffcLocalNew As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcnew" & ".exe"
-        Dim ffcRemoteNew As String = "http://www.updateserver.example/rtm/" & "ffcnew" & ".exe"
+        Dim ffcRemoteNew As String = ffcGeneral.FFCUpdateServer & "/rtm/" & "ffcnew" & ".exe"
         Dim ffcLocalInst As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcinst" & ".exe"
 
         If DownloadInstaller() > 0 Then
@@ -423,12 +427,12 @@ Public Class frmUpdate
                 System.Diagnostics.Process.Start(ffcLocalInst)
             Else
                 MsgBox("Unable to locate updater." & vbNewLine & vbNewLine & "Please download the update manually from the website.", MsgBoxStyle.Exclamation)
-                System.Diagnostics.Process.Start("http://www.updateserver.example")
+                System.Diagnostics.Process.Start(ffcGeneral.FFCUpdateServer)
             End If
 
         Else
             MsgBox("Unable to locate updater." & vbNewLine & vbNewLine & "Please download the update manually from the website.", MsgBoxStyle.Exclamation)
-            System.Diagnostics.Process.Start("http://www.updateserver.example")
+            System.Diagnostics.Process.Start(ffcGeneral.FFCUpdateServer)
         End If
 
         EnableButtons("")
@@ -442,7 +446,7 @@ Public Class frmUpdate
         Dim rawVersions As String = ""
         Dim spltVer As String()
         Dim updateName As String()
-        Dim ffcRemoteNewDat As String = "http://www.updateserver.example/rtm/" & "ffcnew" & ".dat"
+        Dim ffcRemoteNewDat As String = ffcGeneral.FFCUpdateServer & "/rtm/" & "ffcnew" & ".dat"
         Dim ffcLocal As String = System.Windows.Forms.Application.StartupPath & "\" & "FFXICalculator" & ".exe"
         Dim ffcLocalNew As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcnew" & ".exe"
         Dim ffcLocalInst As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcinst" & ".exe"
@@ -468,7 +472,7 @@ Public Class frmUpdate
                     System.Diagnostics.Process.Start(ffcLocalInst)
                 Else
                     MsgBox("Unable to locate updater." & vbNewLine & vbNewLine & "Please download the update manually from the website.", MsgBoxStyle.Exclamation)
-                    System.Diagnostics.Process.Start("http://www.updateserver.example")
+                    System.Diagnostics.Process.Start(ffcGeneral.FFCUpdateServer)
                 End If
 
                 System.Windows.Forms.Application.Exit()
@@ -479,11 +483,11 @@ Public Class frmUpdate
 
     End Sub
 
-    Private Sub UpdateVersion()
+    Friend Sub UpdateVersion()
 
         Dim ffcLocal As String = System.Windows.Forms.Application.StartupPath & "\" & "FFXICalculator" & ".exe"
         Dim newFile As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcnew" & ".exe"
-        Dim gzFile As String = "http://www.updateserver.example/rtm/" & "ffcnew" & ".exe.gz"
+        Dim gzFile As String = ffcGeneral.FFCUpdateServer & "/rtm/" & "ffcnew" & ".exe.gz"
         Dim ffcLocalInst As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcinst4" & ".exe"
 
         If DownloadInstaller() > 0 Then
@@ -534,6 +538,7 @@ Public Class frmUpdate
                         File.Delete(ffcLocalInst)
                     Catch ex As Exception
                     End Try
+                    EnableButtons("")
                     Exit Sub
                 End If
 
@@ -553,16 +558,21 @@ Public Class frmUpdate
 
             If File.Exists(ffcLocalInst) AndAlso File.Exists(newFile) Then
                 System.Diagnostics.Process.Start(ffcLocalInst)
-                System.Windows.Forms.Application.Exit()
+                ' The program closes on the thread that owns its windows.
+                If Me.InvokeRequired Then
+                    Me.Invoke(New MethodInvoker(AddressOf System.Windows.Forms.Application.Exit))
+                Else
+                    System.Windows.Forms.Application.Exit()
+                End If
             Else
                 MsgBox("Unable to locate updater." & vbNewLine & vbNewLine & "Please download the update manually from the website.", MsgBoxStyle.Exclamation)
-                System.Diagnostics.Process.Start("http://www.updateserver.example")
+                System.Diagnostics.Process.Start(ffcGeneral.FFCUpdateServer)
             End If
 
 
         Else
             MsgBox("Unable to locate updater." & vbNewLine & vbNewLine & "Please download the update manually from the website.", MsgBoxStyle.Exclamation)
-            System.Diagnostics.Process.Start("http://www.updateserver.example")
+            System.Diagnostics.Process.Start(ffcGeneral.FFCUpdateServer)
         End If
 
     End Sub
@@ -707,7 +717,7 @@ Public Class frmUpdate
         Dim errorStatus As Integer = 0
 
         Dim ffcLocalInst As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcinst4" & ".exe"
-        Dim instFile As String = "http://www.updateserver.example/rtm/" & "ffcinst4" & ".exe"
+        Dim instFile As String = ffcGeneral.FFCUpdateServer & "/rtm/" & "ffcinst4" & ".exe"
 
         Dim objResponse As HttpWebResponse
         Dim lengthOfFile As Long

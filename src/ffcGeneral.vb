@@ -37,6 +37,11 @@ Module ffcGeneral
     Friend FFCUACheckAtStartup As String = "/S" 'Used when updates are checked at startup (no updated detected).
     Friend FFCUAUpdateAtStartup As String = "/A" 'Used when updates are checked at startup (updated detected).
     Friend FFCAutoUpdateFailed As String = "Automatic update failed.  Click here to manually download the update from the website."
+    ''' <summary>
+    ''' The update server and website, with no trailing "/"; the update files lie under "/rtm/".
+    ''' settings.dat's UpdateServer line sets it, e.g. to the stand-in server in stubs/.
+    ''' </summary>
+    Friend FFCUpdateServer As String = "http://www.updateserver.example"
 
     'Downloads: Flag to stop auto-updating
     Friend FFCCancelDownload As Boolean = False
@@ -215,6 +220,11 @@ Module ffcGeneral
                             strArray = strLine.Split("="c)
                             FFCAutoSaveFile = strArray(1)
 
+                        ElseIf strLine.ToUpper.StartsWith("UPDATESERVER") Then
+                            'UpdateServer=http://www.updateserver.example
+                            strArray = strLine.Split("="c)
+                            FFCUpdateServer = strArray(1)
+
                         End If
 
                     End While
@@ -254,6 +264,7 @@ Module ffcGeneral
             FFCSettingsStreamWriter.WriteLine("DefaultFile=" & FFCDefaultFile)
             FFCSettingsStreamWriter.WriteLine("SavePrompt/" & FFCSavePrompt.ToString)
             FFCSettingsStreamWriter.WriteLine("AutoSaveFile=" & FFCAutoSaveFile)
+            FFCSettingsStreamWriter.WriteLine("UpdateServer=" & FFCUpdateServer)
 
             FFCSettingsStreamWriter.Close()
 

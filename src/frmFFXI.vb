@@ -118,6 +118,43 @@ Partial Class frmFFXI
     End Sub
 
     ''' <summary>
+    ''' Not modal, so that a finished download can close the program from the main message loop.
+    ''' </summary>
+    Private Sub tsmiCheckForUpdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiCheckForUpdates.Click
+        frmUpdate.Show(Me)
+    End Sub
+
+    ''' <summary>
+    ''' One update check after start-up when the Options ask for it; with automatic updates on, a
+    ''' newer version is downloaded and installed. The status bar tells the outcome.
+    ''' </summary>
+    Private Sub timerUpdateCheckLaunch_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerUpdateCheckLaunch.Tick
+        timerUpdateCheckLaunch.Stop()
+        If Not ffcGeneral.FFCCheckAtStartup Then Exit Sub
+
+        Using check As New frmUpdate
+            check.GetFFCVersion()
+            check.CheckForUpdateNew(ffcGeneral.FFCUACheckAtStartup)
+            If check.lblUpdateVersionSite.Text = "--" Then
+                ' The server gave no version.
+                toolStripUpdateStatus.Text = ffcGeneral.FFCAutoUpdateFailed
+                Exit Sub
+            End If
+            toolStripUpdateStatus.Text = check.lblUpdateNewVersion.Text
+            If ffcGeneral.FFCUpdateAtStartup AndAlso check.butUpdateDownloadInstall.Enabled Then
+                ' UpdateVersion closes the program once it starts the installer; otherwise it failed.
+                ffcGeneral.FFCCancelDownload = False
+                check.UpdateVersion()
+                toolStripUpdateStatus.Text = ffcGeneral.FFCAutoUpdateFailed
+            End If
+        End Using
+    End Sub
+
+    Private Sub toolStripUpdateStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolStripUpdateStatus.Click
+        System.Diagnostics.Process.Start(ffcGeneral.FFCUpdateServer)
+    End Sub
+
+    ''' <summary>
     ''' Saves the displayed screen through its own Save.
     ''' </summary>
     Private Sub SaveDisplayedForm()
