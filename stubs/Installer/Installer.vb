@@ -2,8 +2,6 @@
 ' before it closes (stubs/, not part of the program): it puts ffcnew.exe, the new version unpacked
 ' beside it, in place of FFXICalculator.exe.
 
-Imports System.IO
-
 Module Installer
 
     Sub Main()

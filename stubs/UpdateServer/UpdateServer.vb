@@ -4,10 +4,6 @@
 ' request with the user agent that sent it.
 ' Start: mono UpdateServer.exe <folder> <prefix>, e.g. mono UpdateServer.exe stubs/update-site http://localhost:8709/
 
-Imports System.IO
-Imports System.Net
-Imports System.Threading
-
 Public Class UpdateServer
 
     Private ReadOnly Listener As New HttpListener
