@@ -213,23 +213,16 @@ Partial Class frmFFXI
     End Sub
 
     ''' <summary>
-    ''' Saves the displayed screen through its own Save.
+    ''' The Save of each screen that has one, by the name it marks itself with.
     ''' </summary>
-    Private Sub SaveDisplayedForm()
-        Select Case DisplayedForm
-            Case "Macros"
-                frmMacros.MacrosSave()
-            Case "FFXI Settings"
-                frmFFXISettings.SettingsSave()
-            Case "Experience Points"
-                frmExperiencePoints.SaveExp()
-            Case "Skillchains"
-                frmSkillchains.LESave()
-        End Select
-    End Sub
+    Private ReadOnly ScreenSaves As New Dictionary(Of String, Action) From {
+        {"Macros", Sub() frmMacros.MacrosSave()},
+        {"FFXI Settings", Sub() frmFFXISettings.SettingsSave()},
+        {"Experience Points", Sub() frmExperiencePoints.SaveExp()},
+        {"Skillchains", Sub() frmSkillchains.LESave()}}
 
     Private Sub tsbSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSave.Click
-        SaveDisplayedForm()
+        If ScreenSaves.ContainsKey(DisplayedForm) Then ScreenSaves(DisplayedForm)()
     End Sub
 
     Private Sub tsbOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbOpen.Click
@@ -306,13 +299,14 @@ Partial Class frmFFXI
     End Sub
 
     ''' <summary>
-    ''' With the save prompt option on, offers the displayed screen's Save before closing.
+    ''' With the save prompt option on, offers the displayed screen's Save, where it has one, before
+    ''' closing.
     ''' </summary>
     Private Sub frmFFXI_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If ffcGeneral.FFCSavePrompt AndAlso DisplayedForm <> "" Then
+        If ffcGeneral.FFCSavePrompt AndAlso ScreenSaves.ContainsKey(DisplayedForm) Then
             Select Case MsgBox("Save " & DisplayedForm & " before closing?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "FFXI Calculator")
                 Case MsgBoxResult.Yes
-                    SaveDisplayedForm()
+                    ScreenSaves(DisplayedForm)()
                 Case MsgBoxResult.Cancel
                     e.Cancel = True
             End Select

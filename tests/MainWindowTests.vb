@@ -47,4 +47,20 @@ Public Class MainWindowTests
         Assert.Equal("FFXI Calculator Options", CloseModal(Sub() Main.tsmiToolsOptions.PerformClick()))
     End Sub
 
+    <Fact>
+    Public Sub ClosingOffersSaveOnlyForAScreenThatSaves()
+        ffcGeneral.FFCSavePrompt = True
+        Try
+            Main.tsbMacros.PerformClick()
+            Application.DoEvents()
+            Assert.Equal("FFXI Calculator", CloseModal(Sub() Main.Close()))
+
+            Main.tsbMerits.PerformClick()
+            Application.DoEvents()
+            Assert.Null(CloseModal(Sub() Main.Close()))
+        Finally
+            ffcGeneral.FFCSavePrompt = False
+        End Try
+    End Sub
+
 End Class
