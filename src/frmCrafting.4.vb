@@ -25,7 +25,7 @@ Partial Public Class frmCrafting
 
     End Sub
 
-    Private Sub chkCraftingUnknown_CheckedChanged(sender As Object, e As System.EventArgs) Handles chkCraftingUnknown.CheckedChanged
+    Private Sub chkCraftingUnknown_CheckedChanged(sender As Object, e As System.EventArgs) Handles chkCraftingUnknown.CheckedChanged, chkCraftingMats.CheckedChanged
 
         ' Any option change reruns the search with the current settings.
         StartCraftingSearch()
@@ -70,6 +70,9 @@ Partial Public Class frmCrafting
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
             StartCraftingSearch()
+        ElseIf e.KeyChar = "$"c Then
+            ' "$" separates the search's fields (SearchRecipeListT), so the key is refused.
+            e.Handled = True
         End If
 
     End Sub

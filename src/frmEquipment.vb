@@ -9,6 +9,10 @@ Public Class frmEquipment
     ''' </summary>
     Friend EquipmentChoices As New Dictionary(Of String, ComboBox)
 
+    Private Sub frmEquipment_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        frmFFXI.MarkDisplayedForm("Equipment")
+    End Sub
+
     ''' <summary>
     ''' Lays out a labelled drop-down per table in slot order, its first entry empty for no item.
     ''' </summary>

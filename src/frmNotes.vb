@@ -5,6 +5,10 @@
 ''' </summary>
 Public Class frmNotes
 
+    Private Sub frmNotes_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        frmFFXI.MarkDisplayedForm("Battle Events")
+    End Sub
+
     Private Sub frmNotes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim tabs As New TabControl With {.Dock = DockStyle.Fill}
         tabs.TabPages.Add("Ambuscade")

@@ -479,7 +479,9 @@ Partial Public Class frmSkillchains
                 clbWeaponSkill5.MouseLeave, _
                 clbWeaponSkill6.MouseLeave
 
-        CType(sender, CheckedListBox).Visible = False
+        ' Moving onto the list's own scroll bar leaves its client area but not its bounds.
+        Dim list As CheckedListBox = CType(sender, CheckedListBox)
+        If Not list.Bounds.Contains(list.Parent.PointToClient(Control.MousePosition)) Then list.Visible = False
     End Sub
 
     Private Sub lblWeaponSkill_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblWeaponSkill1.TextChanged, _

@@ -62,13 +62,18 @@ Public Class CraftingTests
 
         Crafting.numCraftingLevelMin.Value = 1
         Crafting.numCraftingLevelMax.Value = 110
-        Crafting.txtSearchString.Text = "Mythic Wand"
-        Assert.StartsWith("Found 1 result in ", Results)
         Crafting.chkCraftingLiveSearch.Checked = False
-        Crafting.chkCraftingMats.Checked = True
+        Crafting.txtSearchString.Text = "Mythic Wand"
         Raise(Crafting.txtSearchString, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+        Assert.StartsWith("Found 1 result in ", Results)
+        Crafting.chkCraftingMats.Checked = True
         Assert.StartsWith("Found 2 results in ", Results)
         Assert.Contains("Holy Wand", Results)
+
+        ' "$" separates the search's fields, so the key is refused.
+        Dim dollar As New KeyPressEventArgs("$"c)
+        Raise(Crafting.txtSearchString, "OnKeyPress", dollar)
+        Assert.True(dollar.Handled)
     End Sub
 
     <Fact>

@@ -55,7 +55,12 @@ Public Class MainWindowTests
             Application.DoEvents()
             Assert.Equal("FFXI Calculator", CloseModal(Sub() Main.Close()))
 
-            Main.tsbMerits.PerformClick()
+            Main.tsbEquipment.PerformClick()
+            Application.DoEvents()
+            Assert.Null(CloseModal(Sub() Main.tsbSave.PerformClick()))
+
+            Main.tsbMacros.PerformClick()
+            Main.tsbBattleEvents.PerformClick()
             Application.DoEvents()
             Assert.Null(CloseModal(Sub() Main.Close()))
         Finally

@@ -40,11 +40,18 @@ Public Class SkillchainsTests
 
     <Fact>
     Public Sub SkillListShownByMoreHidesWhenTheMouseLeavesIt()
-        Choose(1, "Sword")
+        Choose(1, "Blue Magic")
         Screen.butWeaponSkill1More.PerformClick()
         Assert.True(Screen.clbWeaponSkill1.Visible)
-        Raise(Screen.clbWeaponSkill1, "OnMouseLeave", EventArgs.Empty)
-        Assert.False(Screen.clbWeaponSkill1.Visible)
+        Dim list As CheckedListBox = Screen.clbWeaponSkill1
+
+        ' Onto its own scroll bar, at the right edge, the list stays.
+        Cursor.Position = Screen.PointToScreen(New Point(list.Right - 3, list.Top + list.Height \ 2))
+        Raise(list, "OnMouseLeave", EventArgs.Empty)
+        Assert.True(list.Visible)
+        Cursor.Position = Screen.PointToScreen(New Point(list.Right + 20, list.Top + list.Height \ 2))
+        Raise(list, "OnMouseLeave", EventArgs.Empty)
+        Assert.False(list.Visible)
     End Sub
 
     <Fact>
