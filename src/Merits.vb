@@ -1090,7 +1090,7 @@ Public Class Merits
             Case 71
                 returnValue = mRUNGroup2(meritItem)
             Case Else
-                returnValue = "Invalid Category"
+                returnValue = 0
         End Select
         Return returnValue
     End Function
@@ -1560,211 +1560,212 @@ Public Class Merits
     ''' the caller.
     ''' </summary>
     Public Sub ChangeMerits(ByVal categoryType As Integer, ByVal meritItem As Integer, ByVal newValue As Integer)
+        Dim incrementAmount As Integer = newValue - ReturnMerits(categoryType, meritItem)
         Select Case categoryType
             Case 1
                 If meritItem = 2 Then
-                    If VerifyIncrement(1, meritItem, mMaxMeritsItemMax, mHPMPMax, mHPMP, newValue) = True Then
+                    If VerifyIncrement(1, meritItem, mMaxMeritsItemMax, mHPMPMax, mHPMP, incrementAmount) = True Then
                         mHPMP(meritItem) = newValue
                     End If
                 Else
-                    If VerifyIncrement(1, meritItem, mHPMPItemMax, mHPMPMax, mHPMP, newValue) = True Then
+                    If VerifyIncrement(1, meritItem, mHPMPItemMax, mHPMPMax, mHPMP, incrementAmount) = True Then
                         mHPMP(meritItem) = newValue
                     End If
                 End If
             Case 2
-                If VerifyIncrement(2, meritItem, mAttributesItemMax, mAttributesMax, mAttributes, newValue) = True Then
+                If VerifyIncrement(2, meritItem, mAttributesItemMax, mAttributesMax, mAttributes, incrementAmount) = True Then
                     mAttributes(meritItem) = newValue
                 End If
             Case 3
-                If VerifyIncrement(3, meritItem, mCombatSkillsItemMax, mCombatSkillsMax, mCombatSkills, newValue) = True Then
+                If VerifyIncrement(3, meritItem, mCombatSkillsItemMax, mCombatSkillsMax, mCombatSkills, incrementAmount) = True Then
                     mCombatSkills(meritItem) = newValue
                 End If
             Case 4
-                If VerifyIncrement(4, meritItem, mMagicSkillsItemMax, mMagicSkillsMax, mMagicSkills, newValue) = True Then
+                If VerifyIncrement(4, meritItem, mMagicSkillsItemMax, mMagicSkillsMax, mMagicSkills, incrementAmount) = True Then
                     mMagicSkills(meritItem) = newValue
                 End If
             Case 5
-                If VerifyIncrement(5, meritItem, mOthersItemMax, mOthersMax, mOthers, newValue) = True Then
+                If VerifyIncrement(5, meritItem, mOthersItemMax, mOthersMax, mOthers, incrementAmount) = True Then
                     mOthers(meritItem) = newValue
                 End If
             Case 8
-                If VerifyIncrement(8, meritItem, mWeaponSkillsItemMax, mWeaponSkillsMax, mWeaponSkills, newValue) = True Then
+                If VerifyIncrement(8, meritItem, mWeaponSkillsItemMax, mWeaponSkillsMax, mWeaponSkills, incrementAmount) = True Then
                     mWeaponSkills(meritItem) = newValue
                 End If
             Case 20
-                If VerifyIncrement(20, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWARGroup1, newValue) = True Then
+                If VerifyIncrement(20, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWARGroup1, incrementAmount) = True Then
                     mWARGroup1(meritItem) = newValue
                 End If
             Case 50
-                If VerifyIncrement(50, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWARGroup2, newValue) = True Then
+                If VerifyIncrement(50, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWARGroup2, incrementAmount) = True Then
                     mWARGroup2(meritItem) = newValue
                 End If
             Case 21
-                If VerifyIncrement(21, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mMNKGroup1, newValue) = True Then
+                If VerifyIncrement(21, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mMNKGroup1, incrementAmount) = True Then
                     mMNKGroup1(meritItem) = newValue
                 End If
             Case 51
-                If VerifyIncrement(51, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mMNKGroup2, newValue) = True Then
+                If VerifyIncrement(51, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mMNKGroup2, incrementAmount) = True Then
                     mMNKGroup2(meritItem) = newValue
                 End If
             Case 22
-                If VerifyIncrement(22, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWHMGroup1, newValue) = True Then
+                If VerifyIncrement(22, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWHMGroup1, incrementAmount) = True Then
                     mWHMGroup1(meritItem) = newValue
                 End If
             Case 52
-                If VerifyIncrement(52, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWHMGroup2, newValue) = True Then
+                If VerifyIncrement(52, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWHMGroup2, incrementAmount) = True Then
                     mWHMGroup2(meritItem) = newValue
                 End If
             Case 23
-                If VerifyIncrement(23, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLMGroup1, newValue) = True Then
+                If VerifyIncrement(23, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLMGroup1, incrementAmount) = True Then
                     mBLMGroup1(meritItem) = newValue
                 End If
             Case 53
-                If VerifyIncrement(53, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLMGroup2, newValue) = True Then
+                If VerifyIncrement(53, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLMGroup2, incrementAmount) = True Then
                     mBLMGroup2(meritItem) = newValue
                 End If
             Case 24
-                If VerifyIncrement(24, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRDMGroup1, newValue) = True Then
+                If VerifyIncrement(24, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRDMGroup1, incrementAmount) = True Then
                     mRDMGroup1(meritItem) = newValue
                 End If
             Case 54
-                If VerifyIncrement(54, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRDMGroup2, newValue) = True Then
+                If VerifyIncrement(54, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRDMGroup2, incrementAmount) = True Then
                     mRDMGroup2(meritItem) = newValue
                 End If
             Case 25
-                If VerifyIncrement(25, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mTHFGroup1, newValue) = True Then
+                If VerifyIncrement(25, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mTHFGroup1, incrementAmount) = True Then
                     mTHFGroup1(meritItem) = newValue
                 End If
             Case 55
-                If VerifyIncrement(55, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mTHFGroup2, newValue) = True Then
+                If VerifyIncrement(55, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mTHFGroup2, incrementAmount) = True Then
                     mTHFGroup2(meritItem) = newValue
                 End If
             Case 26
-                If VerifyIncrement(26, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPLDGroup1, newValue) = True Then
+                If VerifyIncrement(26, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPLDGroup1, incrementAmount) = True Then
                     mPLDGroup1(meritItem) = newValue
                 End If
             Case 56
-                If VerifyIncrement(56, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPLDGroup2, newValue) = True Then
+                If VerifyIncrement(56, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPLDGroup2, incrementAmount) = True Then
                     mPLDGroup2(meritItem) = newValue
                 End If
             Case 27
-                If VerifyIncrement(27, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRKGroup1, newValue) = True Then
+                If VerifyIncrement(27, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRKGroup1, incrementAmount) = True Then
                     mDRKGroup1(meritItem) = newValue
                 End If
             Case 57
-                If VerifyIncrement(57, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRKGroup2, newValue) = True Then
+                If VerifyIncrement(57, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRKGroup2, incrementAmount) = True Then
                     mDRKGroup2(meritItem) = newValue
                 End If
             Case 28
-                If VerifyIncrement(28, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBSTGroup1, newValue) = True Then
+                If VerifyIncrement(28, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBSTGroup1, incrementAmount) = True Then
                     mBSTGroup1(meritItem) = newValue
                 End If
             Case 58
-                If VerifyIncrement(58, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBSTGroup2, newValue) = True Then
+                If VerifyIncrement(58, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBSTGroup2, incrementAmount) = True Then
                     mBSTGroup2(meritItem) = newValue
                 End If
             Case 29
-                If VerifyIncrement(29, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBRDGroup1, newValue) = True Then
+                If VerifyIncrement(29, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBRDGroup1, incrementAmount) = True Then
                     mBRDGroup1(meritItem) = newValue
                 End If
             Case 59
-                If VerifyIncrement(59, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBRDGroup2, newValue) = True Then
+                If VerifyIncrement(59, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBRDGroup2, incrementAmount) = True Then
                     mBRDGroup2(meritItem) = newValue
                 End If
             Case 30
-                If VerifyIncrement(30, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRNGGroup1, newValue) = True Then
+                If VerifyIncrement(30, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRNGGroup1, incrementAmount) = True Then
                     mRNGGroup1(meritItem) = newValue
                 End If
             Case 60
-                If VerifyIncrement(60, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRNGGroup2, newValue) = True Then
+                If VerifyIncrement(60, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRNGGroup2, incrementAmount) = True Then
                     mRNGGroup2(meritItem) = newValue
                 End If
             Case 31
-                If VerifyIncrement(31, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSAMGroup1, newValue) = True Then
+                If VerifyIncrement(31, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSAMGroup1, incrementAmount) = True Then
                     mSAMGroup1(meritItem) = newValue
                 End If
             Case 61
-                If VerifyIncrement(61, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSAMGroup2, newValue) = True Then
+                If VerifyIncrement(61, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSAMGroup2, incrementAmount) = True Then
                     mSAMGroup2(meritItem) = newValue
                 End If
             Case 32
-                If VerifyIncrement(32, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mNINGroup1, newValue) = True Then
+                If VerifyIncrement(32, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mNINGroup1, incrementAmount) = True Then
                     mNINGroup1(meritItem) = newValue
                 End If
             Case 62
-                If VerifyIncrement(62, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mNINGroup2, newValue) = True Then
+                If VerifyIncrement(62, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mNINGroup2, incrementAmount) = True Then
                     mNINGroup2(meritItem) = newValue
                 End If
             Case 33
-                If VerifyIncrement(33, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRGGroup1, newValue) = True Then
+                If VerifyIncrement(33, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRGGroup1, incrementAmount) = True Then
                     mDRGGroup1(meritItem) = newValue
                 End If
             Case 63
-                If VerifyIncrement(63, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRGGroup2, newValue) = True Then
+                If VerifyIncrement(63, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRGGroup2, incrementAmount) = True Then
                     mDRGGroup2(meritItem) = newValue
                 End If
             Case 34
-                If VerifyIncrement(34, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSMNGroup1, newValue) = True Then
+                If VerifyIncrement(34, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSMNGroup1, incrementAmount) = True Then
                     mSMNGroup1(meritItem) = newValue
                 End If
             Case 64
-                If VerifyIncrement(64, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSMNGroup2, newValue) = True Then
+                If VerifyIncrement(64, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSMNGroup2, incrementAmount) = True Then
                     mSMNGroup2(meritItem) = newValue
                 End If
             Case 35
-                If VerifyIncrement(35, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLUGroup1, newValue) = True Then
+                If VerifyIncrement(35, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLUGroup1, incrementAmount) = True Then
                     mBLUGroup1(meritItem) = newValue
                 End If
             Case 65
-                If VerifyIncrement(65, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLUGroup2, newValue) = True Then
+                If VerifyIncrement(65, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLUGroup2, incrementAmount) = True Then
                     mBLUGroup2(meritItem) = newValue
                 End If
             Case 36
-                If VerifyIncrement(36, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mCORGroup1, newValue) = True Then
+                If VerifyIncrement(36, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mCORGroup1, incrementAmount) = True Then
                     mCORGroup1(meritItem) = newValue
                 End If
             Case 66
-                If VerifyIncrement(66, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mCORGroup2, newValue) = True Then
+                If VerifyIncrement(66, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mCORGroup2, incrementAmount) = True Then
                     mCORGroup2(meritItem) = newValue
                 End If
             Case 37
-                If VerifyIncrement(37, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPUPGroup1, newValue) = True Then
+                If VerifyIncrement(37, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPUPGroup1, incrementAmount) = True Then
                     mPUPGroup1(meritItem) = newValue
                 End If
             Case 67
-                If VerifyIncrement(67, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPUPGroup2, newValue) = True Then
+                If VerifyIncrement(67, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPUPGroup2, incrementAmount) = True Then
                     mPUPGroup2(meritItem) = newValue
                 End If
             Case 38
-                If VerifyIncrement(38, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDNCGroup1, newValue) = True Then
+                If VerifyIncrement(38, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDNCGroup1, incrementAmount) = True Then
                     mDNCGroup1(meritItem) = newValue
                 End If
             Case 68
-                If VerifyIncrement(68, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDNCGroup2, newValue) = True Then
+                If VerifyIncrement(68, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDNCGroup2, incrementAmount) = True Then
                     mDNCGroup2(meritItem) = newValue
                 End If
             Case 39
-                If VerifyIncrement(39, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSCHGroup1, newValue) = True Then
+                If VerifyIncrement(39, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSCHGroup1, incrementAmount) = True Then
                     mSCHGroup1(meritItem) = newValue
                 End If
             Case 69
-                If VerifyIncrement(69, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSCHGroup2, newValue) = True Then
+                If VerifyIncrement(69, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSCHGroup2, incrementAmount) = True Then
                     mSCHGroup2(meritItem) = newValue
                 End If
             Case 40
-                If VerifyIncrement(40, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mGEOGroup1, newValue) = True Then
+                If VerifyIncrement(40, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mGEOGroup1, incrementAmount) = True Then
                     mGEOGroup1(meritItem) = newValue
                 End If
             Case 70
-                If VerifyIncrement(70, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mGEOGroup2, newValue) = True Then
+                If VerifyIncrement(70, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mGEOGroup2, incrementAmount) = True Then
                     mGEOGroup2(meritItem) = newValue
                 End If
             Case 41
-                If VerifyIncrement(41, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRUNGroup1, newValue) = True Then
+                If VerifyIncrement(41, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRUNGroup1, incrementAmount) = True Then
                     mRUNGroup1(meritItem) = newValue
                 End If
             Case 71
-                If VerifyIncrement(71, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRUNGroup2, newValue) = True Then
+                If VerifyIncrement(71, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRUNGroup2, incrementAmount) = True Then
                     mRUNGroup2(meritItem) = newValue
                 End If
         End Select
