@@ -74,6 +74,8 @@ Public Class ModernProgressBar
             Else
                 Throw New Exception("The entered value is not valid.")
             End If
+
+            Me.Invalidate()
         End Set
     End Property
 
@@ -85,13 +87,19 @@ Public Class ModernProgressBar
             ' 202 give a 100-pixel fill inside the border.
             Dim W As Double = (_Val / _Max) * CType((Me.Width - 2), Double)
             If W > 0 Then
-                G.FillRectangle(New SolidBrush(_ProgressColor), New Rectangle(1, 1, CType(W, Integer), Me.Height - 2))
+                Using B As New SolidBrush(_ProgressColor)
+                    G.FillRectangle(B, New Rectangle(1, 1, CType(W, Integer), Me.Height - 2))
+                End Using
             End If
-            G.DrawRectangle(New Pen(_BorderColor), New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+            Using P As New Pen(_BorderColor)
+                G.DrawRectangle(P, New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+            End Using
         Else
             Dim W As Double = (_Val / _Max) * CType(Me.Width, Double)
             If W > 0 Then
-                G.FillRectangle(New SolidBrush(_ProgressColor), New Rectangle(0, 0, CType(W, Integer), Me.Height))
+                Using B As New SolidBrush(_ProgressColor)
+                    G.FillRectangle(B, New Rectangle(0, 0, CType(W, Integer), Me.Height))
+                End Using
             End If
         End If
 
