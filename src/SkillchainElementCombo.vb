@@ -57,9 +57,12 @@ Public Class SkillchainElementCombo
 
         If OtherItem IsNot Nothing Then
 
-            ' Zero, and so equality, requires the two element comparisons to sum to zero.
-            Return _FirstSkillchain.CompareTo(OtherItem.FirstSkillchain) + _
-                   _SecondSkillchain.CompareTo(OtherItem.SecondSkillchain)
+            ' Zero, and so equality, requires both element comparisons to be zero.
+            Dim FirstResult As Integer = _FirstSkillchain.CompareTo(OtherItem.FirstSkillchain)
+            If FirstResult <> 0 Then
+                Return FirstResult
+            End If
+            Return _SecondSkillchain.CompareTo(OtherItem.SecondSkillchain)
 
         Else
             Throw New ArgumentException("Object is not a SkillchainCombo")
