@@ -505,7 +505,7 @@ Module ffcAccuracy
             Case "Ilm-long Sub"
                 foodOutput(0) = "Ranged Accuracy +3" & vbNewLine _
                                & "Agility +1"
-                foodBonus = (foodBonus + 1) + 3
+                foodBonus = (foodBonus + 1 / 2) + 3
             Case "Jack-o'-Soup"
                 foodOutput(0) = "Ranged Accuracy +8%" & vbNewLine _
                                & "(Cap: 25)" & vbNewLine _
@@ -549,7 +549,7 @@ Module ffcAccuracy
             Case "Pea Soup"
                 foodOutput(0) = "Ranged Accuracy +5" & vbNewLine _
                                & "Agility +1"
-                foodBonus = (foodBonus + 1) + 5
+                foodBonus = (foodBonus + 1 / 2) + 5
             Case "Pumpkin Soup"
                 foodOutput(0) = "Ranged Accuracy +8%" & vbNewLine _
                                & "(Cap: 20)" & vbNewLine _
@@ -586,7 +586,7 @@ Module ffcAccuracy
             Case "Salmon Sub"
                 foodOutput(0) = "Ranged Accuracy +2" & vbNewLine _
                                & "Agility +1"
-                foodBonus = (foodBonus + 1) + 2
+                foodBonus = (foodBonus + 1 / 2) + 2
             Case "Sea Bass Croute"
                 foodOutput(0) = "Ranged Accuracy +6%" & vbNewLine _
                                & "(Cap: 20)"

@@ -72,6 +72,12 @@ Public Class StatisticsTests
         ' (200 + 100 x 0.75 + 1 DEX x 0.75) x 1.1 = 303.325
         Assert.Equal("303.3", Stats.lblAccuracyTotal.Text)
         Assert.StartsWith("Accuracy +10%", Stats.txtStatisticsAccuracyFood.Text)
+
+        Stats.radAccuracyAccuracyTypeRanged.Checked = True
+        Stats.cmbStatisticsAccuracyFood.SelectedItem = "Pea Soup"
+
+        ' 200 + 100 x 0.75 + 1 AGI / 2 + 5 = 280.5
+        Assert.Equal("280.5", Stats.lblAccuracyTotal.Text)
     End Sub
 
     <Fact>
