@@ -74,6 +74,7 @@ Public Class ffcDownload
         Try
             locationReceive = New FileStream(localLocationFull, FileMode.Create)
         Catch
+            response.Close()
             MsgBox("Unable to create file: " & vbCrLf & vbCrLf & localFilename, MsgBoxStyle.Critical)
             responseCode = 1
             DownloadCode = responseCode
@@ -82,17 +83,28 @@ Public Class ffcDownload
         End Try
 
         ' Think of it like a garden hose. This part "fills the bucket".
+        Try
         Do
             Dim binBuffer(4095) As Byte
             Dim bytesRead As Long = response.GetResponseStream.Read(binBuffer, 0, 4096)
             totalBytesRead = totalBytesRead + bytesRead
             ' Example: 8192 bytes read of 20000 gives 40.96, floored to 40.
             Dim tmp1 As Double = CDbl(totalBytesRead * 100) / CDbl(fileSize)
-            DownloadProgressPercent = Math.Floor(tmp1)
+            If fileSize > 0 Then DownloadProgressPercent = Math.Floor(tmp1)
             ' Read returns 0 only at the end of the stream. Shorter reads still go to the file.
             If bytesRead = 0 Then Exit Do
             locationReceive.Write(binBuffer, 0, CInt(bytesRead))
         Loop
+        Catch
+            response.Close()
+            locationReceive.Close()
+            File.Delete(localLocationFull)
+            MsgBox("An error occurred while downloading the file." & vbCrLf & vbCrLf & "Check your internet connection and try again.", MsgBoxStyle.Information)
+            responseCode = 1
+            DownloadCode = responseCode
+            DownloadInProgress = False
+            Exit Sub
+        End Try
 
         ' Forced to 100 once the stream ends, whatever the computed percentage was.
         DownloadProgressPercent = 100

@@ -113,6 +113,14 @@ Public Class WoWToolsTests
                                      context.Response.ContentLength64 = body.Length
                                      context.Response.OutputStream.Write(body, 0, body.Length)
                                      context.Response.Close()
+                                     ' The second file comes in chunks, without a length, with a pause after the first one.
+                                     context = server.GetContext()
+                                     context.Response.SendChunked = True
+                                     context.Response.OutputStream.Write(body, 0, 5)
+                                     context.Response.OutputStream.Flush()
+                                     Threading.Thread.Sleep(1500)
+                                     context.Response.OutputStream.Write(body, 5, body.Length - 5)
+                                     context.Response.Close()
                                  End Sub)
         Try
             WoW.tabCWoWMain.SelectedTab = WoW.TabPage4
@@ -129,6 +137,17 @@ Public Class WoWToolsTests
             Loop
             Assert.Equal("honor and glory", File.ReadAllText(Path.Combine(Folder, "my file.txt")))
             Assert.Equal("100%", WoW.lblDownloadProgress.Text)
+
+            Dim unknownLength As New ffcDownload With {.remoteLocationFilename = "http://127.0.0.1:" & port & "/files/chunked.txt", .localLocation = Folder}
+            unknownLength.BeginDownload()
+            Dim progress As New List(Of Double)
+            deadline = Date.Now.AddSeconds(20)
+            Do While unknownLength.DownloadStatus AndAlso Date.Now < deadline
+                progress.Add(unknownLength.DownloadProgress)
+                Threading.Thread.Sleep(50)
+            Loop
+            Assert.All(progress, Sub(percent) Assert.InRange(percent, 0, 100))
+            Assert.Equal("honor and glory", File.ReadAllText(Path.Combine(Folder, "chunked.txt")))
         Finally
             server.Close()
         End Try
