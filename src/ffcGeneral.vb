@@ -159,7 +159,7 @@ Module ffcGeneral
         Dim strArray(1) As String
         Dim strFileName As String = "settings.dat"
         Dim strFile As String = Application.StartupPath & "\" & strFileName
-        Dim FFCSettingsStreamReader As System.IO.StreamReader
+        Dim FFCSettingsStreamReader As System.IO.StreamReader = Nothing
         Dim strLine As String = ""
 
         If System.IO.File.Exists(strFile) Then
@@ -231,11 +231,13 @@ Module ffcGeneral
 
                 End If
 
-                FFCSettingsStreamReader.Close()
-
             Catch ex As Exception
 
                 FFCSettingsError = "Unable to read Settings file." & vbCrLf & vbCrLf & "Check file permissions or run FFXI Calculator as Administrator."
+
+            Finally
+
+                If FFCSettingsStreamReader IsNot Nothing Then FFCSettingsStreamReader.Close()
 
             End Try
 
