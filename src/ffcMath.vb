@@ -11,7 +11,7 @@ Module ffcMath
         workingValue = inputValue * 10
 
         ' Truncate
-        workingValue = Math.Floor(Val(workingValue.ToString))
+        workingValue = Math.Floor(Val(workingValue.ToString(System.Globalization.CultureInfo.InvariantCulture)))
 
         ' Shift back
         workingValue = workingValue / 10
@@ -32,7 +32,7 @@ Module ffcMath
         workingValue = inputValue * 100
 
         ' Truncate
-        workingValue = Math.Floor(Val(workingValue.ToString))
+        workingValue = Math.Floor(Val(workingValue.ToString(System.Globalization.CultureInfo.InvariantCulture)))
 
         ' Shift back
         workingValue = workingValue / 100
@@ -44,7 +44,7 @@ Module ffcMath
     Friend Function SafeFloor(ByVal inputValue As Double) As Integer
 
         ' Watch for cases like 41.99999999999999 getting truncated to 41 instead of 42 by Math.Floor
-        SafeFloor = CInt(Math.Floor(Val(inputValue.ToString)))
+        SafeFloor = CInt(Math.Floor(Val(inputValue.ToString(System.Globalization.CultureInfo.InvariantCulture))))
 
     End Function
 
