@@ -28,8 +28,7 @@ Partial Module ffcRecipes
         ' Column 1 is a comma-separated list. When no key item is required, the first entry is the
         ' crystal element (Fire, Ice, Wind, Earth, Lightning, Water, Light or Dark) and the rest
         ' are ingredients. An ingredient ending in " xN" is needed N times; one with no suffix is
-        ' needed once. Spacing around commas varies between rows, so each entry should be trimmed
-        ' after the list is split on commas.
+        ' needed once.
         AlchemyRecipes(i, 1) = "Earth,Heart Chocolate,Parchment,Scarlet Ribbon"
         ' Column 2 holds the high-quality results. It is the word "None" when a recipe has no
         ' high-quality result. It starts with "HQ:" when one result is listed, and with "HQ1:",
@@ -364,7 +363,7 @@ Partial Module ffcRecipes
         i = i + 1
         AlchemyRecipes(i, 0) = "Silence Dagger"
         AlchemyRecipes(i, 1) = "Water,Animal Glue,Brass Dagger,Silencing Potion"
-        AlchemyRecipes(i, 2) = "HQ:Silence Dagger +1"
+        AlchemyRecipes(i, 2) = "HQ: Silence Dagger +1"
         AlchemyRecipes(i, 3) = "13"
 
         ' Rank 14
@@ -387,7 +386,7 @@ Partial Module ffcRecipes
         ' Rows with a base of 33 list only two tiers, 66 and 99, which are two and three times the
         ' base, and have no HQ3 entry. A reader must accept a tier list that ends before HQ3.
         AlchemyRecipes(i, 0) = "Cracker x33"
-        AlchemyRecipes(i, 1) = "Earth,Bast,Parchment x2,Firesand"
+        AlchemyRecipes(i, 1) = "Earth,Bast Parchment x2,Firesand"
         AlchemyRecipes(i, 2) = "HQ1: Cracker x66,HQ2: Cracker x99"
         AlchemyRecipes(i, 3) = "15"
 
@@ -745,7 +744,7 @@ Partial Module ffcRecipes
         '------------------------------------------------------------------------------------
         i = i + 1
         AlchemyRecipes(i, 0) = "Minnow"
-        AlchemyRecipes(i, 1) = "Fire,Copper,Ingot,Glass Fiber"
+        AlchemyRecipes(i, 1) = "Fire,Copper Ingot,Glass Fiber"
         AlchemyRecipes(i, 2) = "HQ: Sinking Minnow"
         AlchemyRecipes(i, 3) = "31, Goldsmithing (14)"
 
@@ -1005,7 +1004,7 @@ Partial Module ffcRecipes
 
         i = i + 1
         AlchemyRecipes(i, 0) = "Igqira Manillas"
-        AlchemyRecipes(i, 1) = "Earth, Avatar Blood,Bugard Tusk,Garnet,Manticore Hair,Uragnite Shell"
+        AlchemyRecipes(i, 1) = "Earth,Avatar Blood,Bugard Tusk,Garnet,Manticore Hair,Uragnite Shell"
         AlchemyRecipes(i, 2) = "HQ: Genie Manillas"
         AlchemyRecipes(i, 3) = "41 (Sub), Bonecraft (93), Leathercraft (?)"
 
@@ -1617,7 +1616,7 @@ Partial Module ffcRecipes
 
         i = i + 1
         AlchemyRecipes(i, 0) = "Hosodachi"
-        AlchemyRecipes(i, 1) = "Fire  Ash Lumber,Cermet Chunk,Iron Ingot x2,Raptor Skin,Silver Ingot,Silver Thread,Tama-Hagane"
+        AlchemyRecipes(i, 1) = "Fire,Ash Lumber,Cermet Chunk,Iron Ingot x2,Raptor Skin,Silver Ingot,Silver Thread,Tama-Hagane"
         AlchemyRecipes(i, 2) = "HQ: Hosodachi +1"
         AlchemyRecipes(i, 3) = "57 (Sub), Goldsmithing (64), Leathercraft (40)"
 
@@ -2784,7 +2783,7 @@ Partial Module ffcRecipes
         '------------------------------------------------------------------------------------
         i = i + 1
         AlchemyRecipes(i, 0) = "Cantarella"
-        AlchemyRecipes(i, 1) = "mDark,Distilled Water,Fresh Orc Liver,Mercury,Paralysis Dust,Venom Dust"
+        AlchemyRecipes(i, 1) = "Dark,Distilled Water,Fresh Orc Liver,Mercury,Paralysis Dust,Venom Dust"
         AlchemyRecipes(i, 2) = "None"
         AlchemyRecipes(i, 3) = "99"
 
@@ -3032,7 +3031,7 @@ Partial Module ffcRecipes
         i = i + 1
         AlchemyRecipes(i, 0) = "Glass Fiber x2 (Desynthesis)"
         AlchemyRecipes(i, 1) = "Lightning,Goblin Mask"
-        AlchemyRecipes(i, 2) = "HQ1:: Glass Fiber x4,HQ2: Glass Fiber x6,HQ3: Glass Fiber x8"
+        AlchemyRecipes(i, 2) = "HQ1: Glass Fiber x4,HQ2: Glass Fiber x6,HQ3: Glass Fiber x8"
         AlchemyRecipes(i, 3) = "21"
 
         i = i + 1
@@ -3087,7 +3086,7 @@ Partial Module ffcRecipes
 
         i = i + 1
         AlchemyRecipes(i, 0) = "Glass Fiber x4 (Desynthesis)"
-        AlchemyRecipes(i, 1) = "Lightning,Bugbear Mask "
+        AlchemyRecipes(i, 1) = "Lightning,Bugbear Mask"
         AlchemyRecipes(i, 2) = "HQ: Glass Fiber x8"
         AlchemyRecipes(i, 3) = "62"
 
