@@ -262,9 +262,7 @@ Partial Module ffcRecipes
         ClothcraftRecipes(rv, 2) = "None"
         ClothcraftRecipes(rv, 3) = "15"
         rv += 1
-        ' Same product text as the row just above, from the Spinning key item with 6 Red Moko
-        ' Grass and a Spindle.
-        ClothcraftRecipes(rv, 0) = "Red Grass Thread"
+        ClothcraftRecipes(rv, 0) = "Red Grass Thread x3"
         ClothcraftRecipes(rv, 1) = "Spinning (Key Item),Lightning,Red Moko Grass x6,Spindle"
         ClothcraftRecipes(rv, 2) = "None"
         ClothcraftRecipes(rv, 3) = "15"
@@ -498,7 +496,7 @@ Partial Module ffcRecipes
         rv += 1
         ClothcraftRecipes(rv, 0) = "Shade Tights"
         ClothcraftRecipes(rv, 1) = "Earth,Eft Skin,Luminicloth,Photoanima,Tiger Leather,Uragnite Shell,Velvet Cloth"
-        ClothcraftRecipes(rv, 2) = "HQ: hade Tights +1"
+        ClothcraftRecipes(rv, 2) = "HQ: Shade Tights +1"
         ClothcraftRecipes(rv, 3) = "23 (Sub), Bonecraft (39), Leathercraft (?)"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Trader's Cuffs"
@@ -740,7 +738,7 @@ Partial Module ffcRecipes
         rv += 1
         ClothcraftRecipes(rv, 0) = "Garish Mitts"
         ClothcraftRecipes(rv, 1) = "Earth,Bloodthread,Cotton Cloth,Saruta Cotton,Scarlet Linen,Sheep Leather"
-        ClothcraftRecipes(rv, 2) = "HQ:Rubious Mitts"
+        ClothcraftRecipes(rv, 2) = "HQ: Rubious Mitts"
         ClothcraftRecipes(rv, 3) = "34, Leathercraft (?)"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Shinobi-Tabi x33"
@@ -1348,7 +1346,7 @@ Partial Module ffcRecipes
         rv += 1
         ClothcraftRecipes(rv, 0) = "Aketon"
         ClothcraftRecipes(rv, 1) = "Earth,Beetle Blood,Gold Thread x2,Platinum Ingot,Saruta Cotton x2,Silk Cloth,Velvet Cloth"
-        ClothcraftRecipes(rv, 2) = "Aketon +1"
+        ClothcraftRecipes(rv, 2) = "HQ: Aketon +1"
         ClothcraftRecipes(rv, 3) = "65, Alchemy (?), Goldsmithing (?)"
         rv += 1
         ' Hyo x8 has HQ tiers 12, 16 and 20, adding 4 per tier. Hawkeye and Pinwheel follow the
@@ -1424,7 +1422,7 @@ Partial Module ffcRecipes
         ClothcraftRecipes(rv, 3) = "68"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Silken Coat"
-        ClothcraftRecipes(rv, 1) = "Earth,Gold Thread, Imperial Silk Cloth x2,Silver Thread,Velvet Cloth x2"
+        ClothcraftRecipes(rv, 1) = "Earth,Gold Thread,Imperial Silk Cloth x2,Silver Thread,Velvet Cloth x2"
         ClothcraftRecipes(rv, 2) = "HQ: Magi Coat"
         ClothcraftRecipes(rv, 3) = "68"
         rv += 1
@@ -1591,7 +1589,7 @@ Partial Module ffcRecipes
         ClothcraftRecipes(rv, 2) = "None"
         ClothcraftRecipes(rv, 3) = "78"
         rv += 1
-        ClothcraftRecipes(rv, 0) = "Rainbow Thread"
+        ClothcraftRecipes(rv, 0) = "Rainbow Thread x3"
         ClothcraftRecipes(rv, 1) = "Spinning (Key Item),Lightning,Spider Web x6,Spindle"
         ClothcraftRecipes(rv, 2) = "None"
         ClothcraftRecipes(rv, 3) = "78"
@@ -2337,7 +2335,7 @@ Partial Module ffcRecipes
         ClothcraftRecipes(rv, 3) = "9"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Cotton Thread x2 (Desynthesis)"
-        ClothcraftRecipes(rv, 1) = "Lightning,Antican Robe "
+        ClothcraftRecipes(rv, 1) = "Lightning,Antican Robe"
         ClothcraftRecipes(rv, 2) = "HQ1: Cotton Thread x4,HQ2: Cotton Thread x6,HQ3: Cotton Thread x8"
         ClothcraftRecipes(rv, 3) = "9"
         rv += 1
@@ -2350,7 +2348,7 @@ Partial Module ffcRecipes
         rv += 1
         ClothcraftRecipes(rv, 0) = "Grass Thread x10 (Desynthesis)"
         ClothcraftRecipes(rv, 1) = "Lightning,Doublet"
-        ClothcraftRecipes(rv, 2) = "HQ1: Saruta Cotton x2,HQ2: Saruta Cotton x3 "
+        ClothcraftRecipes(rv, 2) = "HQ1: Saruta Cotton x2,HQ2: Saruta Cotton x3"
         ClothcraftRecipes(rv, 3) = "10"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Grass Thread x3 (Desynthesis)"
@@ -2379,12 +2377,12 @@ Partial Module ffcRecipes
         ClothcraftRecipes(rv, 3) = "14"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Cotton Thread (Desynthesis)"
-        ClothcraftRecipes(rv, 1) = "Lightning,Slacks "
+        ClothcraftRecipes(rv, 1) = "Lightning,Slacks"
         ClothcraftRecipes(rv, 2) = "HQ: Cotton Thread x8"
         ClothcraftRecipes(rv, 3) = "15"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Cotton Thread x4 (Desynthesis)"
-        ClothcraftRecipes(rv, 1) = "Lightning,Cotton Headgear "
+        ClothcraftRecipes(rv, 1) = "Lightning,Cotton Headgear"
         ClothcraftRecipes(rv, 2) = "HQ1: Cotton Thread x5,HQ2: Cotton Thread x6,HQ3: Cotton Thread x7"
         ClothcraftRecipes(rv, 3) = "15"
         rv += 1
@@ -2405,7 +2403,7 @@ Partial Module ffcRecipes
         rv += 1
         ClothcraftRecipes(rv, 0) = "Cotton Thread x4 (Desynthesis)"
         ClothcraftRecipes(rv, 1) = "Lightning,Cotton Cape"
-        ClothcraftRecipes(rv, 2) = "HQ1: Cotton Thread x6,HQ2: Cotton Thread x7 "
+        ClothcraftRecipes(rv, 2) = "HQ1: Cotton Thread x6,HQ2: Cotton Thread x7"
         ClothcraftRecipes(rv, 3) = "18"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Grass Thread x7 (Desynthesis)"
@@ -2440,7 +2438,7 @@ Partial Module ffcRecipes
         rv += 1
         ClothcraftRecipes(rv, 0) = "Cotton Thread (Desynthesis)"
         ClothcraftRecipes(rv, 1) = "Lightning,Linen Slops"
-        ClothcraftRecipes(rv, 2) = "HQ: Linen Thread x7 "
+        ClothcraftRecipes(rv, 2) = "HQ: Linen Thread x7"
         ClothcraftRecipes(rv, 3) = "25"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Grass Thread (Desynthesis)"
@@ -2491,18 +2489,18 @@ Partial Module ffcRecipes
         ClothcraftRecipes(rv, 3) = "52, Goldsmithing (52)"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Silk Thread x4 (Desynthesis)"
-        ClothcraftRecipes(rv, 1) = "Lightning,White Cape "
-        ClothcraftRecipes(rv, 2) = "HQ1: Silk Thread x5,HQ2: Silk Thread x6,HQ3: Wool Thread "
+        ClothcraftRecipes(rv, 1) = "Lightning,White Cape"
+        ClothcraftRecipes(rv, 2) = "HQ1: Silk Thread x5,HQ2: Silk Thread x6,HQ3: Wool Thread"
         ClothcraftRecipes(rv, 3) = "64"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Saruta Cotton (Desynthesis)"
-        ClothcraftRecipes(rv, 1) = "Lightning,White Mitts "
+        ClothcraftRecipes(rv, 1) = "Lightning,White Mitts"
         ClothcraftRecipes(rv, 2) = "HQ1: Silk Thread x4,HQ2: Wool Thread x2,HQ3: Wool Thread"
         ClothcraftRecipes(rv, 3) = "64"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Silk Thread (Desynthesis)"
         ClothcraftRecipes(rv, 1) = "Lightning,Silk Headband"
-        ClothcraftRecipes(rv, 2) = "HQ1: Silk Thread x2,HQ2: Silk Thread x3 "
+        ClothcraftRecipes(rv, 2) = "HQ1: Silk Thread x2,HQ2: Silk Thread x3"
         ClothcraftRecipes(rv, 3) = "69"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Gold Thread (Desynthesis)"
@@ -2517,7 +2515,7 @@ Partial Module ffcRecipes
         ClothcraftRecipes(rv, 3) = "?"
         rv += 1
         ClothcraftRecipes(rv, 0) = "Cotton Thread x2 (Desynthesis)"
-        ClothcraftRecipes(rv, 1) = "Lightning,Moblin Armor "
+        ClothcraftRecipes(rv, 1) = "Lightning,Moblin Armor"
         ClothcraftRecipes(rv, 2) = "HQ1: Cotton Thread x4,HQ2: Cotton Thread x6,HQ3: Cotton Thread x8"
         ClothcraftRecipes(rv, 3) = "?"
         rv += 1
