@@ -429,7 +429,7 @@ Partial Module ffcRecipes
         'Puls
         i = i + 1
         CookingRecipes(i, 0) = "Puls"
-        CookingRecipes(i, 1) = "FireDistilled Water,Honey,Horo Flour,Rye Flour"
+        CookingRecipes(i, 1) = "Fire,Distilled Water,Honey,Horo Flour,Rye Flour"
         CookingRecipes(i, 2) = "HQ: Delicious Puls"
         CookingRecipes(i, 3) = "24"
         'Salsa x12
@@ -537,7 +537,7 @@ Partial Module ffcRecipes
         'Anchovy
         i = i + 1
         CookingRecipes(i, 0) = "Anchovy"
-        CookingRecipes(i, 1) = "Dark,Bay Leaves,Sandfish x4,Olive Oil, Rock Salt"
+        CookingRecipes(i, 1) = "Dark,Bay Leaves,Sandfish x4,Olive Oil,Rock Salt"
         CookingRecipes(i, 2) = "None"
         CookingRecipes(i, 3) = "31"
         'Carrot Paste
@@ -706,7 +706,7 @@ Partial Module ffcRecipes
         i = i + 1
         CookingRecipes(i, 0) = "Dancing Herbal Broth x4"
         CookingRecipes(i, 1) = "Water,Beaugreens x2,Frost Turnip,Napa"
-        CookingRecipes(i, 2) = "HQ1: Dancing Herbal Broth x6,HQ2: Dancing Herbal Broth x8, HQ3: Dancing Herbal Broth x10"
+        CookingRecipes(i, 2) = "HQ1: Dancing Herbal Broth x6,HQ2: Dancing Herbal Broth x8,HQ3: Dancing Herbal Broth x10"
         CookingRecipes(i, 3) = "37"
         'Jack-o'-Lantern
         i = i + 1
@@ -877,7 +877,7 @@ Partial Module ffcRecipes
         'Soba Noodles
         i = i + 1
         CookingRecipes(i, 0) = "Soba Noodles"
-        CookingRecipes(i, 1) = "Noodle Kneading (Key Item),Water,Buckweat Flour"
+        CookingRecipes(i, 1) = "Noodle Kneading (Key Item),Water,Buckwheat Flour"
         CookingRecipes(i, 2) = "HQ1: Soba Noodles x2,HQ2: Soba Noodles x3,HQ3: Soba Noodles x4"
         CookingRecipes(i, 3) = "45"
         'Sugar Rusk x2
@@ -1037,7 +1037,7 @@ Partial Module ffcRecipes
         'Sis Kebabi
         i = i + 1
         CookingRecipes(i, 0) = "Sis Kebabi"
-        CookingRecipes(i, 1) = "Fire,Mhauru Garlic,Black Pepper,Rock Salt,Wild Onion,Mithran Tomato,Karakul Meat"
+        CookingRecipes(i, 1) = "Fire,Mhaura Garlic,Black Pepper,Rock Salt,Wild Onion,Mithran Tomato,Karakul Meat"
         CookingRecipes(i, 2) = "HQ: Sis Kebabi +1"
         CookingRecipes(i, 3) = "51"
         'Loach Slop
@@ -1435,7 +1435,7 @@ Partial Module ffcRecipes
         'Octopus Sushi x4
         i = i + 1
         CookingRecipes(i, 0) = "Octopus Sushi x4"
-        CookingRecipes(i, 1) = "Raw Fish Handling,Earth,Distilled Water,Gigant Octopus,Ground Wasabi,Rice Vinegar,Tarutaru Rice"
+        CookingRecipes(i, 1) = "Raw Fish Handling (Key Item),Earth,Distilled Water,Gigant Octopus,Ground Wasabi,Rice Vinegar,Tarutaru Rice"
         CookingRecipes(i, 2) = "HQ1: Octopus Sushi x6,HQ2: Octopus Sushi +1 x2,HQ3: Octopus Sushi +1 x4"
         CookingRecipes(i, 3) = "64"
         'Bison Steak
@@ -1684,7 +1684,7 @@ Partial Module ffcRecipes
         i = i + 1
         CookingRecipes(i, 0) = "Kohlrouladen"
         CookingRecipes(i, 1) = "Fire,San d'Orian Flour,Black Pepper,Rock Salt,La Theine Cabbage,Selbina Milk,Ruszor Meat"
-        CookingRecipes(i, 2) = "Kohlrouladen +1"
+        CookingRecipes(i, 2) = "HQ: Kohlrouladen +1"
         CookingRecipes(i, 3) = "74"
         'Celerity Salad
         i = i + 1
@@ -1744,13 +1744,13 @@ Partial Module ffcRecipes
         i = i + 1
         CookingRecipes(i, 0) = "Tonno Rosso x2"
         CookingRecipes(i, 1) = "Noodle Kneading (Key Item),Fire,Gugru Tuna,Holy Basil,Mhaura Garlic,Olive Oil,Pomodoro Sauce,Rock Salt,Spaghetti,Wild Onion"
-        CookingRecipes(i, 2) = "HQ1: Tonno Rosso x4,HQ2:Tonno Rosso +1 x2,HQ3: Tonno Rosso +1 x4"
+        CookingRecipes(i, 2) = "HQ1: Tonno Rosso x4,HQ2: Tonno Rosso +1 x2,HQ3: Tonno Rosso +1 x4"
         CookingRecipes(i, 3) = "76"
         'Tonno Rosso x2
         i = i + 1
         CookingRecipes(i, 0) = "Tonno Rosso x2"
         CookingRecipes(i, 1) = "Noodle Kneading (Key Item),Fire,Lakerda,Holy Basil,Mhaura Garlic,Olive Oil,Pomodoro Sauce,Rock Salt,Spaghetti,Wild Onion"
-        CookingRecipes(i, 2) = "HQ1: Tonno Rosso x4,HQ2:Tonno Rosso +1 x2,HQ3: Tonno Rosso +1 x4"
+        CookingRecipes(i, 2) = "HQ1: Tonno Rosso x4,HQ2: Tonno Rosso +1 x2,HQ3: Tonno Rosso +1 x4"
         CookingRecipes(i, 3) = "76"
         'Navarin
         i = i + 1
@@ -1945,7 +1945,7 @@ Partial Module ffcRecipes
         'Pescatora x2
         i = i + 1
         CookingRecipes(i, 0) = "Pescatora x2"
-        CookingRecipes(i, 1) = "Noode Kneading (Key Item),FiremGold Lobster,Grimmonite,Mhaura Garlic,Pomodoro Sauce,Sandfish,Shall Shell,Spaghetti"
+        CookingRecipes(i, 1) = "Noodle Kneading (Key Item),Fire,Gold Lobster,Grimmonite,Mhaura Garlic,Pomodoro Sauce,Sandfish,Shall Shell,Spaghetti"
         CookingRecipes(i, 2) = "HQ1: Pescatora x4,HQ2: Pescatora +1 x2,HQ3: Pescatora +1 x4"
         CookingRecipes(i, 3) = "83"
         'Bream Risotto
@@ -2033,7 +2033,7 @@ Partial Module ffcRecipes
         'Chocolate Cake
         i = i + 1
         CookingRecipes(i, 0) = "Chocolate Cake"
-        CookingRecipes(i, 1) = "Patissier (Key Item),Apkallu Egg,Bird Egg,Heart Chocolate,Maple Sugar,Olive Oil,San d'Orian Flour,Selbina Milk"
+        CookingRecipes(i, 1) = "Patissier (Key Item),Fire,Apkallu Egg,Bird Egg,Heart Chocolate,Maple Sugar,Olive Oil,San d'Orian Flour,Selbina Milk"
         CookingRecipes(i, 2) = "HQ: Silken Spirit"
         CookingRecipes(i, 3) = "86"
         'Marron Glace

@@ -69,6 +69,10 @@ Public Class CraftingTests
         Crafting.chkCraftingMats.Checked = True
         Assert.StartsWith("Found 2 results in ", Results)
         Assert.Contains("Holy Wand", Results)
+        Crafting.txtSearchString.Text = "Buckwheat Flour"
+        Raise(Crafting.txtSearchString, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+        Assert.StartsWith("Found 1 result in ", Results)
+        Assert.Contains("Soba Noodles", Results)
 
         ' "$" separates the search's fields, so the key is refused.
         Dim dollar As New KeyPressEventArgs("$"c)
