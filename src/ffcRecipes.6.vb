@@ -396,7 +396,7 @@ Partial Module ffcRecipes
 
         nIndex += 1
         LeathercraftRecipes(nIndex, 0) = "Solea"
-        LeathercraftRecipes(nIndex, 1) = "Wind,Sheep,Leather x2"
+        LeathercraftRecipes(nIndex, 1) = "Wind,Sheep Leather x2"
         LeathercraftRecipes(nIndex, 2) = "HQ: Solea +1"
         LeathercraftRecipes(nIndex, 3) = "11"
 
@@ -803,7 +803,7 @@ Partial Module ffcRecipes
         ' Upgrades the Leather Bandana from level 5. The desynthesis row at 24 lists Iron Ingot as
         ' its HQ result.
         LeathercraftRecipes(nIndex, 1) = "Earth,Iron Chain,Leather Bandana"
-        LeathercraftRecipes(nIndex, 2) = "HQ:Strong Bandana"
+        LeathercraftRecipes(nIndex, 2) = "HQ: Strong Bandana"
         LeathercraftRecipes(nIndex, 3) = "24"
 
         nIndex += 1
@@ -1201,7 +1201,7 @@ Partial Module ffcRecipes
         ' The result name ends in "+1" and the ingredient is the same name without it. Matching
         ' names by prefix would confuse the two.
         LeathercraftRecipes(nIndex, 1) = "Earth,Combat Caster's Shoes,Dhalmel Leather"
-        LeathercraftRecipes(nIndex, 2) = "HQ: ombat Caster's Shoes +2"
+        LeathercraftRecipes(nIndex, 2) = "HQ: Combat Caster's Shoes +2"
         LeathercraftRecipes(nIndex, 3) = "39"
 
         nIndex += 1
@@ -2544,7 +2544,7 @@ Partial Module ffcRecipes
         ' and column 2 lists tiered extra results. The crystal here is Wind, while most
         ' desynthesis rows use Lightning.
         LeathercraftRecipes(nIndex, 0) = "Sheep Leather (Desynthesis)"
-        LeathercraftRecipes(nIndex, 1) = "Wind,Goblin Mask "
+        LeathercraftRecipes(nIndex, 1) = "Wind,Goblin Mask"
         LeathercraftRecipes(nIndex, 2) = "None"
         LeathercraftRecipes(nIndex, 3) = "2"
 
@@ -2552,13 +2552,13 @@ Partial Module ffcRecipes
         LeathercraftRecipes(nIndex, 0) = "Ash Lumber (Desynthesis)"
         ' Cesti was made at level 3 from Ash Lumber and Sheep Leather x2. HQ1 and HQ2 return 1 and
         ' 2 Sheep Leather, at most the two that went in.
-        LeathercraftRecipes(nIndex, 1) = "Lightning,Cesti "
+        LeathercraftRecipes(nIndex, 1) = "Lightning,Cesti"
         LeathercraftRecipes(nIndex, 2) = "HQ1: Sheep Leather,HQ2: Sheep Leather x2"
         LeathercraftRecipes(nIndex, 3) = "3"
 
         nIndex += 1
         LeathercraftRecipes(nIndex, 0) = "Sheep Leather (Desynthesis)"
-        LeathercraftRecipes(nIndex, 1) = "Lightning,Leather Bandana "
+        LeathercraftRecipes(nIndex, 1) = "Lightning,Leather Bandana"
         LeathercraftRecipes(nIndex, 2) = "None"
         LeathercraftRecipes(nIndex, 3) = "5"
 
@@ -2587,7 +2587,7 @@ Partial Module ffcRecipes
         ' The count sits before the suffix. Strip " (Desynthesis)" first, then read " x5", which
         ' gives 5 Grass Thread. HQ1 gives 6.
         LeathercraftRecipes(nIndex, 0) = "Grass Thread x5 (Desynthesis)"
-        LeathercraftRecipes(nIndex, 1) = "Lightning,Leather Trousers "
+        LeathercraftRecipes(nIndex, 1) = "Lightning,Leather Trousers"
         LeathercraftRecipes(nIndex, 2) = "HQ1: Grass Thread x6,HQ2: Sheep Leather,HQ3: Sheep Leather x2"
         ' Leather Trousers desynthesis is at 8 while its synthesis row is at 9. The desynthesis
         ' level is separate data, not the synthesis level.
@@ -2595,7 +2595,7 @@ Partial Module ffcRecipes
 
         nIndex += 1
         LeathercraftRecipes(nIndex, 0) = "Sheep Leather (Desynthesis)"
-        LeathercraftRecipes(nIndex, 1) = "Lightning,Leather Vest "
+        LeathercraftRecipes(nIndex, 1) = "Lightning,Leather Vest"
         ' HQ1 and HQ2 return 2 and 3 Sheep Leather, matching the three that Leather Vest took at
         ' level 10.
         LeathercraftRecipes(nIndex, 2) = "HQ1: Sheep Leather x2,HQ2: Sheep Leather x3,HQ3: Lizard Skin"
@@ -2603,7 +2603,7 @@ Partial Module ffcRecipes
 
         nIndex += 1
         LeathercraftRecipes(nIndex, 0) = "Sheep Leather (Desynthesis)"
-        LeathercraftRecipes(nIndex, 1) = "Lightning,Solea "
+        LeathercraftRecipes(nIndex, 1) = "Lightning,Solea"
         LeathercraftRecipes(nIndex, 2) = "HQ1: Sheep Leather x2"
         LeathercraftRecipes(nIndex, 3) = "11"
 
@@ -2623,7 +2623,7 @@ Partial Module ffcRecipes
 
         nIndex += 1
         LeathercraftRecipes(nIndex, 0) = "Grass Thread x3 (Desynthesis)"
-        LeathercraftRecipes(nIndex, 1) = "Lightning,Lizard Gloves "
+        LeathercraftRecipes(nIndex, 1) = "Lightning,Lizard Gloves"
         LeathercraftRecipes(nIndex, 2) = "HQ1: Sheep Leather,HQ2: Lizard Skin"
         LeathercraftRecipes(nIndex, 3) = "16"
 
@@ -2708,7 +2708,7 @@ Partial Module ffcRecipes
 
         nIndex += 1
         LeathercraftRecipes(nIndex, 0) = "Sheep Leather (Desynthesis)"
-        LeathercraftRecipes(nIndex, 1) = "Wind,Moblin Mask "
+        LeathercraftRecipes(nIndex, 1) = "Wind,Moblin Mask"
         LeathercraftRecipes(nIndex, 2) = "None"
         ' The only leading level in the table that is not a number. Code that parses the text
         ' before the first comma or space in column 3 as an integer fails on this row.
