@@ -169,7 +169,7 @@ Partial Module ffcRecipes
         'battery
         SmithingRecipes(x, 0) = "Battery x99"
         SmithingRecipes(x, 1) = "Water,Cermet Chunk,Copper Ingot,Distilled Water,Lightning Cluster,Rock Salt,Tin Ingot"
-        SmithingRecipes(x, 2) = "None'"
+        SmithingRecipes(x, 2) = "None"
         SmithingRecipes(x, 3) = "6 (Sub), Alchemy (66)"
         x += 1
         'mahogany shield
@@ -385,7 +385,7 @@ Partial Module ffcRecipes
         SmithingRecipes(x, 0) = "Bronze Bolt Heads x6"
         SmithingRecipes(x, 1) = "Wind,Bronze Ingot"
         ' One ingot gives six bolt heads, and the tiers add two each: 8, 10 and 12.
-        SmithingRecipes(x, 2) = "HQ: Bronze Bolt Heads x8,HQ2: Bronze Bolt Heads x10,HQ3: Bronze Bolt Heads x12"
+        SmithingRecipes(x, 2) = "HQ1: Bronze Bolt Heads x8,HQ2: Bronze Bolt Heads x10,HQ3: Bronze Bolt Heads x12"
         SmithingRecipes(x, 3) = "14"
         x += 1
 
@@ -501,7 +501,7 @@ Partial Module ffcRecipes
         'round shield
         SmithingRecipes(x, 0) = "Round Shield"
         SmithingRecipes(x, 1) = "Earth,Iron Sheet,Mahogany Lumber,Oak Lumber"
-        SmithingRecipes(x, 2) = "Round Shield +1"
+        SmithingRecipes(x, 2) = "HQ: Round Shield +1"
         SmithingRecipes(x, 3) = "19 (Sub), Woodworking (74)"
         x += 1
 
@@ -970,7 +970,7 @@ Partial Module ffcRecipes
         'mythril bolt
         SmithingRecipes(x, 0) = "Mythril Bolt"
         SmithingRecipes(x, 1) = "Wind,Chestnut Lumber,Mythril Ingot"
-        SmithingRecipes(x, 2) = "HQ 1: Mythril Bolt x66,HQ 2: Mythril Bolt x99,HQ 3: Mythril Bolt x99"
+        SmithingRecipes(x, 2) = "HQ1: Mythril Bolt x66,HQ2: Mythril Bolt x99,HQ3: Mythril Bolt x99"
         SmithingRecipes(x, 3) = "45, Woodworking (?)"
         x += 1
 
@@ -1402,7 +1402,7 @@ Partial Module ffcRecipes
 
         'Alumine Brayettes
         SmithingRecipes(x, 0) = "Alumine Brayettes"
-        SmithingRecipes(x, 1) = "Earth  Darksteel Chain,Aluminum Chain,Linen Cloth,Ram Leather x2"
+        SmithingRecipes(x, 1) = "Earth,Darksteel Chain,Aluminum Chain,Linen Cloth,Ram Leather x2"
         SmithingRecipes(x, 2) = "HQ1: Luisant Brayettes"
         SmithingRecipes(x, 3) = "61, Leathercraft (?)"
         x += 1
@@ -1426,7 +1426,7 @@ Partial Module ffcRecipes
 
         'Sai
         SmithingRecipes(x, 0) = "Sai"
-        SmithingRecipes(x, 1) = "Fire,Steel Ingot x2, Silver Thread, Habu Skin"
+        SmithingRecipes(x, 1) = "Fire,Steel Ingot x2,Silver Thread,Habu Skin"
         SmithingRecipes(x, 2) = "HQ: Sai +1"
         SmithingRecipes(x, 3) = "61, Leathercraft(37)"
         x += 1
@@ -1532,7 +1532,7 @@ Partial Module ffcRecipes
 
         'Darksteel Mufflers
         SmithingRecipes(x, 0) = "Darksteel Mufflers"
-        SmithingRecipes(x, 1) = "Earth,Darksteel Sheet x2, Chain Mittens"
+        SmithingRecipes(x, 1) = "Earth,Darksteel Sheet x2,Chain Mittens"
         SmithingRecipes(x, 2) = "HQ: Darksteel Mufflers +1"
         SmithingRecipes(x, 3) = "64"
         x += 1
@@ -2043,7 +2043,7 @@ Partial Module ffcRecipes
         'adaman sheet X6
         SmithingRecipes(x, 0) = "Adaman Sheet x6"
         ' Six ingots give six sheets, the same rate as the single-sheet row above.
-        SmithingRecipes(x, 1) = "Sheeting Fire,Adaman Ingot x6,Workshop Anvil"
+        SmithingRecipes(x, 1) = "Sheeting,Fire,Adaman Ingot x6,Workshop Anvil"
         SmithingRecipes(x, 2) = "None"
         SmithingRecipes(x, 3) = "85"
         x += 1
@@ -2340,7 +2340,7 @@ Partial Module ffcRecipes
         x += 1
 
         'Ponderous Gully
-        SmithingRecipes(x, 0) = "Ponderous Gully 92"
+        SmithingRecipes(x, 0) = "Ponderous Gully"
         ' Takes the Spirit Core from the level-90 rows and a finished Gully from level 91.
         SmithingRecipes(x, 1) = "Fire,Spirit Core,Gully"
         SmithingRecipes(x, 2) = "None"
@@ -2626,7 +2626,7 @@ Partial Module ffcRecipes
 
         'Smithing
         'imperial wootz ingot
-        SmithingRecipes(x, 0) = "Imperial Wootz Ingot 99"
+        SmithingRecipes(x, 0) = "Imperial Wootz Ingot"
         ' Three kinds of ore: one Iron, two Khroma and one Wootz.
         SmithingRecipes(x, 1) = "Fire,Iron Ore,Khroma Ore x2,Wootz Ore"
         SmithingRecipes(x, 2) = "None"
@@ -2715,7 +2715,7 @@ Partial Module ffcRecipes
         ' "(Desynthesis)", which sets it apart from a synthesis row of the same name. Column 1 is
         ' the crystal followed by the single item broken down. Column 2 lists what each
         ' high-quality tier returns, and column 3 is the Smithing level.
-        SmithingRecipes(x, 1) = "Lightning,Bronze Cap "
+        SmithingRecipes(x, 1) = "Lightning,Bronze Cap"
         ' In these rows the high-quality tiers are materials, not better items: HQ1 returns Sheep
         ' Leather and HQ2 another Bronze Ingot.
         SmithingRecipes(x, 2) = "HQ1: Sheep Leather,HQ2: Bronze Ingot"
@@ -2724,21 +2724,21 @@ Partial Module ffcRecipes
 
         'bronze ingot from bronze mittens
         SmithingRecipes(x, 0) = "Bronze Ingot (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Bronze Mittens "
+        SmithingRecipes(x, 1) = "Lightning,Bronze Mittens"
         SmithingRecipes(x, 2) = "HQ: Sheep Leather"
         SmithingRecipes(x, 3) = "5"
         x += 1
 
         'bronze ingot from bronze sword
         SmithingRecipes(x, 0) = "Bronze Ingot (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Bronze Sword "
+        SmithingRecipes(x, 1) = "Lightning,Bronze Sword"
         SmithingRecipes(x, 2) = "None"
         SmithingRecipes(x, 3) = "6"
         x += 1
 
         'bronze ingot from bronze leggings
         SmithingRecipes(x, 0) = "Bronze Ingot (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Bronze Leggings "
+        SmithingRecipes(x, 1) = "Lightning,Bronze Leggings"
         ' Three tiers of returns: two ingots, one leather, or two leathers.
         SmithingRecipes(x, 2) = "HQ1: Bronze Ingot x2,HQ2: Sheep Leather,HQ3: Sheep Leather x2"
         SmithingRecipes(x, 3) = "7"
@@ -2784,7 +2784,7 @@ Partial Module ffcRecipes
 
         'bronze ingot from Bronze Rod
         SmithingRecipes(x, 0) = "Bronze Ingot (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Bronze Rod "
+        SmithingRecipes(x, 1) = "Lightning,Bronze Rod"
         ' The tiers return one ingot, two ingots, or a Copper Ingot.
         SmithingRecipes(x, 2) = "HQ1: Bronze Ingot,HQ2: Bronze Ingot x2,HQ3: Copper Ingot"
         SmithingRecipes(x, 3) = "12"
@@ -2809,7 +2809,7 @@ Partial Module ffcRecipes
         SmithingRecipes(x, 0) = "Bronze Ingot x3 (Desynthesis)"
         ' Breaking one Goblin Mail returns three Bronze Ingots. The Wind row for the same item
         ' returns three sheets instead.
-        SmithingRecipes(x, 1) = "Lightning,Goblin Mail "
+        SmithingRecipes(x, 1) = "Lightning,Goblin Mail"
         SmithingRecipes(x, 2) = "HQ1: Iron Ingot x2,HQ2: Steel Ingot"
         SmithingRecipes(x, 3) = "19"
         x += 1
@@ -2853,7 +2853,7 @@ Partial Module ffcRecipes
 
         'Iron Ingot from Iron Sword
         SmithingRecipes(x, 0) = "Iron Ingot (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Iron Sword "
+        SmithingRecipes(x, 1) = "Lightning,Iron Sword"
         SmithingRecipes(x, 2) = "None"
         SmithingRecipes(x, 3) = "25"
         x += 1
@@ -2890,7 +2890,7 @@ Partial Module ffcRecipes
 
         'Sheep Leather from Iron Cuisses
         SmithingRecipes(x, 0) = "Sheep Leather (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Iron Cuisses "
+        SmithingRecipes(x, 1) = "Lightning,Iron Cuisses"
         SmithingRecipes(x, 2) = "None"
         SmithingRecipes(x, 3) = "35"
         x += 1
@@ -2954,7 +2954,7 @@ Partial Module ffcRecipes
 
         'bronze Ingot from Quadav Backplate
         SmithingRecipes(x, 0) = "Bronze Ingot (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Quadav Backplate "
+        SmithingRecipes(x, 1) = "Lightning,Quadav Backplate"
         SmithingRecipes(x, 2) = "HQ1: Iron Ingot,HQ2: Darksteel Ingot"
         SmithingRecipes(x, 3) = "51"
         x += 1
@@ -3015,7 +3015,7 @@ Partial Module ffcRecipes
 
         'bronze Ingot from Legionnaire's Knuckles
         SmithingRecipes(x, 0) = "Bronze Ingot (Desynthesis)"
-        SmithingRecipes(x, 1) = "Lightning,Legionnaire's Knuckles "
+        SmithingRecipes(x, 1) = "Lightning,Legionnaire's Knuckles"
         SmithingRecipes(x, 2) = "None"
         SmithingRecipes(x, 3) = "?"
         x += 1
