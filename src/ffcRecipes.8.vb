@@ -401,7 +401,7 @@ Partial Module ffcRecipes
         v += 1
 
         WoodworkingRecipes(v, 0) = "Willow Lumber x3"
-        WoodworkingRecipes(v, 1) = "Wind,Bundling Twine,Willow Log x3"
+        WoodworkingRecipes(v, 1) = "Lumberjack,Wind,Bundling Twine,Willow Log x3"
         WoodworkingRecipes(v, 2) = "HQ1: Willow Lumber x6,HQ2: Willow Lumber x9,HQ3: Willow Lumber x12"
         WoodworkingRecipes(v, 3) = "13"
         v += 1
@@ -1218,10 +1218,8 @@ Partial Module ffcRecipes
         v += 1
 
         WoodworkingRecipes(v, 0) = "Sleep Arrow x33"
-        ' This row has a space after one of its commas, and its HQ text has one too. Split tokens
-        ' must be trimmed before they are compared with names in other rows.
-        WoodworkingRecipes(v, 1) = "Earth,Arrowwood Lumber,Bird Fletchings, Sleep Arrowheads"
-        WoodworkingRecipes(v, 2) = "HQ1: Sleep Arrow x66, HQ2: Sleep Arrow x99"
+        WoodworkingRecipes(v, 1) = "Earth,Arrowwood Lumber,Bird Fletchings,Sleep Arrowheads"
+        WoodworkingRecipes(v, 2) = "HQ1: Sleep Arrow x66,HQ2: Sleep Arrow x99"
         WoodworkingRecipes(v, 3) = "50"
         v += 1
 
@@ -1267,7 +1265,7 @@ Partial Module ffcRecipes
 
         WoodworkingRecipes(v, 0) = "Meifu Goma x33"
         WoodworkingRecipes(v, 1) = "Earth,Arrowwood Lumber,Koma,Firesand,Cotton Thread"
-        WoodworkingRecipes(v, 2) = "HQ1: Meifu Goma x66, HQ2: Meifu Goma x99"
+        WoodworkingRecipes(v, 2) = "HQ1: Meifu Goma x66,HQ2: Meifu Goma x99"
         WoodworkingRecipes(v, 3) = "53, Clothcraft (11), Alchemy (46)"
         v += 1
 
@@ -1517,7 +1515,7 @@ Partial Module ffcRecipes
 
         WoodworkingRecipes(v, 0) = "Angon x33"
         WoodworkingRecipes(v, 1) = "Wind,Iron Ingot x2,Yew Lumber x3,Wool Thread"
-        WoodworkingRecipes(v, 2) = "HQ: Angon x66,HQ2: Angon x99"
+        WoodworkingRecipes(v, 2) = "HQ1: Angon x66,HQ2: Angon x99"
         WoodworkingRecipes(v, 3) = "69, Smithing (12)"
         v += 1
 
@@ -1540,9 +1538,7 @@ Partial Module ffcRecipes
         v += 1
 
         WoodworkingRecipes(v, 0) = "Hickory Shield"
-        ' A space follows every comma in this list, unlike most rows, so each ingredient has to be
-        ' trimmed before use.
-        WoodworkingRecipes(v, 1) = "Earth, Iron Sheet, Hickory Lumber x2"
+        WoodworkingRecipes(v, 1) = "Earth,Iron Sheet,Hickory Lumber x2"
         WoodworkingRecipes(v, 2) = "HQ: Picaroon's Shield"
         WoodworkingRecipes(v, 3) = "70, Smithing (?)"
         v += 1
@@ -1936,12 +1932,12 @@ Partial Module ffcRecipes
         v += 1
 
         WoodworkingRecipes(v, 0) = "Lacquer Tree Lumber"
-        WoodworkingRecipes(v, 1) = "WindmLacquer Tree Log"
+        WoodworkingRecipes(v, 1) = "Wind,Lacquer Tree Log"
         WoodworkingRecipes(v, 2) = "HQ1: Lacquer Tree Lumber x2,HQ2: Lacquer Tree Lumber x3,HQ3: Lacquer Tree Lumber x4"
         WoodworkingRecipes(v, 3) = "91"
         v += 1
 
-        WoodworkingRecipes(v, 0) = "Lacquer Tree Lumber"
+        WoodworkingRecipes(v, 0) = "Lacquer Tree Lumber x3"
         WoodworkingRecipes(v, 1) = "Lumberjack,Wind,Lacquer Tree Log x3,Bundling Twine"
         WoodworkingRecipes(v, 2) = "HQ1: Lacquer Tree Lumber x6,HQ2: Lacquer Tree Lumber x9,HQ3: Lacquer Tree Lumber x12"
         WoodworkingRecipes(v, 3) = "91"
@@ -2052,7 +2048,7 @@ Partial Module ffcRecipes
 
         WoodworkingRecipes(v, 0) = "Lacquer Tree Sap x4"
         WoodworkingRecipes(v, 1) = "Water,Lacquer Tree Log"
-        WoodworkingRecipes(v, 2) = "HQ1: Lacquer Tree Sap x6,HQ1: Lacquer Tree Sap x8,HQ1: Lacquer Tree Sap x10"
+        WoodworkingRecipes(v, 2) = "HQ1: Lacquer Tree Sap x6,HQ2: Lacquer Tree Sap x8,HQ3: Lacquer Tree Sap x10"
         WoodworkingRecipes(v, 3) = "96"
         v += 1
 
@@ -2273,7 +2269,7 @@ Partial Module ffcRecipes
         WoodworkingRecipes(v, 3) = "?"
         v += 1
 
-        WoodworkingRecipes(v, 0) = "Dogwood Lumber"
+        WoodworkingRecipes(v, 0) = "Dogwood Lumber x3"
         WoodworkingRecipes(v, 1) = "Lumberjack,Wind,Dogwood Log x3,Bundling Twine"
         WoodworkingRecipes(v, 2) = "HQ1: Dogwood Lumber x6,HQ2: Dogwood Lumber x9,HQ3: Dogwood Lumber x12"
         WoodworkingRecipes(v, 3) = "?"
@@ -2601,18 +2597,14 @@ Partial Module ffcRecipes
         v += 1
 
         WoodworkingRecipes(v, 0) = "Lauan Lumber (Desynthesis)"
-        ' This token ends in a space. Under an exact compare, "Lauan Shield " is not equal to the
-        ' "Lauan Shield" in the crafted row's column 0, so it must be trimmed before matching.
-        WoodworkingRecipes(v, 1) = "Lightning,Lauan Shield "
+        WoodworkingRecipes(v, 1) = "Lightning,Lauan Shield"
         WoodworkingRecipes(v, 2) = "HQ: Lauan Lumber x2"
         WoodworkingRecipes(v, 3) = "7"
         v += 1
 
         WoodworkingRecipes(v, 0) = "Ash Lumber (Desynthesis)"
         WoodworkingRecipes(v, 1) = "Lightning,Ash Pole"
-        ' "None " has a trailing space, so an exact compare with "None" fails unless the text is
-        ' trimmed.
-        WoodworkingRecipes(v, 2) = "None "
+        WoodworkingRecipes(v, 2) = "None"
         WoodworkingRecipes(v, 3) = "8"
         v += 1
 
@@ -2629,15 +2621,14 @@ Partial Module ffcRecipes
         v += 1
 
         WoodworkingRecipes(v, 0) = "Maple Lumber (Desynthesis)"
-        WoodworkingRecipes(v, 1) = "Lightning,Maple Shield "
+        WoodworkingRecipes(v, 1) = "Lightning,Maple Shield"
         WoodworkingRecipes(v, 2) = "HQ: Maple Lumber x2"
         WoodworkingRecipes(v, 3) = "11"
         v += 1
 
         WoodworkingRecipes(v, 0) = "Ash Lumber (Desynthesis)"
-        ' Both the broken-down item and the HQ result in this row end in a space.
-        WoodworkingRecipes(v, 1) = "Lightning,Ash Clogs "
-        WoodworkingRecipes(v, 2) = "HQ: Sheep Leather "
+        WoodworkingRecipes(v, 1) = "Lightning,Ash Clogs"
+        WoodworkingRecipes(v, 2) = "HQ: Sheep Leather"
         WoodworkingRecipes(v, 3) = "11"
         v += 1
 
@@ -2655,9 +2646,8 @@ Partial Module ffcRecipes
 
         WoodworkingRecipes(v, 0) = "Linen Thread (Desynthesis)"
         ' The Yew Fishing Rod breakdown is split over two rows that swap base and HQ. This one
-        ' returns Linen Thread with Yew Lumber at HQ, and the next does the reverse. The item text
-        ' here ends in a space and the next row's does not.
-        WoodworkingRecipes(v, 1) = "Lightning,Yew Fishing Rod "
+        ' returns Linen Thread with Yew Lumber at HQ, and the next does the reverse.
+        WoodworkingRecipes(v, 1) = "Lightning,Yew Fishing Rod"
         WoodworkingRecipes(v, 2) = "HQ: Yew Lumber"
         WoodworkingRecipes(v, 3) = "20"
         v += 1
@@ -2706,7 +2696,7 @@ Partial Module ffcRecipes
         v += 1
 
         WoodworkingRecipes(v, 0) = "Chestnut Lumber (Desynthesis)"
-        WoodworkingRecipes(v, 1) = "Lightning,Chestnut Wand "
+        WoodworkingRecipes(v, 1) = "Lightning,Chestnut Wand"
         WoodworkingRecipes(v, 2) = "HQ: Bird Feather"
         WoodworkingRecipes(v, 3) = "32"
         v += 1
