@@ -528,7 +528,7 @@ Module ffcSkillchains
                                                                       AndAlso ((weaponTypeFour(WS4Count, 0).Contains("(M)") And advancedEnspell1Flag) Or (weaponTypeFour(WS4Count, 0).Contains("(R)") And advancedEnspell2Flag) Or (weaponTypeFour(WS4Count, 0).Contains("(E)") And advancedEnlight1Flag) Or (weaponTypeFour(WS4Count, 0).Contains("(C)") And advancedEndark1Flag) Or
                                                                       (Not weaponTypeFour(WS4Count, 0).Contains("(M)") And Not weaponTypeFour(WS4Count, 0).Contains("(R)") And Not weaponTypeFour(WS4Count, 0).Contains("(E)") And Not weaponTypeFour(WS4Count, 0).Contains("(C)"))) Then
 
-                                                                        Select Case SearchCount
+                                                                        Select Case SearchCount2
                                                                             Case 0 '<<Liquefaction
                                                                                 ' Each entry is four spaces, then the skill names
                                                                                 ' joined by " > ", ending with a CRLF. The names
