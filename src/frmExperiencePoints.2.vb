@@ -107,11 +107,12 @@ Partial Public Class frmExperiencePoints
     ''' below what is already held.
     ''' </summary>
     Private Sub txtExpMeritsCurrent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpMeritsCurrent.TextChanged
-        ' The two merit handlers keep current at or below desired. Raising desired here fires
-        ' ValueChanged, whose own check then finds the two equal and changes nothing, so the pair
-        ' settles after one pass instead of looping.
+        ' The two merit handlers keep current at or below desired. Raising desired here, at most
+        ' to its maximum, fires ValueChanged, whose own check then finds the two equal and changes
+        ' nothing, or pulls a larger current down to that maximum, so the pair settles after one
+        ' pass instead of looping.
         If Val(txtExpMeritsCurrent.Text) > numExpMeritsDesired.Value Then
-            numExpMeritsDesired.Value = CDec(Val(txtExpMeritsCurrent.Text))
+            numExpMeritsDesired.Value = CDec(Math.Min(Val(txtExpMeritsCurrent.Text), numExpMeritsDesired.Maximum))
         End If
         CalculateExp()
     End Sub

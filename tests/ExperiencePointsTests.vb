@@ -37,6 +37,9 @@ Public Class ExperiencePointsTests
         Assert.Equal({"144", "932,700", "50,000", "982,700"}, {Exp.lblExpDesiredLevels.Text, Exp.lblExpDesiredJobs.Text, Exp.lblExpDesiredMerits.Text, Exp.lblExpDesiredOverall.Text})
         Assert.Equal({"113,300", "11.3 hours", "567"}, {Exp.lblExpTotalsEXP.Text, Exp.lblExpTotalsHours.Text, Exp.lblExpTotalsKills.Text})
         Assert.Equal({"1", "1"}, {Exp.lblExpMaatAvailable.Text, Exp.lblExpMaatCompleted.Text})
+
+        Exp.txtExpMeritsCurrent.Text = "12000"
+        Assert.Equal({"9999", "9999"}, {Exp.txtExpMeritsCurrent.Text, Exp.numExpMeritsDesired.Value.ToString()})
     End Sub
 
     <Fact>
