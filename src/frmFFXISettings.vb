@@ -672,6 +672,7 @@ Public Class frmFFXISettings
         'Check to see if the file exists.
         If System.IO.File.Exists(OpenFileNameChosen) Then
             Dim rFile As New System.IO.StreamReader(OpenFileNameChosen)
+            Try
             lineReadHeader = rFile.ReadLine()
 
             Select Case lineReadHeader
@@ -687,6 +688,7 @@ Public Class frmFFXISettings
                         ' does not matter; CBool still accepts "TRUE" and "FALSE". Only the text
                         ' between the first and second "=" is used as the value.
                         lineReadArray = rFile.ReadLine().Split("=")
+                        If lineReadArray.Length < 2 Then Continue Do
                         lineReadArray(0) = lineReadArray(0).ToUpper()
                         lineReadArray(1) = lineReadArray(1).ToUpper()
 
@@ -806,8 +808,10 @@ Public Class frmFFXISettings
                     MsgBox("This is not a proper FFXI Calculator FFXI Settings file!", MsgBoxStyle.Critical, "FFXI Calculator")
             End Select
 
-            'Close the file.
-            rFile.Close()
+            Finally
+                'Close the file.
+                rFile.Close()
+            End Try
 
         End If
     End Sub
@@ -1064,7 +1068,7 @@ Public Class frmFFXISettings
         ' The placeholder label text means no file is selected, and nothing is written then.
         If Not newWindowerINI = "" And Not newWindowerINI = "No launcher.ini Selected" Then
             Dim wStringFile As New System.IO.StreamWriter(newWindowerINI, False)
-            wStringFile.WriteLine(updatedWindowerINI)
+            wStringFile.Write(updatedWindowerINI)
             wStringFile.Close()
 
             ' After a write, the current boxes show what the file now holds.

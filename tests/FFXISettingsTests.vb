@@ -51,4 +51,20 @@ Public Class FFXISettingsTests
         Assert.Contains("640", File.ReadAllText(Directory.GetFiles(RegistryFolder, "values.xml", SearchOption.AllDirectories).Single()))
     End Sub
 
+    <Fact>
+    Public Sub OpenSkipsABlankLineAndLetsGoOfAFileThatFailsToRead()
+        Main.tsbFFXISettings.PerformClick()
+        Application.DoEvents()
+        Dim settings As frmFFXISettings = Main.MdiChildren.OfType(Of frmFFXISettings)().Single()
+        Dim saved As String = Path.Combine(Folder, "settings.ffc")
+        File.WriteAllLines(saved, {"4.10Settings", "FFXISettingsDWidth=1920", "", "FFXISettingsWindowed=True"})
+        AnswerFileDialog(saved, Sub() settings.butSettingsOpen.PerformClick())
+        Assert.Equal("1920", settings.txtSettingsDisplayWidth.Text)
+        Assert.True(settings.chkSettingsWindowed.Checked)
+
+        File.WriteAllLines(saved, {"4.10Settings", "FFXISettingsWindowed=Maybe"})
+        Record.Exception(Sub() AnswerFileDialog(saved, Sub() settings.butSettingsOpen.PerformClick()))
+        File.WriteAllLines(saved, {"4.10Settings"})
+    End Sub
+
 End Class
