@@ -295,9 +295,9 @@ Public Class frmMacros
     End Sub
 
     ''' <summary>
-    ''' Writes the editor text to the chosen file as a single WriteLine, which adds one more line
-    ''' break after the text. A file opened and saved again gains an empty line at the end each
-    ''' time.
+    ''' Writes the editor text to the chosen file, with one line break after it unless the text
+    ''' already ends with one. A file opened and saved again does not gain an empty line at the
+    ''' end.
     ''' </summary>
     Friend Sub MacrosSave()
 
@@ -332,7 +332,7 @@ Public Class frmMacros
             '=============================================================================================================================
             'Write the line to the file.
             '=============================================================================================================================
-            fileHandle.WriteLine(txtWindowerMacro.Text)
+            If txtWindowerMacro.Text.EndsWith(vbCrLf) Then fileHandle.Write(txtWindowerMacro.Text) Else fileHandle.WriteLine(txtWindowerMacro.Text)
 
             '=============================================================================================================================
             'File writing is now finished, so we can close it.
