@@ -316,7 +316,7 @@ Partial Public Class frmSkillchains
 
         ' If index 1 still shows the text recorded before the rebuild, the list is taken as
         ' unchanged and the old index is restored. Otherwise the selection falls back to index 0.
-        If tmpWeaponSkillItem1 <> "First Run" Then
+        If tmpWeaponSkillItem1 <> "First Run" AndAlso cmbWeaponSkill1.Items.Count > 1 Then
             cmbWeaponSkill1.SelectedIndex = 1
             If cmbWeaponSkill1.Text = tmpWeaponSkillItem1 Then
                 cmbWeaponSkill1.SelectedIndex = tmpWeaponSkill1
@@ -324,7 +324,7 @@ Partial Public Class frmSkillchains
                 cmbWeaponSkill1.SelectedIndex = 0
             End If
         End If
-        If tmpWeaponSkillItem2 <> "First Run" Then
+        If tmpWeaponSkillItem2 <> "First Run" AndAlso cmbWeaponSkill2.Items.Count > 1 Then
             cmbWeaponSkill2.SelectedIndex = 1
             If cmbWeaponSkill2.Text = tmpWeaponSkillItem2 Then
                 cmbWeaponSkill2.SelectedIndex = tmpWeaponSkill2
@@ -332,7 +332,7 @@ Partial Public Class frmSkillchains
                 cmbWeaponSkill2.SelectedIndex = 0
             End If
         End If
-        If tmpWeaponSkillItem3 <> "First Run" Then
+        If tmpWeaponSkillItem3 <> "First Run" AndAlso cmbWeaponSkill3.Items.Count > 1 Then
             cmbWeaponSkill3.SelectedIndex = 1
             If cmbWeaponSkill3.Text = tmpWeaponSkillItem3 Then
                 cmbWeaponSkill3.SelectedIndex = tmpWeaponSkill3
@@ -340,7 +340,7 @@ Partial Public Class frmSkillchains
                 cmbWeaponSkill3.SelectedIndex = 0
             End If
         End If
-        If tmpWeaponSkillItem4 <> "First Run" Then
+        If tmpWeaponSkillItem4 <> "First Run" AndAlso cmbWeaponSkill4.Items.Count > 1 Then
             cmbWeaponSkill4.SelectedIndex = 1
             If cmbWeaponSkill4.Text = tmpWeaponSkillItem4 Then
                 cmbWeaponSkill4.SelectedIndex = tmpWeaponSkill4
@@ -348,7 +348,7 @@ Partial Public Class frmSkillchains
                 cmbWeaponSkill4.SelectedIndex = 0
             End If
         End If
-        If tmpWeaponSkillItem5 <> "First Run" Then
+        If tmpWeaponSkillItem5 <> "First Run" AndAlso cmbWeaponSkill5.Items.Count > 1 Then
             cmbWeaponSkill5.SelectedIndex = 1
             If cmbWeaponSkill5.Text = tmpWeaponSkillItem5 Then
                 cmbWeaponSkill5.SelectedIndex = tmpWeaponSkill5
@@ -356,7 +356,7 @@ Partial Public Class frmSkillchains
                 cmbWeaponSkill5.SelectedIndex = 0
             End If
         End If
-        If tmpWeaponSkillItem6 <> "First Run" Then
+        If tmpWeaponSkillItem6 <> "First Run" AndAlso cmbWeaponSkill6.Items.Count > 1 Then
             cmbWeaponSkill6.SelectedIndex = 1
             If cmbWeaponSkill6.Text = tmpWeaponSkillItem6 Then
                 cmbWeaponSkill6.SelectedIndex = tmpWeaponSkill6
