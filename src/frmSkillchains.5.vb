@@ -92,7 +92,7 @@ Partial Public Class frmSkillchains
         ' Slots fill in order, so an empty slot 2 blanks the labels of slots 3 to 6 and resets
         ' their weapon boxes.
         If Me.cmbWeapon2.SelectedItem = Nothing Or Me.cmbWeapon2.SelectedItem = "" Then
-            Me.cmbWeaponSkill2.Items.Clear()
+            Me.clbWeaponSkill2.Items.Clear()
             Me.lblWeaponSkill2.Text = ""
 
             Me.lblWeaponSkill3.Text = ""
