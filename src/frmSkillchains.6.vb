@@ -367,6 +367,7 @@ Partial Public Class frmSkillchains
         If IO.File.Exists(Filename) Then
             'Otherwise proceed to open the file.
             Dim OpenFile As New IO.StreamReader(Filename)
+            Try
 
             ' The header must match exactly. An empty file gives no line, fails this test and
             ' shows the message without changing any value.
@@ -392,7 +393,9 @@ Partial Public Class frmSkillchains
                 MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
             End If
 
-            OpenFile.Close()
+            Finally
+                OpenFile.Close()
+            End Try
         End If
     End Sub
 

@@ -147,6 +147,10 @@ Public Class SkillchainsTests
 
             AnswerFileDialog(file, Sub() Main.tsbOpen.PerformClick())
             Assert.Equal("29", Screen.lblLETotal.Text)
+
+            System.IO.File.WriteAllLines(file, {"2.22Latent", "ten", "0", "0", "0"})
+            Record.Exception(Sub() AnswerFileDialog(file, Sub() Main.tsbOpen.PerformClick()))
+            System.IO.File.WriteAllLines(file, {"2.22Latent"})
         Finally
             System.IO.File.Delete(file)
         End Try
