@@ -744,7 +744,7 @@ Partial Public Class frmStatistics
 
             intPercentCurePotencyTotalActualCastRawCuration = ReturnCurePotencyTotal()
 
-            dblRawCurePercentCurePotencyAreaMultiplier = 1 + intPercentCurePotencyTotalActualCastRawCuration / 100
+            dblRawCurePercentCurePotencyAreaMultiplier = 1 + Math.Min(intPercentCurePotencyTotalActualCastRawCuration, 50) / 100
 
 #Region "Healing Magic"
             ' Each tier's MND/VIT factor depends on the chkStatisticsMagicHealingMagicTypeDNCMain

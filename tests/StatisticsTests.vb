@@ -59,6 +59,12 @@ Public Class StatisticsTests
         Assert.Equal("20", Stats.txtStatisticsMagicHealingMNDAtma.Text)
         Assert.Equal("90", Stats.lblStatisticsMagicHealingCure1.Text)
 
+        ' Potency counts as 50% here too: 90 x 1.5 = 135.
+        Stats.txtStatisticsMagicHealingCurePotencyBody.Text = "30"
+        Stats.txtStatisticsMagicHealingCurePotencyHands.Text = "30"
+        Assert.Equal("50% (60%)", Stats.txtStatisticsMagicHealingCurePotencyTotal.Text)
+        Assert.Equal("135", Stats.lblStatisticsMagicHealingCure1.Text)
+
         Stats.radStatisticsMagicHealingMagicTypeWhiteBlue.Checked = True
         Assert.Equal("0", Stats.txtStatisticsMagicHealingMNDAtma.Text)
     End Sub
