@@ -485,6 +485,7 @@ Partial Public Class frmStatistics
             lblStatisticsMagicHealingVITTotal.Text = ncCuraVITCalc.ToString
             lblStatisticsMagicHealingHealingSkillTotal.Text = ncCuraHealingSkillCalc.ToString
             txtStatisticsMagicHealingCurePotencyTotal.Text = ncCuraCurePotency.ToString & "%"
+            txtStatisticsMagicHealingCurePotencyIITotal.Text = ncCuraCurePotencyII.ToString & "%"
             ' ToString prints the Double as it is, fraction included, while the HP/MP labels
             ' always use Format with two decimals.
             lblStatisticsMagicHealingCure1.Text = ncCuraI_Unmodified.ToString
