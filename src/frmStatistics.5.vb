@@ -52,7 +52,7 @@ Partial Public Class frmStatistics
         Dim PhantomRollACCAffectWithClass As Integer()
         ' Each entry is the plain accuracy value plus 15 (10 becomes 25, 50 becomes 65), except
         ' the last, which stays at -5.
-        PhantomRollACCAffectWithClass = New Integer() {25, 28, 30, 55, 33, 35, 40, 20, 43, 45, 65, -5}
+        PhantomRollACCAffectWithClass = New Integer() {25, 28, 30, 55, 33, 35, 40, 20, 42, 45, 65, -5}
 
         Dim PhantomRollDEFEffect As Integer()
         PhantomRollDEFEffect = New Integer() {8, 32, 10, 12, 14, 4, 16, 20, 22, 24, 40, -5}
@@ -74,8 +74,8 @@ Partial Public Class frmStatistics
         rollEffect = 0
         rollIndexTemp = 0
 
-        ' Any index above 12 reads the last table entry, index 11.
-        If rollIndex > 12 Then
+        ' Any index above 11 reads the last table entry, index 11.
+        If rollIndex > 11 Then
             rollIndexTemp = 11
         Else
             rollIndexTemp = rollIndex

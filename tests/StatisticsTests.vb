@@ -79,6 +79,13 @@ Public Class StatisticsTests
         Assert.Equal("303.3", Stats.lblAccuracyTotal.Text)
         Assert.StartsWith("Accuracy +10%", Stats.txtStatisticsAccuracyFood.Text)
 
+        ' A roll of 9 with a Ranger in the party gives 27 + 15 = 42.
+        Stats.chkStatisticsAccuracyHunterRoll.Checked = True
+        Stats.chkStatisticsAccuracyHunterRollRNG.Checked = True
+        Stats.cmbStatisticsAccuracyHunterRoll.SelectedItem = "9"
+        Assert.Equal("345.3", Stats.lblAccuracyTotal.Text)
+        Stats.chkStatisticsAccuracyHunterRoll.Checked = False
+
         Stats.radAccuracyAccuracyTypeRanged.Checked = True
         Stats.cmbStatisticsAccuracyFood.SelectedItem = "Pea Soup"
 
