@@ -531,9 +531,11 @@ Partial Public Class frmStatistics
         End If
 
         If chkDelaySwordStrap.Checked = True Then
-            ' Val must read the sub delay before the next line empties the box; in the other order
+            ' Val must read the sub delay before the box is emptied below; in the other order
             ' nothing would be subtracted. Example: main 300 and sub 200 give 500 − 200 = 300, and
             ' the 3% below makes it 291.
+            iBaseWeaponDelay = iBaseWeaponDelay - Val(txtDelayWeaponSub.Text)
+            iMonkBaseWeaponDelay = iBaseWeaponDelay
             iDelayBaseDelay = iDelayBaseDelay - Val(txtDelayWeaponSub.Text)
             txtDelayWeaponSub.Text = ""
             If txtDelayWeaponSub.Visible = True Then
@@ -624,7 +626,7 @@ Partial Public Class frmStatistics
             chkDelayMartialArts100JPGiftMNK.Visible = False
 
             chkDelayKenkonken.Visible = True
-            chkDelayKenkonken.Enabled = True
+            chkDelayKenkonken.Enabled = (DelayLevel > 74)
         ElseIf cmbDelayMainJob.SelectedIndex = 4 Then 'DRK
             chkDelayMartialArts1200JPGiftMNK.Enabled = False
             chkDelayMartialArts1200JPGiftMNK.Checked = False
@@ -698,9 +700,8 @@ Partial Public Class frmStatistics
                 iDelayBaseDelay = iDelayBaseDelay * (1 - decDualWieldReductionTotal)
 
             End If
-            ' These are separate Ifs, so a main job and a sub job that both match apply their
-            ' reductions one after the other. The display fields then keep the values from the
-            ' last block run.
+            ' These are separate Ifs, but the sub job blocks skip main jobs that have their own
+            ' reduction, so only one block applies and the display fields show its values.
             If cmbDelayMainJob.SelectedIndex = 7 And cmbDelaySubJob.SelectedIndex <> 1 And cmbDelaySubJob.SelectedIndex <> 5 Then     'Blue Mage, non SAM
                 Select Case DelayLevel
                     Case 99 To 99
@@ -738,7 +739,7 @@ Partial Public Class frmStatistics
                 iDelayBaseDelay = iDelayBaseDelay * (1 - decDualWieldReductionTotal)
 
             End If
-            If cmbDelaySubJob.SelectedIndex = 1 Then
+            If cmbDelaySubJob.SelectedIndex = 1 And cmbDelayMainJob.SelectedIndex <> 2 And cmbDelayMainJob.SelectedIndex <> 6 Then
                 Select Case DelayLevel
                     Case 90 To 99
                         decDualWieldReductionFromJob = 25 / 100
@@ -756,7 +757,7 @@ Partial Public Class frmStatistics
                 iDelayBaseDelay = iDelayBaseDelay * (1 - decDualWieldReductionTotal)
 
             End If
-            If cmbDelaySubJob.SelectedIndex = 5 Then     'DNC
+            If cmbDelaySubJob.SelectedIndex = 5 And cmbDelayMainJob.SelectedIndex <> 2 And cmbDelayMainJob.SelectedIndex <> 6 Then     'DNC
                 ' Below level 40 this sub job gives no dual wield from the job.
                 Select Case DelayLevel
                     Case 80 To 99
@@ -1205,8 +1206,9 @@ Partial Public Class frmStatistics
         End If
 
         ' For jobs without a martial arts branch, iMonkBaseWeaponDelay still holds the plain main
-        ' plus sub delay from the top, so this 20% floor applies to every job. Example: base 480
-        ' and final 90 give 0.1875, so the delay is raised to 96 and shown in dark red.
+        ' plus sub delay from the top (main alone with Sword Strap), so this 20% floor applies to
+        ' every job. Example: base 480 and final 90 give 0.1875, so the delay is raised to 96 and
+        ' shown in dark red.
         If (sngFinalDelay / iMonkBaseWeaponDelay) < 0.2 Then
             sngFinalDelay = iMonkBaseWeaponDelay * 0.2
             lblDelayTotal.ForeColor = Color.DarkRed

@@ -100,6 +100,12 @@ Public Class StatisticsTests
 
         ' 480 x (1 - 150 / 1024)
         Assert.StartsWith("409.6875 (6.83 seconds)", Stats.lblDelayTotal.Text)
+
+        ' Sword Strap drops the sub weapon: 480 x 0.97 x (1 - 150 / 1024), measured against 480.
+        Stats.cmbDelaySubJob.SelectedIndex = 1
+        Stats.txtDelayWeaponSub.Text = "200"
+        Stats.chkDelaySwordStrap.Checked = True
+        Assert.Equal("397.3969 (6.62 seconds) (Delay/Gear - 83%)", Stats.lblDelayTotal.Text)
     End Sub
 
     <Fact>
