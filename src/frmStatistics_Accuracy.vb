@@ -588,7 +588,7 @@ Partial Public Class frmStatistics
         iHeadAccuracy + iNeckAccuracy + iEar1Accuracy + iEar2Accuracy + iBodyAccuracy + _
         iHandsAccuracy + iRing1Accuracy + iRing2Accuracy + iBackAccuracy + iWaistAccuracy + _
         iLegsAccuracy + iFeetAccuracy
-        If iTotalAccuracy > 1000 Then
+        If iTotalAccuracy > 999 Then
             iTotalAccuracy = 999
         End If
         txtAccuracyEquipment.Text = iTotalAccuracy.ToString
