@@ -104,6 +104,7 @@ Public Class frmWSPoints
         ' Loads information from selected file
         If System.IO.File.Exists(strOpenFrom) = True Then
             Dim srLEOpenFile As New System.IO.StreamReader(strOpenFrom)
+            Try
             Dim strFileLine As String = srLEOpenFile.ReadLine()
 
             If strFileLine = "2.22Latent" Then
@@ -123,8 +124,15 @@ Public Class frmWSPoints
             Else
                 MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
             End If
-
-            srLEOpenFile.Close()
+            Catch ex As InvalidCastException
+                MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
+            Catch ex As OverflowException
+                MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
+            Catch ex As ArgumentOutOfRangeException
+                MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
+            Finally
+                srLEOpenFile.Close()
+            End Try
 
         End If
     End Sub
