@@ -330,9 +330,9 @@ Partial Public Class frmWoW
             lblPvPHonorSummaryRemaining.Text = "0 (+" + Math.Abs(numRemaining).ToString() + ")"
         End If
 
-        ' The estimate is only added when the daily rate is above zero, so a zero rate never
-        ' reaches the division.
-        If Val(txtPvPHonorPerDay.Text) > 0 Then
+        ' The estimate is only added when the daily rate is above zero and there is no surplus,
+        ' so a zero rate never reaches the division.
+        If Val(txtPvPHonorPerDay.Text) > 0 AndAlso numRemaining >= 0 Then
             ' The division uses "/", which gives a Double, so Math.Ceiling rounds a part day up.
             ' Example: 4500 remaining at 1000 per day is 4.5, shown as 5 days. Integer division
             ' would truncate this to 4.

@@ -67,6 +67,8 @@ Public Class WoWToolsTests
         AnswerFileDialog(plan, Sub() WoW.butOpenHonor.PerformClick())
         Assert.Equal("1500 | 500 | 300 | 700 (7 days) | 15 | 0 (+3)", summary())
         Assert.True(WoW.chkPvPHonorShoulder.Checked)
+        WoW.txtPvPHonorStored.Text = "2000"
+        Assert.Equal("0 (+1100)", WoW.lblPvPHonorSummaryRemaining.Text)
     End Sub
 
     <Fact>
