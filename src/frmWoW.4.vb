@@ -451,22 +451,27 @@ Partial Public Class frmWoW
     Private Sub DownloadFiles()
         Dim currentfile, localFilename As String
         Dim file As ffcDownload
-        For Each currentfile In lstDownloadFiles.Items
+        Dim downloadLocation As String = CStr(Me.Invoke(New Func(Of String)(Function() txtDownloadLocation.Text)))
+        Dim queuedFiles As Object() = CType(Me.Invoke(New Func(Of Object())(Function() New System.Collections.ArrayList(lstDownloadFiles.Items).ToArray())), Object())
+        Dim shownProgress As Integer
+        For Each currentfile In queuedFiles
             SetUpdateStatus(currentfile)
             file = New ffcDownload()
             file.remoteLocationFilename = currentfile
-            file.localLocation = txtDownloadLocation.Text
+            file.localLocation = downloadLocation
             file.BeginDownload()
 
             SetProgress(0)
+            shownProgress = 0
 
             ' Polls DownloadStatus. While the percentage has not moved it sleeps one second;
             ' otherwise it updates the bar at once and checks again without waiting.
             While file.DownloadStatus = True
-                If prgDownloadProgress.Value = file.DownloadProgress Then
+                If shownProgress = file.DownloadProgress Then
                     Threading.Thread.Sleep(1000)
                 Else
-                    SetProgress(file.DownloadProgress)
+                    shownProgress = file.DownloadProgress
+                    SetProgress(shownProgress)
                 End If
             End While
             ' Sets the bar full once the download reports it is done, since the last poll may have
@@ -541,6 +546,7 @@ Partial Public Class frmWoW
             strResult = New FileStream(localfile, FileMode.Create)
         Catch ex As Exception
             MsgBox("Unable to create file: " & vbCrLf & vbCrLf & localFilename, MsgBoxStyle.Critical)
+            httpResponse.Close()
             start = 1
             Return start
         End Try
@@ -557,7 +563,7 @@ Partial Public Class frmWoW
             total += BytesRead
             ' Percentage of ContentLength received so far. For example, 2048 of 8192 bytes gives
             ' 25.
-            progress = (total * 100) / (lContentLength)
+            If lContentLength > 0 Then progress = (total * 100) / (lContentLength)
             prgDownloadProgress.Value = CInt(Math.Floor(progress))
             My.Application.DoEvents()
             lblDownloadProgress.Text = localFilename & " " & Math.Floor(progress).ToString & "%"
