@@ -340,9 +340,7 @@ Module ffcAccuracy
                 foodOutput(0) = "Name Not Found!"
         End Select
 
-        ' ToString uses the current culture, so the decimal separator may be a comma; any caller
-        ' that parses this text back must use the same culture.
-        foodOutput(1) = foodBonus.ToString
+        foodOutput(1) = foodBonus.ToString(System.Globalization.CultureInfo.InvariantCulture)
         Return foodOutput
     End Function
 
@@ -737,7 +735,7 @@ Module ffcAccuracy
                 foodOutput(0) = "Name Not Found!"
         End Select
 
-        foodOutput(1) = foodBonus.ToString
+        foodOutput(1) = foodBonus.ToString(System.Globalization.CultureInfo.InvariantCulture)
         Return foodOutput
     End Function
 #End Region

@@ -94,6 +94,22 @@ Public Class StatisticsTests
     End Sub
 
     <Fact>
+    Public Sub AccuracyKeepsTheFoodFractionWhereTheDecimalSeparatorIsAComma()
+        Dim previous As System.Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("de-DE")
+        Try
+            Stats.txtAccuracyWeaponSkill.Text = "200"
+            Stats.txtAccuracyDex.Text = "100"
+            Stats.cmbStatisticsAccuracyFood.SelectedItem = "Carp Sushi"
+
+            ' (200 + 100 x 0.75 + 1 DEX x 0.75) x 1.1 = 303.325
+            Assert.Equal("303,3", Stats.lblAccuracyTotal.Text)
+        Finally
+            System.Threading.Thread.CurrentThread.CurrentCulture = previous
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DelayTakesHasteOffTheWeapon()
         Stats.txtDelayWeaponMain.Text = "480"
         Stats.chkDelayHaste.Checked = True
