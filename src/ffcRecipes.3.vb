@@ -173,7 +173,7 @@ Partial Module ffcRecipes
 
         BonecraftRecipes(i, 0) = "Darksteel Claws"
         BonecraftRecipes(i, 1) = "Fire,Beetle Jaw,Darksteel Ingot"
-        BonecraftRecipes(i, 2) = "Darksteel Claws +1"
+        BonecraftRecipes(i, 2) = "HQ: Darksteel Claws +1"
         BonecraftRecipes(i, 3) = "14 (Sub), Smithing (56)"
         i += 1
 
@@ -1677,7 +1677,7 @@ Partial Module ffcRecipes
         i += 1
 
         BonecraftRecipes(i, 0) = "Brass Ingot (Desynthesis)"
-        BonecraftRecipes(i, 1) = "Lightning,Cornette "
+        BonecraftRecipes(i, 1) = "Lightning,Cornette"
         BonecraftRecipes(i, 2) = "HQ: Bone Chip"
         BonecraftRecipes(i, 3) = "14"
         i += 1
@@ -1714,7 +1714,7 @@ Partial Module ffcRecipes
 
         BonecraftRecipes(i, 0) = "Beetle Jaw x2 (Desynthesis)"
         BonecraftRecipes(i, 1) = "Lightning,Beetle Gorget"
-        BonecraftRecipes(i, 2) = "None "
+        BonecraftRecipes(i, 2) = "None"
         BonecraftRecipes(i, 3) = "31"
         i += 1
 
@@ -1731,19 +1731,19 @@ Partial Module ffcRecipes
         i += 1
 
         BonecraftRecipes(i, 0) = "Turtle Shell (Desynthesis)"
-        BonecraftRecipes(i, 1) = "Lightning,Shell Hairpin "
+        BonecraftRecipes(i, 1) = "Lightning,Shell Hairpin"
         BonecraftRecipes(i, 2) = "None"
         BonecraftRecipes(i, 3) = "53"
         i += 1
 
         BonecraftRecipes(i, 0) = "Beetle Shell (Desynthesis)"
-        BonecraftRecipes(i, 1) = "Lightning,Justaucorps "
+        BonecraftRecipes(i, 1) = "Lightning,Justaucorps"
         BonecraftRecipes(i, 2) = "None"
         BonecraftRecipes(i, 3) = "56"
         i += 1
 
         BonecraftRecipes(i, 0) = "Grass Thread (Desynthesis)"
-        BonecraftRecipes(i, 1) = "Lightning,Blood Stone "
+        BonecraftRecipes(i, 1) = "Lightning,Blood Stone"
         BonecraftRecipes(i, 2) = "HQ: Giant Femur"
         BonecraftRecipes(i, 3) = "57"
         i += 1
@@ -1762,7 +1762,7 @@ Partial Module ffcRecipes
 
         BonecraftRecipes(i, 0) = "Linen Thread x2 (Desynthesis)"
         BonecraftRecipes(i, 1) = "Lightning,Coral Subligar"
-        BonecraftRecipes(i, 2) = "None "
+        BonecraftRecipes(i, 2) = "None"
         BonecraftRecipes(i, 3) = "71"
         i += 1
 
