@@ -250,8 +250,11 @@ Partial Class frmFFXI
     ''' </summary>
     Private Sub OpenExpFile(ByVal fileName As String)
         Dim reader As New System.IO.StreamReader(fileName)
-        frmExperiencePoints.OpenExp(reader.ReadLine(), reader)
-        reader.Close()
+        Try
+            frmExperiencePoints.OpenExp(reader.ReadLine(), reader)
+        Finally
+            reader.Close()
+        End Try
     End Sub
 
     Private Sub tsmiClearAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiClearAll.Click
