@@ -133,6 +133,7 @@ Partial Public Class frmWoW
         If File.Exists(hsfile) = True Then
             Dim objReader As System.IO.StreamReader
             objReader = New System.IO.StreamReader(hsfile)
+            Try
 
             Dim VersionNumber As String
             VersionNumber = objReader.ReadLine()
@@ -303,7 +304,9 @@ Partial Public Class frmWoW
             Else
                 MsgBox("This is not a proper WoW Calculator Honor file!", MsgBoxStyle.Critical, "WoW Calculator")
             End If
-            objReader.Close()
+            Finally
+                objReader.Close()
+            End Try
         End If
     End Sub
     Private Sub butSaveHonor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSaveHonor.Click
