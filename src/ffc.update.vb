@@ -743,6 +743,7 @@ Public Class frmUpdate
             outputStream = New FileStream(ffcLocalInst, FileMode.Create)
         Catch exErr As Exception
             'handles error event
+            objResponse.Close()
             MsgBox("Unable to create temporary file: ffcinst4.exe" & vbNewLine & vbNewLine & "Close ffcinst.exe and/or run FFXI Calculator as Administrator.", MsgBoxStyle.Critical)
             EnableButtons("")
             errorStatus = 1
