@@ -515,6 +515,7 @@ Public Class frmUpdate
             totalSize = objResponse.ContentLength
             ReDim outputBuffer(totalSize)
 
+            Try
             While (True)
                 Dim writeBuffer As Byte() = New Byte(4095) {}
 
@@ -551,6 +552,15 @@ Public Class frmUpdate
                 Next
 
             End While
+            Catch exErr As Exception
+                objResponse.Close()
+                Try
+                    File.Delete(ffcLocalInst)
+                Catch ex As Exception
+                End Try
+                EnableButtons("")
+                Exit Sub
+            End Try
 
             objResponse.GetResponseStream().Close()
 
@@ -753,6 +763,7 @@ Public Class frmUpdate
         Dim progCount As Integer = 0
         Dim percentage As Double = 0
 
+        Try
         Do
             Dim buffer As Byte() = New Byte(4095) {}
             ' Read the next block from the response stream
@@ -778,6 +789,15 @@ Public Class frmUpdate
             End If
 
         Loop
+        Catch exErr As Exception
+            objResponse.Close()
+            outputStream.Close()
+            File.Delete(ffcLocalInst)
+            MsgBox("An error occurred while accessing the website." & vbNewLine & vbNewLine & "Check your internet connection and try again.", MsgBoxStyle.Information)
+            EnableButtons("")
+            errorStatus = 1
+            Return errorStatus
+        End Try
 
         DownloadInstaller = errorStatus
 
