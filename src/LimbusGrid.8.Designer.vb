@@ -1,4 +1,0 @@
-Partial Class LimbusGrid
-    Inherits System.Windows.Forms.UserControl
-
-End Class

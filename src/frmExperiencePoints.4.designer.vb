@@ -1,4 +1,0 @@
-Partial Class frmExperiencePoints
-    Inherits System.Windows.Forms.Form
-
-End Class

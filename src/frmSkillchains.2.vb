@@ -1,4 +1,0 @@
-Partial Public Class frmSkillchains
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmStatistics
-    Inherits System.Windows.Forms.Form
-
-End Class
