@@ -437,7 +437,7 @@ Partial Public Class frmStatistics
         CalculateAccuracy()
     End Sub
 
-    Private Sub CheckBox108_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStatisticsAccuracyAmbush.CheckedChanged
+    Private Sub chkStatisticsAccuracyAmbush_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStatisticsAccuracyAmbush.CheckedChanged
         ' Turning the option on starts at the first merit level, worth 3; turning it off clears
         ' the level.
         If chkStatisticsAccuracyAmbush.Checked = True Then
