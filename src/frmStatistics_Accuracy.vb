@@ -364,11 +364,11 @@ Partial Public Class frmStatistics
         CalculateAccuracy()
     End Sub
 
-    Private Sub chkStatisticsAccuracyMadrigalI_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkStatisticsAccuracySongI.CheckedChanged
+    Private Sub chkStatisticsAccuracySongI_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkStatisticsAccuracySongI.CheckedChanged
         CalculateAccuracy()
     End Sub
 
-    Private Sub chkStatisticsAccuracyMadrigalII_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkStatisticsAccuracySongII.CheckedChanged
+    Private Sub chkStatisticsAccuracySongII_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkStatisticsAccuracySongII.CheckedChanged
         CalculateAccuracy()
     End Sub
 
