@@ -507,7 +507,7 @@ Partial Public Class frmStatistics
         End If
     End Sub
 
-    Private Sub txtAccuracyAccuracyEquipment_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAccuracyEquipment.KeyPress
+    Private Sub txtAccuracyEquipment_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAccuracyEquipment.KeyPress
         If Not IsNumeric(e.KeyChar) And e.KeyChar <> vbBack Then
             e.Handled = True
         End If
