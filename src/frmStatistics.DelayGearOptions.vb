@@ -795,7 +795,7 @@ Partial Public Class frmStatistics
         CalculateDelay()
     End Sub
 
-    Private Sub txtDelayEquipment_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDelayHasteTotal.KeyPress
+    Private Sub txtDelayHasteTotal_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDelayHasteTotal.KeyPress
         If Not IsNumeric(e.KeyChar) And e.KeyChar <> Chr(Keys.Back) Then e.Handled = True
     End Sub
 
@@ -803,7 +803,7 @@ Partial Public Class frmStatistics
     ''' A total haste typed directly recalculates the delay without going through the per-slot haste
     ''' handlers.
     ''' </summary>
-    Private Sub txtDelayEquipment_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDelayHasteTotal.TextChanged
+    Private Sub txtDelayHasteTotal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDelayHasteTotal.TextChanged
         CalculateDelay()
     End Sub
 
