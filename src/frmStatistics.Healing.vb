@@ -44,9 +44,7 @@ Partial Public Class frmStatistics
         Dim dblWeatherBonus As Double = 0
         Dim dblDayBonus As Double = 0
 
-        ' Declared as Double despite its prefix, so the Select Case statements below compare
-        ' Double values.
-        Dim intRawCureAbilityInputArea As Double 'Healing Magic. Wild Carrot. Exuviation. Magic Fruit.
+        Dim dblRawCureAbilityInputArea As Double 'Healing Magic. Wild Carrot. Exuviation. Magic Fruit.
         Dim dblRawCurePotencyInputAreaMultiplier As Double = 1
         Dim intPercentCurePotencyTotalActualCastRawCuration As Integer
         Dim intPercentCurePotencyIITotalActualCastRawCuration As Integer
@@ -223,12 +221,12 @@ Partial Public Class frmStatistics
             ' This is the input for white magic: healing skill, plus half of MND and a quarter of
             ' VIT, each passed through SafeFloor. Worked example: skill 400, MND 200 and VIT 100
             ' give 400 + 100 + 25 = 525.
-            intRawCureAbilityInputArea = intTotalHealingSkill + SafeFloor(intTotalMND / 2) + SafeFloor(intTotalVIT / 4)
+            dblRawCureAbilityInputArea = intTotalHealingSkill + SafeFloor(intTotalMND / 2) + SafeFloor(intTotalVIT / 4)
 
             ' Each tier sets a slope (A), an offset (B) and the input value where the tier starts
             ' (the breakpoint). The cases must stay ordered and cover every input, or the factors
             ' keep their declared defaults.
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 20
                     dblCureFactorA1 = 4
                     dblCureFactorB1 = 10
@@ -255,17 +253,17 @@ Partial Public Class frmStatistics
             ' weather and day never count toward the cap. A capped spell is set to intCureMax1
             ' first and only then gets its multipliers, so the shown value can go above the cap.
             ' DarkRed marks a capped result and DarkGreen an uncapped one.
-            dblBaseCure1Raw = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT1, dblCureFactorA1, dblCureFactorB1, 1, 1)
+            dblBaseCure1Raw = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT1, dblCureFactorA1, dblCureFactorB1, 1, 1)
             If dblBaseCure1Raw >= intCureMax1 Then
                 dblBaseCure1Raw = intCureMax1
                 dblCure1 = ApplyWeatherDayBonus(dblBaseCure1Raw, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure1.ForeColor = Color.DarkRed
             Else
-                dblCure1 = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT1, dblCureFactorA1, dblCureFactorB1, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
+                dblCure1 = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT1, dblCureFactorA1, dblCureFactorB1, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure1.ForeColor = Color.DarkGreen
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 70
                     dblCureFactorA2 = 1
                     dblCureFactorB2 = 60
@@ -289,17 +287,17 @@ Partial Public Class frmStatistics
             End Select
 
             ' This uses the same cap-then-multiply steps as Cure 1, with the Cure 2 tiers and cap.
-            dblBaseCure2Raw = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT2, dblCureFactorA2, dblCureFactorB2, 1, 1)
+            dblBaseCure2Raw = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT2, dblCureFactorA2, dblCureFactorB2, 1, 1)
             If dblBaseCure2Raw >= intCureMax2 Then
                 dblBaseCure2Raw = intCureMax2
                 dblCure2 = ApplyWeatherDayBonus(dblBaseCure2Raw, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure2.ForeColor = Color.DarkRed
             Else
-                dblCure2 = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT2, dblCureFactorA2, dblCureFactorB2, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
+                dblCure2 = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT2, dblCureFactorA2, dblCureFactorB2, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure2.ForeColor = Color.DarkGreen
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 125
                     dblCureFactorA3 = 11 / 5
                     dblCureFactorB3 = 130
@@ -320,17 +318,17 @@ Partial Public Class frmStatistics
 
 
             ' This uses the same cap-then-multiply steps as Cure 1, with the Cure 3 tiers and cap.
-            dblBaseCure3Raw = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT3, dblCureFactorA3, dblCureFactorB3, 1, 1)
+            dblBaseCure3Raw = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT3, dblCureFactorA3, dblCureFactorB3, 1, 1)
             If dblBaseCure3Raw >= intCureMax3 Then
                 dblBaseCure3Raw = intCureMax3
                 dblCure3 = ApplyWeatherDayBonus(dblBaseCure3Raw, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure3.ForeColor = Color.DarkRed
             Else
-                dblCure3 = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT3, dblCureFactorA3, dblCureFactorB3, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
+                dblCure3 = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT3, dblCureFactorA3, dblCureFactorB3, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure3.ForeColor = Color.DarkGreen
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 200
                     dblCureFactorA4 = 1
                     dblCureFactorB4 = 270
@@ -350,17 +348,17 @@ Partial Public Class frmStatistics
             End Select
 
             ' This uses the same cap-then-multiply steps as Cure 1, with the Cure 4 tiers and cap.
-            dblBaseCure4Raw = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT4, dblCureFactorA4, dblCureFactorB4, 1, 1)
+            dblBaseCure4Raw = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT4, dblCureFactorA4, dblCureFactorB4, 1, 1)
             If dblBaseCure4Raw >= intCureMax4 Then
                 dblBaseCure4Raw = intCureMax4
                 dblCure4 = ApplyWeatherDayBonus(dblBaseCure4Raw, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure4.ForeColor = Color.DarkRed
             Else
-                dblCure4 = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT4, dblCureFactorA4, dblCureFactorB4, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
+                dblCure4 = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT4, dblCureFactorA4, dblCureFactorB4, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure4.ForeColor = Color.DarkGreen
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 150
                     dblCureFactorA5 = 7 / 10
                     dblCureFactorB5 = 450
@@ -388,17 +386,17 @@ Partial Public Class frmStatistics
             End Select
 
             ' This uses the same cap-then-multiply steps as Cure 1, with the Cure 5 tiers and cap.
-            dblBaseCure5Raw = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT5, dblCureFactorA5, dblCureFactorB5, 1, 1)
+            dblBaseCure5Raw = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT5, dblCureFactorA5, dblCureFactorB5, 1, 1)
             If dblBaseCure5Raw >= intCureMax5 Then
                 dblBaseCure5Raw = intCureMax5
                 dblCure5 = ApplyWeatherDayBonus(dblBaseCure5Raw, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure5.ForeColor = Color.DarkRed
             Else
-                dblCure5 = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT5, dblCureFactorA5, dblCureFactorB5, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
+                dblCure5 = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT5, dblCureFactorA5, dblCureFactorB5, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure5.ForeColor = Color.DarkGreen
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 210
                     dblCureFactorA6 = 3 / 2
                     dblCureFactorB6 = 600
@@ -422,13 +420,13 @@ Partial Public Class frmStatistics
             End Select
 
             ' This uses the same cap-then-multiply steps as Cure 1, with the Cure 6 tiers and cap.
-            dblBaseCure6Raw = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT6, dblCureFactorA6, dblCureFactorB6, 1, 1)
+            dblBaseCure6Raw = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT6, dblCureFactorA6, dblCureFactorB6, 1, 1)
             If dblBaseCure6Raw >= intCureMax6 Then
                 dblBaseCure6Raw = intCureMax6
                 dblCure6 = ApplyWeatherDayBonus(dblBaseCure6Raw, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure6.ForeColor = Color.DarkRed
             Else
-                dblCure6 = ReturnCureValueNew(intRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT6, dblCureFactorA6, dblCureFactorB6, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
+                dblCure6 = ReturnCureValueNew(dblRawCureAbilityInputArea, dblCureFactorAMNDBREAKPOINT6, dblCureFactorA6, dblCureFactorB6, dblRawCurePercentCurePotencyAreaMultiplier, dblRawCurePotencyInputAreaMultiplier)
                 lblStatisticsMagicHealingCure6.ForeColor = Color.DarkGreen
             End If
 
@@ -552,10 +550,10 @@ Partial Public Class frmStatistics
             ' Blue magic uses a different input. Worked example: MND 100, healing skill 250 and
             ' VIT 80 give 3 * (100 + 50) + 80 = 530. CInt rounds any fraction to the nearest whole
             ' number, and an exact half goes to the even number.
-            intRawCureAbilityInputArea = CInt((3 * (intTotalMND + SafeFloor(intTotalHealingSkill / 5))) + intTotalVIT)
+            dblRawCureAbilityInputArea = CInt((3 * (intTotalMND + SafeFloor(intTotalHealingSkill / 5))) + intTotalVIT)
 
             ' The blue-magic tiers have no breakpoint, only a slope and an offset.
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 60
                     dblCureFactorA1 = 2
                     dblCureFactorB1 = -10
@@ -570,12 +568,12 @@ Partial Public Class frmStatistics
             ' ReturnCureValue takes no breakpoint, unlike the white-magic ReturnCureValueNew.
             ' Potency and weather are left at 1 here, because the bonuses are applied to each
             ' spell value further down.
-            dblBaseCure1Raw = ReturnCureValue(intRawCureAbilityInputArea, dblCureFactorA1, dblCureFactorB1, 1, 1)
+            dblBaseCure1Raw = ReturnCureValue(dblRawCureAbilityInputArea, dblCureFactorA1, dblCureFactorB1, 1, 1)
             If dblBaseCure1Raw >= intCureMax1 Then
                 dblBaseCure1Raw = intCureMax1
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 110
                     dblCureFactorA2 = 2
                     dblCureFactorB2 = 20
@@ -587,12 +585,12 @@ Partial Public Class frmStatistics
                     dblCureFactorB2 = 87.62
             End Select
 
-            dblBaseCure2Raw = ReturnCureValue(intRawCureAbilityInputArea, dblCureFactorA2, dblCureFactorB2, 1, 1)
+            dblBaseCure2Raw = ReturnCureValue(dblRawCureAbilityInputArea, dblCureFactorA2, dblCureFactorB2, 1, 1)
             If dblBaseCure2Raw >= intCureMax2 Then
                 dblBaseCure2Raw = intCureMax2
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 180
                     dblCureFactorA3 = 2
                     dblCureFactorB3 = 70
@@ -604,12 +602,12 @@ Partial Public Class frmStatistics
                     dblCureFactorB3 = 180.43
             End Select
 
-            dblBaseCure3Raw = ReturnCureValue(intRawCureAbilityInputArea, dblCureFactorA3, dblCureFactorB3, 1, 1)
+            dblBaseCure3Raw = ReturnCureValue(dblRawCureAbilityInputArea, dblCureFactorA3, dblCureFactorB3, 1, 1)
             If dblBaseCure3Raw >= intCureMax3 Then
                 dblBaseCure3Raw = intCureMax3
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 220
                     dblCureFactorA4 = 4 / 3
                     dblCureFactorB4 = 165
@@ -621,12 +619,12 @@ Partial Public Class frmStatistics
                     dblCureFactorB4 = 354 + 2 / 3
             End Select
 
-            dblBaseCure4Raw = ReturnCureValue(intRawCureAbilityInputArea, dblCureFactorA4, dblCureFactorB4, 1, 1)
+            dblBaseCure4Raw = ReturnCureValue(dblRawCureAbilityInputArea, dblCureFactorA4, dblCureFactorB4, 1, 1)
             If dblBaseCure4Raw >= intCureMax4 Then
                 dblBaseCure4Raw = intCureMax4
             End If
 
-            Select Case intRawCureAbilityInputArea
+            Select Case dblRawCureAbilityInputArea
                 Case Is < 320
                     dblCureFactorA5 = 4 / 3
                     dblCureFactorB5 = 330
@@ -638,7 +636,7 @@ Partial Public Class frmStatistics
                     dblCureFactorB5 = 591 + (1 / 5)
             End Select
 
-            dblBaseCure5Raw = ReturnCureValue(intRawCureAbilityInputArea, dblCureFactorA5, dblCureFactorB5, 1, 1)
+            dblBaseCure5Raw = ReturnCureValue(dblRawCureAbilityInputArea, dblCureFactorA5, dblCureFactorB5, 1, 1)
             If dblBaseCure5Raw >= intCureMax5 Then
                 dblBaseCure5Raw = intCureMax5
             End If
