@@ -1186,7 +1186,6 @@ Partial Public Class frmStatistics
                 ' The space before "Paladin" does not stop a match, because Contains searches for
                 ' a substring rather than splitting on commas.
                 Dim stockJobList As String = "Warrior,Monk,White Mage, Paladin"
-                Dim noSubJobList As String = "None"
                 Dim unlockMartialArtsJobList As String = "Warrior,Monk,White Mage,Black Mage,Paladin,Bard,Dragoon,Summoner"
 
                 Dim weaponSkillCap As Integer
