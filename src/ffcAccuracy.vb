@@ -776,7 +776,6 @@ Module ffcAccuracy
                 maximumHitRate = 95
         End Select
         ' The result is already clamped to 20..95 when it is passed on.
-        maximumHitRate = ffcMath.TruncateToTenth(maximumHitRate)
-        Return maximumHitRate
+        Return ffcMath.TruncateToTenth(maximumHitRate)
     End Function
 End Module
