@@ -210,14 +210,14 @@ Partial Module ffcRecipes
         ' Each craft is searched in three consecutive index ranges; with 450 alchemy recipes this
         ' gives 150, so the ranges are 0-150, 151-300 and 301-450, and the last one ends at the
         ' recipe total itself.
-        Dim alcLength As Integer = CInt(Math.Floor(AlchemyRecipeTotal / 3))
-        Dim bonLength As Integer = CInt(Math.Floor(BonecraftRecipeTotal / 3))
-        Dim cloLength As Integer = CInt(Math.Floor(ClothcraftRecipeTotal / 3))
-        Dim cooLength As Integer = CInt(Math.Floor(CookingRecipeTotal / 3))
-        Dim golLength As Integer = CInt(Math.Floor(GoldsmithingRecipeTotal / 3))
-        Dim leaLength As Integer = CInt(Math.Floor(LeathercraftRecipeTotal / 3))
-        Dim smiLength As Integer = CInt(Math.Floor(SmithingRecipeTotal / 3))
-        Dim wooLength As Integer = CInt(Math.Floor(WoodworkingRecipeTotal / 3))
+        Dim alcLength As Integer = AlchemyRecipeTotal \ 3
+        Dim bonLength As Integer = BonecraftRecipeTotal \ 3
+        Dim cloLength As Integer = ClothcraftRecipeTotal \ 3
+        Dim cooLength As Integer = CookingRecipeTotal \ 3
+        Dim golLength As Integer = GoldsmithingRecipeTotal \ 3
+        Dim leaLength As Integer = LeathercraftRecipeTotal \ 3
+        Dim smiLength As Integer = SmithingRecipeTotal \ 3
+        Dim wooLength As Integer = WoodworkingRecipeTotal \ 3
 
         ' Passing craftSkill 0 from the related search makes every craft's list pass the skill
         ' check. Craft numbers run 1 to 8 in the order of these blocks.
