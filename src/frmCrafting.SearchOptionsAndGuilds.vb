@@ -262,13 +262,6 @@ Partial Public Class frmCrafting
                 WeekdayText = "Darksday"
         End Select
 
-        Dim MoonPhasePercent As Long = ((VanaDay + 26) Mod 84)
-        Dim NewMoonPercent As Integer = CInt((42 - MoonPhasePercent) * 100 / 42)
-        If NewMoonPercent < 0 Then
-            NewMoonPercent = Math.Abs(NewMoonPercent)
-        End If
-        NewMoonPercent = CInt(Math.Round(CDec(NewMoonPercent)))
-
         vanaHour = CInt(Hour)
         vanaMinute = CInt(Minute)
         vanaSecond = CInt(Second)
