@@ -234,14 +234,14 @@ Partial Public Class frmCrafting
         ' step with the day-after table in GuildStatusReturn. Example: VanaDay 1 gives 2,
         ' Earthsday. A negative VanaDay can give 0 or less, which matches no case, and WeekdayText
         ' stays empty.
-        Dim VanaTimeInWeekdayHours As Long = CLng(VanaDay Mod 8) + 1
+        Dim VanaTimeInWeekdayHours As Long = VanaDay Mod 8 + 1
 
         ' VANA_MINUTES_PER_RL_HOUR serves both as 60 seconds per minute and as 60 minutes per
         ' hour, so squared it is 3600. Example: a count of 90061 gives hour 1 (25 Mod 24), minute
         ' 1 (1501 Mod 60) and second 1.
         Dim Hour As Long = CLng(Math.Floor(VanaTimeInRlMinutes / (VANA_MINUTES_PER_RL_HOUR * VANA_MINUTES_PER_RL_HOUR)) Mod VANA_HOURS_PER_RL_DAY)
         Dim Minute As Long = CLng(Math.Floor(VanaTimeInRlMinutes / VANA_MINUTES_PER_RL_HOUR) Mod VANA_MINUTES_PER_RL_HOUR)
-        Dim Second As Long = CType(Math.Floor(VanaTimeInRlMinutes) Mod VANA_MINUTES_PER_RL_HOUR, Long)
+        Dim Second As Long = VanaTimeInRlMinutes Mod VANA_MINUTES_PER_RL_HOUR
 
         Select Case VanaTimeInWeekdayHours
             Case 1
