@@ -225,10 +225,10 @@ Partial Public Class frmCrafting
         ' Each real second adds 25 to this count, and the steps below read it as game seconds:
         ' 86400 per day, 3600 per hour, 60 per minute. The current time is rounded to the whole
         ' second before the subtraction, so the count moves in steps of 25.
-        Dim VanaTimeInRlMinutes As Long = CLng((Math.Round(RlTimeNow.Subtract(UnixEpoch).TotalMilliseconds / 1000) - VanaOffset) * 25)
+        Dim TotalVanaSeconds As Long = CLng((Math.Round(RlTimeNow.Subtract(UnixEpoch).TotalMilliseconds / 1000) - VanaOffset) * 25)
 
         ' VanaDay = our total days since the epoch
-        Dim VanaDay As Long = CLng(Math.Floor(VanaTimeInRlMinutes / SECONDS_PER_VANA_DAY))
+        Dim VanaDay As Long = CLng(Math.Floor(TotalVanaSeconds / SECONDS_PER_VANA_DAY))
 
         ' The weekday runs 1 to 8 in the order of the Select below, and that order must stay in
         ' step with the day-after table in GuildStatusReturn. Example: VanaDay 1 gives 2,
@@ -239,9 +239,9 @@ Partial Public Class frmCrafting
         ' VANA_MINUTES_PER_RL_HOUR serves both as 60 seconds per minute and as 60 minutes per
         ' hour, so squared it is 3600. Example: a count of 90061 gives hour 1 (25 Mod 24), minute
         ' 1 (1501 Mod 60) and second 1.
-        Dim Hour As Long = CLng(Math.Floor(VanaTimeInRlMinutes / (VANA_MINUTES_PER_RL_HOUR * VANA_MINUTES_PER_RL_HOUR)) Mod VANA_HOURS_PER_RL_DAY)
-        Dim Minute As Long = CLng(Math.Floor(VanaTimeInRlMinutes / VANA_MINUTES_PER_RL_HOUR) Mod VANA_MINUTES_PER_RL_HOUR)
-        Dim Second As Long = VanaTimeInRlMinutes Mod VANA_MINUTES_PER_RL_HOUR
+        Dim Hour As Long = CLng(Math.Floor(TotalVanaSeconds / (VANA_MINUTES_PER_RL_HOUR * VANA_MINUTES_PER_RL_HOUR)) Mod VANA_HOURS_PER_RL_DAY)
+        Dim Minute As Long = CLng(Math.Floor(TotalVanaSeconds / VANA_MINUTES_PER_RL_HOUR) Mod VANA_MINUTES_PER_RL_HOUR)
+        Dim Second As Long = TotalVanaSeconds Mod VANA_MINUTES_PER_RL_HOUR
 
         Select Case VanaTimeInWeekdayHours
             Case 1
