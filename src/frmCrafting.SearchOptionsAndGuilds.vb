@@ -234,7 +234,7 @@ Partial Public Class frmCrafting
         ' step with the day-after table in GuildStatusReturn. Example: VanaDay 1 gives 2,
         ' Earthsday. A negative VanaDay can give 0 or less, which matches no case, and WeekdayText
         ' stays empty.
-        Dim VanaTimeInWeekdayHours As Long = VanaDay Mod 8 + 1
+        Dim VanaWeekdayNumber As Long = VanaDay Mod 8 + 1
 
         ' VANA_MINUTES_PER_RL_HOUR serves both as 60 seconds per minute and as 60 minutes per
         ' hour, so squared it is 3600. Example: a count of 90061 gives hour 1 (25 Mod 24), minute
@@ -243,7 +243,7 @@ Partial Public Class frmCrafting
         Dim Minute As Long = CLng(Math.Floor(TotalVanaSeconds / VANA_MINUTES_PER_RL_HOUR) Mod VANA_MINUTES_PER_RL_HOUR)
         Dim Second As Long = TotalVanaSeconds Mod VANA_MINUTES_PER_RL_HOUR
 
-        Select Case VanaTimeInWeekdayHours
+        Select Case VanaWeekdayNumber
             Case 1
                 WeekdayText = "Firesday"
             Case 2
