@@ -210,7 +210,7 @@ Partial Public Class frmCrafting
 
         Const SECONDS_PER_VANA_DAY As Long = 86400
         Const VANA_MINUTES_PER_RL_HOUR As Long = 60
-        Const VANA_HOURS_PER_RL_DAY As Long = 24
+        Const HOURS_PER_VANA_DAY As Long = 24
 
         WeekdayText = ""
 
@@ -239,7 +239,7 @@ Partial Public Class frmCrafting
         ' VANA_MINUTES_PER_RL_HOUR serves both as 60 seconds per minute and as 60 minutes per
         ' hour, so squared it is 3600. Example: a count of 90061 gives hour 1 (25 Mod 24), minute
         ' 1 (1501 Mod 60) and second 1.
-        Dim Hour As Long = CLng(Math.Floor(TotalVanaSeconds / (VANA_MINUTES_PER_RL_HOUR * VANA_MINUTES_PER_RL_HOUR)) Mod VANA_HOURS_PER_RL_DAY)
+        Dim Hour As Long = CLng(Math.Floor(TotalVanaSeconds / (VANA_MINUTES_PER_RL_HOUR * VANA_MINUTES_PER_RL_HOUR)) Mod HOURS_PER_VANA_DAY)
         Dim Minute As Long = CLng(Math.Floor(TotalVanaSeconds / VANA_MINUTES_PER_RL_HOUR) Mod VANA_MINUTES_PER_RL_HOUR)
         Dim Second As Long = TotalVanaSeconds Mod VANA_MINUTES_PER_RL_HOUR
 
