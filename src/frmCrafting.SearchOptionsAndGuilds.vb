@@ -209,7 +209,7 @@ Partial Public Class frmCrafting
     Friend Shared Sub ReturnVanaTime(ByVal RlTimeNow As DateTime, ByRef WeekdayText As String, ByRef vanaHour As Integer, ByRef vanaMinute As Integer, ByRef vanaSecond As Integer)
 
         Const SECONDS_PER_VANA_DAY As Long = 86400
-        Const VANA_MINUTES_PER_RL_HOUR As Long = 60
+        Const SECONDS_PER_VANA_MINUTE As Long = 60
         Const HOURS_PER_VANA_DAY As Long = 24
 
         WeekdayText = ""
@@ -236,12 +236,12 @@ Partial Public Class frmCrafting
         ' stays empty.
         Dim VanaWeekdayNumber As Long = VanaDay Mod 8 + 1
 
-        ' VANA_MINUTES_PER_RL_HOUR serves both as 60 seconds per minute and as 60 minutes per
+        ' SECONDS_PER_VANA_MINUTE serves both as 60 seconds per minute and as 60 minutes per
         ' hour, so squared it is 3600. Example: a count of 90061 gives hour 1 (25 Mod 24), minute
         ' 1 (1501 Mod 60) and second 1.
-        Dim Hour As Long = CLng(Math.Floor(TotalVanaSeconds / (VANA_MINUTES_PER_RL_HOUR * VANA_MINUTES_PER_RL_HOUR)) Mod HOURS_PER_VANA_DAY)
-        Dim Minute As Long = CLng(Math.Floor(TotalVanaSeconds / VANA_MINUTES_PER_RL_HOUR) Mod VANA_MINUTES_PER_RL_HOUR)
-        Dim Second As Long = TotalVanaSeconds Mod VANA_MINUTES_PER_RL_HOUR
+        Dim Hour As Long = CLng(Math.Floor(TotalVanaSeconds / (SECONDS_PER_VANA_MINUTE * SECONDS_PER_VANA_MINUTE)) Mod HOURS_PER_VANA_DAY)
+        Dim Minute As Long = CLng(Math.Floor(TotalVanaSeconds / SECONDS_PER_VANA_MINUTE) Mod SECONDS_PER_VANA_MINUTE)
+        Dim Second As Long = TotalVanaSeconds Mod SECONDS_PER_VANA_MINUTE
 
         Select Case VanaWeekdayNumber
             Case 1
