@@ -294,8 +294,6 @@ Partial Public Class frmCrafting
         Dim searchUnknown As Boolean = objText(7)
         Dim displayRelated As Boolean = objText(8)
 
-        Dim materials(7) As String
-        Dim conditions(2) As String
         Dim recipeListName(,) As String
         Dim recipeListCount As Integer
 
