@@ -52,12 +52,12 @@ Partial Class frmCrafting
     Friend WithEvents tabCCraftingGuildInformation As System.Windows.Forms.TabControl
     Friend WithEvents tabGuildInformationAlchemy As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox450 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblAlchemyTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblAlchemyTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblAlchemyTest9 As System.Windows.Forms.Label
-    Friend WithEvents lblAlchemyTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblAlchemyTest5 As System.Windows.Forms.Label
-    Friend WithEvents lblAlchemyTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblAlchemyTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblAlchemyTest2 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem9 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem2 As System.Windows.Forms.Label
 End Class

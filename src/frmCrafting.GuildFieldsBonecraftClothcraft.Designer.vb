@@ -1,7 +1,7 @@
 Partial Class frmCrafting
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents lblAlchemyTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblAlchemyItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1105 As System.Windows.Forms.Label
     Friend WithEvents Label1106 As System.Windows.Forms.Label
     Friend WithEvents Label1107 As System.Windows.Forms.Label
@@ -14,15 +14,15 @@ Partial Class frmCrafting
     Friend WithEvents Label1108 As System.Windows.Forms.Label
     Friend WithEvents tabGuildInformationBonecraft As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox451 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblBonecraftTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest9 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest5 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest2 As System.Windows.Forms.Label
-    Friend WithEvents lblBonecraftTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem9 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblBonecraftItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1110 As System.Windows.Forms.Label
     Friend WithEvents Label1111 As System.Windows.Forms.Label
     Friend WithEvents Label1112 As System.Windows.Forms.Label
@@ -35,15 +35,15 @@ Partial Class frmCrafting
     Friend WithEvents Label1117 As System.Windows.Forms.Label
     Friend WithEvents tabGuildInformationClothcraft As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox454 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblClothcraftTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest9 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest5 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest2 As System.Windows.Forms.Label
-    Friend WithEvents lblClothcraftTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem9 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblClothcraftItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1118 As System.Windows.Forms.Label
     Friend WithEvents Label1119 As System.Windows.Forms.Label
     Friend WithEvents Label1120 As System.Windows.Forms.Label
@@ -57,7 +57,7 @@ Partial Class frmCrafting
     Friend WithEvents Label1125 As System.Windows.Forms.Label
     Friend WithEvents tabGuildInformationCooking As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox457 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblCookingTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblCookingTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblCookingTest9 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem9 As System.Windows.Forms.Label
 End Class

@@ -1,12 +1,12 @@
 Partial Class frmCrafting
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents lblCookingTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblCookingTest5 As System.Windows.Forms.Label
-    Friend WithEvents lblCookingTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblCookingTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblCookingTest2 As System.Windows.Forms.Label
-    Friend WithEvents lblCookingTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblCookingItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1126 As System.Windows.Forms.Label
     Friend WithEvents Label1127 As System.Windows.Forms.Label
     Friend WithEvents Label1128 As System.Windows.Forms.Label
@@ -33,15 +33,15 @@ Partial Class frmCrafting
     Friend WithEvents Label1141 As System.Windows.Forms.Label
     Friend WithEvents tabGuildInformationGoldsmithing As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox463 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblGoldsmithingTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest9 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest5 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest2 As System.Windows.Forms.Label
-    Friend WithEvents lblGoldsmithingTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem9 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblGoldsmithingItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1142 As System.Windows.Forms.Label
     Friend WithEvents Label1143 As System.Windows.Forms.Label
     Friend WithEvents Label1144 As System.Windows.Forms.Label
@@ -55,9 +55,9 @@ Partial Class frmCrafting
     Friend WithEvents Label1149 As System.Windows.Forms.Label
     Friend WithEvents tabGuildInformationLeathercraft As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox466 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblLeathercraftTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblLeathercraftTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblLeathercraftTest9 As System.Windows.Forms.Label
-    Friend WithEvents lblLeathercraftTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblLeathercraftTest5 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem9 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem5 As System.Windows.Forms.Label
 End Class

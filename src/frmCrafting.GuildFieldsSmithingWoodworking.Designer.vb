@@ -1,10 +1,10 @@
 Partial Class frmCrafting
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents lblLeathercraftTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblLeathercraftTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblLeathercraftTest2 As System.Windows.Forms.Label
-    Friend WithEvents lblLeathercraftTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblLeathercraftItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1150 As System.Windows.Forms.Label
     Friend WithEvents Label1151 As System.Windows.Forms.Label
     Friend WithEvents Label1152 As System.Windows.Forms.Label
@@ -17,15 +17,15 @@ Partial Class frmCrafting
     Friend WithEvents Label1157 As System.Windows.Forms.Label
     Friend WithEvents tabGuildInformationSmithing As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox469 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblSmithingTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest9 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest5 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest2 As System.Windows.Forms.Label
-    Friend WithEvents lblSmithingTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem9 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblSmithingItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1158 As System.Windows.Forms.Label
     Friend WithEvents Label1159 As System.Windows.Forms.Label
     Friend WithEvents Label1160 As System.Windows.Forms.Label
@@ -40,15 +40,15 @@ Partial Class frmCrafting
     Friend WithEvents Label1165 As System.Windows.Forms.Label
     Friend WithEvents tabGuildInformationWoodworking As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox472 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblWoodworkingTest8 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest7 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest9 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest6 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest5 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest4 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest3 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest2 As System.Windows.Forms.Label
-    Friend WithEvents lblWoodworkingTest1 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem9 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem6 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblWoodworkingItem1 As System.Windows.Forms.Label
     Friend WithEvents Label1166 As System.Windows.Forms.Label
     Friend WithEvents Label1167 As System.Windows.Forms.Label
     Friend WithEvents Label1168 As System.Windows.Forms.Label

@@ -62,15 +62,15 @@ Partial Class frmCrafting
         Me.tabCCraftingGuildInformation = New System.Windows.Forms.TabControl()
         Me.tabGuildInformationAlchemy = New System.Windows.Forms.TabPage()
         Me.GroupBox450 = New System.Windows.Forms.GroupBox()
-        Me.lblAlchemyTest8 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest7 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest9 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest6 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest5 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest4 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest3 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest2 = New System.Windows.Forms.Label()
-        Me.lblAlchemyTest1 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem8 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem7 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem9 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem6 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem5 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem4 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem3 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem2 = New System.Windows.Forms.Label()
+        Me.lblAlchemyItem1 = New System.Windows.Forms.Label()
         Me.Label1105 = New System.Windows.Forms.Label()
         Me.Label1106 = New System.Windows.Forms.Label()
         Me.Label1107 = New System.Windows.Forms.Label()
@@ -83,15 +83,15 @@ Partial Class frmCrafting
         Me.Label1108 = New System.Windows.Forms.Label()
         Me.tabGuildInformationBonecraft = New System.Windows.Forms.TabPage()
         Me.GroupBox451 = New System.Windows.Forms.GroupBox()
-        Me.lblBonecraftTest8 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest7 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest9 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest6 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest5 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest4 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest3 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest2 = New System.Windows.Forms.Label()
-        Me.lblBonecraftTest1 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem8 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem7 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem9 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem6 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem5 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem4 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem3 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem2 = New System.Windows.Forms.Label()
+        Me.lblBonecraftItem1 = New System.Windows.Forms.Label()
         Me.Label1110 = New System.Windows.Forms.Label()
         Me.Label1111 = New System.Windows.Forms.Label()
         Me.Label1112 = New System.Windows.Forms.Label()
@@ -104,15 +104,15 @@ Partial Class frmCrafting
         Me.Label1117 = New System.Windows.Forms.Label()
         Me.tabGuildInformationClothcraft = New System.Windows.Forms.TabPage()
         Me.GroupBox454 = New System.Windows.Forms.GroupBox()
-        Me.lblClothcraftTest8 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest7 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest9 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest6 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest5 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest4 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest3 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest2 = New System.Windows.Forms.Label()
-        Me.lblClothcraftTest1 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem8 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem7 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem9 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem6 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem5 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem4 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem3 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem2 = New System.Windows.Forms.Label()
+        Me.lblClothcraftItem1 = New System.Windows.Forms.Label()
         Me.Label1118 = New System.Windows.Forms.Label()
         Me.Label1119 = New System.Windows.Forms.Label()
         Me.Label1120 = New System.Windows.Forms.Label()
@@ -126,15 +126,15 @@ Partial Class frmCrafting
         Me.Label1125 = New System.Windows.Forms.Label()
         Me.tabGuildInformationCooking = New System.Windows.Forms.TabPage()
         Me.GroupBox457 = New System.Windows.Forms.GroupBox()
-        Me.lblCookingTest8 = New System.Windows.Forms.Label()
-        Me.lblCookingTest7 = New System.Windows.Forms.Label()
-        Me.lblCookingTest9 = New System.Windows.Forms.Label()
-        Me.lblCookingTest6 = New System.Windows.Forms.Label()
-        Me.lblCookingTest5 = New System.Windows.Forms.Label()
-        Me.lblCookingTest4 = New System.Windows.Forms.Label()
-        Me.lblCookingTest3 = New System.Windows.Forms.Label()
-        Me.lblCookingTest2 = New System.Windows.Forms.Label()
-        Me.lblCookingTest1 = New System.Windows.Forms.Label()
+        Me.lblCookingItem8 = New System.Windows.Forms.Label()
+        Me.lblCookingItem7 = New System.Windows.Forms.Label()
+        Me.lblCookingItem9 = New System.Windows.Forms.Label()
+        Me.lblCookingItem6 = New System.Windows.Forms.Label()
+        Me.lblCookingItem5 = New System.Windows.Forms.Label()
+        Me.lblCookingItem4 = New System.Windows.Forms.Label()
+        Me.lblCookingItem3 = New System.Windows.Forms.Label()
+        Me.lblCookingItem2 = New System.Windows.Forms.Label()
+        Me.lblCookingItem1 = New System.Windows.Forms.Label()
         Me.Label1126 = New System.Windows.Forms.Label()
         Me.Label1127 = New System.Windows.Forms.Label()
         Me.Label1128 = New System.Windows.Forms.Label()
@@ -161,15 +161,15 @@ Partial Class frmCrafting
         Me.Label1141 = New System.Windows.Forms.Label()
         Me.tabGuildInformationGoldsmithing = New System.Windows.Forms.TabPage()
         Me.GroupBox463 = New System.Windows.Forms.GroupBox()
-        Me.lblGoldsmithingTest8 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest7 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest9 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest6 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest5 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest4 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest3 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest2 = New System.Windows.Forms.Label()
-        Me.lblGoldsmithingTest1 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem8 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem7 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem9 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem6 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem5 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem4 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem3 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem2 = New System.Windows.Forms.Label()
+        Me.lblGoldsmithingItem1 = New System.Windows.Forms.Label()
         Me.Label1142 = New System.Windows.Forms.Label()
         Me.Label1143 = New System.Windows.Forms.Label()
         Me.Label1144 = New System.Windows.Forms.Label()
@@ -183,15 +183,15 @@ Partial Class frmCrafting
         Me.Label1149 = New System.Windows.Forms.Label()
         Me.tabGuildInformationLeathercraft = New System.Windows.Forms.TabPage()
         Me.GroupBox466 = New System.Windows.Forms.GroupBox()
-        Me.lblLeathercraftTest8 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest7 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest9 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest6 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest5 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest4 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest3 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest2 = New System.Windows.Forms.Label()
-        Me.lblLeathercraftTest1 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem8 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem7 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem9 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem6 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem5 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem4 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem3 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem2 = New System.Windows.Forms.Label()
+        Me.lblLeathercraftItem1 = New System.Windows.Forms.Label()
         Me.Label1150 = New System.Windows.Forms.Label()
         Me.Label1151 = New System.Windows.Forms.Label()
         Me.Label1152 = New System.Windows.Forms.Label()
@@ -204,15 +204,15 @@ Partial Class frmCrafting
         Me.Label1157 = New System.Windows.Forms.Label()
         Me.tabGuildInformationSmithing = New System.Windows.Forms.TabPage()
         Me.GroupBox469 = New System.Windows.Forms.GroupBox()
-        Me.lblSmithingTest8 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest7 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest9 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest6 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest5 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest4 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest3 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest2 = New System.Windows.Forms.Label()
-        Me.lblSmithingTest1 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem8 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem7 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem9 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem6 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem5 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem4 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem3 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem2 = New System.Windows.Forms.Label()
+        Me.lblSmithingItem1 = New System.Windows.Forms.Label()
         Me.Label1158 = New System.Windows.Forms.Label()
         Me.Label1159 = New System.Windows.Forms.Label()
         Me.Label1160 = New System.Windows.Forms.Label()
@@ -227,15 +227,15 @@ Partial Class frmCrafting
         Me.Label1165 = New System.Windows.Forms.Label()
         Me.tabGuildInformationWoodworking = New System.Windows.Forms.TabPage()
         Me.GroupBox472 = New System.Windows.Forms.GroupBox()
-        Me.lblWoodworkingTest8 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest7 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest9 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest6 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest5 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest4 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest3 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest2 = New System.Windows.Forms.Label()
-        Me.lblWoodworkingTest1 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem8 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem7 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem9 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem6 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem5 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem4 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem3 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem2 = New System.Windows.Forms.Label()
+        Me.lblWoodworkingItem1 = New System.Windows.Forms.Label()
         Me.Label1166 = New System.Windows.Forms.Label()
         Me.Label1167 = New System.Windows.Forms.Label()
         Me.Label1168 = New System.Windows.Forms.Label()
@@ -708,15 +708,15 @@ Partial Class frmCrafting
         '
         'GroupBox450
         '
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest8)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest7)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest9)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest6)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest5)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest4)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest3)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest2)
-        Me.GroupBox450.Controls.Add(Me.lblAlchemyTest1)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem8)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem7)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem9)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem6)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem5)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem4)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem3)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem2)
+        Me.GroupBox450.Controls.Add(Me.lblAlchemyItem1)
         Me.GroupBox450.Controls.Add(Me.Label1105)
         Me.GroupBox450.Controls.Add(Me.Label1106)
         Me.GroupBox450.Controls.Add(Me.Label1107)
@@ -724,68 +724,68 @@ Partial Class frmCrafting
         Me.GroupBox450.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox450.Name = "GroupBox450"
         '
-        'lblAlchemyTest8
+        'lblAlchemyItem8
         '
-        Me.lblAlchemyTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblAlchemyTest8.AutoSize = True
-        Me.lblAlchemyTest8.Text = "X-Potion"
-        Me.lblAlchemyTest8.Name = "lblAlchemyTest8"
+        Me.lblAlchemyItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblAlchemyItem8.AutoSize = True
+        Me.lblAlchemyItem8.Text = "X-Potion"
+        Me.lblAlchemyItem8.Name = "lblAlchemyItem8"
         '
-        'lblAlchemyTest7
+        'lblAlchemyItem7
         '
-        Me.lblAlchemyTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblAlchemyTest7.AutoSize = True
-        Me.lblAlchemyTest7.Text = "Acid Kukri"
-        Me.lblAlchemyTest7.Name = "lblAlchemyTest7"
+        Me.lblAlchemyItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblAlchemyItem7.AutoSize = True
+        Me.lblAlchemyItem7.Text = "Acid Kukri"
+        Me.lblAlchemyItem7.Name = "lblAlchemyItem7"
         '
-        'lblAlchemyTest9
+        'lblAlchemyItem9
         '
-        Me.lblAlchemyTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblAlchemyTest9.AutoSize = True
-        Me.lblAlchemyTest9.Text = "Bloody Sword"
-        Me.lblAlchemyTest9.Name = "lblAlchemyTest9"
+        Me.lblAlchemyItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblAlchemyItem9.AutoSize = True
+        Me.lblAlchemyItem9.Text = "Bloody Sword"
+        Me.lblAlchemyItem9.Name = "lblAlchemyItem9"
         '
-        'lblAlchemyTest6
+        'lblAlchemyItem6
         '
-        Me.lblAlchemyTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblAlchemyTest6.AutoSize = True
-        Me.lblAlchemyTest6.Text = "Hi-Potion"
-        Me.lblAlchemyTest6.Name = "lblAlchemyTest6"
+        Me.lblAlchemyItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblAlchemyItem6.AutoSize = True
+        Me.lblAlchemyItem6.Text = "Hi-Potion"
+        Me.lblAlchemyItem6.Name = "lblAlchemyItem6"
         '
-        'lblAlchemyTest5
+        'lblAlchemyItem5
         '
-        Me.lblAlchemyTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblAlchemyTest5.AutoSize = True
-        Me.lblAlchemyTest5.Text = "Fire Sword"
-        Me.lblAlchemyTest5.Name = "lblAlchemyTest5"
+        Me.lblAlchemyItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblAlchemyItem5.AutoSize = True
+        Me.lblAlchemyItem5.Text = "Fire Sword"
+        Me.lblAlchemyItem5.Name = "lblAlchemyItem5"
         '
-        'lblAlchemyTest4
+        'lblAlchemyItem4
         '
-        Me.lblAlchemyTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblAlchemyTest4.AutoSize = True
-        Me.lblAlchemyTest4.Text = "Firesand"
-        Me.lblAlchemyTest4.Name = "lblAlchemyTest4"
+        Me.lblAlchemyItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblAlchemyItem4.AutoSize = True
+        Me.lblAlchemyItem4.Text = "Firesand"
+        Me.lblAlchemyItem4.Name = "lblAlchemyItem4"
         '
-        'lblAlchemyTest3
+        'lblAlchemyItem3
         '
-        Me.lblAlchemyTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblAlchemyTest3.AutoSize = True
-        Me.lblAlchemyTest3.Text = "Blinding Potion"
-        Me.lblAlchemyTest3.Name = "lblAlchemyTest3"
+        Me.lblAlchemyItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblAlchemyItem3.AutoSize = True
+        Me.lblAlchemyItem3.Text = "Blinding Potion"
+        Me.lblAlchemyItem3.Name = "lblAlchemyItem3"
         '
-        'lblAlchemyTest2
+        'lblAlchemyItem2
         '
-        Me.lblAlchemyTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblAlchemyTest2.AutoSize = True
-        Me.lblAlchemyTest2.Text = "Poison Potion"
-        Me.lblAlchemyTest2.Name = "lblAlchemyTest2"
+        Me.lblAlchemyItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblAlchemyItem2.AutoSize = True
+        Me.lblAlchemyItem2.Text = "Poison Potion"
+        Me.lblAlchemyItem2.Name = "lblAlchemyItem2"
         '
-        'lblAlchemyTest1
+        'lblAlchemyItem1
         '
-        Me.lblAlchemyTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblAlchemyTest1.AutoSize = True
-        Me.lblAlchemyTest1.Text = "Animal Glue"
-        Me.lblAlchemyTest1.Name = "lblAlchemyTest1"
+        Me.lblAlchemyItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblAlchemyItem1.AutoSize = True
+        Me.lblAlchemyItem1.Text = "Animal Glue"
+        Me.lblAlchemyItem1.Name = "lblAlchemyItem1"
         '
         'Label1105
         '
@@ -862,15 +862,15 @@ Partial Class frmCrafting
         '
         'GroupBox451
         '
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest8)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest7)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest9)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest6)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest5)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest4)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest3)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest2)
-        Me.GroupBox451.Controls.Add(Me.lblBonecraftTest1)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem8)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem7)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem9)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem6)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem5)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem4)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem3)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem2)
+        Me.GroupBox451.Controls.Add(Me.lblBonecraftItem1)
         Me.GroupBox451.Controls.Add(Me.Label1110)
         Me.GroupBox451.Controls.Add(Me.Label1111)
         Me.GroupBox451.Controls.Add(Me.Label1112)
@@ -878,68 +878,68 @@ Partial Class frmCrafting
         Me.GroupBox451.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox451.Name = "GroupBox451"
         '
-        'lblBonecraftTest8
+        'lblBonecraftItem8
         '
-        Me.lblBonecraftTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblBonecraftTest8.AutoSize = True
-        Me.lblBonecraftTest8.Text = "Coral Hairpin"
-        Me.lblBonecraftTest8.Name = "lblBonecraftTest8"
+        Me.lblBonecraftItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblBonecraftItem8.AutoSize = True
+        Me.lblBonecraftItem8.Text = "Coral Hairpin"
+        Me.lblBonecraftItem8.Name = "lblBonecraftItem8"
         '
-        'lblBonecraftTest7
+        'lblBonecraftItem7
         '
-        Me.lblBonecraftTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblBonecraftTest7.AutoSize = True
-        Me.lblBonecraftTest7.Text = "Bone Patas"
-        Me.lblBonecraftTest7.Name = "lblBonecraftTest7"
+        Me.lblBonecraftItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblBonecraftItem7.AutoSize = True
+        Me.lblBonecraftItem7.Text = "Bone Patas"
+        Me.lblBonecraftItem7.Name = "lblBonecraftItem7"
         '
-        'lblBonecraftTest9
+        'lblBonecraftItem9
         '
-        Me.lblBonecraftTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblBonecraftTest9.AutoSize = True
-        Me.lblBonecraftTest9.Text = "Coral Bangles"
-        Me.lblBonecraftTest9.Name = "lblBonecraftTest9"
+        Me.lblBonecraftItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblBonecraftItem9.AutoSize = True
+        Me.lblBonecraftItem9.Text = "Coral Bangles"
+        Me.lblBonecraftItem9.Name = "lblBonecraftItem9"
         '
-        'lblBonecraftTest6
+        'lblBonecraftItem6
         '
-        Me.lblBonecraftTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblBonecraftTest6.AutoSize = True
-        Me.lblBonecraftTest6.Text = "Astragalos"
-        Me.lblBonecraftTest6.Name = "lblBonecraftTest6"
+        Me.lblBonecraftItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblBonecraftItem6.AutoSize = True
+        Me.lblBonecraftItem6.Text = "Astragalos"
+        Me.lblBonecraftItem6.Name = "lblBonecraftItem6"
         '
-        'lblBonecraftTest5
+        'lblBonecraftItem5
         '
-        Me.lblBonecraftTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblBonecraftTest5.AutoSize = True
-        Me.lblBonecraftTest5.Text = "Carapace Gorget"
-        Me.lblBonecraftTest5.Name = "lblBonecraftTest5"
+        Me.lblBonecraftItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblBonecraftItem5.AutoSize = True
+        Me.lblBonecraftItem5.Text = "Carapace Gorget"
+        Me.lblBonecraftItem5.Name = "lblBonecraftItem5"
         '
-        'lblBonecraftTest4
+        'lblBonecraftItem4
         '
-        Me.lblBonecraftTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblBonecraftTest4.AutoSize = True
-        Me.lblBonecraftTest4.Text = "Horn Ring"
-        Me.lblBonecraftTest4.Name = "lblBonecraftTest4"
+        Me.lblBonecraftItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblBonecraftItem4.AutoSize = True
+        Me.lblBonecraftItem4.Text = "Horn Ring"
+        Me.lblBonecraftItem4.Name = "lblBonecraftItem4"
         '
-        'lblBonecraftTest3
+        'lblBonecraftItem3
         '
-        Me.lblBonecraftTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblBonecraftTest3.AutoSize = True
-        Me.lblBonecraftTest3.Text = "Beetle Earring"
-        Me.lblBonecraftTest3.Name = "lblBonecraftTest3"
+        Me.lblBonecraftItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblBonecraftItem3.AutoSize = True
+        Me.lblBonecraftItem3.Text = "Beetle Earring"
+        Me.lblBonecraftItem3.Name = "lblBonecraftItem3"
         '
-        'lblBonecraftTest2
+        'lblBonecraftItem2
         '
-        Me.lblBonecraftTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblBonecraftTest2.AutoSize = True
-        Me.lblBonecraftTest2.Text = "Bone Ring"
-        Me.lblBonecraftTest2.Name = "lblBonecraftTest2"
+        Me.lblBonecraftItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblBonecraftItem2.AutoSize = True
+        Me.lblBonecraftItem2.Text = "Bone Ring"
+        Me.lblBonecraftItem2.Name = "lblBonecraftItem2"
         '
-        'lblBonecraftTest1
+        'lblBonecraftItem1
         '
-        Me.lblBonecraftTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblBonecraftTest1.AutoSize = True
-        Me.lblBonecraftTest1.Text = "Shell Ring"
-        Me.lblBonecraftTest1.Name = "lblBonecraftTest1"
+        Me.lblBonecraftItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblBonecraftItem1.AutoSize = True
+        Me.lblBonecraftItem1.Text = "Shell Ring"
+        Me.lblBonecraftItem1.Name = "lblBonecraftItem1"
         '
         'Label1110
         '
@@ -1016,15 +1016,15 @@ Partial Class frmCrafting
         '
         'GroupBox454
         '
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest8)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest7)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest9)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest6)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest5)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest4)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest3)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest2)
-        Me.GroupBox454.Controls.Add(Me.lblClothcraftTest1)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem8)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem7)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem9)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem6)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem5)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem4)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem3)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem2)
+        Me.GroupBox454.Controls.Add(Me.lblClothcraftItem1)
         Me.GroupBox454.Controls.Add(Me.Label1118)
         Me.GroupBox454.Controls.Add(Me.Label1119)
         Me.GroupBox454.Controls.Add(Me.Label1120)
@@ -1032,68 +1032,68 @@ Partial Class frmCrafting
         Me.GroupBox454.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox454.Name = "GroupBox454"
         '
-        'lblClothcraftTest8
+        'lblClothcraftItem8
         '
-        Me.lblClothcraftTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblClothcraftTest8.AutoSize = True
-        Me.lblClothcraftTest8.Text = "Silk Cloak"
-        Me.lblClothcraftTest8.Name = "lblClothcraftTest8"
+        Me.lblClothcraftItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblClothcraftItem8.AutoSize = True
+        Me.lblClothcraftItem8.Text = "Silk Cloak"
+        Me.lblClothcraftItem8.Name = "lblClothcraftItem8"
         '
-        'lblClothcraftTest7
+        'lblClothcraftItem7
         '
-        Me.lblClothcraftTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblClothcraftTest7.AutoSize = True
-        Me.lblClothcraftTest7.Text = "Wool Doublet"
-        Me.lblClothcraftTest7.Name = "lblClothcraftTest7"
+        Me.lblClothcraftItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblClothcraftItem7.AutoSize = True
+        Me.lblClothcraftItem7.Text = "Wool Doublet"
+        Me.lblClothcraftItem7.Name = "lblClothcraftItem7"
         '
-        'lblClothcraftTest9
+        'lblClothcraftItem9
         '
-        Me.lblClothcraftTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblClothcraftTest9.AutoSize = True
-        Me.lblClothcraftTest9.Text = "Arhat's Hakama"
-        Me.lblClothcraftTest9.Name = "lblClothcraftTest9"
+        Me.lblClothcraftItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblClothcraftItem9.AutoSize = True
+        Me.lblClothcraftItem9.Text = "Arhat's Hakama"
+        Me.lblClothcraftItem9.Name = "lblClothcraftItem9"
         '
-        'lblClothcraftTest6
+        'lblClothcraftItem6
         '
-        Me.lblClothcraftTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblClothcraftTest6.AutoSize = True
-        Me.lblClothcraftTest6.Text = "Red Cape"
-        Me.lblClothcraftTest6.Name = "lblClothcraftTest6"
+        Me.lblClothcraftItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblClothcraftItem6.AutoSize = True
+        Me.lblClothcraftItem6.Text = "Red Cape"
+        Me.lblClothcraftItem6.Name = "lblClothcraftItem6"
         '
-        'lblClothcraftTest5
+        'lblClothcraftItem5
         '
-        Me.lblClothcraftTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblClothcraftTest5.AutoSize = True
-        Me.lblClothcraftTest5.Text = "Wool Bracers"
-        Me.lblClothcraftTest5.Name = "lblClothcraftTest5"
+        Me.lblClothcraftItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblClothcraftItem5.AutoSize = True
+        Me.lblClothcraftItem5.Text = "Wool Bracers"
+        Me.lblClothcraftItem5.Name = "lblClothcraftItem5"
         '
-        'lblClothcraftTest4
+        'lblClothcraftItem4
         '
-        Me.lblClothcraftTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblClothcraftTest4.AutoSize = True
-        Me.lblClothcraftTest4.Text = "Feather Collar"
-        Me.lblClothcraftTest4.Name = "lblClothcraftTest4"
+        Me.lblClothcraftItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblClothcraftItem4.AutoSize = True
+        Me.lblClothcraftItem4.Text = "Feather Collar"
+        Me.lblClothcraftItem4.Name = "lblClothcraftItem4"
         '
-        'lblClothcraftTest3
+        'lblClothcraftItem3
         '
-        Me.lblClothcraftTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblClothcraftTest3.AutoSize = True
-        Me.lblClothcraftTest3.Text = "Heko Obi"
-        Me.lblClothcraftTest3.Name = "lblClothcraftTest3"
+        Me.lblClothcraftItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblClothcraftItem3.AutoSize = True
+        Me.lblClothcraftItem3.Text = "Heko Obi"
+        Me.lblClothcraftItem3.Name = "lblClothcraftItem3"
         '
-        'lblClothcraftTest2
+        'lblClothcraftItem2
         '
-        Me.lblClothcraftTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblClothcraftTest2.AutoSize = True
-        Me.lblClothcraftTest2.Text = "Cotton Cape"
-        Me.lblClothcraftTest2.Name = "lblClothcraftTest2"
+        Me.lblClothcraftItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblClothcraftItem2.AutoSize = True
+        Me.lblClothcraftItem2.Text = "Cotton Cape"
+        Me.lblClothcraftItem2.Name = "lblClothcraftItem2"
         '
-        'lblClothcraftTest1
+        'lblClothcraftItem1
         '
-        Me.lblClothcraftTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblClothcraftTest1.AutoSize = True
-        Me.lblClothcraftTest1.Text = "Cape"
-        Me.lblClothcraftTest1.Name = "lblClothcraftTest1"
+        Me.lblClothcraftItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblClothcraftItem1.AutoSize = True
+        Me.lblClothcraftItem1.Text = "Cape"
+        Me.lblClothcraftItem1.Name = "lblClothcraftItem1"
         '
         'Label1118
         '
@@ -1177,15 +1177,15 @@ Partial Class frmCrafting
         '
         'GroupBox457
         '
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest8)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest7)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest9)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest6)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest5)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest4)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest3)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest2)
-        Me.GroupBox457.Controls.Add(Me.lblCookingTest1)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem8)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem7)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem9)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem6)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem5)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem4)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem3)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem2)
+        Me.GroupBox457.Controls.Add(Me.lblCookingItem1)
         Me.GroupBox457.Controls.Add(Me.Label1126)
         Me.GroupBox457.Controls.Add(Me.Label1127)
         Me.GroupBox457.Controls.Add(Me.Label1128)
@@ -1193,68 +1193,68 @@ Partial Class frmCrafting
         Me.GroupBox457.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox457.Name = "GroupBox457"
         '
-        'lblCookingTest8
+        'lblCookingItem8
         '
-        Me.lblCookingTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblCookingTest8.AutoSize = True
-        Me.lblCookingTest8.Text = "Whitefish Stew"
-        Me.lblCookingTest8.Name = "lblCookingTest8"
+        Me.lblCookingItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblCookingItem8.AutoSize = True
+        Me.lblCookingItem8.Text = "Whitefish Stew"
+        Me.lblCookingItem8.Name = "lblCookingItem8"
         '
-        'lblCookingTest7
+        'lblCookingItem7
         '
-        Me.lblCookingTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblCookingTest7.AutoSize = True
-        Me.lblCookingTest7.Text = "Raisin Bread"
-        Me.lblCookingTest7.Name = "lblCookingTest7"
+        Me.lblCookingItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblCookingItem7.AutoSize = True
+        Me.lblCookingItem7.Text = "Raisin Bread"
+        Me.lblCookingItem7.Name = "lblCookingItem7"
         '
-        'lblCookingTest9
+        'lblCookingItem9
         '
-        Me.lblCookingTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblCookingTest9.AutoSize = True
-        Me.lblCookingTest9.Text = "Seafood Stew"
-        Me.lblCookingTest9.Name = "lblCookingTest9"
+        Me.lblCookingItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblCookingItem9.AutoSize = True
+        Me.lblCookingItem9.Text = "Seafood Stew"
+        Me.lblCookingItem9.Name = "lblCookingItem9"
         '
-        'lblCookingTest6
+        'lblCookingItem6
         '
-        Me.lblCookingTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblCookingTest6.AutoSize = True
-        Me.lblCookingTest6.Text = "Yagudo Drink"
-        Me.lblCookingTest6.Name = "lblCookingTest6"
+        Me.lblCookingItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblCookingItem6.AutoSize = True
+        Me.lblCookingItem6.Text = "Yagudo Drink"
+        Me.lblCookingItem6.Name = "lblCookingItem6"
         '
-        'lblCookingTest5
+        'lblCookingItem5
         '
-        Me.lblCookingTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblCookingTest5.AutoSize = True
-        Me.lblCookingTest5.Text = "Apple Pie"
-        Me.lblCookingTest5.Name = "lblCookingTest5"
+        Me.lblCookingItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblCookingItem5.AutoSize = True
+        Me.lblCookingItem5.Text = "Apple Pie"
+        Me.lblCookingItem5.Name = "lblCookingItem5"
         '
-        'lblCookingTest4
+        'lblCookingItem4
         '
-        Me.lblCookingTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblCookingTest4.AutoSize = True
-        Me.lblCookingTest4.Text = "Meat Mithkabob"
-        Me.lblCookingTest4.Name = "lblCookingTest4"
+        Me.lblCookingItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblCookingItem4.AutoSize = True
+        Me.lblCookingItem4.Text = "Meat Mithkabob"
+        Me.lblCookingItem4.Name = "lblCookingItem4"
         '
-        'lblCookingTest3
+        'lblCookingItem3
         '
-        Me.lblCookingTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblCookingTest3.AutoSize = True
-        Me.lblCookingTest3.Text = "Vegetable Gruel"
-        Me.lblCookingTest3.Name = "lblCookingTest3"
+        Me.lblCookingItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblCookingItem3.AutoSize = True
+        Me.lblCookingItem3.Text = "Vegetable Gruel"
+        Me.lblCookingItem3.Name = "lblCookingItem3"
         '
-        'lblCookingTest2
+        'lblCookingItem2
         '
-        Me.lblCookingTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblCookingTest2.AutoSize = True
-        Me.lblCookingTest2.Text = "Pea Soup"
-        Me.lblCookingTest2.Name = "lblCookingTest2"
+        Me.lblCookingItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblCookingItem2.AutoSize = True
+        Me.lblCookingItem2.Text = "Pea Soup"
+        Me.lblCookingItem2.Name = "lblCookingItem2"
         '
-        'lblCookingTest1
+        'lblCookingItem1
         '
-        Me.lblCookingTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblCookingTest1.AutoSize = True
-        Me.lblCookingTest1.Text = "Salmon Sub Sandwich"
-        Me.lblCookingTest1.Name = "lblCookingTest1"
+        Me.lblCookingItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblCookingItem1.AutoSize = True
+        Me.lblCookingItem1.Text = "Salmon Sub Sandwich"
+        Me.lblCookingItem1.Name = "lblCookingItem1"
         '
         'Label1126
         '
@@ -1427,15 +1427,15 @@ Partial Class frmCrafting
         '
         'GroupBox463
         '
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest8)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest7)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest9)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest6)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest5)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest4)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest3)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest2)
-        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingTest1)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem8)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem7)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem9)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem6)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem5)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem4)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem3)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem2)
+        Me.GroupBox463.Controls.Add(Me.lblGoldsmithingItem1)
         Me.GroupBox463.Controls.Add(Me.Label1142)
         Me.GroupBox463.Controls.Add(Me.Label1143)
         Me.GroupBox463.Controls.Add(Me.Label1144)
@@ -1443,68 +1443,68 @@ Partial Class frmCrafting
         Me.GroupBox463.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox463.Name = "GroupBox463"
         '
-        'lblGoldsmithingTest8
+        'lblGoldsmithingItem8
         '
-        Me.lblGoldsmithingTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblGoldsmithingTest8.AutoSize = True
-        Me.lblGoldsmithingTest8.Text = "Torque"
-        Me.lblGoldsmithingTest8.Name = "lblGoldsmithingTest8"
+        Me.lblGoldsmithingItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblGoldsmithingItem8.AutoSize = True
+        Me.lblGoldsmithingItem8.Text = "Torque"
+        Me.lblGoldsmithingItem8.Name = "lblGoldsmithingItem8"
         '
-        'lblGoldsmithingTest7
+        'lblGoldsmithingItem7
         '
-        Me.lblGoldsmithingTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblGoldsmithingTest7.AutoSize = True
-        Me.lblGoldsmithingTest7.Text = "Mythril Breastplate"
-        Me.lblGoldsmithingTest7.Name = "lblGoldsmithingTest7"
+        Me.lblGoldsmithingItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblGoldsmithingItem7.AutoSize = True
+        Me.lblGoldsmithingItem7.Text = "Mythril Breastplate"
+        Me.lblGoldsmithingItem7.Name = "lblGoldsmithingItem7"
         '
-        'lblGoldsmithingTest9
+        'lblGoldsmithingItem9
         '
-        Me.lblGoldsmithingTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblGoldsmithingTest9.AutoSize = True
-        Me.lblGoldsmithingTest9.Text = "Colichemarde"
-        Me.lblGoldsmithingTest9.Name = "lblGoldsmithingTest9"
+        Me.lblGoldsmithingItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblGoldsmithingItem9.AutoSize = True
+        Me.lblGoldsmithingItem9.Text = "Colichemarde"
+        Me.lblGoldsmithingItem9.Name = "lblGoldsmithingItem9"
         '
-        'lblGoldsmithingTest6
+        'lblGoldsmithingItem6
         '
-        Me.lblGoldsmithingTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblGoldsmithingTest6.AutoSize = True
-        Me.lblGoldsmithingTest6.Text = "Mythril Gorget"
-        Me.lblGoldsmithingTest6.Name = "lblGoldsmithingTest6"
+        Me.lblGoldsmithingItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblGoldsmithingItem6.AutoSize = True
+        Me.lblGoldsmithingItem6.Text = "Mythril Gorget"
+        Me.lblGoldsmithingItem6.Name = "lblGoldsmithingItem6"
         '
-        'lblGoldsmithingTest5
+        'lblGoldsmithingItem5
         '
-        Me.lblGoldsmithingTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblGoldsmithingTest5.AutoSize = True
-        Me.lblGoldsmithingTest5.Text = "Mythril Ring"
-        Me.lblGoldsmithingTest5.Name = "lblGoldsmithingTest5"
+        Me.lblGoldsmithingItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblGoldsmithingItem5.AutoSize = True
+        Me.lblGoldsmithingItem5.Text = "Mythril Ring"
+        Me.lblGoldsmithingItem5.Name = "lblGoldsmithingItem5"
         '
-        'lblGoldsmithingTest4
+        'lblGoldsmithingItem4
         '
-        Me.lblGoldsmithingTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblGoldsmithingTest4.AutoSize = True
-        Me.lblGoldsmithingTest4.Text = "Chain Gorget"
-        Me.lblGoldsmithingTest4.Name = "lblGoldsmithingTest4"
+        Me.lblGoldsmithingItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblGoldsmithingItem4.AutoSize = True
+        Me.lblGoldsmithingItem4.Text = "Chain Gorget"
+        Me.lblGoldsmithingItem4.Name = "lblGoldsmithingItem4"
         '
-        'lblGoldsmithingTest3
+        'lblGoldsmithingItem3
         '
-        Me.lblGoldsmithingTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblGoldsmithingTest3.AutoSize = True
-        Me.lblGoldsmithingTest3.Text = "Silver Hairpin"
-        Me.lblGoldsmithingTest3.Name = "lblGoldsmithingTest3"
+        Me.lblGoldsmithingItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblGoldsmithingItem3.AutoSize = True
+        Me.lblGoldsmithingItem3.Text = "Silver Hairpin"
+        Me.lblGoldsmithingItem3.Name = "lblGoldsmithingItem3"
         '
-        'lblGoldsmithingTest2
+        'lblGoldsmithingItem2
         '
-        Me.lblGoldsmithingTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblGoldsmithingTest2.AutoSize = True
-        Me.lblGoldsmithingTest2.Text = "Brass Hairpin"
-        Me.lblGoldsmithingTest2.Name = "lblGoldsmithingTest2"
+        Me.lblGoldsmithingItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblGoldsmithingItem2.AutoSize = True
+        Me.lblGoldsmithingItem2.Text = "Brass Hairpin"
+        Me.lblGoldsmithingItem2.Name = "lblGoldsmithingItem2"
         '
-        'lblGoldsmithingTest1
+        'lblGoldsmithingItem1
         '
-        Me.lblGoldsmithingTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblGoldsmithingTest1.AutoSize = True
-        Me.lblGoldsmithingTest1.Text = "Copper Hairpin"
-        Me.lblGoldsmithingTest1.Name = "lblGoldsmithingTest1"
+        Me.lblGoldsmithingItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblGoldsmithingItem1.AutoSize = True
+        Me.lblGoldsmithingItem1.Text = "Copper Hairpin"
+        Me.lblGoldsmithingItem1.Name = "lblGoldsmithingItem1"
         '
         'Label1142
         '
@@ -1588,15 +1588,15 @@ Partial Class frmCrafting
         '
         'GroupBox466
         '
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest8)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest7)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest9)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest6)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest5)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest4)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest3)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest2)
-        Me.GroupBox466.Controls.Add(Me.lblLeathercraftTest1)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem8)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem7)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem9)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem6)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem5)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem4)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem3)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem2)
+        Me.GroupBox466.Controls.Add(Me.lblLeathercraftItem1)
         Me.GroupBox466.Controls.Add(Me.Label1150)
         Me.GroupBox466.Controls.Add(Me.Label1151)
         Me.GroupBox466.Controls.Add(Me.Label1152)
@@ -1604,68 +1604,68 @@ Partial Class frmCrafting
         Me.GroupBox466.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox466.Name = "GroupBox466"
         '
-        'lblLeathercraftTest8
+        'lblLeathercraftItem8
         '
-        Me.lblLeathercraftTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblLeathercraftTest8.AutoSize = True
-        Me.lblLeathercraftTest8.Text = "Tiger Gloves"
-        Me.lblLeathercraftTest8.Name = "lblLeathercraftTest8"
+        Me.lblLeathercraftItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblLeathercraftItem8.AutoSize = True
+        Me.lblLeathercraftItem8.Text = "Tiger Gloves"
+        Me.lblLeathercraftItem8.Name = "lblLeathercraftItem8"
         '
-        'lblLeathercraftTest7
+        'lblLeathercraftItem7
         '
-        Me.lblLeathercraftTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblLeathercraftTest7.AutoSize = True
-        Me.lblLeathercraftTest7.Text = "Battle Boots"
-        Me.lblLeathercraftTest7.Name = "lblLeathercraftTest7"
+        Me.lblLeathercraftItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblLeathercraftItem7.AutoSize = True
+        Me.lblLeathercraftItem7.Text = "Battle Boots"
+        Me.lblLeathercraftItem7.Name = "lblLeathercraftItem7"
         '
-        'lblLeathercraftTest9
+        'lblLeathercraftItem9
         '
-        Me.lblLeathercraftTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblLeathercraftTest9.AutoSize = True
-        Me.lblLeathercraftTest9.Text = "Coeurl Mask"
-        Me.lblLeathercraftTest9.Name = "lblLeathercraftTest9"
+        Me.lblLeathercraftItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblLeathercraftItem9.AutoSize = True
+        Me.lblLeathercraftItem9.Text = "Coeurl Mask"
+        Me.lblLeathercraftItem9.Name = "lblLeathercraftItem9"
         '
-        'lblLeathercraftTest6
+        'lblLeathercraftItem6
         '
-        Me.lblLeathercraftTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblLeathercraftTest6.AutoSize = True
-        Me.lblLeathercraftTest6.Text = "Raptor Jerkin"
-        Me.lblLeathercraftTest6.Name = "lblLeathercraftTest6"
+        Me.lblLeathercraftItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblLeathercraftItem6.AutoSize = True
+        Me.lblLeathercraftItem6.Text = "Raptor Jerkin"
+        Me.lblLeathercraftItem6.Name = "lblLeathercraftItem6"
         '
-        'lblLeathercraftTest5
+        'lblLeathercraftItem5
         '
-        Me.lblLeathercraftTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblLeathercraftTest5.AutoSize = True
-        Me.lblLeathercraftTest5.Text = "Cuir Bouilli"
-        Me.lblLeathercraftTest5.Name = "lblLeathercraftTest5"
+        Me.lblLeathercraftItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblLeathercraftItem5.AutoSize = True
+        Me.lblLeathercraftItem5.Text = "Cuir Bouilli"
+        Me.lblLeathercraftItem5.Name = "lblLeathercraftItem5"
         '
-        'lblLeathercraftTest4
+        'lblLeathercraftItem4
         '
-        Me.lblLeathercraftTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblLeathercraftTest4.AutoSize = True
-        Me.lblLeathercraftTest4.Text = "Magic Belt"
-        Me.lblLeathercraftTest4.Name = "lblLeathercraftTest4"
+        Me.lblLeathercraftItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblLeathercraftItem4.AutoSize = True
+        Me.lblLeathercraftItem4.Text = "Magic Belt"
+        Me.lblLeathercraftItem4.Name = "lblLeathercraftItem4"
         '
-        'lblLeathercraftTest3
+        'lblLeathercraftItem3
         '
-        Me.lblLeathercraftTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblLeathercraftTest3.AutoSize = True
-        Me.lblLeathercraftTest3.Text = "Dhalmel Mantle"
-        Me.lblLeathercraftTest3.Name = "lblLeathercraftTest3"
+        Me.lblLeathercraftItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblLeathercraftItem3.AutoSize = True
+        Me.lblLeathercraftItem3.Text = "Dhalmel Mantle"
+        Me.lblLeathercraftItem3.Name = "lblLeathercraftItem3"
         '
-        'lblLeathercraftTest2
+        'lblLeathercraftItem2
         '
-        Me.lblLeathercraftTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblLeathercraftTest2.AutoSize = True
-        Me.lblLeathercraftTest2.Text = "Lizard Cesti"
-        Me.lblLeathercraftTest2.Name = "lblLeathercraftTest2"
+        Me.lblLeathercraftItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblLeathercraftItem2.AutoSize = True
+        Me.lblLeathercraftItem2.Text = "Lizard Cesti"
+        Me.lblLeathercraftItem2.Name = "lblLeathercraftItem2"
         '
-        'lblLeathercraftTest1
+        'lblLeathercraftItem1
         '
-        Me.lblLeathercraftTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblLeathercraftTest1.AutoSize = True
-        Me.lblLeathercraftTest1.Text = "Rabbit Mantle"
-        Me.lblLeathercraftTest1.Name = "lblLeathercraftTest1"
+        Me.lblLeathercraftItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblLeathercraftItem1.AutoSize = True
+        Me.lblLeathercraftItem1.Text = "Rabbit Mantle"
+        Me.lblLeathercraftItem1.Name = "lblLeathercraftItem1"
         '
         'Label1150
         '
@@ -1742,15 +1742,15 @@ Partial Class frmCrafting
         '
         'GroupBox469
         '
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest8)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest7)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest9)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest6)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest5)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest4)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest3)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest2)
-        Me.GroupBox469.Controls.Add(Me.lblSmithingTest1)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem8)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem7)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem9)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem6)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem5)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem4)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem3)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem2)
+        Me.GroupBox469.Controls.Add(Me.lblSmithingItem1)
         Me.GroupBox469.Controls.Add(Me.Label1158)
         Me.GroupBox469.Controls.Add(Me.Label1159)
         Me.GroupBox469.Controls.Add(Me.Label1160)
@@ -1758,68 +1758,68 @@ Partial Class frmCrafting
         Me.GroupBox469.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox469.Name = "GroupBox469"
         '
-        'lblSmithingTest8
+        'lblSmithingItem8
         '
-        Me.lblSmithingTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblSmithingTest8.AutoSize = True
-        Me.lblSmithingTest8.Text = "Bastard Sword"
-        Me.lblSmithingTest8.Name = "lblSmithingTest8"
+        Me.lblSmithingItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblSmithingItem8.AutoSize = True
+        Me.lblSmithingItem8.Text = "Bastard Sword"
+        Me.lblSmithingItem8.Name = "lblSmithingItem8"
         '
-        'lblSmithingTest7
+        'lblSmithingItem7
         '
-        Me.lblSmithingTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblSmithingTest7.AutoSize = True
-        Me.lblSmithingTest7.Text = "Bascinet"
-        Me.lblSmithingTest7.Name = "lblSmithingTest7"
+        Me.lblSmithingItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblSmithingItem7.AutoSize = True
+        Me.lblSmithingItem7.Text = "Bascinet"
+        Me.lblSmithingItem7.Name = "lblSmithingItem7"
         '
-        'lblSmithingTest9
+        'lblSmithingItem9
         '
-        Me.lblSmithingTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblSmithingTest9.AutoSize = True
-        Me.lblSmithingTest9.Text = "Celata"
-        Me.lblSmithingTest9.Name = "lblSmithingTest9"
+        Me.lblSmithingItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblSmithingItem9.AutoSize = True
+        Me.lblSmithingItem9.Text = "Celata"
+        Me.lblSmithingItem9.Name = "lblSmithingItem9"
         '
-        'lblSmithingTest6
+        'lblSmithingItem6
         '
-        Me.lblSmithingTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblSmithingTest6.AutoSize = True
-        Me.lblSmithingTest6.Text = "Darksteel Falchion"
-        Me.lblSmithingTest6.Name = "lblSmithingTest6"
+        Me.lblSmithingItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblSmithingItem6.AutoSize = True
+        Me.lblSmithingItem6.Text = "Darksteel Falchion"
+        Me.lblSmithingItem6.Name = "lblSmithingItem6"
         '
-        'lblSmithingTest5
+        'lblSmithingItem5
         '
-        Me.lblSmithingTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblSmithingTest5.AutoSize = True
-        Me.lblSmithingTest5.Text = "Mythril Pick"
-        Me.lblSmithingTest5.Name = "lblSmithingTest5"
+        Me.lblSmithingItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblSmithingItem5.AutoSize = True
+        Me.lblSmithingItem5.Text = "Mythril Pick"
+        Me.lblSmithingItem5.Name = "lblSmithingItem5"
         '
-        'lblSmithingTest4
+        'lblSmithingItem4
         '
-        Me.lblSmithingTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblSmithingTest4.AutoSize = True
-        Me.lblSmithingTest4.Text = "War Pick"
-        Me.lblSmithingTest4.Name = "lblSmithingTest4"
+        Me.lblSmithingItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblSmithingItem4.AutoSize = True
+        Me.lblSmithingItem4.Text = "War Pick"
+        Me.lblSmithingItem4.Name = "lblSmithingItem4"
         '
-        'lblSmithingTest3
+        'lblSmithingItem3
         '
-        Me.lblSmithingTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblSmithingTest3.AutoSize = True
-        Me.lblSmithingTest3.Text = "Bilbo"
-        Me.lblSmithingTest3.Name = "lblSmithingTest3"
+        Me.lblSmithingItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblSmithingItem3.AutoSize = True
+        Me.lblSmithingItem3.Text = "Bilbo"
+        Me.lblSmithingItem3.Name = "lblSmithingItem3"
         '
-        'lblSmithingTest2
+        'lblSmithingItem2
         '
-        Me.lblSmithingTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblSmithingTest2.AutoSize = True
-        Me.lblSmithingTest2.Text = "Aspis"
-        Me.lblSmithingTest2.Name = "lblSmithingTest2"
+        Me.lblSmithingItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblSmithingItem2.AutoSize = True
+        Me.lblSmithingItem2.Text = "Aspis"
+        Me.lblSmithingItem2.Name = "lblSmithingItem2"
         '
-        'lblSmithingTest1
+        'lblSmithingItem1
         '
-        Me.lblSmithingTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblSmithingTest1.AutoSize = True
-        Me.lblSmithingTest1.Text = "Xiphos"
-        Me.lblSmithingTest1.Name = "lblSmithingTest1"
+        Me.lblSmithingItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblSmithingItem1.AutoSize = True
+        Me.lblSmithingItem1.Text = "Xiphos"
+        Me.lblSmithingItem1.Name = "lblSmithingItem1"
         '
         'Label1158
         '
@@ -1910,15 +1910,15 @@ Partial Class frmCrafting
         '
         'GroupBox472
         '
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest8)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest7)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest9)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest6)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest5)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest4)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest3)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest2)
-        Me.GroupBox472.Controls.Add(Me.lblWoodworkingTest1)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem8)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem7)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem9)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem6)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem5)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem4)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem3)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem2)
+        Me.GroupBox472.Controls.Add(Me.lblWoodworkingItem1)
         Me.GroupBox472.Controls.Add(Me.Label1166)
         Me.GroupBox472.Controls.Add(Me.Label1167)
         Me.GroupBox472.Controls.Add(Me.Label1168)
@@ -1926,68 +1926,68 @@ Partial Class frmCrafting
         Me.GroupBox472.Size = New System.Drawing.Size(280, 316)
         Me.GroupBox472.Name = "GroupBox472"
         '
-        'lblWoodworkingTest8
+        'lblWoodworkingItem8
         '
-        Me.lblWoodworkingTest8.Location = New System.Drawing.Point(10, 188)
-        Me.lblWoodworkingTest8.AutoSize = True
-        Me.lblWoodworkingTest8.Text = "Commode"
-        Me.lblWoodworkingTest8.Name = "lblWoodworkingTest8"
+        Me.lblWoodworkingItem8.Location = New System.Drawing.Point(10, 188)
+        Me.lblWoodworkingItem8.AutoSize = True
+        Me.lblWoodworkingItem8.Text = "Commode"
+        Me.lblWoodworkingItem8.Name = "lblWoodworkingItem8"
         '
-        'lblWoodworkingTest7
+        'lblWoodworkingItem7
         '
-        Me.lblWoodworkingTest7.Location = New System.Drawing.Point(10, 164)
-        Me.lblWoodworkingTest7.AutoSize = True
-        Me.lblWoodworkingTest7.Text = "Ebony Wand"
-        Me.lblWoodworkingTest7.Name = "lblWoodworkingTest7"
+        Me.lblWoodworkingItem7.Location = New System.Drawing.Point(10, 164)
+        Me.lblWoodworkingItem7.AutoSize = True
+        Me.lblWoodworkingItem7.Text = "Ebony Wand"
+        Me.lblWoodworkingItem7.Name = "lblWoodworkingItem7"
         '
-        'lblWoodworkingTest9
+        'lblWoodworkingItem9
         '
-        Me.lblWoodworkingTest9.Location = New System.Drawing.Point(10, 212)
-        Me.lblWoodworkingTest9.AutoSize = True
-        Me.lblWoodworkingTest9.Text = "Mythic Pole"
-        Me.lblWoodworkingTest9.Name = "lblWoodworkingTest9"
+        Me.lblWoodworkingItem9.Location = New System.Drawing.Point(10, 212)
+        Me.lblWoodworkingItem9.AutoSize = True
+        Me.lblWoodworkingItem9.Text = "Mythic Pole"
+        Me.lblWoodworkingItem9.Name = "lblWoodworkingItem9"
         '
-        'lblWoodworkingTest6
+        'lblWoodworkingItem6
         '
-        Me.lblWoodworkingTest6.Location = New System.Drawing.Point(10, 140)
-        Me.lblWoodworkingTest6.AutoSize = True
-        Me.lblWoodworkingTest6.Text = "Kaman"
-        Me.lblWoodworkingTest6.Name = "lblWoodworkingTest6"
+        Me.lblWoodworkingItem6.Location = New System.Drawing.Point(10, 140)
+        Me.lblWoodworkingItem6.AutoSize = True
+        Me.lblWoodworkingItem6.Text = "Kaman"
+        Me.lblWoodworkingItem6.Name = "lblWoodworkingItem6"
         '
-        'lblWoodworkingTest5
+        'lblWoodworkingItem5
         '
-        Me.lblWoodworkingTest5.Location = New System.Drawing.Point(10, 116)
-        Me.lblWoodworkingTest5.AutoSize = True
-        Me.lblWoodworkingTest5.Text = "Rose Wand"
-        Me.lblWoodworkingTest5.Name = "lblWoodworkingTest5"
+        Me.lblWoodworkingItem5.Location = New System.Drawing.Point(10, 116)
+        Me.lblWoodworkingItem5.AutoSize = True
+        Me.lblWoodworkingItem5.Text = "Rose Wand"
+        Me.lblWoodworkingItem5.Name = "lblWoodworkingItem5"
         '
-        'lblWoodworkingTest4
+        'lblWoodworkingItem4
         '
-        Me.lblWoodworkingTest4.Location = New System.Drawing.Point(10, 92)
-        Me.lblWoodworkingTest4.AutoSize = True
-        Me.lblWoodworkingTest4.Text = "Traversiere"
-        Me.lblWoodworkingTest4.Name = "lblWoodworkingTest4"
+        Me.lblWoodworkingItem4.Location = New System.Drawing.Point(10, 92)
+        Me.lblWoodworkingItem4.AutoSize = True
+        Me.lblWoodworkingItem4.Text = "Traversiere"
+        Me.lblWoodworkingItem4.Name = "lblWoodworkingItem4"
         '
-        'lblWoodworkingTest3
+        'lblWoodworkingItem3
         '
-        Me.lblWoodworkingTest3.Location = New System.Drawing.Point(10, 68)
-        Me.lblWoodworkingTest3.AutoSize = True
-        Me.lblWoodworkingTest3.Text = "Harp"
-        Me.lblWoodworkingTest3.Name = "lblWoodworkingTest3"
+        Me.lblWoodworkingItem3.Location = New System.Drawing.Point(10, 68)
+        Me.lblWoodworkingItem3.AutoSize = True
+        Me.lblWoodworkingItem3.Text = "Harp"
+        Me.lblWoodworkingItem3.Name = "lblWoodworkingItem3"
         '
-        'lblWoodworkingTest2
+        'lblWoodworkingItem2
         '
-        Me.lblWoodworkingTest2.Location = New System.Drawing.Point(10, 44)
-        Me.lblWoodworkingTest2.AutoSize = True
-        Me.lblWoodworkingTest2.Text = "Maple Table"
-        Me.lblWoodworkingTest2.Name = "lblWoodworkingTest2"
+        Me.lblWoodworkingItem2.Location = New System.Drawing.Point(10, 44)
+        Me.lblWoodworkingItem2.AutoSize = True
+        Me.lblWoodworkingItem2.Text = "Maple Table"
+        Me.lblWoodworkingItem2.Name = "lblWoodworkingItem2"
         '
-        'lblWoodworkingTest1
+        'lblWoodworkingItem1
         '
-        Me.lblWoodworkingTest1.Location = New System.Drawing.Point(10, 20)
-        Me.lblWoodworkingTest1.AutoSize = True
-        Me.lblWoodworkingTest1.Text = "Workbench"
-        Me.lblWoodworkingTest1.Name = "lblWoodworkingTest1"
+        Me.lblWoodworkingItem1.Location = New System.Drawing.Point(10, 20)
+        Me.lblWoodworkingItem1.AutoSize = True
+        Me.lblWoodworkingItem1.Text = "Workbench"
+        Me.lblWoodworkingItem1.Name = "lblWoodworkingItem1"
         '
         'Label1166
         '

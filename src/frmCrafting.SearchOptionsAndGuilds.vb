@@ -422,275 +422,275 @@ Partial Public Class frmCrafting
 
 #End Region
 
-#Region " Alchemy Testing "
+#Region " Alchemy Items "
 
-    Private Sub lblAlchemyTest1_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest1.Click
+    Private Sub lblAlchemyItem1_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem1.Click
         ' The number picks the craft; the regions number them 1 to 8 in alphabetical order,
         ' Alchemy 1 through Woodworking 8.
         UseCraftingSearch("Animal Glue", 1)
     End Sub
-    Private Sub lblAlchemyTest2_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest2.Click
+    Private Sub lblAlchemyItem2_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem2.Click
         UseCraftingSearch("Poison Potion", 1)
     End Sub
-    Private Sub lblAlchemyTest3_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest3.Click
+    Private Sub lblAlchemyItem3_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem3.Click
         UseCraftingSearch("Blinding Potion", 1)
     End Sub
-    Private Sub lblAlchemyTest4_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest4.Click
+    Private Sub lblAlchemyItem4_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem4.Click
         UseCraftingSearch("Firesand", 1)
     End Sub
-    Private Sub lblAlchemyTest5_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest5.Click
+    Private Sub lblAlchemyItem5_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem5.Click
         UseCraftingSearch("Fire Sword", 1)
     End Sub
-    Private Sub lblAlchemyTest6_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest6.Click
+    Private Sub lblAlchemyItem6_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem6.Click
         UseCraftingSearch("Hi-Potion", 1)
     End Sub
-    Private Sub lblAlchemyTest7_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest7.Click
+    Private Sub lblAlchemyItem7_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem7.Click
         UseCraftingSearch("Acid Kukri", 1)
     End Sub
-    Private Sub lblAlchemyTest8_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest8.Click
+    Private Sub lblAlchemyItem8_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem8.Click
         UseCraftingSearch("X-Potion", 1)
     End Sub
-    Private Sub lblAlchemyTest9_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyTest9.Click
+    Private Sub lblAlchemyItem9_Click(sender As System.Object, e As System.EventArgs) Handles lblAlchemyItem9.Click
         UseCraftingSearch("Bloody Sword", 1)
     End Sub
 
 #End Region
 
-#Region " Bonecraft Testing "
+#Region " Bonecraft Items "
 
-    Private Sub lblBonecraftTest1_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest1.Click
+    Private Sub lblBonecraftItem1_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem1.Click
         UseCraftingSearch("Shell Ring", 2)
     End Sub
 
-    Private Sub lblBonecraftTest2_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest2.Click
+    Private Sub lblBonecraftItem2_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem2.Click
         UseCraftingSearch("Bone Ring", 2)
     End Sub
 
-    Private Sub lblBonecraftTest3_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest3.Click
+    Private Sub lblBonecraftItem3_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem3.Click
         UseCraftingSearch("Beetle Earring", 2)
     End Sub
 
-    Private Sub lblBonecraftTest4_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest4.Click
+    Private Sub lblBonecraftItem4_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem4.Click
         UseCraftingSearch("Horn Ring", 2)
     End Sub
 
-    Private Sub lblBonecraftTest5_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest5.Click
+    Private Sub lblBonecraftItem5_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem5.Click
         UseCraftingSearch("Carapace Gorget", 2)
     End Sub
 
-    Private Sub lblBonecraftTest6_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest6.Click
+    Private Sub lblBonecraftItem6_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem6.Click
         UseCraftingSearch("Astragalos", 2)
     End Sub
 
-    Private Sub lblBonecraftTest7_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest7.Click
+    Private Sub lblBonecraftItem7_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem7.Click
         UseCraftingSearch("Bone Patas", 2)
     End Sub
 
-    Private Sub lblBonecraftTest8_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest8.Click
+    Private Sub lblBonecraftItem8_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem8.Click
         UseCraftingSearch("Coral Hairpin", 2)
     End Sub
 
-    Private Sub lblBonecraftTest9_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftTest9.Click
+    Private Sub lblBonecraftItem9_Click(sender As Object, e As System.EventArgs) Handles lblBonecraftItem9.Click
         UseCraftingSearch("Coral Bangles", 2)
     End Sub
 
 #End Region
 
-#Region " Clothcraft Testing "
+#Region " Clothcraft Items "
 
-    Private Sub lblClothcraftTest1_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest1.Click
+    Private Sub lblClothcraftItem1_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem1.Click
         UseCraftingSearch("Cape", 3)
     End Sub
-    Private Sub lblClothcraftTest2_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest2.Click
+    Private Sub lblClothcraftItem2_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem2.Click
         UseCraftingSearch("Cotton Cape", 3)
     End Sub
-    Private Sub lblClothcraftTest3_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest3.Click
+    Private Sub lblClothcraftItem3_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem3.Click
         UseCraftingSearch("Heko Obi", 3)
     End Sub
-    Private Sub lblClothcraftTest4_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest4.Click
+    Private Sub lblClothcraftItem4_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem4.Click
         UseCraftingSearch("Feather Collar", 3)
     End Sub
-    Private Sub lblClothcraftTest5_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest5.Click
+    Private Sub lblClothcraftItem5_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem5.Click
         UseCraftingSearch("Wool Bracers", 3)
     End Sub
-    Private Sub lblClothcraftTest6_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest6.Click
+    Private Sub lblClothcraftItem6_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem6.Click
         UseCraftingSearch("Red Cape", 3)
     End Sub
-    Private Sub lblClothcraftTest7_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest7.Click
+    Private Sub lblClothcraftItem7_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem7.Click
         UseCraftingSearch("Wool Doublet", 3)
     End Sub
-    Private Sub lblClothcraftTest8_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest8.Click
+    Private Sub lblClothcraftItem8_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem8.Click
         UseCraftingSearch("Silk Cloak", 3)
     End Sub
-    Private Sub lblClothcraftTest9_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftTest9.Click
+    Private Sub lblClothcraftItem9_Click(sender As System.Object, e As System.EventArgs) Handles lblClothcraftItem9.Click
         UseCraftingSearch("Arhat's Hakama", 3)
     End Sub
 
 #End Region
 
-#Region " Cooking Testing "
+#Region " Cooking Items "
 
-    Private Sub lblCookingTest1_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest1.Click
+    Private Sub lblCookingItem1_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem1.Click
         UseCraftingSearch("Salmon Sub Sandwich", 4)
     End Sub
 
-    Private Sub lblCookingTest2_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest2.Click
+    Private Sub lblCookingItem2_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem2.Click
         UseCraftingSearch("Pea Soup", 4)
     End Sub
 
-    Private Sub lblCookingTest3_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest3.Click
+    Private Sub lblCookingItem3_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem3.Click
         UseCraftingSearch("Vegetable Gruel", 4)
     End Sub
 
-    Private Sub lblCookingTest4_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest4.Click
+    Private Sub lblCookingItem4_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem4.Click
         UseCraftingSearch("Meat Mithkabob", 4)
     End Sub
 
-    Private Sub lblCookingTest5_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest5.Click
+    Private Sub lblCookingItem5_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem5.Click
         UseCraftingSearch("Apple Pie", 4)
     End Sub
 
-    Private Sub lblCookingTest6_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest6.Click
+    Private Sub lblCookingItem6_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem6.Click
         UseCraftingSearch("Yagudo Drink", 4)
     End Sub
 
-    Private Sub lblCookingTest7_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest7.Click
+    Private Sub lblCookingItem7_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem7.Click
         UseCraftingSearch("Raisin Bread", 4)
     End Sub
 
-    Private Sub lblCookingTest8_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest8.Click
+    Private Sub lblCookingItem8_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem8.Click
         UseCraftingSearch("Whitefish Stew", 4)
     End Sub
 
-    Private Sub lblCookingTest9_Click(sender As Object, e As System.EventArgs) Handles lblCookingTest9.Click
+    Private Sub lblCookingItem9_Click(sender As Object, e As System.EventArgs) Handles lblCookingItem9.Click
         UseCraftingSearch("Seafood Stew", 4)
     End Sub
 
 #End Region
 
-#Region " Goldsmithing Testing "
+#Region " Goldsmithing Items "
 
-    Private Sub lblGoldsmithingTest1_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest1.Click
+    Private Sub lblGoldsmithingItem1_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem1.Click
         UseCraftingSearch("Copper Hairpin", 5)
     End Sub
-    Private Sub lblGoldsmithingTest2_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest2.Click
+    Private Sub lblGoldsmithingItem2_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem2.Click
         UseCraftingSearch("Brass Hairpin", 5)
     End Sub
-    Private Sub lblGoldsmithingTest3_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest3.Click
+    Private Sub lblGoldsmithingItem3_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem3.Click
         UseCraftingSearch("Silver Hairpin", 5)
     End Sub
-    Private Sub lblGoldsmithingTest4_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest4.Click
+    Private Sub lblGoldsmithingItem4_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem4.Click
         UseCraftingSearch("Chain Gorget", 5)
     End Sub
-    Private Sub lblGoldsmithingTest5_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest5.Click
+    Private Sub lblGoldsmithingItem5_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem5.Click
         UseCraftingSearch("Mythril Ring", 5)
     End Sub
-    Private Sub lblGoldsmithingTest6_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest6.Click
+    Private Sub lblGoldsmithingItem6_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem6.Click
         UseCraftingSearch("Mythril Gorget", 5)
     End Sub
-    Private Sub lblGoldsmithingTest7_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest7.Click
+    Private Sub lblGoldsmithingItem7_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem7.Click
         UseCraftingSearch("Mythril Breastplate", 5)
     End Sub
-    Private Sub lblGoldsmithingTest8_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest8.Click
+    Private Sub lblGoldsmithingItem8_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem8.Click
         UseCraftingSearch("Torque", 5)
     End Sub
-    Private Sub lblGoldsmithingTest9_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingTest9.Click
+    Private Sub lblGoldsmithingItem9_Click(sender As System.Object, e As System.EventArgs) Handles lblGoldsmithingItem9.Click
         UseCraftingSearch("Colichemarde", 5)
     End Sub
 
 #End Region
 
-#Region " Leathercraft Testing "
+#Region " Leathercraft Items "
 
-    Private Sub lblLeathercraftTest1_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest1.Click
+    Private Sub lblLeathercraftItem1_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem1.Click
         UseCraftingSearch("Rabbit Mantle", 6)
     End Sub
-    Private Sub lblLeathercraftTest2_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest2.Click
+    Private Sub lblLeathercraftItem2_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem2.Click
         UseCraftingSearch("Lizard Cesti", 6)
     End Sub
-    Private Sub lblLeathercraftTest3_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest3.Click
+    Private Sub lblLeathercraftItem3_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem3.Click
         UseCraftingSearch("Dhalmel Mantle", 6)
     End Sub
-    Private Sub lblLeathercraftTest4_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest4.Click
+    Private Sub lblLeathercraftItem4_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem4.Click
         UseCraftingSearch("Magic Belt", 6)
     End Sub
-    Private Sub lblLeathercraftTest5_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest5.Click
+    Private Sub lblLeathercraftItem5_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem5.Click
         UseCraftingSearch("Cuir Bouilli", 6)
     End Sub
-    Private Sub lblLeathercraftTest6_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest6.Click
+    Private Sub lblLeathercraftItem6_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem6.Click
         UseCraftingSearch("Raptor Jerkin", 6)
     End Sub
-    Private Sub lblLeathercraftTest7_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest7.Click
+    Private Sub lblLeathercraftItem7_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem7.Click
         UseCraftingSearch("Battle Boots", 6)
     End Sub
-    Private Sub lblLeathercraftTest8_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest8.Click
+    Private Sub lblLeathercraftItem8_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem8.Click
         UseCraftingSearch("Tiger Gloves", 6)
     End Sub
-    Private Sub lblLeathercraftTest9_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftTest9.Click
+    Private Sub lblLeathercraftItem9_Click(sender As System.Object, e As System.EventArgs) Handles lblLeathercraftItem9.Click
         UseCraftingSearch("Coeurl Mask", 6)
     End Sub
 
 #End Region
 
-#Region " Smithing Testing "
+#Region " Smithing Items "
 
-    Private Sub lblSmithingTest1_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest1.Click
+    Private Sub lblSmithingItem1_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem1.Click
         UseCraftingSearch("Xiphos", 7)
     End Sub
-    Private Sub lblSmithingTest2_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest2.Click
+    Private Sub lblSmithingItem2_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem2.Click
         UseCraftingSearch("Aspis", 7)
     End Sub
-    Private Sub lblSmithingTest3_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest3.Click
+    Private Sub lblSmithingItem3_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem3.Click
         UseCraftingSearch("Bilbo", 7)
     End Sub
-    Private Sub lblSmithingTest4_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest4.Click
+    Private Sub lblSmithingItem4_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem4.Click
         UseCraftingSearch("War Pick", 7)
     End Sub
-    Private Sub lblSmithingTest5_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest5.Click
+    Private Sub lblSmithingItem5_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem5.Click
         UseCraftingSearch("Mythril Pick", 7)
     End Sub
-    Private Sub lblSmithingTest6_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest6.Click
+    Private Sub lblSmithingItem6_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem6.Click
         UseCraftingSearch("Darksteel Falchion", 7)
     End Sub
-    Private Sub lblSmithingTest7_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest7.Click
+    Private Sub lblSmithingItem7_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem7.Click
         UseCraftingSearch("Bascinet", 7)
     End Sub
-    Private Sub lblSmithingTest8_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest8.Click
+    Private Sub lblSmithingItem8_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem8.Click
         UseCraftingSearch("Bastard Sword", 7)
     End Sub
-    Private Sub lblSmithingTest9_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingTest9.Click
+    Private Sub lblSmithingItem9_Click(sender As System.Object, e As System.EventArgs) Handles lblSmithingItem9.Click
         UseCraftingSearch("Celata", 7)
     End Sub
 
 #End Region
 
-#Region " Woodworking Testing "
+#Region " Woodworking Items "
 
-    Private Sub lblWoodworkingTest1_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest1.Click
+    Private Sub lblWoodworkingItem1_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem1.Click
         UseCraftingSearch("Workbench", 8)
     End Sub
-    Private Sub lblWoodworkingTest2_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest2.Click
+    Private Sub lblWoodworkingItem2_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem2.Click
         UseCraftingSearch("Maple Table", 8)
     End Sub
-    Private Sub lblWoodworkingTest3_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest3.Click
+    Private Sub lblWoodworkingItem3_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem3.Click
         UseCraftingSearch("Harp", 8)
     End Sub
-    Private Sub lblWoodworkingTest4_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest4.Click
+    Private Sub lblWoodworkingItem4_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem4.Click
         UseCraftingSearch("Traversiere", 8)
     End Sub
-    Private Sub lblWoodworkingTest5_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest5.Click
+    Private Sub lblWoodworkingItem5_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem5.Click
         UseCraftingSearch("Rose Wand", 8)
     End Sub
-    Private Sub lblWoodworkingTest6_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest6.Click
+    Private Sub lblWoodworkingItem6_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem6.Click
         UseCraftingSearch("Kaman", 8)
     End Sub
-    Private Sub lblWoodworkingTest7_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest7.Click
+    Private Sub lblWoodworkingItem7_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem7.Click
         UseCraftingSearch("Ebony Wand", 8)
     End Sub
-    Private Sub lblWoodworkingTest8_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest8.Click
+    Private Sub lblWoodworkingItem8_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem8.Click
         UseCraftingSearch("Commode", 8)
     End Sub
-    Private Sub lblWoodworkingTest9_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingTest9.Click
+    Private Sub lblWoodworkingItem9_Click(sender As System.Object, e As System.EventArgs) Handles lblWoodworkingItem9.Click
         UseCraftingSearch("Mythic Pole", 8)
     End Sub
 

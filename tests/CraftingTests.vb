@@ -94,8 +94,8 @@ Public Class CraftingTests
     <Fact>
     Public Sub ItemLabelSearchesItsItemInItsCraft()
         Crafting.tabCCrafting.SelectedTab = Crafting.tabCraftingGuildInformation
-        Assert.Equal("Rose Wand", Crafting.lblWoodworkingTest5.Text)
-        Raise(Crafting.lblWoodworkingTest5, "OnClick", EventArgs.Empty)
+        Assert.Equal("Rose Wand", Crafting.lblWoodworkingItem5.Text)
+        Raise(Crafting.lblWoodworkingItem5, "OnClick", EventArgs.Empty)
         Assert.Same(Crafting.tabCraftingSearch, Crafting.tabCCrafting.SelectedTab)
         Assert.Equal("Woodworking", Crafting.cmbCraftingSearch.Text)
         Assert.StartsWith("Found 1 result in ", Results)
