@@ -153,7 +153,7 @@ Partial Public Class frmWoW
 
     End Sub
 
-    Private Sub cmbResolution_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbResolution.Click
+    Private Sub butResolution_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butResolution.Click
         CalculateResolutionDifference()
     End Sub
 

@@ -299,7 +299,7 @@ Partial Class frmWoW
         Me.CheckedListBox1 = New System.Windows.Forms.CheckedListBox()
         Me.TabPage8 = New System.Windows.Forms.TabPage()
         Me.txtResolutionOther = New System.Windows.Forms.TextBox()
-        Me.cmbResolution = New System.Windows.Forms.Button()
+        Me.butResolution = New System.Windows.Forms.Button()
         Me.txtResolutionEnd = New System.Windows.Forms.TextBox()
         Me.txtResolutionStart = New System.Windows.Forms.TextBox()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
@@ -3371,7 +3371,7 @@ Partial Class frmWoW
         '
         Me.TabPage8.BackColor = System.Drawing.SystemColors.Control
         Me.TabPage8.Controls.Add(Me.txtResolutionOther)
-        Me.TabPage8.Controls.Add(Me.cmbResolution)
+        Me.TabPage8.Controls.Add(Me.butResolution)
         Me.TabPage8.Controls.Add(Me.txtResolutionEnd)
         Me.TabPage8.Controls.Add(Me.txtResolutionStart)
         Me.TabPage8.Controls.Add(Me.TextBox3)
@@ -3389,14 +3389,14 @@ Partial Class frmWoW
         Me.txtResolutionOther.Size = New System.Drawing.Size(100, 21)
         Me.txtResolutionOther.TabIndex = 5
         '
-        'cmbResolution
+        'butResolution
         '
-        Me.cmbResolution.Location = New System.Drawing.Point(440, 216)
-        Me.cmbResolution.Name = "cmbResolution"
-        Me.cmbResolution.Size = New System.Drawing.Size(75, 23)
-        Me.cmbResolution.TabIndex = 4
-        Me.cmbResolution.Text = "Button5"
-        Me.cmbResolution.UseVisualStyleBackColor = True
+        Me.butResolution.Location = New System.Drawing.Point(440, 216)
+        Me.butResolution.Name = "butResolution"
+        Me.butResolution.Size = New System.Drawing.Size(75, 23)
+        Me.butResolution.TabIndex = 4
+        Me.butResolution.Text = "Button5"
+        Me.butResolution.UseVisualStyleBackColor = True
         '
         'txtResolutionEnd
         '

@@ -31,11 +31,7 @@ Partial Public Class frmWoW
     Friend WithEvents CheckedListBox1 As System.Windows.Forms.CheckedListBox
     Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' This is a Button despite its prefix, so it raises Click and has no Items or
-    ''' SelectedIndexChanged.
-    ''' </summary>
-    Friend WithEvents cmbResolution As System.Windows.Forms.Button
+    Friend WithEvents butResolution As System.Windows.Forms.Button
     Friend WithEvents txtResolutionEnd As System.Windows.Forms.TextBox
     Friend WithEvents txtResolutionStart As System.Windows.Forms.TextBox
     Friend WithEvents txtResolutionOther As System.Windows.Forms.TextBox

@@ -161,7 +161,7 @@ Public Class WoWToolsTests
         WoW.txtResolutionStart.Text = "360"
         WoW.txtResolutionEnd.Text = "720"
         WoW.txtResolutionOther.Text = "1280"
-        WoW.cmbResolution.PerformClick()
+        WoW.butResolution.PerformClick()
         Assert.Equal("360: 0.5(640)", WoW.TextBox3.Lines.First())
         Assert.Equal("720: 1(1280)", WoW.TextBox3.Lines.Last(Function(l) l <> ""))
     End Sub
