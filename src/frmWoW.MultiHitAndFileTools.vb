@@ -157,7 +157,7 @@ Partial Public Class frmWoW
         CalculateResolutionDifference()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackup.Click
+    Private Sub btnBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackup.Click
         Dim NewestDir As FileInfo
 
         ' Only the direct subfolders of the source are listed, but each is dated by the newest
