@@ -44,9 +44,9 @@ Partial Public Class frmWoW
 
         'Get total experience when guild has 25 levels
         Dim totalGuildExperience As Integer = 0
-        Dim XPLevel3 As Integer = 0
-        Dim XPLevel9 As Integer = 0
-        Dim XPLevel13 As Integer = 0
+        Dim ExperienceToLevel12 As Integer = 0
+        Dim ExperienceToLevel20 As Integer = 0
+        Dim ExperienceToLevel15 As Integer = 0
         ' Sums entries 2 to 25, giving 855690, which fits easily in an Integer.
         For i As Integer = 2 To GuildLevels
             totalGuildExperience += GuildExperiencePerLevel(i)
@@ -55,27 +55,27 @@ Partial Public Class frmWoW
         ' Sums entries 2 to 12, giving 273620. Entries 2 to 20 give 598650, and entries 2 to 15
         ' give 383070.
         For i As Integer = 2 To 12
-            XPLevel3 += GuildExperiencePerLevel(i)
+            ExperienceToLevel12 += GuildExperiencePerLevel(i)
         Next
 
         For i As Integer = 2 To 20
-            XPLevel9 += GuildExperiencePerLevel(i)
+            ExperienceToLevel20 += GuildExperiencePerLevel(i)
         Next
 
         For i As Integer = 2 To 15
-            XPLevel13 += GuildExperiencePerLevel(i)
+            ExperienceToLevel15 += GuildExperiencePerLevel(i)
         Next
 
         ' VB's / divides as Double, so the ratio is not truncated to 0. CInt then rounds: 19128 /
         ' 34820 * 100 = 54.9, shown as 55.
         ProgressBar1.Value = CInt((19128 / GuildExperiencePerLevel(13)) * 100)
         ' (273620 + 19128) / 855690 * 100 = 34.2, which gives 34.
-        ProgressBar2.Value = CInt(((XPLevel3 + 19128) / totalGuildExperience) * 100)
+        ProgressBar2.Value = CInt(((ExperienceToLevel12 + 19128) / totalGuildExperience) * 100)
 
         ' Markers sit at a fraction of the bar width: 598650 / 855690 ≈ 0.70 here, 383070 / 855690
         ' ≈ 0.45 next, and 27025 / 34820 ≈ 0.78 of ProgressBar1.
-        Label35.Left = CInt((XPLevel9 / totalGuildExperience) * ProgressBar2.Width)
-        Label36.Left = CInt((XPLevel13 / totalGuildExperience) * ProgressBar2.Width)
+        Label35.Left = CInt((ExperienceToLevel20 / totalGuildExperience) * ProgressBar2.Width)
+        Label36.Left = CInt((ExperienceToLevel15 / totalGuildExperience) * ProgressBar2.Width)
         Label37.Left = CInt((27025 / GuildExperiencePerLevel(13)) * ProgressBar1.Width)
     End Sub
 
