@@ -432,7 +432,7 @@ Partial Public Class frmWoW
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub butCalculateZandalar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCalculateZandalar.Click
         CalculateZandalar()
     End Sub
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click

@@ -49,7 +49,7 @@ Partial Class frmWoW
     Friend WithEvents chkRep999Exalted As System.Windows.Forms.CheckBox
     Friend WithEvents chkRepUseValor As System.Windows.Forms.CheckBox
     Friend WithEvents chkRepHuman As System.Windows.Forms.CheckBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents butCalculateZandalar As System.Windows.Forms.Button
     Friend WithEvents prgRepExalted As System.Windows.Forms.ProgressBar
     Friend WithEvents prgRepRevered As System.Windows.Forms.ProgressBar
     Friend WithEvents prgRepHonored As System.Windows.Forms.ProgressBar

@@ -182,7 +182,7 @@ Partial Class frmWoW
         Me.txtRepCoin11 = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.butCalculateZandalar = New System.Windows.Forms.Button()
         Me.chkRep999Exalted = New System.Windows.Forms.CheckBox()
         Me.chkRepUseValor = New System.Windows.Forms.CheckBox()
         Me.chkRepHuman = New System.Windows.Forms.CheckBox()
@@ -2207,7 +2207,7 @@ Partial Class frmWoW
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.Button1)
+        Me.GroupBox4.Controls.Add(Me.butCalculateZandalar)
         Me.GroupBox4.Controls.Add(Me.chkRep999Exalted)
         Me.GroupBox4.Controls.Add(Me.chkRepUseValor)
         Me.GroupBox4.Controls.Add(Me.chkRepHuman)
@@ -2221,14 +2221,14 @@ Partial Class frmWoW
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Current"
         '
-        'Button1
+        'butCalculateZandalar
         '
-        Me.Button1.Location = New System.Drawing.Point(123, 69)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 64
-        Me.Button1.Text = "Button1"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.butCalculateZandalar.Location = New System.Drawing.Point(123, 69)
+        Me.butCalculateZandalar.Name = "butCalculateZandalar"
+        Me.butCalculateZandalar.Size = New System.Drawing.Size(75, 23)
+        Me.butCalculateZandalar.TabIndex = 64
+        Me.butCalculateZandalar.Text = "Button1"
+        Me.butCalculateZandalar.UseVisualStyleBackColor = True
         '
         'chkRep999Exalted
         '

@@ -78,7 +78,7 @@ Public Class WoWToolsTests
         WoW.txtRepCoin21.Text = "2" : WoW.txtRepCoin22.Text = "2" : WoW.txtRepCoin23.Text = "2"
         WoW.txtRepBijou1.Text = "40"
         WoW.chkRepUseValor.Checked = True
-        WoW.Button1.PerformClick()
+        WoW.butCalculateZandalar.PerformClick()
         Assert.Contains("Reputation from Coins: 375", WoW.txtRepDisplayRepInfo.Text)
         Assert.Contains("Reputation from Bijous: 5000", WoW.txtRepDisplayRepInfo.Text)
         Assert.Equal({3000, 2375, 0}, {WoW.prgRepNeutral.Value, WoW.prgRepFriendly.Value, WoW.prgRepHonored.Value})
