@@ -435,12 +435,12 @@ Partial Public Class frmWoW
     Private Sub butCalculateZandalar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCalculateZandalar.Click
         CalculateZandalar()
     End Sub
-    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
+    Private Sub butDownloadAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDownloadAdd.Click
         ' Only %20 is turned back into a space before queuing; no other escapes are decoded.
         lstDownloadFiles.Items.Add(txtDownloadInput.Text.Replace("%20", " "))
         txtDownloadInput.Text = ""
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub butDownloadStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDownloadStart.Click
         ' Downloads run on a separate thread so the form keeps responding while files arrive.
         DownloadThread = New Threading.Thread(New ThreadStart(AddressOf DownloadFiles))
         DownloadThread.IsBackground = True 'Allows the thread to exit even if it's still running

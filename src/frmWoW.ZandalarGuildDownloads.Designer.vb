@@ -66,8 +66,8 @@ Partial Class frmWoW
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
     Friend WithEvents prgDownloadProgress As System.Windows.Forms.ProgressBar
-    Friend WithEvents Add As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents butDownloadAdd As System.Windows.Forms.Button
+    Friend WithEvents butDownloadStart As System.Windows.Forms.Button
     Friend WithEvents lstDownloadFiles As System.Windows.Forms.ListBox
     Friend WithEvents txtDownloadInput As System.Windows.Forms.TextBox
     Friend WithEvents txtDownloadLocation As System.Windows.Forms.TextBox

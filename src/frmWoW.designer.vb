@@ -196,8 +196,8 @@ Partial Class frmWoW
         Me.lblDownloadCurrent = New System.Windows.Forms.Label()
         Me.txtDownloadLocation = New System.Windows.Forms.TextBox()
         Me.prgDownloadProgress = New System.Windows.Forms.ProgressBar()
-        Me.Add = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.butDownloadAdd = New System.Windows.Forms.Button()
+        Me.butDownloadStart = New System.Windows.Forms.Button()
         Me.lstDownloadFiles = New System.Windows.Forms.ListBox()
         Me.txtDownloadInput = New System.Windows.Forms.TextBox()
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
@@ -2311,8 +2311,8 @@ Partial Class frmWoW
         Me.GroupBox10.Controls.Add(Me.lblDownloadCurrent)
         Me.GroupBox10.Controls.Add(Me.txtDownloadLocation)
         Me.GroupBox10.Controls.Add(Me.prgDownloadProgress)
-        Me.GroupBox10.Controls.Add(Me.Add)
-        Me.GroupBox10.Controls.Add(Me.Button2)
+        Me.GroupBox10.Controls.Add(Me.butDownloadAdd)
+        Me.GroupBox10.Controls.Add(Me.butDownloadStart)
         Me.GroupBox10.Controls.Add(Me.lstDownloadFiles)
         Me.GroupBox10.Controls.Add(Me.txtDownloadInput)
         Me.GroupBox10.Location = New System.Drawing.Point(6, 150)
@@ -2363,23 +2363,23 @@ Partial Class frmWoW
         Me.prgDownloadProgress.Size = New System.Drawing.Size(540, 23)
         Me.prgDownloadProgress.TabIndex = 4
         '
-        'Add
+        'butDownloadAdd
         '
-        Me.Add.Location = New System.Drawing.Point(597, 20)
-        Me.Add.Name = "Add"
-        Me.Add.Size = New System.Drawing.Size(75, 23)
-        Me.Add.TabIndex = 3
-        Me.Add.Text = "Button3"
-        Me.Add.UseVisualStyleBackColor = True
+        Me.butDownloadAdd.Location = New System.Drawing.Point(597, 20)
+        Me.butDownloadAdd.Name = "butDownloadAdd"
+        Me.butDownloadAdd.Size = New System.Drawing.Size(75, 23)
+        Me.butDownloadAdd.TabIndex = 3
+        Me.butDownloadAdd.Text = "Button3"
+        Me.butDownloadAdd.UseVisualStyleBackColor = True
         '
-        'Button2
+        'butDownloadStart
         '
-        Me.Button2.Location = New System.Drawing.Point(597, 239)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Button2"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.butDownloadStart.Location = New System.Drawing.Point(597, 239)
+        Me.butDownloadStart.Name = "butDownloadStart"
+        Me.butDownloadStart.Size = New System.Drawing.Size(75, 23)
+        Me.butDownloadStart.TabIndex = 2
+        Me.butDownloadStart.Text = "Button2"
+        Me.butDownloadStart.UseVisualStyleBackColor = True
         '
         'lstDownloadFiles
         '

@@ -127,9 +127,9 @@ Public Class WoWToolsTests
         Try
             WoW.tabCWoWMain.SelectedTab = WoW.TabPage4
             WoW.txtDownloadInput.Text = "http://127.0.0.1:" & port & "/files/my%20file.txt"
-            WoW.Add.PerformClick()
+            WoW.butDownloadAdd.PerformClick()
             WoW.txtDownloadLocation.Text = Folder
-            WoW.Button2.PerformClick()
+            WoW.butDownloadStart.PerformClick()
             ' The download thread reports through Invoke, so the form's messages are pumped until it ends.
             Dim downloading = CType(GetType(frmWoW).GetField("DownloadThread", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(WoW), Threading.Thread)
             Dim deadline As Date = Date.Now.AddSeconds(20)
