@@ -586,7 +586,7 @@ Partial Public Class frmWoW
 
     End Function
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub butWSPoints_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butWSPoints.Click
         frmWSPoints.Show()
     End Sub
 

@@ -73,5 +73,5 @@ Partial Class frmWoW
     Friend WithEvents txtDownloadLocation As System.Windows.Forms.TextBox
     Friend WithEvents lblDownloadProgress As System.Windows.Forms.Label
     Friend WithEvents lblDownloadCurrent As System.Windows.Forms.Label
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents butWSPoints As System.Windows.Forms.Button
 End Class

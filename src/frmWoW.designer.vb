@@ -191,7 +191,7 @@ Partial Class frmWoW
         Me.txtRepCurrent = New System.Windows.Forms.TextBox()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.GroupBox10 = New System.Windows.Forms.GroupBox()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.butWSPoints = New System.Windows.Forms.Button()
         Me.lblDownloadProgress = New System.Windows.Forms.Label()
         Me.lblDownloadCurrent = New System.Windows.Forms.Label()
         Me.txtDownloadLocation = New System.Windows.Forms.TextBox()
@@ -2306,7 +2306,7 @@ Partial Class frmWoW
         '
         'GroupBox10
         '
-        Me.GroupBox10.Controls.Add(Me.Button3)
+        Me.GroupBox10.Controls.Add(Me.butWSPoints)
         Me.GroupBox10.Controls.Add(Me.lblDownloadProgress)
         Me.GroupBox10.Controls.Add(Me.lblDownloadCurrent)
         Me.GroupBox10.Controls.Add(Me.txtDownloadLocation)
@@ -2322,14 +2322,14 @@ Partial Class frmWoW
         Me.GroupBox10.TabStop = False
         Me.GroupBox10.Text = "Downloader"
         '
-        'Button3
+        'butWSPoints
         '
-        Me.Button3.Location = New System.Drawing.Point(354, 189)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 23)
-        Me.Button3.TabIndex = 8
-        Me.Button3.Text = "WS Points"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.butWSPoints.Location = New System.Drawing.Point(354, 189)
+        Me.butWSPoints.Name = "butWSPoints"
+        Me.butWSPoints.Size = New System.Drawing.Size(75, 23)
+        Me.butWSPoints.TabIndex = 8
+        Me.butWSPoints.Text = "WS Points"
+        Me.butWSPoints.UseVisualStyleBackColor = True
         '
         'lblDownloadProgress
         '

@@ -196,7 +196,7 @@ Public Class WoWToolsTests
     <Fact>
     Public Sub WSPointsWindowCountsPointsAndSavesAndOpensThem()
         WoW.tabCWoWMain.SelectedTab = WoW.TabPage4
-        WoW.Button3.PerformClick()
+        WoW.butWSPoints.PerformClick()
         Dim points As frmWSPoints = Application.OpenForms.OfType(Of frmWSPoints)().Single()
         points.numLESolo.Value = 10
         points.numLELevel1.Value = 4
