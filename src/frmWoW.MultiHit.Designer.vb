@@ -64,7 +64,7 @@ Partial Class frmWoW
     Friend WithEvents txtTotalQA As System.Windows.Forms.TextBox
     Friend WithEvents txtTotalSA As System.Windows.Forms.TextBox
     Friend WithEvents txtAPR As System.Windows.Forms.TextBox
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents butCalculateMultiHit As System.Windows.Forms.Button
     Friend WithEvents Label44 As System.Windows.Forms.Label
     Friend WithEvents Label43 As System.Windows.Forms.Label
     Friend WithEvents Label42 As System.Windows.Forms.Label

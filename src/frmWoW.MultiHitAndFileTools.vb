@@ -124,7 +124,7 @@ Partial Public Class frmWoW
         txtActualDelay.Text = ActualDelay
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub butCalculateMultiHit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCalculateMultiHit.Click
         CalculateMultiHit()
     End Sub
 

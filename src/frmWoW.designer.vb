@@ -231,7 +231,7 @@ Partial Class frmWoW
         Me.txtAPRWeaponSub = New System.Windows.Forms.TextBox()
         Me.txtActualDelay = New System.Windows.Forms.TextBox()
         Me.txtActualAPS = New System.Windows.Forms.TextBox()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.butCalculateMultiHit = New System.Windows.Forms.Button()
         Me.txtAPS = New System.Windows.Forms.TextBox()
         Me.txtAPRDW = New System.Windows.Forms.TextBox()
         Me.txtAPR = New System.Windows.Forms.TextBox()
@@ -2525,7 +2525,7 @@ Partial Class frmWoW
         Me.TabPage6.Controls.Add(Me.txtAPRWeaponSub)
         Me.TabPage6.Controls.Add(Me.txtActualDelay)
         Me.TabPage6.Controls.Add(Me.txtActualAPS)
-        Me.TabPage6.Controls.Add(Me.Button4)
+        Me.TabPage6.Controls.Add(Me.butCalculateMultiHit)
         Me.TabPage6.Controls.Add(Me.txtAPS)
         Me.TabPage6.Controls.Add(Me.txtAPRDW)
         Me.TabPage6.Controls.Add(Me.txtAPR)
@@ -2723,14 +2723,14 @@ Partial Class frmWoW
         Me.txtActualAPS.Size = New System.Drawing.Size(100, 21)
         Me.txtActualAPS.TabIndex = 19
         '
-        'Button4
+        'butCalculateMultiHit
         '
-        Me.Button4.Location = New System.Drawing.Point(553, 372)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(75, 23)
-        Me.Button4.TabIndex = 20
-        Me.Button4.Text = "Button4"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.butCalculateMultiHit.Location = New System.Drawing.Point(553, 372)
+        Me.butCalculateMultiHit.Name = "butCalculateMultiHit"
+        Me.butCalculateMultiHit.Size = New System.Drawing.Size(75, 23)
+        Me.butCalculateMultiHit.TabIndex = 20
+        Me.butCalculateMultiHit.Text = "Button4"
+        Me.butCalculateMultiHit.UseVisualStyleBackColor = True
         '
         'txtAPS
         '

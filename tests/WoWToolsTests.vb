@@ -93,7 +93,7 @@ Public Class WoWToolsTests
         WoW.txtAPRTAMain.Text = "20"
         WoW.txtAPRDAMain.Text = "30"
         WoW.txtAPRDaken.Text = "35"
-        WoW.Button4.PerformClick()
+        WoW.butCalculateMultiHit.PerformClick()
         Assert.Equal(18, CDbl(WoW.txtTotalTA.Text), 6)
         Assert.Equal(2.226, CDbl(WoW.txtAPR.Text), 6)
         Assert.Equal(4.102, CDbl(WoW.txtAPRDW.Text), 6)
