@@ -591,19 +591,19 @@ Partial Public Class frmWoW
     End Sub
 
     ''' <summary>
-    ''' Copies the second tab-separated column of every line into TextBox2, one value per line, each
+    ''' Copies the second tab-separated column of every line into txtColumnOutput, one value per line, each
     ''' ending in CRLF. Lines without a tab are skipped, and "a", tab, "b", tab, "c" yields "b". The
-    ''' output is rebuilt in full on every change to TextBox1.
+    ''' output is rebuilt in full on every change to txtColumnInput.
     ''' </summary>
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub txtColumnInput_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtColumnInput.TextChanged
 
         Dim lineArray() As String
 
         Dim newTemp As String = ""
-        For Each line As String In TextBox1.Lines
+        For Each line As String In txtColumnInput.Lines
             lineArray = line.Split(vbTab)
             If lineArray.Length > 1 Then newTemp &= lineArray(1) & vbCrLf
         Next
-        TextBox2.Text = newTemp
+        txtColumnOutput.Text = newTemp
     End Sub
 End Class

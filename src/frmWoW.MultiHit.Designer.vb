@@ -2,8 +2,8 @@ Partial Class frmWoW
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtColumnOutput As System.Windows.Forms.TextBox
+    Friend WithEvents txtColumnInput As System.Windows.Forms.TextBox
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
     Friend WithEvents txtAPRQAFeet As System.Windows.Forms.TextBox

@@ -209,8 +209,8 @@ Partial Class frmWoW
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.ProgressBar2 = New System.Windows.Forms.ProgressBar()
         Me.TabPage5 = New System.Windows.Forms.TabPage()
-        Me.TextBox2 = New System.Windows.Forms.TextBox()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtColumnOutput = New System.Windows.Forms.TextBox()
+        Me.txtColumnInput = New System.Windows.Forms.TextBox()
         Me.TabPage6 = New System.Windows.Forms.TabPage()
         Me.lblDelay = New System.Windows.Forms.Label()
         Me.chkAPRWARSub = New System.Windows.Forms.CheckBox()
@@ -2474,8 +2474,8 @@ Partial Class frmWoW
         'TabPage5
         '
         Me.TabPage5.BackColor = System.Drawing.SystemColors.Control
-        Me.TabPage5.Controls.Add(Me.TextBox2)
-        Me.TabPage5.Controls.Add(Me.TextBox1)
+        Me.TabPage5.Controls.Add(Me.txtColumnOutput)
+        Me.TabPage5.Controls.Add(Me.txtColumnInput)
         Me.TabPage5.Location = New System.Drawing.Point(4, 22)
         Me.TabPage5.Name = "TabPage5"
         Me.TabPage5.Padding = New System.Windows.Forms.Padding(3)
@@ -2483,25 +2483,25 @@ Partial Class frmWoW
         Me.TabPage5.TabIndex = 3
         Me.TabPage5.Text = "TabPage5"
         '
-        'TextBox2
+        'txtColumnOutput
         '
-        Me.TextBox2.Location = New System.Drawing.Point(380, 6)
-        Me.TextBox2.Multiline = True
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.TextBox2.Size = New System.Drawing.Size(304, 412)
-        Me.TextBox2.TabIndex = 0
-        Me.TextBox2.WordWrap = False
+        Me.txtColumnOutput.Location = New System.Drawing.Point(380, 6)
+        Me.txtColumnOutput.Multiline = True
+        Me.txtColumnOutput.Name = "txtColumnOutput"
+        Me.txtColumnOutput.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.txtColumnOutput.Size = New System.Drawing.Size(304, 412)
+        Me.txtColumnOutput.TabIndex = 0
+        Me.txtColumnOutput.WordWrap = False
         '
-        'TextBox1
+        'txtColumnInput
         '
-        Me.TextBox1.Location = New System.Drawing.Point(6, 6)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.TextBox1.Size = New System.Drawing.Size(304, 412)
-        Me.TextBox1.TabIndex = 0
-        Me.TextBox1.WordWrap = False
+        Me.txtColumnInput.Location = New System.Drawing.Point(6, 6)
+        Me.txtColumnInput.Multiline = True
+        Me.txtColumnInput.Name = "txtColumnInput"
+        Me.txtColumnInput.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.txtColumnInput.Size = New System.Drawing.Size(304, 412)
+        Me.txtColumnInput.TabIndex = 0
+        Me.txtColumnInput.WordWrap = False
         '
         'TabPage6
         '
