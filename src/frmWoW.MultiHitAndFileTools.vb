@@ -138,9 +138,9 @@ Partial Public Class frmWoW
         Dim ResolutionCalc As Double : ResolutionCalc = 0
         Dim sResolution As String : sResolution = ""
 
-        ' When End is below Start, TextBox3 keeps its previous text.
+        ' When End is below Start, txtResolutionTable keeps its previous text.
         If ResolutionEnd >= ResolutionStart Then
-            TextBox3.Text = ""
+            txtResolutionTable.Text = ""
             For ctr As Integer = ResolutionStart To ResolutionEnd
                 ' Each size is scaled against the end value, and the same ratio is applied to the
                 ' other dimension. With End 720 and Other 1280, 360 gives 0.5(640).
@@ -148,7 +148,7 @@ Partial Public Class frmWoW
                 ResolutionCalc = ResolutionOther * ResolutionRatio
                 sResolution = sResolution & (ctr.ToString + ": " + ResolutionRatio.ToString + "(" + ResolutionCalc.ToString + ")" + vbCrLf)
             Next ctr
-            TextBox3.Text = sResolution
+            txtResolutionTable.Text = sResolution
         End If
 
     End Sub

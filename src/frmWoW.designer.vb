@@ -302,7 +302,7 @@ Partial Class frmWoW
         Me.butResolution = New System.Windows.Forms.Button()
         Me.txtResolutionEnd = New System.Windows.Forms.TextBox()
         Me.txtResolutionStart = New System.Windows.Forms.TextBox()
-        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.txtResolutionTable = New System.Windows.Forms.TextBox()
         Me.TabPage9 = New System.Windows.Forms.TabPage()
         Me.butMDLoad = New System.Windows.Forms.Button()
         Me.chkMDALL = New System.Windows.Forms.CheckBox()
@@ -3374,7 +3374,7 @@ Partial Class frmWoW
         Me.TabPage8.Controls.Add(Me.butResolution)
         Me.TabPage8.Controls.Add(Me.txtResolutionEnd)
         Me.TabPage8.Controls.Add(Me.txtResolutionStart)
-        Me.TabPage8.Controls.Add(Me.TextBox3)
+        Me.TabPage8.Controls.Add(Me.txtResolutionTable)
         Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
         Me.TabPage8.Padding = New System.Windows.Forms.Padding(3)
@@ -3412,15 +3412,15 @@ Partial Class frmWoW
         Me.txtResolutionStart.Size = New System.Drawing.Size(100, 21)
         Me.txtResolutionStart.TabIndex = 2
         '
-        'TextBox3
+        'txtResolutionTable
         '
-        Me.TextBox3.Location = New System.Drawing.Point(6, 6)
-        Me.TextBox3.Multiline = True
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.TextBox3.Size = New System.Drawing.Size(304, 412)
-        Me.TextBox3.TabIndex = 1
-        Me.TextBox3.WordWrap = False
+        Me.txtResolutionTable.Location = New System.Drawing.Point(6, 6)
+        Me.txtResolutionTable.Multiline = True
+        Me.txtResolutionTable.Name = "txtResolutionTable"
+        Me.txtResolutionTable.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.txtResolutionTable.Size = New System.Drawing.Size(304, 412)
+        Me.txtResolutionTable.TabIndex = 1
+        Me.txtResolutionTable.WordWrap = False
         '
         'TabPage9
         '

@@ -30,7 +30,7 @@ Partial Public Class frmWoW
     ''' </summary>
     Friend WithEvents CheckedListBox1 As System.Windows.Forms.CheckedListBox
     Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtResolutionTable As System.Windows.Forms.TextBox
     Friend WithEvents butResolution As System.Windows.Forms.Button
     Friend WithEvents txtResolutionEnd As System.Windows.Forms.TextBox
     Friend WithEvents txtResolutionStart As System.Windows.Forms.TextBox

@@ -162,8 +162,8 @@ Public Class WoWToolsTests
         WoW.txtResolutionEnd.Text = "720"
         WoW.txtResolutionOther.Text = "1280"
         WoW.butResolution.PerformClick()
-        Assert.Equal("360: 0.5(640)", WoW.TextBox3.Lines.First())
-        Assert.Equal("720: 1(1280)", WoW.TextBox3.Lines.Last(Function(l) l <> ""))
+        Assert.Equal("360: 0.5(640)", WoW.txtResolutionTable.Lines.First())
+        Assert.Equal("720: 1(1280)", WoW.txtResolutionTable.Lines.Last(Function(l) l <> ""))
     End Sub
 
     <Fact>
