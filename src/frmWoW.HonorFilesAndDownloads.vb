@@ -333,7 +333,7 @@ Partial Public Class frmWoW
         Dim RepCoin As Double, RepBijou As Double, RepTotal As Double
         Dim BijouTotal As Integer, CoinMin(2) As Integer
         Dim c1 As Integer, c2 As Integer, c3 As Integer
-        Dim GuildModifier As Double, MaxGuild As Integer, RepGained As Integer
+        Dim GuildModifier As Double, MaxGuild As Integer
         GuildModifier = 1
         MaxGuild = 0
         ' Human adds 10% to every gain. The valor option adds 50 to the per-item amount before
@@ -452,7 +452,7 @@ Partial Public Class frmWoW
     ''' file at a time.
     ''' </summary>
     Private Sub DownloadFiles()
-        Dim currentfile, localFilename As String
+        Dim currentfile As String
         Dim file As ffcDownload
         Dim downloadLocation As String = CStr(Me.Invoke(New Func(Of String)(Function() txtDownloadLocation.Text)))
         Dim queuedFiles As Object() = CType(Me.Invoke(New Func(Of Object())(Function() New System.Collections.ArrayList(lstDownloadFiles.Items).ToArray())), Object())
@@ -487,7 +487,7 @@ Partial Public Class frmWoW
     ''' while it waits.
     ''' </summary>
     Private Sub OldButton2()
-        Dim currentfile, localFilename As String
+        Dim currentfile As String
         Dim file As ffcDownload
         For Each currentfile In lstDownloadFiles.Items
             lblDownloadCurrent.Text = currentfile
@@ -518,17 +518,14 @@ Partial Public Class frmWoW
         Dim start As Integer = 0
         Dim lContentLength As Long
         Dim strResult As FileStream
-        Dim sngLength As Long = 0
 
         Dim ByteArray As Byte()
         Dim BytesRead As Long
         Dim total As Long
         Dim progress As Double
-        Dim split As String
         Dim localfile As String = localLocation & "\" & localFilename
         Dim httpRequest As HttpWebRequest
         Dim httpResponse As HttpWebResponse
-        Dim responseStream As Stream
         Dim downloadUrl As String = remoteLocationFilename 'The complete HTTP url
         Try
             httpRequest = CType(WebRequest.Create(downloadUrl), HttpWebRequest)
