@@ -15,6 +15,6 @@ Partial Public Class frmMerits
     ''' </summary>
     Private Sub frmMerits_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SwitchGeneralMerits(1)
-        SwitchJobMeritsNew(0)
+        SwitchJobMerits(0)
     End Sub
 End Class

@@ -233,7 +233,7 @@ Partial Public Class frmMerits
         lblMeritsJobSpecificMeritsCOR.MouseDown, lblMeritsJobSpecificMeritsPUP.MouseDown, _
         lblMeritsJobSpecificMeritsDNC.MouseDown, lblMeritsJobSpecificMeritsSCH.MouseDown, _
         lblMeritsJobSpecificMeritsGEO.MouseDown, lblMeritsJobSpecificMeritsRUN.MouseDown
-        SwitchJobMeritsNew(Array.IndexOf(JobHeaders(), sender))
+        SwitchJobMerits(Array.IndexOf(JobHeaders(), sender))
     End Sub
 
     ''' <summary>

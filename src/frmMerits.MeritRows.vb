@@ -232,7 +232,7 @@ Partial Public Class frmMerits
     ''' job's header, shows its rows and reloads names and values. An index outside 0 to 21 hides
     ''' every row, highlights nothing and reloads only the totals.
     ''' </summary>
-    Friend Sub SwitchJobMeritsNew(categorySelected As Integer)
+    Friend Sub SwitchJobMerits(categorySelected As Integer)
         'get and set the new category
         ffcExperience.MeritsSwitching = True
         ' This must be set before RefreshJobMerits below, because that method picks the job from
@@ -334,7 +334,7 @@ Partial Public Class frmMerits
         Select Case ffcExperience.MeritsCurrentJob
             Case 0
                 ' The last two numbers per job must stay in step with the ShowJobMerits call for
-                ' that job in SwitchJobMeritsNew.
+                ' that job in SwitchJobMerits.
                 UpdateJobDisplay(20, 50, 5, 4, refreshNames)
             Case 1
                 UpdateJobDisplay(21, 51, 5, 4, refreshNames)
