@@ -14,7 +14,7 @@ Partial Public Class frmMerits
     ''' general and job merit panels.
     ''' </summary>
     Private Sub frmMerits_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        SwitchGeneralMerits(1)
+        SwitchGeneralMerits(GeneralMeritsCategories.HPMP)
         SwitchJobMerits(0)
     End Sub
 End Class
