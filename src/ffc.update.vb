@@ -112,7 +112,7 @@ Public Class frmUpdate
 
         ' Download the file to the local file location.
         Try
-            My.Computer.Network.DownloadFile(sRemoteFile, sLocalFile, "", "", False, 5000, True)
+            My.Computer.Network.DownloadFile(sRemoteFile, sLocalFile, "", "", False, DownloadTimeout, True)
         Catch ex As Exception
             MessageBox.Show("An error occurred while accessing the website." & vbNewLine & vbNewLine & "Check your internet connection and try again.")
             Exit Sub
@@ -120,7 +120,7 @@ Public Class frmUpdate
 
         ' Download the history file.
         Try
-            My.Computer.Network.DownloadFile(rHistoryFile, lHistoryFile, "", "", False, 5000, True)
+            My.Computer.Network.DownloadFile(rHistoryFile, lHistoryFile, "", "", False, DownloadTimeout, True)
         Catch ex As Exception
             MessageBox.Show("An error occurred while accessing the website." & vbNewLine & vbNewLine & "Check your internet connection and try again.")
             Exit Sub
@@ -211,7 +211,7 @@ Public Class frmUpdate
         ' Try and make the web request and download the Version Information
         Try
             Dim objHttpRequest As HttpWebRequest = DirectCast(HttpWebRequest.Create(ver5), HttpWebRequest)
-            objHttpRequest.Timeout = 5000
+            objHttpRequest.Timeout = DownloadTimeout
             objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent & userAgentSuffix
             objResponseVer = DirectCast(objHttpRequest.GetResponse(), HttpWebResponse)
         Catch exErr As System.Exception
@@ -262,7 +262,7 @@ Public Class frmUpdate
         ' Try and make the web request and download the Version History
         Try
             Dim objHttpRequest As HttpWebRequest = DirectCast(HttpWebRequest.Create(history5), HttpWebRequest)
-            objHttpRequest.Timeout = 5000
+            objHttpRequest.Timeout = DownloadTimeout
             objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent & userAgentSuffix
             objResponseHistory = DirectCast(objHttpRequest.GetResponse(), HttpWebResponse)
         Catch exErr As System.Exception
@@ -352,7 +352,7 @@ Public Class frmUpdate
 
             Try
                 Dim objHttpRequest As HttpWebRequest = DirectCast(HttpWebRequest.Create(ffcRemoteNew), HttpWebRequest)
-                objHttpRequest.Timeout = 5000
+                objHttpRequest.Timeout = DownloadTimeout
                 objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent
                 objResponse = DirectCast(objHttpRequest.GetResponse(), HttpWebResponse)
             Catch exErr As System.Exception
@@ -504,7 +504,7 @@ Public Class frmUpdate
 
             Try
                 Dim objHttpRequest As HttpWebRequest = DirectCast(HttpWebRequest.Create(gzFile), HttpWebRequest)
-                objHttpRequest.Timeout = 5000
+                objHttpRequest.Timeout = DownloadTimeout
                 objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent & ffcGeneral.FFCUAUpdateAtStartup
                 objResponse = DirectCast(objHttpRequest.GetResponse(), HttpWebResponse)
             Catch exErr As System.Exception
@@ -734,7 +734,7 @@ Public Class frmUpdate
 
         Try
             Dim objHttpRequest As HttpWebRequest = DirectCast(HttpWebRequest.Create(instFile), HttpWebRequest)
-            objHttpRequest.Timeout = 5000
+            objHttpRequest.Timeout = DownloadTimeout
             objHttpRequest.UserAgent = ffcGeneral.FFCUserAgent
             objResponse = DirectCast(objHttpRequest.GetResponse(), HttpWebResponse)
         Catch exErr As Exception
