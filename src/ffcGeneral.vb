@@ -25,8 +25,9 @@ Module ffcGeneral
     'Processor Threads
     Friend ProcessorThreads As Integer = System.Environment.ProcessorCount
 
-    'Downloads: User Agent for FFC servers
+    'Downloads: timeout in milliseconds of update downloads and requests
     Friend Const DownloadTimeout As Integer = 5000
+    'Downloads: User Agent for FFC servers
     ''' <summary>
     ''' Built once when the module initializes, e.g. "FFXICalculator/1.02.0003.0004/x64". Module
     ''' fields initialize in declaration order, so fields declared after this line still hold their
