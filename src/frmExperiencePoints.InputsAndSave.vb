@@ -8,88 +8,88 @@ Partial Public Class frmExperiencePoints
     ''' counts as 0. Such text passes the cap unchanged.
     ''' </summary>
     Private Sub txtExpJobsBuffer11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer11.TextChanged
-        ' The buffer is capped at one below LevelTNL(99). Writing the capped value back fires
+        ' The buffer is capped at one below LevelTNL(LevelLimit). Writing the capped value back fires
         ' TextChanged again. That second pass finds the value within the limit and only
         ' recalculates, so CalculateExp runs twice on a clamp.
-        If Val(txtExpJobsBuffer11.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer11.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer11.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer11.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer12.TextChanged
-        If Val(txtExpJobsBuffer12.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer12.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer12.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer12.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer13.TextChanged
-        If Val(txtExpJobsBuffer13.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer13.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer13.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer13.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer14.TextChanged
-        If Val(txtExpJobsBuffer14.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer14.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer14.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer14.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer15.TextChanged
-        If Val(txtExpJobsBuffer15.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer15.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer15.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer15.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer16.TextChanged
-        If Val(txtExpJobsBuffer16.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer16.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer16.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer16.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer17.TextChanged
-        If Val(txtExpJobsBuffer17.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer17.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer17.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer17.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer18.TextChanged
-        If Val(txtExpJobsBuffer18.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer18.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer18.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer18.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer19.TextChanged
-        If Val(txtExpJobsBuffer19.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer19.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer19.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer19.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer20.TextChanged
-        If Val(txtExpJobsBuffer20.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer20.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer20.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer20.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer21_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer21.TextChanged
-        If Val(txtExpJobsBuffer21.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer21.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer21.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer21.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer22_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExpJobsBuffer22.TextChanged
-        If Val(txtExpJobsBuffer22.Text) > ffcExperience.LevelTNL(99) - 1 Then
-            txtExpJobsBuffer22.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer22.Text) > ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1 Then
+            txtExpJobsBuffer22.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub

@@ -157,9 +157,9 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent1.Value > numExpJobsDesired1.Value Then
             numExpJobsDesired1.Value = numExpJobsCurrent1.Value
         End If
-        ' The buffer field is open only at level 99. The TextChanged clamp uses the same literal
-        ' through LevelTNL(99), so the two must change together.
-        If numExpJobsCurrent1.Value = 99 Then
+        ' The buffer field is open only at the level cap, LevelLimit. The TextChanged clamp uses the
+        ' same constant through LevelTNL(LevelLimit), so the two stay together.
+        If numExpJobsCurrent1.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer1.Enabled = True
         Else
             ' Text is cleared before the field is disabled, so a stored amount cannot outlive the
@@ -182,7 +182,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent2.Value > numExpJobsDesired2.Value Then
             numExpJobsDesired2.Value = numExpJobsCurrent2.Value
         End If
-        If numExpJobsCurrent2.Value = 99 Then
+        If numExpJobsCurrent2.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer2.Enabled = True
         Else
             txtExpJobsBuffer2.Text = ""
@@ -196,7 +196,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent3.Value > numExpJobsDesired3.Value Then
             numExpJobsDesired3.Value = numExpJobsCurrent3.Value
         End If
-        If numExpJobsCurrent3.Value = 99 Then
+        If numExpJobsCurrent3.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer3.Enabled = True
         Else
             txtExpJobsBuffer3.Text = ""
@@ -210,7 +210,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent4.Value > numExpJobsDesired4.Value Then
             numExpJobsDesired4.Value = numExpJobsCurrent4.Value
         End If
-        If numExpJobsCurrent4.Value = 99 Then
+        If numExpJobsCurrent4.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer4.Enabled = True
         Else
             txtExpJobsBuffer4.Text = ""
@@ -224,7 +224,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent5.Value > numExpJobsDesired5.Value Then
             numExpJobsDesired5.Value = numExpJobsCurrent5.Value
         End If
-        If numExpJobsCurrent5.Value = 99 Then
+        If numExpJobsCurrent5.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer5.Enabled = True
         Else
             txtExpJobsBuffer5.Text = ""
@@ -238,7 +238,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent6.Value > numExpJobsDesired6.Value Then
             numExpJobsDesired6.Value = numExpJobsCurrent6.Value
         End If
-        If numExpJobsCurrent6.Value = 99 Then
+        If numExpJobsCurrent6.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer6.Enabled = True
         Else
             txtExpJobsBuffer6.Text = ""
@@ -252,7 +252,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent7.Value > numExpJobsDesired7.Value Then
             numExpJobsDesired7.Value = numExpJobsCurrent7.Value
         End If
-        If numExpJobsCurrent7.Value = 99 Then
+        If numExpJobsCurrent7.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer7.Enabled = True
         Else
             txtExpJobsBuffer7.Text = ""
@@ -266,7 +266,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent8.Value > numExpJobsDesired8.Value Then
             numExpJobsDesired8.Value = numExpJobsCurrent8.Value
         End If
-        If numExpJobsCurrent8.Value = 99 Then
+        If numExpJobsCurrent8.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer8.Enabled = True
         Else
             txtExpJobsBuffer8.Text = ""
@@ -280,7 +280,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent9.Value > numExpJobsDesired9.Value Then
             numExpJobsDesired9.Value = numExpJobsCurrent9.Value
         End If
-        If numExpJobsCurrent9.Value = 99 Then
+        If numExpJobsCurrent9.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer9.Enabled = True
         Else
             txtExpJobsBuffer9.Text = ""
@@ -294,7 +294,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent10.Value > numExpJobsDesired10.Value Then
             numExpJobsDesired10.Value = numExpJobsCurrent10.Value
         End If
-        If numExpJobsCurrent10.Value = 99 Then
+        If numExpJobsCurrent10.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer10.Enabled = True
         Else
             txtExpJobsBuffer10.Text = ""
@@ -308,7 +308,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent11.Value > numExpJobsDesired11.Value Then
             numExpJobsDesired11.Value = numExpJobsCurrent11.Value
         End If
-        If numExpJobsCurrent11.Value = 99 Then
+        If numExpJobsCurrent11.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer11.Enabled = True
         Else
             txtExpJobsBuffer11.Text = ""
@@ -322,7 +322,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent12.Value > numExpJobsDesired12.Value Then
             numExpJobsDesired12.Value = numExpJobsCurrent12.Value
         End If
-        If numExpJobsCurrent12.Value = 99 Then
+        If numExpJobsCurrent12.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer12.Enabled = True
         Else
             txtExpJobsBuffer12.Text = ""
@@ -336,7 +336,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent13.Value > numExpJobsDesired13.Value Then
             numExpJobsDesired13.Value = numExpJobsCurrent13.Value
         End If
-        If numExpJobsCurrent13.Value = 99 Then
+        If numExpJobsCurrent13.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer13.Enabled = True
         Else
             txtExpJobsBuffer13.Text = ""
@@ -350,7 +350,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent14.Value > numExpJobsDesired14.Value Then
             numExpJobsDesired14.Value = numExpJobsCurrent14.Value
         End If
-        If numExpJobsCurrent14.Value = 99 Then
+        If numExpJobsCurrent14.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer14.Enabled = True
         Else
             txtExpJobsBuffer14.Text = ""
@@ -364,7 +364,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent15.Value > numExpJobsDesired15.Value Then
             numExpJobsDesired15.Value = numExpJobsCurrent15.Value
         End If
-        If numExpJobsCurrent15.Value = 99 Then
+        If numExpJobsCurrent15.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer15.Enabled = True
         Else
             txtExpJobsBuffer15.Text = ""
@@ -378,7 +378,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent16.Value > numExpJobsDesired16.Value Then
             numExpJobsDesired16.Value = numExpJobsCurrent16.Value
         End If
-        If numExpJobsCurrent16.Value = 99 Then
+        If numExpJobsCurrent16.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer16.Enabled = True
         Else
             txtExpJobsBuffer16.Text = ""
@@ -392,7 +392,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent17.Value > numExpJobsDesired17.Value Then
             numExpJobsDesired17.Value = numExpJobsCurrent17.Value
         End If
-        If numExpJobsCurrent17.Value = 99 Then
+        If numExpJobsCurrent17.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer17.Enabled = True
         Else
             txtExpJobsBuffer17.Text = ""
@@ -406,7 +406,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent18.Value > numExpJobsDesired18.Value Then
             numExpJobsDesired18.Value = numExpJobsCurrent18.Value
         End If
-        If numExpJobsCurrent18.Value = 99 Then
+        If numExpJobsCurrent18.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer18.Enabled = True
         Else
             txtExpJobsBuffer18.Text = ""
@@ -420,7 +420,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent19.Value > numExpJobsDesired19.Value Then
             numExpJobsDesired19.Value = numExpJobsCurrent19.Value
         End If
-        If numExpJobsCurrent19.Value = 99 Then
+        If numExpJobsCurrent19.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer19.Enabled = True
         Else
             txtExpJobsBuffer19.Text = ""
@@ -434,7 +434,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent20.Value > numExpJobsDesired20.Value Then
             numExpJobsDesired20.Value = numExpJobsCurrent20.Value
         End If
-        If numExpJobsCurrent20.Value = 99 Then
+        If numExpJobsCurrent20.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer20.Enabled = True
         Else
             txtExpJobsBuffer20.Text = ""
@@ -448,7 +448,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent21.Value > numExpJobsDesired21.Value Then
             numExpJobsDesired21.Value = numExpJobsCurrent21.Value
         End If
-        If numExpJobsCurrent21.Value = 99 Then
+        If numExpJobsCurrent21.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer21.Enabled = True
         Else
             txtExpJobsBuffer21.Text = ""
@@ -462,7 +462,7 @@ Partial Public Class frmExperiencePoints
         If numExpJobsCurrent22.Value > numExpJobsDesired22.Value Then
             numExpJobsDesired22.Value = numExpJobsCurrent22.Value
         End If
-        If numExpJobsCurrent22.Value = 99 Then
+        If numExpJobsCurrent22.Value = ffcExperience.LevelLimit Then
             txtExpJobsBuffer22.Enabled = True
         Else
             txtExpJobsBuffer22.Text = ""
@@ -675,19 +675,20 @@ Partial Public Class frmExperiencePoints
     End Sub
 
     ''' <summary>
-    ''' Caps the stored amount at one below LevelTNL(99), so the buffer always stays under that
-    ''' amount. For example, were LevelTNL(99) 1000, typing 1200 would leave 999 in the box.
+    ''' Caps the stored amount at one below LevelTNL(LevelLimit), so the buffer always stays under
+    ''' that amount. For example, were LevelTNL(LevelLimit) 1000, typing 1200 would leave 999 in
+    ''' the box.
     ''' </summary>
     Private Sub txtExpJobsBuffer1_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer1.TextChanged
         ' Val reads the leading digits as a Double and does not throw. Empty text gives 0 and
         ' passes unchanged. A digit string too long for an Integer still compares as a large
         ' number and is clamped.
-        If Val(txtExpJobsBuffer1.Text) > (ffcExperience.LevelTNL(99) - 1) Then
+        If Val(txtExpJobsBuffer1.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
             ' Assigning Text here raises TextChanged again. The new value is not above the cap, so
             ' the second pass changes nothing and stops after its own CalculateExp. A clamped
             ' entry therefore runs CalculateExp twice.
-            txtExpJobsBuffer1.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+            txtExpJobsBuffer1.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         ' Runs on every change, including the clear made when the job leaves level 99.
         CalculateExp()
@@ -698,72 +699,72 @@ Partial Public Class frmExperiencePoints
     ''' </summary>
     Private Sub txtExpJobsBuffer2_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer2.TextChanged
-        If Val(txtExpJobsBuffer2.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer2.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer2.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer2.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer3_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer3.TextChanged
-        If Val(txtExpJobsBuffer3.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer3.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer3.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer3.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer4_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer4.TextChanged
-        If Val(txtExpJobsBuffer4.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer4.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer4.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer4.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer5_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer5.TextChanged
-        If Val(txtExpJobsBuffer5.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer5.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer5.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer5.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer6_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer6.TextChanged
-        If Val(txtExpJobsBuffer6.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer6.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer6.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer6.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer7_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer7.TextChanged
-        If Val(txtExpJobsBuffer7.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer7.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer7.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer7.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer8_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer8.TextChanged
-        If Val(txtExpJobsBuffer8.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer8.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer8.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer8.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer9_TextChanged(sender As Object, _
                                               e As System.EventArgs) Handles txtExpJobsBuffer9.TextChanged
-        If Val(txtExpJobsBuffer9.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer9.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer9.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer9.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
 
     Private Sub txtExpJobsBuffer10_TextChanged(sender As Object, _
                                                e As System.EventArgs) Handles txtExpJobsBuffer10.TextChanged
-        If Val(txtExpJobsBuffer10.Text) > (ffcExperience.LevelTNL(99) - 1) Then
-            txtExpJobsBuffer10.Text = (ffcExperience.LevelTNL(99) - 1).ToString
+        If Val(txtExpJobsBuffer10.Text) > (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1) Then
+            txtExpJobsBuffer10.Text = (ffcExperience.LevelTNL(ffcExperience.LevelLimit) - 1).ToString
         End If
         CalculateExp()
     End Sub
