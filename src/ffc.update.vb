@@ -485,7 +485,6 @@ Public Class frmUpdate
 
     Friend Sub UpdateVersion()
 
-        Dim ffcLocal As String = System.Windows.Forms.Application.StartupPath & "\" & "FFXICalculator" & ".exe"
         Dim newFile As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcnew" & ".exe"
         Dim gzFile As String = ffcGeneral.FFCUpdateServer & "/rtm/" & "ffcnew" & ".exe.gz"
         Dim ffcLocalInst As String = System.Windows.Forms.Application.StartupPath & "\" & "ffcinst4" & ".exe"

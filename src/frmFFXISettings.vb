@@ -60,7 +60,6 @@ Public Class frmFFXISettings
             regLocationChosen = regLocationAlternate
         End If
         Dim regValue As Integer
-        Dim myRegValue As String
 
         '0000 - MIP Mapping - Forcing Number
         regValue = CInt(numSettingsMIPLevel.Value)

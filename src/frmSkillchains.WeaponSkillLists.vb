@@ -9,13 +9,6 @@ Partial Public Class frmSkillchains
     ''' </summary>
     Private Sub UpdateWeaponSkillsNew()
 
-        Dim WeaponSkillIndex1 As String = 0
-        Dim WeaponSkillIndex2 As String = 0
-        Dim WeaponSkillIndex3 As String = 0
-        Dim WeaponSkillIndex4 As String = 0
-        Dim WeaponSkillIndex5 As String = 0
-        Dim WeaponSkillIndex6 As String = 0
-
         Dim CustomList1 As New List(Of String)
         Dim CustomList2 As New List(Of String)
         Dim CustomList3 As New List(Of String)
