@@ -9,12 +9,12 @@ Partial Public Class frmSkillchains
     ''' </summary>
     Private Sub UpdateWeaponSkillsNew()
 
-        Dim CustomList1 As New List(Of String)
-        Dim CustomList2 As New List(Of String)
-        Dim CustomList3 As New List(Of String)
-        Dim CustomList4 As New List(Of String)
-        Dim CustomList5 As New List(Of String)
-        Dim CustomList6 As New List(Of String)
+        Dim CustomList1 As List(Of String)
+        Dim CustomList2 As List(Of String)
+        Dim CustomList3 As List(Of String)
+        Dim CustomList4 As List(Of String)
+        Dim CustomList5 As List(Of String)
+        Dim CustomList6 As List(Of String)
 
         ' Stays True until the end of this method, including while the SelectedIndex resets below
         ' run.
