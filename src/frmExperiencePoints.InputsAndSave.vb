@@ -97,7 +97,7 @@ Partial Public Class frmExperiencePoints
     Private Sub txtExpMeritsCurrent_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtExpMeritsCurrent.KeyPress
         ' Only digits and backspace (Chr(8)) reach the box. Setting Handled stops the key from
         ' being inserted.
-        If Not IsNumeric(e.KeyChar) And CStr(e.KeyChar) <> Chr(8) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Chr(8) Then
             e.Handled = True
         End If
     End Sub
@@ -131,14 +131,14 @@ Partial Public Class frmExperiencePoints
         ' Only one decimal point is accepted. Once the text holds a ".", further dots are rejected
         ' along with any other non-digit, so "12.5" can be typed but "12.5.3" cannot.
         If txtExpPerHour.Text.Contains(".") Then
-            If Not IsNumeric(e.KeyChar) And CStr(e.KeyChar) <> Chr(8) Then
+            If Not IsNumeric(e.KeyChar) And e.KeyChar <> Chr(8) Then
                 e.Handled = True
                 Exit Sub
             End If
         Else
             ' Digits, backspace and a single "." pass here. Everything else, including a minus
             ' sign, is swallowed.
-            If Not IsNumeric(e.KeyChar) And CStr(e.KeyChar) <> Chr(8) And Not e.KeyChar = "."c Then
+            If Not IsNumeric(e.KeyChar) And e.KeyChar <> Chr(8) And Not e.KeyChar = "."c Then
                 e.Handled = True
             End If
         End If
@@ -156,7 +156,7 @@ Partial Public Class frmExperiencePoints
     ''' allowed here, unlike the hourly rate.
     ''' </summary>
     Private Sub txtExpPerMonster_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtExpPerMonster.KeyPress
-        If Not IsNumeric(e.KeyChar) And CStr(e.KeyChar) <> Chr(8) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Chr(8) Then
             e.Handled = True
         End If
     End Sub
@@ -170,7 +170,7 @@ Partial Public Class frmExperiencePoints
     ''' as 0.
     ''' </summary>
     Private Sub txtExpStoredLimitPoints_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtExpStoredLimitPoints.KeyPress
-        If Not IsNumeric(e.KeyChar) And CStr(e.KeyChar) <> Chr(8) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Chr(8) Then
             e.Handled = True
         End If
     End Sub

@@ -413,7 +413,7 @@ Partial Public Class frmSkillchains
 
     Private Sub txtLEInput_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLEInput.KeyPress
         'Make sure that the input is always Numbers and Backspaces only
-        If Not IsNumeric(e.KeyChar) And Not CStr(e.KeyChar) = vbBack Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = vbBack Then
             e.Handled = True
         End If
     End Sub
