@@ -274,21 +274,21 @@ Module ffcSkillchains
 
         ' The elements in parentheses mirror the weakness checks at the end of this function. If
         ' one is changed without the other, a heading will name elements it is not filtered by.
-        Dim l1AdvancedTitle As String = "Liquefaction (Fire) - Level 1"
-        Dim d1AdvancedTitle As String = "Detonation (Wind) - Level 1"
-        Dim i1AdvancedTitle As String = "Impaction (Lightning) - Level 1"
-        Dim s1AdvancedTitle As String = "Scission (Earth) - Level 1"
-        Dim ind1AdvancedTitle As String = "Induration (Ice) - Level 1"
-        Dim r1AdvancedTitle As String = "Reverberation (Water) - Level 1"
-        Dim t1AdvancedTitle As String = "Transfixion (Light) - Level 1"
+        Dim liquefactionTitle As String = "Liquefaction (Fire) - Level 1"
+        Dim detonationTitle As String = "Detonation (Wind) - Level 1"
+        Dim impactionTitle As String = "Impaction (Lightning) - Level 1"
+        Dim scissionTitle As String = "Scission (Earth) - Level 1"
+        Dim indurationTitle As String = "Induration (Ice) - Level 1"
+        Dim reverberationTitle As String = "Reverberation (Water) - Level 1"
+        Dim transfixionTitle As String = "Transfixion (Light) - Level 1"
 
-        Dim c1AdvancedTitle As String = "Compression (Dark) - Level 1"
-        Dim f2AdvancedTitle As String = "Fusion (Fire, Light) - Level 2"
-        Dim d2AdvancedTitle As String = "Distortion (Ice, Water) - Level 2"
-        Dim f1d1AdvancedTitle As String = "Fragmentation (Wind, Lightning) - Level 2"
-        Dim g2AdvancedTitle As String = "Gravitation (Earth, Dark) - Level 2"
-        Dim d3AdvancedTitle As String = "Darkness (Earth, Ice, Water, Dark) - Level 3"
-        Dim l3AdvancedTitle As String = "Light (Fire, Wind, Lightning, Light) - Level 3"
+        Dim compressionTitle As String = "Compression (Dark) - Level 1"
+        Dim fusionTitle As String = "Fusion (Fire, Light) - Level 2"
+        Dim distortionTitle As String = "Distortion (Ice, Water) - Level 2"
+        Dim fragmentationTitle As String = "Fragmentation (Wind, Lightning) - Level 2"
+        Dim gravitationTitle As String = "Gravitation (Earth, Dark) - Level 2"
+        Dim darknessTitle As String = "Darkness (Earth, Ice, Water, Dark) - Level 3"
+        Dim lightTitle As String = "Light (Fire, Wind, Lightning, Light) - Level 3"
 
         ' advancedSkills(0) to (3) enable names tagged "(M)", "(R)", "(E)" and "(C)", in that
         ' order. The tag test is a substring match on the name, so the tag must appear exactly
@@ -876,46 +876,46 @@ Module ffcSkillchains
         ' Liquefaction can appear and every other heading is left out. Headings are written level
         ' 3 first, then level 2, then level 1, which is not the row order of SkillchainElements.
         If lightTotal <> "" And chainLevels(2) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And (monsterWeaknessLight Or monsterWeaknessFire Or monsterWeaknessLightning Or monsterWeaknessWind)) Then
-            resultString &= l3AdvancedTitle & vbCrLf & vbCrLf & lightTotal & vbCrLf
+            resultString &= lightTitle & vbCrLf & vbCrLf & lightTotal & vbCrLf
         End If
         If darknessTotal <> "" And chainLevels(2) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And (monsterWeaknessDark Or monsterWeaknessWater Or monsterWeaknessIce Or monsterWeaknessEarth)) Then
-            resultString &= d3AdvancedTitle & vbCrLf & vbCrLf & darknessTotal & vbCrLf
+            resultString &= darknessTitle & vbCrLf & vbCrLf & darknessTotal & vbCrLf
         End If
         If fusionTotal <> "" And chainLevels(1) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And (monsterWeaknessLight Or monsterWeaknessFire)) Then
-            resultString &= f2AdvancedTitle & vbCrLf & vbCrLf & fusionTotal & vbCrLf
+            resultString &= fusionTitle & vbCrLf & vbCrLf & fusionTotal & vbCrLf
         End If
         If distortionTotal <> "" And chainLevels(1) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And (monsterWeaknessIce Or monsterWeaknessWater)) Then
-            resultString &= d2AdvancedTitle & vbCrLf & vbCrLf & distortionTotal & vbCrLf
+            resultString &= distortionTitle & vbCrLf & vbCrLf & distortionTotal & vbCrLf
         End If
         If fragmentationTotal <> "" And chainLevels(1) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And (monsterWeaknessLightning Or monsterWeaknessWind)) Then
-            resultString &= f1d1AdvancedTitle & vbCrLf & vbCrLf & fragmentationTotal & vbCrLf
+            resultString &= fragmentationTitle & vbCrLf & vbCrLf & fragmentationTotal & vbCrLf
         End If
         If gravitationTotal <> "" And chainLevels(1) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And (monsterWeaknessEarth Or monsterWeaknessDark)) Then
-            resultString &= g2AdvancedTitle & vbCrLf & vbCrLf & gravitationTotal & vbCrLf
+            resultString &= gravitationTitle & vbCrLf & vbCrLf & gravitationTotal & vbCrLf
         End If
         If liquefactionTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessFire) Then
-            resultString &= l1AdvancedTitle & vbCrLf & vbCrLf & liquefactionTotal & vbCrLf
+            resultString &= liquefactionTitle & vbCrLf & vbCrLf & liquefactionTotal & vbCrLf
         End If
         If detonationTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessWind) Then
-            resultString &= d1AdvancedTitle & vbCrLf & vbCrLf & detonationTotal & vbCrLf
+            resultString &= detonationTitle & vbCrLf & vbCrLf & detonationTotal & vbCrLf
         End If
         If scissionTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessEarth) Then
-            resultString &= s1AdvancedTitle & vbCrLf & vbCrLf & scissionTotal & vbCrLf
+            resultString &= scissionTitle & vbCrLf & vbCrLf & scissionTotal & vbCrLf
         End If
         If reverberationTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessWater) Then
-            resultString &= r1AdvancedTitle & vbCrLf & vbCrLf & reverberationTotal & vbCrLf
+            resultString &= reverberationTitle & vbCrLf & vbCrLf & reverberationTotal & vbCrLf
         End If
         If impactionTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessLightning) Then
-            resultString &= i1AdvancedTitle & vbCrLf & vbCrLf & impactionTotal & vbCrLf
+            resultString &= impactionTitle & vbCrLf & vbCrLf & impactionTotal & vbCrLf
         End If
         If compressionTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessDark) Then
-            resultString &= c1AdvancedTitle & vbCrLf & vbCrLf & compressionTotal & vbCrLf
+            resultString &= compressionTitle & vbCrLf & vbCrLf & compressionTotal & vbCrLf
         End If
         If indurationTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessIce) Then
-            resultString &= ind1AdvancedTitle & vbCrLf & vbCrLf & indurationTotal & vbCrLf
+            resultString &= indurationTitle & vbCrLf & vbCrLf & indurationTotal & vbCrLf
         End If
         If transfixionTotal <> "" And chainLevels(0) = True And (monsterWeaknessBoolean = False Or monsterWeaknessBoolean And monsterWeaknessLight) Then
-            resultString &= t1AdvancedTitle & vbCrLf & vbCrLf & transfixionTotal & vbCrLf
+            resultString &= transfixionTitle & vbCrLf & vbCrLf & transfixionTotal & vbCrLf
         End If
 
         ' This is empty when no heading passed its filters. The caller receives "" rather than a
