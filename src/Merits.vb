@@ -543,214 +543,214 @@ Public Class Merits
     ''' </summary>
     Public Sub IncreaseMerits(ByVal categoryType As Integer, ByVal meritItem As Integer)
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 ' Item 2 is Maximum Merit Points. It gets the larger item cap of 45 but still
                 ' counts against the shared HPMP cap of 75.
                 If meritItem = 2 Then
-                    If VerifyIncrement(1, meritItem, mMaxMeritsItemMax, mHPMPMax, mHPMP) = True Then
+                    If VerifyIncrement(mCategoryHPMP, meritItem, mMaxMeritsItemMax, mHPMPMax, mHPMP) = True Then
                         mHPMP(meritItem) += 1
                     End If
                 Else
                     ' Max HP and Max MP stop at 15 each and also count against the shared HPMP cap
                     ' of 75.
-                    If VerifyIncrement(1, meritItem, mHPMPItemMax, mHPMPMax, mHPMP) = True Then
+                    If VerifyIncrement(mCategoryHPMP, meritItem, mHPMPItemMax, mHPMPMax, mHPMP) = True Then
                         mHPMP(meritItem) += 1
                     End If
                 End If
-            Case 2
-                If VerifyIncrement(2, meritItem, mAttributesItemMax, mAttributesMax, mAttributes) = True Then
+            Case mCategoryAttributes
+                If VerifyIncrement(mCategoryAttributes, meritItem, mAttributesItemMax, mAttributesMax, mAttributes) = True Then
                     mAttributes(meritItem) += 1
                 End If
-            Case 3
-                If VerifyIncrement(3, meritItem, mCombatSkillsItemMax, mCombatSkillsMax, mCombatSkills) = True Then
+            Case mCategoryCombatSkills
+                If VerifyIncrement(mCategoryCombatSkills, meritItem, mCombatSkillsItemMax, mCombatSkillsMax, mCombatSkills) = True Then
                     mCombatSkills(meritItem) += 1
                 End If
-            Case 4
-                If VerifyIncrement(4, meritItem, mMagicSkillsItemMax, mMagicSkillsMax, mMagicSkills) = True Then
+            Case mCategoryMagicSkills
+                If VerifyIncrement(mCategoryMagicSkills, meritItem, mMagicSkillsItemMax, mMagicSkillsMax, mMagicSkills) = True Then
                     mMagicSkills(meritItem) += 1
                 End If
-            Case 5
-                If VerifyIncrement(5, meritItem, mOthersItemMax, mOthersMax, mOthers) = True Then
+            Case mCategoryOthers
+                If VerifyIncrement(mCategoryOthers, meritItem, mOthersItemMax, mOthersMax, mOthers) = True Then
                     mOthers(meritItem) += 1
                 End If
-            Case 8
-                If VerifyIncrement(8, meritItem, mWeaponSkillsItemMax, mWeaponSkillsMax, mWeaponSkills) = True Then
+            Case mCategoryWeaponSkills
+                If VerifyIncrement(mCategoryWeaponSkills, meritItem, mWeaponSkillsItemMax, mWeaponSkillsMax, mWeaponSkills) = True Then
                     mWeaponSkills(meritItem) += 1
                 End If
-            Case 20
-                If VerifyIncrement(20, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWARGroup1) = True Then
+            Case mCategoryWARGroup1
+                If VerifyIncrement(mCategoryWARGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWARGroup1) = True Then
                     mWARGroup1(meritItem) += 1
                 End If
-            Case 50
-                If VerifyIncrement(50, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWARGroup2) = True Then
+            Case mCategoryWARGroup2
+                If VerifyIncrement(mCategoryWARGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWARGroup2) = True Then
                     mWARGroup2(meritItem) += 1
                 End If
-            Case 21
-                If VerifyIncrement(21, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mMNKGroup1) = True Then
+            Case mCategoryMNKGroup1
+                If VerifyIncrement(mCategoryMNKGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mMNKGroup1) = True Then
                     mMNKGroup1(meritItem) += 1
                 End If
-            Case 51
-                If VerifyIncrement(51, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mMNKGroup2) = True Then
+            Case mCategoryMNKGroup2
+                If VerifyIncrement(mCategoryMNKGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mMNKGroup2) = True Then
                     mMNKGroup2(meritItem) += 1
                 End If
-            Case 22
-                If VerifyIncrement(22, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWHMGroup1) = True Then
+            Case mCategoryWHMGroup1
+                If VerifyIncrement(mCategoryWHMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWHMGroup1) = True Then
                     mWHMGroup1(meritItem) += 1
                 End If
-            Case 52
-                If VerifyIncrement(52, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWHMGroup2) = True Then
+            Case mCategoryWHMGroup2
+                If VerifyIncrement(mCategoryWHMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWHMGroup2) = True Then
                     mWHMGroup2(meritItem) += 1
                 End If
-            Case 23
-                If VerifyIncrement(23, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLMGroup1) = True Then
+            Case mCategoryBLMGroup1
+                If VerifyIncrement(mCategoryBLMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLMGroup1) = True Then
                     mBLMGroup1(meritItem) += 1
                 End If
-            Case 53
-                If VerifyIncrement(53, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLMGroup2) = True Then
+            Case mCategoryBLMGroup2
+                If VerifyIncrement(mCategoryBLMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLMGroup2) = True Then
                     mBLMGroup2(meritItem) += 1
                 End If
-            Case 24
-                If VerifyIncrement(24, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRDMGroup1) = True Then
+            Case mCategoryRDMGroup1
+                If VerifyIncrement(mCategoryRDMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRDMGroup1) = True Then
                     mRDMGroup1(meritItem) += 1
                 End If
-            Case 54
-                If VerifyIncrement(54, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRDMGroup2) = True Then
+            Case mCategoryRDMGroup2
+                If VerifyIncrement(mCategoryRDMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRDMGroup2) = True Then
                     mRDMGroup2(meritItem) += 1
                 End If
-            Case 25
-                If VerifyIncrement(25, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mTHFGroup1) = True Then
+            Case mCategoryTHFGroup1
+                If VerifyIncrement(mCategoryTHFGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mTHFGroup1) = True Then
                     mTHFGroup1(meritItem) += 1
                 End If
-            Case 55
-                If VerifyIncrement(55, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mTHFGroup2) = True Then
+            Case mCategoryTHFGroup2
+                If VerifyIncrement(mCategoryTHFGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mTHFGroup2) = True Then
                     mTHFGroup2(meritItem) += 1
                 End If
-            Case 26
-                If VerifyIncrement(26, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPLDGroup1) = True Then
+            Case mCategoryPLDGroup1
+                If VerifyIncrement(mCategoryPLDGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPLDGroup1) = True Then
                     mPLDGroup1(meritItem) += 1
                 End If
-            Case 56
-                If VerifyIncrement(56, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPLDGroup2) = True Then
+            Case mCategoryPLDGroup2
+                If VerifyIncrement(mCategoryPLDGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPLDGroup2) = True Then
                     mPLDGroup2(meritItem) += 1
                 End If
-            Case 27
-                If VerifyIncrement(27, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRKGroup1) = True Then
+            Case mCategoryDRKGroup1
+                If VerifyIncrement(mCategoryDRKGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRKGroup1) = True Then
                     mDRKGroup1(meritItem) += 1
                 End If
-            Case 57
-                If VerifyIncrement(57, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRKGroup2) = True Then
+            Case mCategoryDRKGroup2
+                If VerifyIncrement(mCategoryDRKGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRKGroup2) = True Then
                     mDRKGroup2(meritItem) += 1
                 End If
-            Case 28
-                If VerifyIncrement(28, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBSTGroup1) = True Then
+            Case mCategoryBSTGroup1
+                If VerifyIncrement(mCategoryBSTGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBSTGroup1) = True Then
                     mBSTGroup1(meritItem) += 1
                 End If
-            Case 58
-                If VerifyIncrement(58, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBSTGroup2) = True Then
+            Case mCategoryBSTGroup2
+                If VerifyIncrement(mCategoryBSTGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBSTGroup2) = True Then
                     mBSTGroup2(meritItem) += 1
                 End If
-            Case 29
-                If VerifyIncrement(29, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBRDGroup1) = True Then
+            Case mCategoryBRDGroup1
+                If VerifyIncrement(mCategoryBRDGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBRDGroup1) = True Then
                     mBRDGroup1(meritItem) += 1
                 End If
-            Case 59
-                If VerifyIncrement(59, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBRDGroup2) = True Then
+            Case mCategoryBRDGroup2
+                If VerifyIncrement(mCategoryBRDGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBRDGroup2) = True Then
                     mBRDGroup2(meritItem) += 1
                 End If
-            Case 30
-                If VerifyIncrement(30, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRNGGroup1) = True Then
+            Case mCategoryRNGGroup1
+                If VerifyIncrement(mCategoryRNGGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRNGGroup1) = True Then
                     mRNGGroup1(meritItem) += 1
                 End If
-            Case 60
-                If VerifyIncrement(60, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRNGGroup2) = True Then
+            Case mCategoryRNGGroup2
+                If VerifyIncrement(mCategoryRNGGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRNGGroup2) = True Then
                     mRNGGroup2(meritItem) += 1
                 End If
-            Case 31
-                If VerifyIncrement(31, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSAMGroup1) = True Then
+            Case mCategorySAMGroup1
+                If VerifyIncrement(mCategorySAMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSAMGroup1) = True Then
                     mSAMGroup1(meritItem) += 1
                 End If
-            Case 61
-                If VerifyIncrement(61, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSAMGroup2) = True Then
+            Case mCategorySAMGroup2
+                If VerifyIncrement(mCategorySAMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSAMGroup2) = True Then
                     mSAMGroup2(meritItem) += 1
                 End If
-            Case 32
-                If VerifyIncrement(32, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mNINGroup1) = True Then
+            Case mCategoryNINGroup1
+                If VerifyIncrement(mCategoryNINGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mNINGroup1) = True Then
                     mNINGroup1(meritItem) += 1
                 End If
-            Case 62
-                If VerifyIncrement(62, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mNINGroup2) = True Then
+            Case mCategoryNINGroup2
+                If VerifyIncrement(mCategoryNINGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mNINGroup2) = True Then
                     mNINGroup2(meritItem) += 1
                 End If
-            Case 33
-                If VerifyIncrement(33, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRGGroup1) = True Then
+            Case mCategoryDRGGroup1
+                If VerifyIncrement(mCategoryDRGGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRGGroup1) = True Then
                     mDRGGroup1(meritItem) += 1
                 End If
-            Case 63
-                If VerifyIncrement(63, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRGGroup2) = True Then
+            Case mCategoryDRGGroup2
+                If VerifyIncrement(mCategoryDRGGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRGGroup2) = True Then
                     mDRGGroup2(meritItem) += 1
                 End If
-            Case 34
-                If VerifyIncrement(34, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSMNGroup1) = True Then
+            Case mCategorySMNGroup1
+                If VerifyIncrement(mCategorySMNGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSMNGroup1) = True Then
                     mSMNGroup1(meritItem) += 1
                 End If
-            Case 64
-                If VerifyIncrement(64, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSMNGroup2) = True Then
+            Case mCategorySMNGroup2
+                If VerifyIncrement(mCategorySMNGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSMNGroup2) = True Then
                     mSMNGroup2(meritItem) += 1
                 End If
-            Case 35
-                If VerifyIncrement(35, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLUGroup1) = True Then
+            Case mCategoryBLUGroup1
+                If VerifyIncrement(mCategoryBLUGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLUGroup1) = True Then
                     mBLUGroup1(meritItem) += 1
                 End If
-            Case 65
-                If VerifyIncrement(65, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLUGroup2) = True Then
+            Case mCategoryBLUGroup2
+                If VerifyIncrement(mCategoryBLUGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLUGroup2) = True Then
                     mBLUGroup2(meritItem) += 1
                 End If
-            Case 36
-                If VerifyIncrement(36, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mCORGroup1) = True Then
+            Case mCategoryCORGroup1
+                If VerifyIncrement(mCategoryCORGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mCORGroup1) = True Then
                     mCORGroup1(meritItem) += 1
                 End If
-            Case 66
-                If VerifyIncrement(66, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mCORGroup2) = True Then
+            Case mCategoryCORGroup2
+                If VerifyIncrement(mCategoryCORGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mCORGroup2) = True Then
                     mCORGroup2(meritItem) += 1
                 End If
-            Case 37
-                If VerifyIncrement(37, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPUPGroup1) = True Then
+            Case mCategoryPUPGroup1
+                If VerifyIncrement(mCategoryPUPGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPUPGroup1) = True Then
                     mPUPGroup1(meritItem) += 1
                 End If
-            Case 67
-                If VerifyIncrement(67, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPUPGroup2) = True Then
+            Case mCategoryPUPGroup2
+                If VerifyIncrement(mCategoryPUPGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPUPGroup2) = True Then
                     mPUPGroup2(meritItem) += 1
                 End If
-            Case 38
-                If VerifyIncrement(38, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDNCGroup1) = True Then
+            Case mCategoryDNCGroup1
+                If VerifyIncrement(mCategoryDNCGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDNCGroup1) = True Then
                     mDNCGroup1(meritItem) += 1
                 End If
-            Case 68
-                If VerifyIncrement(68, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDNCGroup2) = True Then
+            Case mCategoryDNCGroup2
+                If VerifyIncrement(mCategoryDNCGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDNCGroup2) = True Then
                     mDNCGroup2(meritItem) += 1
                 End If
-            Case 39
-                If VerifyIncrement(39, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSCHGroup1) = True Then
+            Case mCategorySCHGroup1
+                If VerifyIncrement(mCategorySCHGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSCHGroup1) = True Then
                     mSCHGroup1(meritItem) += 1
                 End If
-            Case 69
-                If VerifyIncrement(69, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSCHGroup2) = True Then
+            Case mCategorySCHGroup2
+                If VerifyIncrement(mCategorySCHGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSCHGroup2) = True Then
                     mSCHGroup2(meritItem) += 1
                 End If
-            Case 40
-                If VerifyIncrement(40, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mGEOGroup1) = True Then
+            Case mCategoryGEOGroup1
+                If VerifyIncrement(mCategoryGEOGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mGEOGroup1) = True Then
                     mGEOGroup1(meritItem) += 1
                 End If
-            Case 70
-                If VerifyIncrement(70, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mGEOGroup2) = True Then
+            Case mCategoryGEOGroup2
+                If VerifyIncrement(mCategoryGEOGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mGEOGroup2) = True Then
                     mGEOGroup2(meritItem) += 1
                 End If
-            Case 41
-                If VerifyIncrement(41, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRUNGroup1) = True Then
+            Case mCategoryRUNGroup1
+                If VerifyIncrement(mCategoryRUNGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRUNGroup1) = True Then
                     mRUNGroup1(meritItem) += 1
                 End If
-            Case 71
-                If VerifyIncrement(71, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRUNGroup2) = True Then
+            Case mCategoryRUNGroup2
+                If VerifyIncrement(mCategoryRUNGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRUNGroup2) = True Then
                     mRUNGroup2(meritItem) += 1
                 End If
         End Select
@@ -762,203 +762,203 @@ Public Class Merits
     ''' </summary>
     Public Sub DecreaseMerits(ByVal categoryType As Integer, ByVal meritItem As Integer)
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 If mHPMP(meritItem) > 0 Then
                     mHPMP(meritItem) -= 1
                 End If
-            Case 2
+            Case mCategoryAttributes
                 If mAttributes(meritItem) > 0 Then
                     mAttributes(meritItem) -= 1
                 End If
-            Case 3
+            Case mCategoryCombatSkills
                 If mCombatSkills(meritItem) > 0 Then
                     mCombatSkills(meritItem) -= 1
                 End If
-            Case 4
+            Case mCategoryMagicSkills
                 If mMagicSkills(meritItem) > 0 Then
                     mMagicSkills(meritItem) -= 1
                 End If
-            Case 5
+            Case mCategoryOthers
                 If mOthers(meritItem) > 0 Then
                     mOthers(meritItem) -= 1
                 End If
-            Case 8
+            Case mCategoryWeaponSkills
                 If mWeaponSkills(meritItem) > 0 Then
                     mWeaponSkills(meritItem) -= 1
                 End If
-            Case 20
+            Case mCategoryWARGroup1
                 If mWARGroup1(meritItem) > 0 Then
                     mWARGroup1(meritItem) -= 1
                 End If
-            Case 50
+            Case mCategoryWARGroup2
                 If mWARGroup2(meritItem) > 0 Then
                     mWARGroup2(meritItem) -= 1
                 End If
-            Case 21
+            Case mCategoryMNKGroup1
                 If mMNKGroup1(meritItem) > 0 Then
                     mMNKGroup1(meritItem) -= 1
                 End If
-            Case 51
+            Case mCategoryMNKGroup2
                 If mMNKGroup2(meritItem) > 0 Then
                     mMNKGroup2(meritItem) -= 1
                 End If
-            Case 22
+            Case mCategoryWHMGroup1
                 If mWHMGroup1(meritItem) > 0 Then
                     mWHMGroup1(meritItem) -= 1
                 End If
-            Case 52
+            Case mCategoryWHMGroup2
                 If mWHMGroup2(meritItem) > 0 Then
                     mWHMGroup2(meritItem) -= 1
                 End If
-            Case 23
+            Case mCategoryBLMGroup1
                 If mBLMGroup1(meritItem) > 0 Then
                     mBLMGroup1(meritItem) -= 1
                 End If
-            Case 53
+            Case mCategoryBLMGroup2
                 If mBLMGroup2(meritItem) > 0 Then
                     mBLMGroup2(meritItem) -= 1
                 End If
-            Case 24
+            Case mCategoryRDMGroup1
                 If mRDMGroup1(meritItem) > 0 Then
                     mRDMGroup1(meritItem) -= 1
                 End If
-            Case 54
+            Case mCategoryRDMGroup2
                 If mRDMGroup2(meritItem) > 0 Then
                     mRDMGroup2(meritItem) -= 1
                 End If
-            Case 25
+            Case mCategoryTHFGroup1
                 If mTHFGroup1(meritItem) > 0 Then
                     mTHFGroup1(meritItem) -= 1
                 End If
-            Case 55
+            Case mCategoryTHFGroup2
                 If mTHFGroup2(meritItem) > 0 Then
                     mTHFGroup2(meritItem) -= 1
                 End If
-            Case 26
+            Case mCategoryPLDGroup1
                 If mPLDGroup1(meritItem) > 0 Then
                     mPLDGroup1(meritItem) -= 1
                 End If
-            Case 56
+            Case mCategoryPLDGroup2
                 If mPLDGroup2(meritItem) > 0 Then
                     mPLDGroup2(meritItem) -= 1
                 End If
-            Case 27
+            Case mCategoryDRKGroup1
                 If mDRKGroup1(meritItem) > 0 Then
                     mDRKGroup1(meritItem) -= 1
                 End If
-            Case 57
+            Case mCategoryDRKGroup2
                 If mDRKGroup2(meritItem) > 0 Then
                     mDRKGroup2(meritItem) -= 1
                 End If
-            Case 28
+            Case mCategoryBSTGroup1
                 If mBSTGroup1(meritItem) > 0 Then
                     mBSTGroup1(meritItem) -= 1
                 End If
-            Case 58
+            Case mCategoryBSTGroup2
                 If mBSTGroup2(meritItem) > 0 Then
                     mBSTGroup2(meritItem) -= 1
                 End If
-            Case 29
+            Case mCategoryBRDGroup1
                 If mBRDGroup1(meritItem) > 0 Then
                     mBRDGroup1(meritItem) -= 1
                 End If
-            Case 59
+            Case mCategoryBRDGroup2
                 If mBRDGroup2(meritItem) > 0 Then
                     mBRDGroup2(meritItem) -= 1
                 End If
-            Case 30
+            Case mCategoryRNGGroup1
                 If mRNGGroup1(meritItem) > 0 Then
                     mRNGGroup1(meritItem) -= 1
                 End If
-            Case 60
+            Case mCategoryRNGGroup2
                 If mRNGGroup2(meritItem) > 0 Then
                     mRNGGroup2(meritItem) -= 1
                 End If
-            Case 31
+            Case mCategorySAMGroup1
                 If mSAMGroup1(meritItem) > 0 Then
                     mSAMGroup1(meritItem) -= 1
                 End If
-            Case 61
+            Case mCategorySAMGroup2
                 If mSAMGroup2(meritItem) > 0 Then
                     mSAMGroup2(meritItem) -= 1
                 End If
-            Case 32
+            Case mCategoryNINGroup1
                 If mNINGroup1(meritItem) > 0 Then
                     mNINGroup1(meritItem) -= 1
                 End If
-            Case 62
+            Case mCategoryNINGroup2
                 If mNINGroup2(meritItem) > 0 Then
                     mNINGroup2(meritItem) -= 1
                 End If
-            Case 33
+            Case mCategoryDRGGroup1
                 If mDRGGroup1(meritItem) > 0 Then
                     mDRGGroup1(meritItem) -= 1
                 End If
-            Case 63
+            Case mCategoryDRGGroup2
                 If mDRGGroup2(meritItem) > 0 Then
                     mDRGGroup2(meritItem) -= 1
                 End If
-            Case 34
+            Case mCategorySMNGroup1
                 If mSMNGroup1(meritItem) > 0 Then
                     mSMNGroup1(meritItem) -= 1
                 End If
-            Case 64
+            Case mCategorySMNGroup2
                 If mSMNGroup2(meritItem) > 0 Then
                     mSMNGroup2(meritItem) -= 1
                 End If
-            Case 35
+            Case mCategoryBLUGroup1
                 If mBLUGroup1(meritItem) > 0 Then
                     mBLUGroup1(meritItem) -= 1
                 End If
-            Case 65
+            Case mCategoryBLUGroup2
                 If mBLUGroup2(meritItem) > 0 Then
                     mBLUGroup2(meritItem) -= 1
                 End If
-            Case 36
+            Case mCategoryCORGroup1
                 If mCORGroup1(meritItem) > 0 Then
                     mCORGroup1(meritItem) -= 1
                 End If
-            Case 66
+            Case mCategoryCORGroup2
                 If mCORGroup2(meritItem) > 0 Then
                     mCORGroup2(meritItem) -= 1
                 End If
-            Case 37
+            Case mCategoryPUPGroup1
                 If mPUPGroup1(meritItem) > 0 Then
                     mPUPGroup1(meritItem) -= 1
                 End If
-            Case 67
+            Case mCategoryPUPGroup2
                 If mPUPGroup2(meritItem) > 0 Then
                     mPUPGroup2(meritItem) -= 1
                 End If
-            Case 38
+            Case mCategoryDNCGroup1
                 If mDNCGroup1(meritItem) > 0 Then
                     mDNCGroup1(meritItem) -= 1
                 End If
-            Case 68
+            Case mCategoryDNCGroup2
                 If mDNCGroup2(meritItem) > 0 Then
                     mDNCGroup2(meritItem) -= 1
                 End If
-            Case 39
+            Case mCategorySCHGroup1
                 If mSCHGroup1(meritItem) > 0 Then
                     mSCHGroup1(meritItem) -= 1
                 End If
-            Case 69
+            Case mCategorySCHGroup2
                 If mSCHGroup2(meritItem) > 0 Then
                     mSCHGroup2(meritItem) -= 1
                 End If
-            Case 40
+            Case mCategoryGEOGroup1
                 If mGEOGroup1(meritItem) > 0 Then
                     mGEOGroup1(meritItem) -= 1
                 End If
-            Case 70
+            Case mCategoryGEOGroup2
                 If mGEOGroup2(meritItem) > 0 Then
                     mGEOGroup2(meritItem) -= 1
                 End If
-            Case 41
+            Case mCategoryRUNGroup1
                 If mRUNGroup1(meritItem) > 0 Then
                     mRUNGroup1(meritItem) -= 1
                 End If
-            Case 71
+            Case mCategoryRUNGroup2
                 If mRUNGroup2(meritItem) > 0 Then
                     mRUNGroup2(meritItem) -= 1
                 End If
@@ -989,105 +989,105 @@ Public Class Merits
     Public Function ReturnMerits(ByVal categoryType As Integer, ByVal meritItem As Integer) As Integer
         Dim returnValue As Integer
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 returnValue = mHPMP(meritItem)
-            Case 2
+            Case mCategoryAttributes
                 returnValue = mAttributes(meritItem)
-            Case 3
+            Case mCategoryCombatSkills
                 returnValue = mCombatSkills(meritItem)
-            Case 4
+            Case mCategoryMagicSkills
                 returnValue = mMagicSkills(meritItem)
-            Case 5
+            Case mCategoryOthers
                 returnValue = mOthers(meritItem)
-            Case 8
+            Case mCategoryWeaponSkills
                 returnValue = mWeaponSkills(meritItem)
-            Case 20
+            Case mCategoryWARGroup1
                 returnValue = mWARGroup1(meritItem)
-            Case 50
+            Case mCategoryWARGroup2
                 returnValue = mWARGroup2(meritItem)
-            Case 21
+            Case mCategoryMNKGroup1
                 returnValue = mMNKGroup1(meritItem)
-            Case 51
+            Case mCategoryMNKGroup2
                 returnValue = mMNKGroup2(meritItem)
-            Case 22
+            Case mCategoryWHMGroup1
                 returnValue = mWHMGroup1(meritItem)
-            Case 52
+            Case mCategoryWHMGroup2
                 returnValue = mWHMGroup2(meritItem)
-            Case 23
+            Case mCategoryBLMGroup1
                 returnValue = mBLMGroup1(meritItem)
-            Case 53
+            Case mCategoryBLMGroup2
                 returnValue = mBLMGroup2(meritItem)
-            Case 24
+            Case mCategoryRDMGroup1
                 returnValue = mRDMGroup1(meritItem)
-            Case 54
+            Case mCategoryRDMGroup2
                 returnValue = mRDMGroup2(meritItem)
-            Case 25
+            Case mCategoryTHFGroup1
                 returnValue = mTHFGroup1(meritItem)
-            Case 55
+            Case mCategoryTHFGroup2
                 returnValue = mTHFGroup2(meritItem)
-            Case 26
+            Case mCategoryPLDGroup1
                 returnValue = mPLDGroup1(meritItem)
-            Case 56
+            Case mCategoryPLDGroup2
                 returnValue = mPLDGroup2(meritItem)
-            Case 27
+            Case mCategoryDRKGroup1
                 returnValue = mDRKGroup1(meritItem)
-            Case 57
+            Case mCategoryDRKGroup2
                 returnValue = mDRKGroup2(meritItem)
-            Case 28
+            Case mCategoryBSTGroup1
                 returnValue = mBSTGroup1(meritItem)
-            Case 58
+            Case mCategoryBSTGroup2
                 returnValue = mBSTGroup2(meritItem)
-            Case 29
+            Case mCategoryBRDGroup1
                 returnValue = mBRDGroup1(meritItem)
-            Case 59
+            Case mCategoryBRDGroup2
                 returnValue = mBRDGroup2(meritItem)
-            Case 30
+            Case mCategoryRNGGroup1
                 returnValue = mRNGGroup1(meritItem)
-            Case 60
+            Case mCategoryRNGGroup2
                 returnValue = mRNGGroup2(meritItem)
-            Case 31
+            Case mCategorySAMGroup1
                 returnValue = mSAMGroup1(meritItem)
-            Case 61
+            Case mCategorySAMGroup2
                 returnValue = mSAMGroup2(meritItem)
-            Case 32
+            Case mCategoryNINGroup1
                 returnValue = mNINGroup1(meritItem)
-            Case 62
+            Case mCategoryNINGroup2
                 returnValue = mNINGroup2(meritItem)
-            Case 33
+            Case mCategoryDRGGroup1
                 returnValue = mDRGGroup1(meritItem)
-            Case 63
+            Case mCategoryDRGGroup2
                 returnValue = mDRGGroup2(meritItem)
-            Case 34
+            Case mCategorySMNGroup1
                 returnValue = mSMNGroup1(meritItem)
-            Case 64
+            Case mCategorySMNGroup2
                 returnValue = mSMNGroup2(meritItem)
-            Case 35
+            Case mCategoryBLUGroup1
                 returnValue = mBLUGroup1(meritItem)
-            Case 65
+            Case mCategoryBLUGroup2
                 returnValue = mBLUGroup2(meritItem)
-            Case 36
+            Case mCategoryCORGroup1
                 returnValue = mCORGroup1(meritItem)
-            Case 66
+            Case mCategoryCORGroup2
                 returnValue = mCORGroup2(meritItem)
-            Case 37
+            Case mCategoryPUPGroup1
                 returnValue = mPUPGroup1(meritItem)
-            Case 67
+            Case mCategoryPUPGroup2
                 returnValue = mPUPGroup2(meritItem)
-            Case 38
+            Case mCategoryDNCGroup1
                 returnValue = mDNCGroup1(meritItem)
-            Case 68
+            Case mCategoryDNCGroup2
                 returnValue = mDNCGroup2(meritItem)
-            Case 39
+            Case mCategorySCHGroup1
                 returnValue = mSCHGroup1(meritItem)
-            Case 69
+            Case mCategorySCHGroup2
                 returnValue = mSCHGroup2(meritItem)
-            Case 40
+            Case mCategoryGEOGroup1
                 returnValue = mGEOGroup1(meritItem)
-            Case 70
+            Case mCategoryGEOGroup2
                 returnValue = mGEOGroup2(meritItem)
-            Case 41
+            Case mCategoryRUNGroup1
                 returnValue = mRUNGroup1(meritItem)
-            Case 71
+            Case mCategoryRUNGroup2
                 returnValue = mRUNGroup2(meritItem)
             Case Else
                 returnValue = 0
@@ -1102,105 +1102,105 @@ Public Class Merits
     Public Function ReturnMeritsName(ByVal categoryType As Integer, ByVal meritItem As Integer) As String
         Dim returnValue As String
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 returnValue = mHPMPName(meritItem)
-            Case 2
+            Case mCategoryAttributes
                 returnValue = mAttributesName(meritItem)
-            Case 3
+            Case mCategoryCombatSkills
                 returnValue = mCombatSkillsName(meritItem)
-            Case 4
+            Case mCategoryMagicSkills
                 returnValue = mMagicSkillsName(meritItem)
-            Case 5
+            Case mCategoryOthers
                 returnValue = mOthersName(meritItem)
-            Case 8
+            Case mCategoryWeaponSkills
                 returnValue = mWeaponSkillsName(meritItem)
-            Case 20
+            Case mCategoryWARGroup1
                 returnValue = mWARGroup1Name(meritItem)
-            Case 50
+            Case mCategoryWARGroup2
                 returnValue = mWARGroup2Name(meritItem)
-            Case 21
+            Case mCategoryMNKGroup1
                 returnValue = mMNKGroup1Name(meritItem)
-            Case 51
+            Case mCategoryMNKGroup2
                 returnValue = mMNKGroup2Name(meritItem)
-            Case 22
+            Case mCategoryWHMGroup1
                 returnValue = mWHMGroup1Name(meritItem)
-            Case 52
+            Case mCategoryWHMGroup2
                 returnValue = mWHMGroup2Name(meritItem)
-            Case 23
+            Case mCategoryBLMGroup1
                 returnValue = mBLMGroup1Name(meritItem)
-            Case 53
+            Case mCategoryBLMGroup2
                 returnValue = mBLMGroup2Name(meritItem)
-            Case 24
+            Case mCategoryRDMGroup1
                 returnValue = mRDMGroup1Name(meritItem)
-            Case 54
+            Case mCategoryRDMGroup2
                 returnValue = mRDMGroup2Name(meritItem)
-            Case 25
+            Case mCategoryTHFGroup1
                 returnValue = mTHFGroup1Name(meritItem)
-            Case 55
+            Case mCategoryTHFGroup2
                 returnValue = mTHFGroup2Name(meritItem)
-            Case 26
+            Case mCategoryPLDGroup1
                 returnValue = mPLDGroup1Name(meritItem)
-            Case 56
+            Case mCategoryPLDGroup2
                 returnValue = mPLDGroup2Name(meritItem)
-            Case 27
+            Case mCategoryDRKGroup1
                 returnValue = mDRKGroup1Name(meritItem)
-            Case 57
+            Case mCategoryDRKGroup2
                 returnValue = mDRKGroup2Name(meritItem)
-            Case 28
+            Case mCategoryBSTGroup1
                 returnValue = mBSTGroup1Name(meritItem)
-            Case 58
+            Case mCategoryBSTGroup2
                 returnValue = mBSTGroup2Name(meritItem)
-            Case 29
+            Case mCategoryBRDGroup1
                 returnValue = mBRDGroup1Name(meritItem)
-            Case 59
+            Case mCategoryBRDGroup2
                 returnValue = mBRDGroup2Name(meritItem)
-            Case 30
+            Case mCategoryRNGGroup1
                 returnValue = mRNGGroup1Name(meritItem)
-            Case 60
+            Case mCategoryRNGGroup2
                 returnValue = mRNGGroup2Name(meritItem)
-            Case 31
+            Case mCategorySAMGroup1
                 returnValue = mSAMGroup1Name(meritItem)
-            Case 61
+            Case mCategorySAMGroup2
                 returnValue = mSAMGroup2Name(meritItem)
-            Case 32
+            Case mCategoryNINGroup1
                 returnValue = mNINGroup1Name(meritItem)
-            Case 62
+            Case mCategoryNINGroup2
                 returnValue = mNINGroup2Name(meritItem)
-            Case 33
+            Case mCategoryDRGGroup1
                 returnValue = mDRGGroup1Name(meritItem)
-            Case 63
+            Case mCategoryDRGGroup2
                 returnValue = mDRGGroup2Name(meritItem)
-            Case 34
+            Case mCategorySMNGroup1
                 returnValue = mSMNGroup1Name(meritItem)
-            Case 64
+            Case mCategorySMNGroup2
                 returnValue = mSMNGroup2Name(meritItem)
-            Case 35
+            Case mCategoryBLUGroup1
                 returnValue = mBLUGroup1Name(meritItem)
-            Case 65
+            Case mCategoryBLUGroup2
                 returnValue = mBLUGroup2Name(meritItem)
-            Case 36
+            Case mCategoryCORGroup1
                 returnValue = mCORGroup1Name(meritItem)
-            Case 66
+            Case mCategoryCORGroup2
                 returnValue = mCORGroup2Name(meritItem)
-            Case 37
+            Case mCategoryPUPGroup1
                 returnValue = mPUPGroup1Name(meritItem)
-            Case 67
+            Case mCategoryPUPGroup2
                 returnValue = mPUPGroup2Name(meritItem)
-            Case 38
+            Case mCategoryDNCGroup1
                 returnValue = mDNCGroup1Name(meritItem)
-            Case 68
+            Case mCategoryDNCGroup2
                 returnValue = mDNCGroup2Name(meritItem)
-            Case 39
+            Case mCategorySCHGroup1
                 returnValue = mSCHGroup1Name(meritItem)
-            Case 69
+            Case mCategorySCHGroup2
                 returnValue = mSCHGroup2Name(meritItem)
-            Case 40
+            Case mCategoryGEOGroup1
                 returnValue = mGEOGroup1Name(meritItem)
-            Case 70
+            Case mCategoryGEOGroup2
                 returnValue = mGEOGroup2Name(meritItem)
-            Case 41
+            Case mCategoryRUNGroup1
                 returnValue = mRUNGroup1Name(meritItem)
-            Case 71
+            Case mCategoryRUNGroup2
                 returnValue = mRUNGroup2Name(meritItem)
             Case Else
                 returnValue = "Invalid Category"
@@ -1215,105 +1215,105 @@ Public Class Merits
     Public Function ReturnCategoryTotal(ByVal categoryType As Integer) As Integer
         Dim categoryTotal As Integer = 0
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 categoryTotal = AddCategoryMerits(mHPMP)
-            Case 2
+            Case mCategoryAttributes
                 categoryTotal = AddCategoryMerits(mAttributes)
-            Case 3
+            Case mCategoryCombatSkills
                 categoryTotal = AddCategoryMerits(mCombatSkills)
-            Case 4
+            Case mCategoryMagicSkills
                 categoryTotal = AddCategoryMerits(mMagicSkills)
-            Case 5
+            Case mCategoryOthers
                 categoryTotal = AddCategoryMerits(mOthers)
-            Case 8
+            Case mCategoryWeaponSkills
                 categoryTotal = AddCategoryMerits(mWeaponSkills)
-            Case 20
+            Case mCategoryWARGroup1
                 categoryTotal = AddCategoryMerits(mWARGroup1)
-            Case 50
+            Case mCategoryWARGroup2
                 categoryTotal = AddCategoryMerits(mWARGroup2)
-            Case 21
+            Case mCategoryMNKGroup1
                 categoryTotal = AddCategoryMerits(mMNKGroup1)
-            Case 51
+            Case mCategoryMNKGroup2
                 categoryTotal = AddCategoryMerits(mMNKGroup2)
-            Case 22
+            Case mCategoryWHMGroup1
                 categoryTotal = AddCategoryMerits(mWHMGroup1)
-            Case 52
+            Case mCategoryWHMGroup2
                 categoryTotal = AddCategoryMerits(mWHMGroup2)
-            Case 23
+            Case mCategoryBLMGroup1
                 categoryTotal = AddCategoryMerits(mBLMGroup1)
-            Case 53
+            Case mCategoryBLMGroup2
                 categoryTotal = AddCategoryMerits(mBLMGroup2)
-            Case 24
+            Case mCategoryRDMGroup1
                 categoryTotal = AddCategoryMerits(mRDMGroup1)
-            Case 54
+            Case mCategoryRDMGroup2
                 categoryTotal = AddCategoryMerits(mRDMGroup2)
-            Case 25
+            Case mCategoryTHFGroup1
                 categoryTotal = AddCategoryMerits(mTHFGroup1)
-            Case 55
+            Case mCategoryTHFGroup2
                 categoryTotal = AddCategoryMerits(mTHFGroup2)
-            Case 26
+            Case mCategoryPLDGroup1
                 categoryTotal = AddCategoryMerits(mPLDGroup1)
-            Case 56
+            Case mCategoryPLDGroup2
                 categoryTotal = AddCategoryMerits(mPLDGroup2)
-            Case 27
+            Case mCategoryDRKGroup1
                 categoryTotal = AddCategoryMerits(mDRKGroup1)
-            Case 57
+            Case mCategoryDRKGroup2
                 categoryTotal = AddCategoryMerits(mDRKGroup2)
-            Case 28
+            Case mCategoryBSTGroup1
                 categoryTotal = AddCategoryMerits(mBSTGroup1)
-            Case 58
+            Case mCategoryBSTGroup2
                 categoryTotal = AddCategoryMerits(mBSTGroup2)
-            Case 29
+            Case mCategoryBRDGroup1
                 categoryTotal = AddCategoryMerits(mBRDGroup1)
-            Case 59
+            Case mCategoryBRDGroup2
                 categoryTotal = AddCategoryMerits(mBRDGroup2)
-            Case 30
+            Case mCategoryRNGGroup1
                 categoryTotal = AddCategoryMerits(mRNGGroup1)
-            Case 60
+            Case mCategoryRNGGroup2
                 categoryTotal = AddCategoryMerits(mRNGGroup2)
-            Case 31
+            Case mCategorySAMGroup1
                 categoryTotal = AddCategoryMerits(mSAMGroup1)
-            Case 61
+            Case mCategorySAMGroup2
                 categoryTotal = AddCategoryMerits(mSAMGroup2)
-            Case 32
+            Case mCategoryNINGroup1
                 categoryTotal = AddCategoryMerits(mNINGroup1)
-            Case 62
+            Case mCategoryNINGroup2
                 categoryTotal = AddCategoryMerits(mNINGroup2)
-            Case 33
+            Case mCategoryDRGGroup1
                 categoryTotal = AddCategoryMerits(mDRGGroup1)
-            Case 63
+            Case mCategoryDRGGroup2
                 categoryTotal = AddCategoryMerits(mDRGGroup2)
-            Case 34
+            Case mCategorySMNGroup1
                 categoryTotal = AddCategoryMerits(mSMNGroup1)
-            Case 64
+            Case mCategorySMNGroup2
                 categoryTotal = AddCategoryMerits(mSMNGroup2)
-            Case 35
+            Case mCategoryBLUGroup1
                 categoryTotal = AddCategoryMerits(mBLUGroup1)
-            Case 65
+            Case mCategoryBLUGroup2
                 categoryTotal = AddCategoryMerits(mBLUGroup2)
-            Case 36
+            Case mCategoryCORGroup1
                 categoryTotal = AddCategoryMerits(mCORGroup1)
-            Case 66
+            Case mCategoryCORGroup2
                 categoryTotal = AddCategoryMerits(mCORGroup2)
-            Case 37
+            Case mCategoryPUPGroup1
                 categoryTotal = AddCategoryMerits(mPUPGroup1)
-            Case 67
+            Case mCategoryPUPGroup2
                 categoryTotal = AddCategoryMerits(mPUPGroup2)
-            Case 38
+            Case mCategoryDNCGroup1
                 categoryTotal = AddCategoryMerits(mDNCGroup1)
-            Case 68
+            Case mCategoryDNCGroup2
                 categoryTotal = AddCategoryMerits(mDNCGroup2)
-            Case 39
+            Case mCategorySCHGroup1
                 categoryTotal = AddCategoryMerits(mSCHGroup1)
-            Case 69
+            Case mCategorySCHGroup2
                 categoryTotal = AddCategoryMerits(mSCHGroup2)
-            Case 40
+            Case mCategoryGEOGroup1
                 categoryTotal = AddCategoryMerits(mGEOGroup1)
-            Case 70
+            Case mCategoryGEOGroup2
                 categoryTotal = AddCategoryMerits(mGEOGroup2)
-            Case 41
+            Case mCategoryRUNGroup1
                 categoryTotal = AddCategoryMerits(mRUNGroup1)
-            Case 71
+            Case mCategoryRUNGroup2
                 categoryTotal = AddCategoryMerits(mRUNGroup2)
         End Select
         ' The category is not validated, so the caller can only read 0 as either an empty category
@@ -1324,27 +1324,27 @@ Public Class Merits
     Public Function ReturnCategoryMax(ByVal categoryType As Integer) As Integer
         Dim categoryMax As Integer = 0
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 categoryMax = mHPMPMax
             ' 80 is not a category code anywhere else in this class. It returns the item cap of
             ' Maximum Merit Points, not a category total.
-            Case 80
+            Case mCategoryMaximumMeritPoints
                 categoryMax = mMaxMeritsItemMax
-            Case 2
+            Case mCategoryAttributes
                 categoryMax = mAttributesMax
-            Case 3
+            Case mCategoryCombatSkills
                 categoryMax = mCombatSkillsMax
-            Case 4
+            Case mCategoryMagicSkills
                 categoryMax = mMagicSkillsMax
-            Case 5
+            Case mCategoryOthers
                 categoryMax = mOthersMax
-            Case 8
+            Case mCategoryWeaponSkills
                 categoryMax = mWeaponSkillsMax
             ' The job codes 20 to 41 are the 22 group 1 arrays, and 50 to 71 are the matching
             ' group 2 arrays. Each group 2 code is its group 1 code plus 30.
-            Case 20 To 41
+            Case mCategoryWARGroup1 To mCategoryRUNGroup1
                 categoryMax = mJobSpecificGroup1Max
-            Case 50 To 71
+            Case mCategoryWARGroup2 To mCategoryRUNGroup2
                 categoryMax = mJobSpecificGroup2Max
         End Select
         ' An unknown code returns 0 rather than raising an error.
@@ -1379,7 +1379,7 @@ Public Class Merits
         'this value to determine the maximum merit level you can achieve.
         Dim categoryCost As Integer = 0
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 ' Max HP (0) and Max MP (1) share the HPMP cost table. Each level is summed from
                 ' index 0, so Max HP at 3 costs 0+1+2+3 = 6 points.
                 For i As Integer = 0 To 1
@@ -1392,105 +1392,105 @@ Public Class Merits
                 For j As Integer = 0 To mHPMP(2)
                     categoryCost += mMaximumMeritPointsMeritsCost(j)
                 Next
-            Case 2
+            Case mCategoryAttributes
                 ' Every non-HPMP category goes through AddCategoryMeritsCost with its own cost
                 ' table. Jobs share mJobSpecificGroup1MeritsCost and mJobSpecificGroup2MeritsCost.
                 categoryCost = AddCategoryMeritsCost(mAttributes, mAttributesMeritsCost)
-            Case 3
+            Case mCategoryCombatSkills
                 categoryCost = AddCategoryMeritsCost(mCombatSkills, mCombatSkillsMeritsCost)
-            Case 4
+            Case mCategoryMagicSkills
                 categoryCost = AddCategoryMeritsCost(mMagicSkills, mMagicSkillsMeritsCost)
-            Case 5
+            Case mCategoryOthers
                 categoryCost = AddCategoryMeritsCost(mOthers, mOthersMeritsCost)
-            Case 8
+            Case mCategoryWeaponSkills
                 categoryCost = AddCategoryMeritsCost(mWeaponSkills, mWeaponSkillsMeritsCost)
-            Case 20
+            Case mCategoryWARGroup1
                 categoryCost = AddCategoryMeritsCost(mWARGroup1, mJobSpecificGroup1MeritsCost)
-            Case 50
+            Case mCategoryWARGroup2
                 categoryCost = AddCategoryMeritsCost(mWARGroup2, mJobSpecificGroup2MeritsCost)
-            Case 21
+            Case mCategoryMNKGroup1
                 categoryCost = AddCategoryMeritsCost(mMNKGroup1, mJobSpecificGroup1MeritsCost)
-            Case 51
+            Case mCategoryMNKGroup2
                 categoryCost = AddCategoryMeritsCost(mMNKGroup2, mJobSpecificGroup2MeritsCost)
-            Case 22
+            Case mCategoryWHMGroup1
                 categoryCost = AddCategoryMeritsCost(mWHMGroup1, mJobSpecificGroup1MeritsCost)
-            Case 52
+            Case mCategoryWHMGroup2
                 categoryCost = AddCategoryMeritsCost(mWHMGroup2, mJobSpecificGroup2MeritsCost)
-            Case 23
+            Case mCategoryBLMGroup1
                 categoryCost = AddCategoryMeritsCost(mBLMGroup1, mJobSpecificGroup1MeritsCost)
-            Case 53
+            Case mCategoryBLMGroup2
                 categoryCost = AddCategoryMeritsCost(mBLMGroup2, mJobSpecificGroup2MeritsCost)
-            Case 24
+            Case mCategoryRDMGroup1
                 categoryCost = AddCategoryMeritsCost(mRDMGroup1, mJobSpecificGroup1MeritsCost)
-            Case 54
+            Case mCategoryRDMGroup2
                 categoryCost = AddCategoryMeritsCost(mRDMGroup2, mJobSpecificGroup2MeritsCost)
-            Case 25
+            Case mCategoryTHFGroup1
                 categoryCost = AddCategoryMeritsCost(mTHFGroup1, mJobSpecificGroup1MeritsCost)
-            Case 55
+            Case mCategoryTHFGroup2
                 categoryCost = AddCategoryMeritsCost(mTHFGroup2, mJobSpecificGroup2MeritsCost)
-            Case 26
+            Case mCategoryPLDGroup1
                 categoryCost = AddCategoryMeritsCost(mPLDGroup1, mJobSpecificGroup1MeritsCost)
-            Case 56
+            Case mCategoryPLDGroup2
                 categoryCost = AddCategoryMeritsCost(mPLDGroup2, mJobSpecificGroup2MeritsCost)
-            Case 27
+            Case mCategoryDRKGroup1
                 categoryCost = AddCategoryMeritsCost(mDRKGroup1, mJobSpecificGroup1MeritsCost)
-            Case 57
+            Case mCategoryDRKGroup2
                 categoryCost = AddCategoryMeritsCost(mDRKGroup2, mJobSpecificGroup2MeritsCost)
-            Case 28
+            Case mCategoryBSTGroup1
                 categoryCost = AddCategoryMeritsCost(mBSTGroup1, mJobSpecificGroup1MeritsCost)
-            Case 58
+            Case mCategoryBSTGroup2
                 categoryCost = AddCategoryMeritsCost(mBSTGroup2, mJobSpecificGroup2MeritsCost)
-            Case 29
+            Case mCategoryBRDGroup1
                 categoryCost = AddCategoryMeritsCost(mBRDGroup1, mJobSpecificGroup1MeritsCost)
-            Case 59
+            Case mCategoryBRDGroup2
                 categoryCost = AddCategoryMeritsCost(mBRDGroup2, mJobSpecificGroup2MeritsCost)
-            Case 30
+            Case mCategoryRNGGroup1
                 categoryCost = AddCategoryMeritsCost(mRNGGroup1, mJobSpecificGroup1MeritsCost)
-            Case 60
+            Case mCategoryRNGGroup2
                 categoryCost = AddCategoryMeritsCost(mRNGGroup2, mJobSpecificGroup2MeritsCost)
-            Case 31
+            Case mCategorySAMGroup1
                 categoryCost = AddCategoryMeritsCost(mSAMGroup1, mJobSpecificGroup1MeritsCost)
-            Case 61
+            Case mCategorySAMGroup2
                 categoryCost = AddCategoryMeritsCost(mSAMGroup2, mJobSpecificGroup2MeritsCost)
-            Case 32
+            Case mCategoryNINGroup1
                 categoryCost = AddCategoryMeritsCost(mNINGroup1, mJobSpecificGroup1MeritsCost)
-            Case 62
+            Case mCategoryNINGroup2
                 categoryCost = AddCategoryMeritsCost(mNINGroup2, mJobSpecificGroup2MeritsCost)
-            Case 33
+            Case mCategoryDRGGroup1
                 categoryCost = AddCategoryMeritsCost(mDRGGroup1, mJobSpecificGroup1MeritsCost)
-            Case 63
+            Case mCategoryDRGGroup2
                 categoryCost = AddCategoryMeritsCost(mDRGGroup2, mJobSpecificGroup2MeritsCost)
-            Case 34
+            Case mCategorySMNGroup1
                 categoryCost = AddCategoryMeritsCost(mSMNGroup1, mJobSpecificGroup1MeritsCost)
-            Case 64
+            Case mCategorySMNGroup2
                 categoryCost = AddCategoryMeritsCost(mSMNGroup2, mJobSpecificGroup2MeritsCost)
-            Case 35
+            Case mCategoryBLUGroup1
                 categoryCost = AddCategoryMeritsCost(mBLUGroup1, mJobSpecificGroup1MeritsCost)
-            Case 65
+            Case mCategoryBLUGroup2
                 categoryCost = AddCategoryMeritsCost(mBLUGroup2, mJobSpecificGroup2MeritsCost)
-            Case 36
+            Case mCategoryCORGroup1
                 categoryCost = AddCategoryMeritsCost(mCORGroup1, mJobSpecificGroup1MeritsCost)
-            Case 66
+            Case mCategoryCORGroup2
                 categoryCost = AddCategoryMeritsCost(mCORGroup2, mJobSpecificGroup2MeritsCost)
-            Case 37
+            Case mCategoryPUPGroup1
                 categoryCost = AddCategoryMeritsCost(mPUPGroup1, mJobSpecificGroup1MeritsCost)
-            Case 67
+            Case mCategoryPUPGroup2
                 categoryCost = AddCategoryMeritsCost(mPUPGroup2, mJobSpecificGroup2MeritsCost)
-            Case 38
+            Case mCategoryDNCGroup1
                 categoryCost = AddCategoryMeritsCost(mDNCGroup1, mJobSpecificGroup1MeritsCost)
-            Case 68
+            Case mCategoryDNCGroup2
                 categoryCost = AddCategoryMeritsCost(mDNCGroup2, mJobSpecificGroup2MeritsCost)
-            Case 39
+            Case mCategorySCHGroup1
                 categoryCost = AddCategoryMeritsCost(mSCHGroup1, mJobSpecificGroup1MeritsCost)
-            Case 69
+            Case mCategorySCHGroup2
                 categoryCost = AddCategoryMeritsCost(mSCHGroup2, mJobSpecificGroup2MeritsCost)
-            Case 40
+            Case mCategoryGEOGroup1
                 categoryCost = AddCategoryMeritsCost(mGEOGroup1, mJobSpecificGroup1MeritsCost)
-            Case 70
+            Case mCategoryGEOGroup2
                 categoryCost = AddCategoryMeritsCost(mGEOGroup2, mJobSpecificGroup2MeritsCost)
-            Case 41
+            Case mCategoryRUNGroup1
                 categoryCost = AddCategoryMeritsCost(mRUNGroup1, mJobSpecificGroup1MeritsCost)
-            Case 71
+            Case mCategoryRUNGroup2
                 categoryCost = AddCategoryMeritsCost(mRUNGroup2, mJobSpecificGroup2MeritsCost)
         End Select
         Return categoryCost
@@ -1521,36 +1521,36 @@ Public Class Merits
     ''' </summary>
     Public Function ReturnTotalMeritsCost() As Integer
         Dim totalMerits As Integer = 0
-        totalMerits += ReturnCategoryMeritsCost(1)
-        totalMerits += ReturnCategoryMeritsCost(2)
-        totalMerits += ReturnCategoryMeritsCost(3)
-        totalMerits += ReturnCategoryMeritsCost(4)
-        totalMerits += ReturnCategoryMeritsCost(5)
-        totalMerits += ReturnCategoryMeritsCost(8)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryHPMP)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryAttributes)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryCombatSkills)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryMagicSkills)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryOthers)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryWeaponSkills)
         ' Group 1 and group 2 for the same job are added on one line. Each job contributes both
         ' groups whichever job is actually in use.
-        totalMerits += ReturnCategoryMeritsCost(20) + ReturnCategoryMeritsCost(50) 'Job specific groups are grouped together so they are always
-        totalMerits += ReturnCategoryMeritsCost(21) + ReturnCategoryMeritsCost(51) 'combined together. I know it would be just easier to add 6-19 etc
-        totalMerits += ReturnCategoryMeritsCost(22) + ReturnCategoryMeritsCost(52) 'But this is cleaner code and provides easier ability to adjust
-        totalMerits += ReturnCategoryMeritsCost(23) + ReturnCategoryMeritsCost(53) 'When different versions of FFXI come about. JP version
-        totalMerits += ReturnCategoryMeritsCost(24) + ReturnCategoryMeritsCost(54) 'With new merits do not need to adjust all code, just one place.
-        totalMerits += ReturnCategoryMeritsCost(25) + ReturnCategoryMeritsCost(55)
-        totalMerits += ReturnCategoryMeritsCost(26) + ReturnCategoryMeritsCost(56)
-        totalMerits += ReturnCategoryMeritsCost(27) + ReturnCategoryMeritsCost(57)
-        totalMerits += ReturnCategoryMeritsCost(28) + ReturnCategoryMeritsCost(58)
-        totalMerits += ReturnCategoryMeritsCost(29) + ReturnCategoryMeritsCost(59)
-        totalMerits += ReturnCategoryMeritsCost(30) + ReturnCategoryMeritsCost(60)
-        totalMerits += ReturnCategoryMeritsCost(31) + ReturnCategoryMeritsCost(61)
-        totalMerits += ReturnCategoryMeritsCost(32) + ReturnCategoryMeritsCost(62)
-        totalMerits += ReturnCategoryMeritsCost(33) + ReturnCategoryMeritsCost(63)
-        totalMerits += ReturnCategoryMeritsCost(34) + ReturnCategoryMeritsCost(64)
-        totalMerits += ReturnCategoryMeritsCost(35) + ReturnCategoryMeritsCost(65)
-        totalMerits += ReturnCategoryMeritsCost(36) + ReturnCategoryMeritsCost(66)
-        totalMerits += ReturnCategoryMeritsCost(37) + ReturnCategoryMeritsCost(67)
-        totalMerits += ReturnCategoryMeritsCost(38) + ReturnCategoryMeritsCost(68)
-        totalMerits += ReturnCategoryMeritsCost(39) + ReturnCategoryMeritsCost(69)
-        totalMerits += ReturnCategoryMeritsCost(40) + ReturnCategoryMeritsCost(70)
-        totalMerits += ReturnCategoryMeritsCost(41) + ReturnCategoryMeritsCost(71)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryWARGroup1) + ReturnCategoryMeritsCost(mCategoryWARGroup2) 'Job specific groups are grouped together so they are always
+        totalMerits += ReturnCategoryMeritsCost(mCategoryMNKGroup1) + ReturnCategoryMeritsCost(mCategoryMNKGroup2) 'combined together. I know it would be just easier to add 6-19 etc
+        totalMerits += ReturnCategoryMeritsCost(mCategoryWHMGroup1) + ReturnCategoryMeritsCost(mCategoryWHMGroup2) 'But this is cleaner code and provides easier ability to adjust
+        totalMerits += ReturnCategoryMeritsCost(mCategoryBLMGroup1) + ReturnCategoryMeritsCost(mCategoryBLMGroup2) 'When different versions of FFXI come about. JP version
+        totalMerits += ReturnCategoryMeritsCost(mCategoryRDMGroup1) + ReturnCategoryMeritsCost(mCategoryRDMGroup2) 'With new merits do not need to adjust all code, just one place.
+        totalMerits += ReturnCategoryMeritsCost(mCategoryTHFGroup1) + ReturnCategoryMeritsCost(mCategoryTHFGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryPLDGroup1) + ReturnCategoryMeritsCost(mCategoryPLDGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryDRKGroup1) + ReturnCategoryMeritsCost(mCategoryDRKGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryBSTGroup1) + ReturnCategoryMeritsCost(mCategoryBSTGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryBRDGroup1) + ReturnCategoryMeritsCost(mCategoryBRDGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryRNGGroup1) + ReturnCategoryMeritsCost(mCategoryRNGGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategorySAMGroup1) + ReturnCategoryMeritsCost(mCategorySAMGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryNINGroup1) + ReturnCategoryMeritsCost(mCategoryNINGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryDRGGroup1) + ReturnCategoryMeritsCost(mCategoryDRGGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategorySMNGroup1) + ReturnCategoryMeritsCost(mCategorySMNGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryBLUGroup1) + ReturnCategoryMeritsCost(mCategoryBLUGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryCORGroup1) + ReturnCategoryMeritsCost(mCategoryCORGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryPUPGroup1) + ReturnCategoryMeritsCost(mCategoryPUPGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryDNCGroup1) + ReturnCategoryMeritsCost(mCategoryDNCGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategorySCHGroup1) + ReturnCategoryMeritsCost(mCategorySCHGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryGEOGroup1) + ReturnCategoryMeritsCost(mCategoryGEOGroup2)
+        totalMerits += ReturnCategoryMeritsCost(mCategoryRUNGroup1) + ReturnCategoryMeritsCost(mCategoryRUNGroup2)
         Return totalMerits
     End Function
 
@@ -1562,210 +1562,210 @@ Public Class Merits
     Public Sub ChangeMerits(ByVal categoryType As Integer, ByVal meritItem As Integer, ByVal newValue As Integer)
         Dim incrementAmount As Integer = newValue - ReturnMerits(categoryType, meritItem)
         Select Case categoryType
-            Case 1
+            Case mCategoryHPMP
                 If meritItem = 2 Then
-                    If VerifyIncrement(1, meritItem, mMaxMeritsItemMax, mHPMPMax, mHPMP, incrementAmount) = True Then
+                    If VerifyIncrement(mCategoryHPMP, meritItem, mMaxMeritsItemMax, mHPMPMax, mHPMP, incrementAmount) = True Then
                         mHPMP(meritItem) = newValue
                     End If
                 Else
-                    If VerifyIncrement(1, meritItem, mHPMPItemMax, mHPMPMax, mHPMP, incrementAmount) = True Then
+                    If VerifyIncrement(mCategoryHPMP, meritItem, mHPMPItemMax, mHPMPMax, mHPMP, incrementAmount) = True Then
                         mHPMP(meritItem) = newValue
                     End If
                 End If
-            Case 2
-                If VerifyIncrement(2, meritItem, mAttributesItemMax, mAttributesMax, mAttributes, incrementAmount) = True Then
+            Case mCategoryAttributes
+                If VerifyIncrement(mCategoryAttributes, meritItem, mAttributesItemMax, mAttributesMax, mAttributes, incrementAmount) = True Then
                     mAttributes(meritItem) = newValue
                 End If
-            Case 3
-                If VerifyIncrement(3, meritItem, mCombatSkillsItemMax, mCombatSkillsMax, mCombatSkills, incrementAmount) = True Then
+            Case mCategoryCombatSkills
+                If VerifyIncrement(mCategoryCombatSkills, meritItem, mCombatSkillsItemMax, mCombatSkillsMax, mCombatSkills, incrementAmount) = True Then
                     mCombatSkills(meritItem) = newValue
                 End If
-            Case 4
-                If VerifyIncrement(4, meritItem, mMagicSkillsItemMax, mMagicSkillsMax, mMagicSkills, incrementAmount) = True Then
+            Case mCategoryMagicSkills
+                If VerifyIncrement(mCategoryMagicSkills, meritItem, mMagicSkillsItemMax, mMagicSkillsMax, mMagicSkills, incrementAmount) = True Then
                     mMagicSkills(meritItem) = newValue
                 End If
-            Case 5
-                If VerifyIncrement(5, meritItem, mOthersItemMax, mOthersMax, mOthers, incrementAmount) = True Then
+            Case mCategoryOthers
+                If VerifyIncrement(mCategoryOthers, meritItem, mOthersItemMax, mOthersMax, mOthers, incrementAmount) = True Then
                     mOthers(meritItem) = newValue
                 End If
-            Case 8
-                If VerifyIncrement(8, meritItem, mWeaponSkillsItemMax, mWeaponSkillsMax, mWeaponSkills, incrementAmount) = True Then
+            Case mCategoryWeaponSkills
+                If VerifyIncrement(mCategoryWeaponSkills, meritItem, mWeaponSkillsItemMax, mWeaponSkillsMax, mWeaponSkills, incrementAmount) = True Then
                     mWeaponSkills(meritItem) = newValue
                 End If
-            Case 20
-                If VerifyIncrement(20, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWARGroup1, incrementAmount) = True Then
+            Case mCategoryWARGroup1
+                If VerifyIncrement(mCategoryWARGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWARGroup1, incrementAmount) = True Then
                     mWARGroup1(meritItem) = newValue
                 End If
-            Case 50
-                If VerifyIncrement(50, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWARGroup2, incrementAmount) = True Then
+            Case mCategoryWARGroup2
+                If VerifyIncrement(mCategoryWARGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWARGroup2, incrementAmount) = True Then
                     mWARGroup2(meritItem) = newValue
                 End If
-            Case 21
-                If VerifyIncrement(21, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mMNKGroup1, incrementAmount) = True Then
+            Case mCategoryMNKGroup1
+                If VerifyIncrement(mCategoryMNKGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mMNKGroup1, incrementAmount) = True Then
                     mMNKGroup1(meritItem) = newValue
                 End If
-            Case 51
-                If VerifyIncrement(51, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mMNKGroup2, incrementAmount) = True Then
+            Case mCategoryMNKGroup2
+                If VerifyIncrement(mCategoryMNKGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mMNKGroup2, incrementAmount) = True Then
                     mMNKGroup2(meritItem) = newValue
                 End If
-            Case 22
-                If VerifyIncrement(22, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWHMGroup1, incrementAmount) = True Then
+            Case mCategoryWHMGroup1
+                If VerifyIncrement(mCategoryWHMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mWHMGroup1, incrementAmount) = True Then
                     mWHMGroup1(meritItem) = newValue
                 End If
-            Case 52
-                If VerifyIncrement(52, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWHMGroup2, incrementAmount) = True Then
+            Case mCategoryWHMGroup2
+                If VerifyIncrement(mCategoryWHMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mWHMGroup2, incrementAmount) = True Then
                     mWHMGroup2(meritItem) = newValue
                 End If
-            Case 23
-                If VerifyIncrement(23, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLMGroup1, incrementAmount) = True Then
+            Case mCategoryBLMGroup1
+                If VerifyIncrement(mCategoryBLMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLMGroup1, incrementAmount) = True Then
                     mBLMGroup1(meritItem) = newValue
                 End If
-            Case 53
-                If VerifyIncrement(53, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLMGroup2, incrementAmount) = True Then
+            Case mCategoryBLMGroup2
+                If VerifyIncrement(mCategoryBLMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLMGroup2, incrementAmount) = True Then
                     mBLMGroup2(meritItem) = newValue
                 End If
-            Case 24
-                If VerifyIncrement(24, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRDMGroup1, incrementAmount) = True Then
+            Case mCategoryRDMGroup1
+                If VerifyIncrement(mCategoryRDMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRDMGroup1, incrementAmount) = True Then
                     mRDMGroup1(meritItem) = newValue
                 End If
-            Case 54
-                If VerifyIncrement(54, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRDMGroup2, incrementAmount) = True Then
+            Case mCategoryRDMGroup2
+                If VerifyIncrement(mCategoryRDMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRDMGroup2, incrementAmount) = True Then
                     mRDMGroup2(meritItem) = newValue
                 End If
-            Case 25
-                If VerifyIncrement(25, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mTHFGroup1, incrementAmount) = True Then
+            Case mCategoryTHFGroup1
+                If VerifyIncrement(mCategoryTHFGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mTHFGroup1, incrementAmount) = True Then
                     mTHFGroup1(meritItem) = newValue
                 End If
-            Case 55
-                If VerifyIncrement(55, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mTHFGroup2, incrementAmount) = True Then
+            Case mCategoryTHFGroup2
+                If VerifyIncrement(mCategoryTHFGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mTHFGroup2, incrementAmount) = True Then
                     mTHFGroup2(meritItem) = newValue
                 End If
-            Case 26
-                If VerifyIncrement(26, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPLDGroup1, incrementAmount) = True Then
+            Case mCategoryPLDGroup1
+                If VerifyIncrement(mCategoryPLDGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPLDGroup1, incrementAmount) = True Then
                     mPLDGroup1(meritItem) = newValue
                 End If
-            Case 56
-                If VerifyIncrement(56, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPLDGroup2, incrementAmount) = True Then
+            Case mCategoryPLDGroup2
+                If VerifyIncrement(mCategoryPLDGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPLDGroup2, incrementAmount) = True Then
                     mPLDGroup2(meritItem) = newValue
                 End If
-            Case 27
-                If VerifyIncrement(27, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRKGroup1, incrementAmount) = True Then
+            Case mCategoryDRKGroup1
+                If VerifyIncrement(mCategoryDRKGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRKGroup1, incrementAmount) = True Then
                     mDRKGroup1(meritItem) = newValue
                 End If
-            Case 57
-                If VerifyIncrement(57, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRKGroup2, incrementAmount) = True Then
+            Case mCategoryDRKGroup2
+                If VerifyIncrement(mCategoryDRKGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRKGroup2, incrementAmount) = True Then
                     mDRKGroup2(meritItem) = newValue
                 End If
-            Case 28
-                If VerifyIncrement(28, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBSTGroup1, incrementAmount) = True Then
+            Case mCategoryBSTGroup1
+                If VerifyIncrement(mCategoryBSTGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBSTGroup1, incrementAmount) = True Then
                     mBSTGroup1(meritItem) = newValue
                 End If
-            Case 58
-                If VerifyIncrement(58, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBSTGroup2, incrementAmount) = True Then
+            Case mCategoryBSTGroup2
+                If VerifyIncrement(mCategoryBSTGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBSTGroup2, incrementAmount) = True Then
                     mBSTGroup2(meritItem) = newValue
                 End If
-            Case 29
-                If VerifyIncrement(29, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBRDGroup1, incrementAmount) = True Then
+            Case mCategoryBRDGroup1
+                If VerifyIncrement(mCategoryBRDGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBRDGroup1, incrementAmount) = True Then
                     mBRDGroup1(meritItem) = newValue
                 End If
-            Case 59
-                If VerifyIncrement(59, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBRDGroup2, incrementAmount) = True Then
+            Case mCategoryBRDGroup2
+                If VerifyIncrement(mCategoryBRDGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBRDGroup2, incrementAmount) = True Then
                     mBRDGroup2(meritItem) = newValue
                 End If
-            Case 30
-                If VerifyIncrement(30, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRNGGroup1, incrementAmount) = True Then
+            Case mCategoryRNGGroup1
+                If VerifyIncrement(mCategoryRNGGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRNGGroup1, incrementAmount) = True Then
                     mRNGGroup1(meritItem) = newValue
                 End If
-            Case 60
-                If VerifyIncrement(60, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRNGGroup2, incrementAmount) = True Then
+            Case mCategoryRNGGroup2
+                If VerifyIncrement(mCategoryRNGGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRNGGroup2, incrementAmount) = True Then
                     mRNGGroup2(meritItem) = newValue
                 End If
-            Case 31
-                If VerifyIncrement(31, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSAMGroup1, incrementAmount) = True Then
+            Case mCategorySAMGroup1
+                If VerifyIncrement(mCategorySAMGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSAMGroup1, incrementAmount) = True Then
                     mSAMGroup1(meritItem) = newValue
                 End If
-            Case 61
-                If VerifyIncrement(61, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSAMGroup2, incrementAmount) = True Then
+            Case mCategorySAMGroup2
+                If VerifyIncrement(mCategorySAMGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSAMGroup2, incrementAmount) = True Then
                     mSAMGroup2(meritItem) = newValue
                 End If
-            Case 32
-                If VerifyIncrement(32, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mNINGroup1, incrementAmount) = True Then
+            Case mCategoryNINGroup1
+                If VerifyIncrement(mCategoryNINGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mNINGroup1, incrementAmount) = True Then
                     mNINGroup1(meritItem) = newValue
                 End If
-            Case 62
-                If VerifyIncrement(62, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mNINGroup2, incrementAmount) = True Then
+            Case mCategoryNINGroup2
+                If VerifyIncrement(mCategoryNINGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mNINGroup2, incrementAmount) = True Then
                     mNINGroup2(meritItem) = newValue
                 End If
-            Case 33
-                If VerifyIncrement(33, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRGGroup1, incrementAmount) = True Then
+            Case mCategoryDRGGroup1
+                If VerifyIncrement(mCategoryDRGGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDRGGroup1, incrementAmount) = True Then
                     mDRGGroup1(meritItem) = newValue
                 End If
-            Case 63
-                If VerifyIncrement(63, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRGGroup2, incrementAmount) = True Then
+            Case mCategoryDRGGroup2
+                If VerifyIncrement(mCategoryDRGGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDRGGroup2, incrementAmount) = True Then
                     mDRGGroup2(meritItem) = newValue
                 End If
-            Case 34
-                If VerifyIncrement(34, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSMNGroup1, incrementAmount) = True Then
+            Case mCategorySMNGroup1
+                If VerifyIncrement(mCategorySMNGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSMNGroup1, incrementAmount) = True Then
                     mSMNGroup1(meritItem) = newValue
                 End If
-            Case 64
-                If VerifyIncrement(64, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSMNGroup2, incrementAmount) = True Then
+            Case mCategorySMNGroup2
+                If VerifyIncrement(mCategorySMNGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSMNGroup2, incrementAmount) = True Then
                     mSMNGroup2(meritItem) = newValue
                 End If
-            Case 35
-                If VerifyIncrement(35, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLUGroup1, incrementAmount) = True Then
+            Case mCategoryBLUGroup1
+                If VerifyIncrement(mCategoryBLUGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mBLUGroup1, incrementAmount) = True Then
                     mBLUGroup1(meritItem) = newValue
                 End If
-            Case 65
-                If VerifyIncrement(65, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLUGroup2, incrementAmount) = True Then
+            Case mCategoryBLUGroup2
+                If VerifyIncrement(mCategoryBLUGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mBLUGroup2, incrementAmount) = True Then
                     mBLUGroup2(meritItem) = newValue
                 End If
-            Case 36
-                If VerifyIncrement(36, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mCORGroup1, incrementAmount) = True Then
+            Case mCategoryCORGroup1
+                If VerifyIncrement(mCategoryCORGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mCORGroup1, incrementAmount) = True Then
                     mCORGroup1(meritItem) = newValue
                 End If
-            Case 66
-                If VerifyIncrement(66, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mCORGroup2, incrementAmount) = True Then
+            Case mCategoryCORGroup2
+                If VerifyIncrement(mCategoryCORGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mCORGroup2, incrementAmount) = True Then
                     mCORGroup2(meritItem) = newValue
                 End If
-            Case 37
-                If VerifyIncrement(37, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPUPGroup1, incrementAmount) = True Then
+            Case mCategoryPUPGroup1
+                If VerifyIncrement(mCategoryPUPGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mPUPGroup1, incrementAmount) = True Then
                     mPUPGroup1(meritItem) = newValue
                 End If
-            Case 67
-                If VerifyIncrement(67, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPUPGroup2, incrementAmount) = True Then
+            Case mCategoryPUPGroup2
+                If VerifyIncrement(mCategoryPUPGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mPUPGroup2, incrementAmount) = True Then
                     mPUPGroup2(meritItem) = newValue
                 End If
-            Case 38
-                If VerifyIncrement(38, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDNCGroup1, incrementAmount) = True Then
+            Case mCategoryDNCGroup1
+                If VerifyIncrement(mCategoryDNCGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mDNCGroup1, incrementAmount) = True Then
                     mDNCGroup1(meritItem) = newValue
                 End If
-            Case 68
-                If VerifyIncrement(68, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDNCGroup2, incrementAmount) = True Then
+            Case mCategoryDNCGroup2
+                If VerifyIncrement(mCategoryDNCGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mDNCGroup2, incrementAmount) = True Then
                     mDNCGroup2(meritItem) = newValue
                 End If
-            Case 39
-                If VerifyIncrement(39, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSCHGroup1, incrementAmount) = True Then
+            Case mCategorySCHGroup1
+                If VerifyIncrement(mCategorySCHGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mSCHGroup1, incrementAmount) = True Then
                     mSCHGroup1(meritItem) = newValue
                 End If
-            Case 69
-                If VerifyIncrement(69, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSCHGroup2, incrementAmount) = True Then
+            Case mCategorySCHGroup2
+                If VerifyIncrement(mCategorySCHGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mSCHGroup2, incrementAmount) = True Then
                     mSCHGroup2(meritItem) = newValue
                 End If
-            Case 40
-                If VerifyIncrement(40, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mGEOGroup1, incrementAmount) = True Then
+            Case mCategoryGEOGroup1
+                If VerifyIncrement(mCategoryGEOGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mGEOGroup1, incrementAmount) = True Then
                     mGEOGroup1(meritItem) = newValue
                 End If
-            Case 70
-                If VerifyIncrement(70, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mGEOGroup2, incrementAmount) = True Then
+            Case mCategoryGEOGroup2
+                If VerifyIncrement(mCategoryGEOGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mGEOGroup2, incrementAmount) = True Then
                     mGEOGroup2(meritItem) = newValue
                 End If
-            Case 41
-                If VerifyIncrement(41, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRUNGroup1, incrementAmount) = True Then
+            Case mCategoryRUNGroup1
+                If VerifyIncrement(mCategoryRUNGroup1, meritItem, mJobSpecificGroup1ItemMax, mJobSpecificGroup1Max, mRUNGroup1, incrementAmount) = True Then
                     mRUNGroup1(meritItem) = newValue
                 End If
-            Case 71
-                If VerifyIncrement(71, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRUNGroup2, incrementAmount) = True Then
+            Case mCategoryRUNGroup2
+                If VerifyIncrement(mCategoryRUNGroup2, meritItem, mJobSpecificGroup2ItemMax, mJobSpecificGroup2Max, mRUNGroup2, incrementAmount) = True Then
                     mRUNGroup2(meritItem) = newValue
                 End If
         End Select
