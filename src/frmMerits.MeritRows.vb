@@ -62,7 +62,7 @@ Partial Public Class frmMerits
         ' counts per category are 3, 7, 19, 14, 5 and 14. Labels above a category's count are not
         ' touched here and keep their earlier text.
         Select Case ffcExperience.MeritsCurrentCategory
-            Case 1
+            Case mCategoryHPMP
                 If refreshNames Then
                     lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(1, 0)
                     lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(1, 1)
@@ -71,7 +71,7 @@ Partial Public Class frmMerits
                 lblMeritsGeneralValue1.Text = PlayerMerits.ReturnMerits(1, 0)
                 lblMeritsGeneralValue2.Text = PlayerMerits.ReturnMerits(1, 1)
                 lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(1, 2)
-            Case 2
+            Case mCategoryAttributes
                 If refreshNames Then
                     lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(2, 0)
                     lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(2, 1)
@@ -88,7 +88,7 @@ Partial Public Class frmMerits
                 lblMeritsGeneralValue5.Text = PlayerMerits.ReturnMerits(2, 4)
                 lblMeritsGeneralValue6.Text = PlayerMerits.ReturnMerits(2, 5)
                 lblMeritsGeneralValue7.Text = PlayerMerits.ReturnMerits(2, 6)
-            Case 3
+            Case mCategoryCombatSkills
                 If refreshNames Then
                     lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(3, 0)
                     lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(3, 1)
@@ -129,7 +129,7 @@ Partial Public Class frmMerits
                 lblMeritsGeneralValue17.Text = PlayerMerits.ReturnMerits(3, 16)
                 lblMeritsGeneralValue18.Text = PlayerMerits.ReturnMerits(3, 17)
                 lblMeritsGeneralValue19.Text = PlayerMerits.ReturnMerits(3, 18)
-            Case 4
+            Case mCategoryMagicSkills
                 If refreshNames Then
                     lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(4, 0)
                     lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(4, 1)
@@ -160,7 +160,7 @@ Partial Public Class frmMerits
                 lblMeritsGeneralValue12.Text = PlayerMerits.ReturnMerits(4, 11)
                 lblMeritsGeneralValue13.Text = PlayerMerits.ReturnMerits(4, 12)
                 lblMeritsGeneralValue14.Text = PlayerMerits.ReturnMerits(4, 13)
-            Case 5
+            Case mCategoryOthers
                 If refreshNames Then
                     lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(5, 0)
                     lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(5, 1)
@@ -173,7 +173,7 @@ Partial Public Class frmMerits
                 lblMeritsGeneralValue3.Text = PlayerMerits.ReturnMerits(5, 2)
                 lblMeritsGeneralValue4.Text = PlayerMerits.ReturnMerits(5, 3)
                 lblMeritsGeneralValue5.Text = PlayerMerits.ReturnMerits(5, 4)
-            Case 8
+            Case mCategoryWeaponSkills
                 If refreshNames Then
                     lblMeritsGeneral1.Text = PlayerMerits.ReturnMeritsName(8, 0)
                     lblMeritsGeneral2.Text = PlayerMerits.ReturnMeritsName(8, 1)
@@ -335,49 +335,49 @@ Partial Public Class frmMerits
             Case 0
                 ' The last two numbers per job must stay in step with the ShowJobMerits call for
                 ' that job in SwitchJobMerits.
-                UpdateJobDisplay(20, 50, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryWARGroup1, mCategoryWARGroup2, 5, 4, refreshNames)
             Case 1
-                UpdateJobDisplay(21, 51, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryMNKGroup1, mCategoryMNKGroup2, 5, 4, refreshNames)
             Case 2
-                UpdateJobDisplay(22, 52, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryWHMGroup1, mCategoryWHMGroup2, 5, 4, refreshNames)
             Case 3
-                UpdateJobDisplay(23, 53, 7, 6, refreshNames)
+                UpdateJobDisplay(mCategoryBLMGroup1, mCategoryBLMGroup2, 7, 6, refreshNames)
             Case 4
-                UpdateJobDisplay(24, 54, 7, 6, refreshNames)
+                UpdateJobDisplay(mCategoryRDMGroup1, mCategoryRDMGroup2, 7, 6, refreshNames)
             Case 5
-                UpdateJobDisplay(25, 55, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryTHFGroup1, mCategoryTHFGroup2, 5, 4, refreshNames)
             Case 6
-                UpdateJobDisplay(26, 56, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryPLDGroup1, mCategoryPLDGroup2, 5, 4, refreshNames)
             Case 7
-                UpdateJobDisplay(27, 57, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryDRKGroup1, mCategoryDRKGroup2, 5, 4, refreshNames)
             Case 8
-                UpdateJobDisplay(28, 58, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryBSTGroup1, mCategoryBSTGroup2, 5, 4, refreshNames)
             Case 9
-                UpdateJobDisplay(29, 59, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryBRDGroup1, mCategoryBRDGroup2, 5, 4, refreshNames)
             Case 10
-                UpdateJobDisplay(30, 60, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryRNGGroup1, mCategoryRNGGroup2, 5, 4, refreshNames)
             Case 11
-                UpdateJobDisplay(31, 61, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategorySAMGroup1, mCategorySAMGroup2, 5, 4, refreshNames)
             Case 12
-                UpdateJobDisplay(32, 62, 7, 8, refreshNames)
+                UpdateJobDisplay(mCategoryNINGroup1, mCategoryNINGroup2, 7, 8, refreshNames)
             Case 13
-                UpdateJobDisplay(33, 63, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryDRGGroup1, mCategoryDRGGroup2, 5, 4, refreshNames)
             Case 14
-                UpdateJobDisplay(34, 64, 5, 6, refreshNames)
+                UpdateJobDisplay(mCategorySMNGroup1, mCategorySMNGroup2, 5, 6, refreshNames)
             Case 15
-                UpdateJobDisplay(35, 65, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryBLUGroup1, mCategoryBLUGroup2, 5, 4, refreshNames)
             Case 16
-                UpdateJobDisplay(36, 66, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryCORGroup1, mCategoryCORGroup2, 5, 4, refreshNames)
             Case 17
-                UpdateJobDisplay(37, 67, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryPUPGroup1, mCategoryPUPGroup2, 5, 4, refreshNames)
             Case 18
-                UpdateJobDisplay(38, 68, 4, 4, refreshNames)
+                UpdateJobDisplay(mCategoryDNCGroup1, mCategoryDNCGroup2, 4, 4, refreshNames)
             Case 19
-                UpdateJobDisplay(39, 69, 4, 6, refreshNames)
+                UpdateJobDisplay(mCategorySCHGroup1, mCategorySCHGroup2, 4, 6, refreshNames)
             Case 20
-                UpdateJobDisplay(40, 70, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryGEOGroup1, mCategoryGEOGroup2, 5, 4, refreshNames)
             Case 21
-                UpdateJobDisplay(41, 71, 5, 4, refreshNames)
+                UpdateJobDisplay(mCategoryRUNGroup1, mCategoryRUNGroup2, 5, 4, refreshNames)
         End Select
         ' Runs after the job rows are updated, so the totals reflect the values just loaded.
         UpdateMeritsTotal()
