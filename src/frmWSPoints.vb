@@ -124,11 +124,7 @@ Public Class frmWSPoints
             Else
                 MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
             End If
-            Catch ex As InvalidCastException
-                MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
-            Catch ex As OverflowException
-                MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
-            Catch ex As ArgumentOutOfRangeException
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is ArgumentOutOfRangeException
                 MsgBox("This is not a proper FFXI Calculator Latent Effect file!", MsgBoxStyle.Critical, "FFXI Calculator")
             Finally
                 srLEOpenFile.Close()
