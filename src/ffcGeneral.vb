@@ -282,8 +282,8 @@ Module ffcGeneral
 
     ''' <summary>
     ''' byteArray must hold a whole GZip stream. The target file is created, replacing any existing
-    ''' file, before decompression starts, so a failure leaves it empty or partial; exceptions are
-    ''' swallowed and the caller gets no signal.
+    ''' file, before decompression starts; when unpacking fails it is deleted again, so the caller
+    ''' finds no file to install.
     ''' </summary>
     Friend Sub DecompressUpdate(ByVal byteArray() As Byte, ByVal fileLocation As String)
 
@@ -296,6 +296,10 @@ Module ffcGeneral
                 End Using
             End Using
         Catch e As Exception
+            Try
+                System.IO.File.Delete(fileLocation)
+            Catch ex As Exception
+            End Try
         End Try
 
     End Sub
