@@ -98,8 +98,6 @@ Public Class frmUpdate
         Dim lHistoryFile As String = Application.StartupPath & "\history.dat"
         Dim strLine As String = ""
         Dim versionSite As String = ""
-        Dim versionCheck As String = ""
-        Dim versionCurrent As String = ""
 
         ' Delete old file.
         If File.Exists(sLocalFile) Then
@@ -139,9 +137,7 @@ Public Class frmUpdate
                     If strLine.StartsWith("ffcver") Then
                         versionSite = strLine.Replace("ffcver", "")
                         lblUpdateVersionSite.Text = versionSite
-                        versionCheck = versionSite.Replace(".", "")
-                        versionCurrent = lblUpdateVersionCurrent.Text.Replace(".", "")
-                        If Val(versionCheck) > Val(versionCurrent) Then
+                        If New Version(versionSite) > New Version(lblUpdateVersionCurrent.Text) Then
                             lblUpdateNewVersion.Text = "New version available!"
                             butUpdateDownloadInstall.Enabled = True
                         Else
@@ -197,9 +193,7 @@ Public Class frmUpdate
 
         Dim ver5 As String = ffcGeneral.FFCUpdateServer & "/rtm/ver5.dat"
         Dim history5 As String = ffcGeneral.FFCUpdateServer & "/rtm/history5.dat"
-        Dim versionCheck As String = ""
         Dim versionSite As String = ""
-        Dim versionCurrent As String = ""
 
         Dim objResponseVer As HttpWebResponse
         Dim objResponseHistory As HttpWebResponse
@@ -315,9 +309,7 @@ Public Class frmUpdate
             If spltVer(1).StartsWith("ffcver") Then
                 versionSite = spltVer(1).Replace("ffcver", "")
                 lblUpdateVersionSite.Text = versionSite
-                versionCheck = versionSite.Replace(".", "")
-                versionCurrent = lblUpdateVersionCurrent.Text.Replace(".", "")
-                If Val(versionCheck) > Val(versionCurrent) Then
+                If New Version(versionSite) > New Version(lblUpdateVersionCurrent.Text) Then
                     lblUpdateNewVersion.Text = "New version available!"
                     butUpdateDownloadInstall.Enabled = True
                 Else
