@@ -129,11 +129,10 @@ Partial Public Class frmWoW
     End Sub
 
     Private Sub CalculateResolutionDifference()
-        ' Convert.ToInt32 throws FormatException on blank or non-numeric text, unlike Val
-        ' elsewhere in this form.
-        Dim ResolutionStart As Int32 : ResolutionStart = Convert.ToInt32(txtResolutionStart.Text)
-        Dim ResolutionEnd As Int32 : ResolutionEnd = Convert.ToInt32(txtResolutionEnd.Text)
-        Dim ResolutionOther As Int32 : ResolutionOther = Convert.ToInt32(txtResolutionOther.Text)
+        ' Val, as elsewhere in this form, reads a blank or non-numeric box as 0.
+        Dim ResolutionStart As Int32 : ResolutionStart = CInt(Val(txtResolutionStart.Text))
+        Dim ResolutionEnd As Int32 : ResolutionEnd = CInt(Val(txtResolutionEnd.Text))
+        Dim ResolutionOther As Int32 : ResolutionOther = CInt(Val(txtResolutionOther.Text))
         Dim ResolutionRatio As Double : ResolutionRatio = 0
         Dim ResolutionCalc As Double : ResolutionCalc = 0
         Dim sResolution As String : sResolution = ""
