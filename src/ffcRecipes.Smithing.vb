@@ -1122,7 +1122,7 @@ Partial Module ffcRecipes
         SmithingRecipes(x, 0) = "Darksteel Ingot"
         ' Three Iron Ore plus one Darksteel Ore.
         SmithingRecipes(x, 1) = "Fire,Iron Ore x3,Darksteel Ore"
-        SmithingRecipes(x, 2) = "HQ: Tabar +1"
+        SmithingRecipes(x, 2) = "None"
         SmithingRecipes(x, 3) = "52"
         x += 1
 
