@@ -577,10 +577,10 @@ Partial Public Class SkillchainCalculator
     Private WeaknessDark As Boolean = False
     Private WeaknessLight As Boolean = False
     ''' <summary>
-    ''' Starts as an empty array, not Nothing. DetermineWeakness replaces it whenever any
+    ''' Starts as Nothing, no weakness filter. DetermineWeakness replaces it whenever any
     ''' weakness setting changes.
     ''' </summary>
-    Private WeaknessElement() As Integer = {}
+    Private WeaknessElement() As Integer
 
     ''' <summary>
     ''' Indexed by chain level minus one. Levels 1 to 3 are shown by default and level 4 is not.
@@ -689,8 +689,7 @@ Partial Public Class SkillchainCalculator
     Private Function VerifyInputElement(ByRef skillchainElement As SkillchainElement) As Boolean
         ' SCLevel counts from 1, so level 1 reads SCLevels(0). A level of 0 or above 4 throws.
         If SCLevels(skillchainElement.SCLevel - 1) Then
-            ' Nothing means no weakness filter. An empty array, which is how WeaknessElement
-            ' starts out, matches no element. Otherwise the made chain passes when any of its
+            ' Nothing means no weakness filter. Otherwise the made chain passes when any of its
             ' SCWeakness codes is among the selected codes.
             If WeaknessElement Is Nothing OrElse skillchainElement.SCWeakness.Intersect(WeaknessElement).Any Then
                 Return True
