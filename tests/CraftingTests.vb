@@ -44,6 +44,12 @@ Public Class CraftingTests
         Assert.DoesNotContain("(Sub)", Results)
         Crafting.cmbCraftingSearch.SelectedIndex = 1
         Assert.Contains("Alchemy 1 (Sub)", Results)
+
+        ' The ore recipe for Darksteel Ingot gives no high-quality item.
+        Crafting.cmbCraftingSearch.SelectedIndex = 0
+        Crafting.txtSearchString.Text = "Darksteel Ingot"
+        Assert.Contains("Iron Ore x3", Results)
+        Assert.DoesNotContain("Tabar", Results)
     End Sub
 
     <Fact>

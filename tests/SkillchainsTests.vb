@@ -90,6 +90,12 @@ Public Class SkillchainsTests
         Screen.chkLevel2.Checked = True
         Screen.chkWeaknessLight.Checked = True
         Assert.Equal("Fusion (Fire, Light) - Level 2" & vbLf & vbLf & "    Burning Blade > Flat Blade" & vbLf & vbLf, Result())
+
+        ' A calculator whose weakness settings are never set filters by none.
+        Dim calculator As New SkillchainCalculator With {.SCStepsSetting = {True, True, True, True, True}}
+        Dim chains As New SkillchainCalculatorResult
+        calculator.ReturnSkillchains({{"Sword", "Fast Blade,Burning Blade,"}, {"Sword", "Burning Blade,Flat Blade,"}}, chains)
+        Assert.Contains("Fusion (Fire, Light) - Level 2", chains.ToString())
     End Sub
 
     <Fact>

@@ -97,6 +97,11 @@ Public Class UpdateTests
         Assert.Equal("New version available!", Dialog.lblUpdateNewVersion.Text)
         Assert.True(Dialog.butUpdateDownloadInstall.Enabled)
         Assert.Equal("9.99: everything new", Dialog.txtUpdateHistory.Text)
+
+        ' The next major version written with fewer digits is newer too.
+        Serve("ver5.dat", "FFCVersion/ffcver" & (GetType(frmFFXI).Assembly.GetName().Version.Major + 1) & ".0")
+        Dialog.butUpdateCheck.PerformClick()
+        Assert.Equal("New version available!", Dialog.lblUpdateNewVersion.Text)
     End Sub
 
     <Fact>
@@ -126,6 +131,14 @@ Public Class UpdateTests
 
         Assert.Equal(newVersion, File.ReadAllBytes(Installed))
         Assert.False(Main.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadThatIsNotGzipLeavesNoNewVersionToInstall()
+        Dim newFile As String = Path.Combine(Application.StartupPath, "ffcnew.exe")
+        StartWith(False, False)
+        ffcGeneral.DecompressUpdate(Text.Encoding.ASCII.GetBytes("<html>Not Found</html>"), newFile)
+        Assert.False(File.Exists(newFile))
     End Sub
 
     <Fact>

@@ -164,6 +164,11 @@ Public Class WoWToolsTests
         WoW.butResolution.PerformClick()
         Assert.Equal("360: 0.5(640)", WoW.txtResolutionTable.Lines.First())
         Assert.Equal("720: 1(1280)", WoW.txtResolutionTable.Lines.Last(Function(l) l <> ""))
+
+        ' A blank box counts from 0.
+        WoW.txtResolutionStart.Text = ""
+        WoW.butResolution.PerformClick()
+        Assert.Equal("0: 0(0)", WoW.txtResolutionTable.Lines.First())
     End Sub
 
     <Fact>
