@@ -28,7 +28,7 @@ Public Class UpdateTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Server.Stop()
         Dialog?.Dispose()
-        Main.Dispose()
+        Main?.Dispose()
         ffcGeneral.FFCCheckAtStartup = False
         ffcGeneral.FFCUpdateAtStartup = False
         ffcGeneral.FFCUpdateServer = ProgramServer
@@ -136,7 +136,6 @@ Public Class UpdateTests
     <Fact>
     Public Sub DownloadThatIsNotGzipLeavesNoNewVersionToInstall()
         Dim newFile As String = Path.Combine(Application.StartupPath, "ffcnew.exe")
-        StartWith(False, False)
         ffcGeneral.DecompressUpdate(Text.Encoding.ASCII.GetBytes("<html>Not Found</html>"), newFile)
         Assert.False(File.Exists(newFile))
     End Sub
